@@ -1,0 +1,75 @@
+Namespace elmeria
+Partial Class Setting
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btncancel As EnhancedGlassButton.GlassButton
+    Friend WithEvents btnsave As EnhancedGlassButton.GlassButton
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents GlassButton1 As EnhancedGlassButton.GlassButton
+    Friend WithEvents GlassButton2 As EnhancedGlassButton.GlassButton
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents GlassButton3 As EnhancedGlassButton.GlassButton
+    Friend WithEvents GlassButton4 As EnhancedGlassButton.GlassButton
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents GlassButton6 As EnhancedGlassButton.GlassButton
+    Friend WithEvents GlassButton5 As EnhancedGlassButton.GlassButton
+    Friend WithEvents topmargin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents rightmargin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bottommargin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents leftmargin As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents cmbdoctor As System.Windows.Forms.ComboBox
+    Friend WithEvents GlassButton7 As EnhancedGlassButton.GlassButton
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtsmspassword As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents txtsmsusername As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents cmbuseropdedit As System.Windows.Forms.ComboBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents btnopdedit As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents cmbdruser As System.Windows.Forms.ComboBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents cmbpageheader As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents cmbpage As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TabPage10 As System.Windows.Forms.TabPage
+    Friend WithEvents bthpathsave As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,306 @@
+Namespace gp
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FormFamilyDetails
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.LabelFamilyID = New System.Windows.Forms.Label
+        Me.LabelFamily = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.ButtonClose = New System.Windows.Forms.Button
+        Me.lbltotal = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.lbldate2 = New System.Windows.Forms.Label
+        Me.lbldate1 = New System.Windows.Forms.Label
+        Me.btnprint = New System.Windows.Forms.Button
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
+        Me.btnexport = New System.Windows.Forms.Button
+        Me.dgvopdsummary = New System.Windows.Forms.DataGridView
+        Me.srno = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.familyid = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.familyname = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.patientname = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.visitno = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.receiptno = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.receiptdate = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.totalamount = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.paid = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.unpaid = New System.Windows.Forms.DataGridViewTextBoxColumn
+        CType(Me.dgvopdsummary, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'LabelFamilyID
+        '
+        Me.LabelFamilyID.AutoSize = True
+        Me.LabelFamilyID.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelFamilyID.Location = New System.Drawing.Point(711, 12)
+        Me.LabelFamilyID.Name = "LabelFamilyID"
+        Me.LabelFamilyID.Size = New System.Drawing.Size(45, 13)
+        Me.LabelFamilyID.TabIndex = 104
+        Me.LabelFamilyID.Text = "Label1"
+        Me.LabelFamilyID.Visible = False
+        '
+        'LabelFamily
+        '
+        Me.LabelFamily.AutoSize = True
+        Me.LabelFamily.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LabelFamily.Location = New System.Drawing.Point(758, 30)
+        Me.LabelFamily.Name = "LabelFamily"
+        Me.LabelFamily.Size = New System.Drawing.Size(45, 13)
+        Me.LabelFamily.TabIndex = 102
+        Me.LabelFamily.Text = "Label1"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(711, 30)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(45, 13)
+        Me.Label3.TabIndex = 103
+        Me.Label3.Text = "Family : "
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(535, 30)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(40, 13)
+        Me.Label4.TabIndex = 100
+        Me.Label4.Text = "Total : "
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(232, 30)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(39, 13)
+        Me.Label1.TabIndex = 97
+        Me.Label1.Text = "From : "
+        '
+        'ButtonClose
+        '
+        Me.ButtonClose.Location = New System.Drawing.Point(151, 25)
+        Me.ButtonClose.Name = "ButtonClose"
+        Me.ButtonClose.Size = New System.Drawing.Size(75, 23)
+        Me.ButtonClose.TabIndex = 101
+        Me.ButtonClose.Text = "Close"
+        Me.ButtonClose.UseVisualStyleBackColor = True
+        '
+        'lbltotal
+        '
+        Me.lbltotal.AutoSize = True
+        Me.lbltotal.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbltotal.Location = New System.Drawing.Point(581, 30)
+        Me.lbltotal.Name = "lbltotal"
+        Me.lbltotal.Size = New System.Drawing.Size(45, 13)
+        Me.lbltotal.TabIndex = 99
+        Me.lbltotal.Text = "Label1"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(365, 30)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(29, 13)
+        Me.Label2.TabIndex = 98
+        Me.Label2.Text = "To : "
+        '
+        'lbldate2
+        '
+        Me.lbldate2.AutoSize = True
+        Me.lbldate2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbldate2.Location = New System.Drawing.Point(394, 30)
+        Me.lbldate2.Name = "lbldate2"
+        Me.lbldate2.Size = New System.Drawing.Size(45, 13)
+        Me.lbldate2.TabIndex = 96
+        Me.lbldate2.Text = "Label1"
+        '
+        'lbldate1
+        '
+        Me.lbldate1.AutoSize = True
+        Me.lbldate1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbldate1.Location = New System.Drawing.Point(274, 30)
+        Me.lbldate1.Name = "lbldate1"
+        Me.lbldate1.Size = New System.Drawing.Size(45, 13)
+        Me.lbldate1.TabIndex = 95
+        Me.lbldate1.Text = "Label1"
+        '
+        'btnprint
+        '
+        Me.btnprint.Location = New System.Drawing.Point(76, 25)
+        Me.btnprint.Name = "btnprint"
+        Me.btnprint.Size = New System.Drawing.Size(75, 23)
+        Me.btnprint.TabIndex = 94
+        Me.btnprint.Text = "Print"
+        Me.btnprint.UseVisualStyleBackColor = True
+        '
+        'PrintDocument1
+        '
+        '
+        'btnexport
+        '
+        Me.btnexport.Location = New System.Drawing.Point(2, 25)
+        Me.btnexport.Name = "btnexport"
+        Me.btnexport.Size = New System.Drawing.Size(75, 23)
+        Me.btnexport.TabIndex = 93
+        Me.btnexport.Text = "Export"
+        Me.btnexport.UseVisualStyleBackColor = True
+        '
+        'dgvopdsummary
+        '
+        Me.dgvopdsummary.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.dgvopdsummary.BackgroundColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.dgvopdsummary.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgvopdsummary.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.srno, Me.familyid, Me.familyname, Me.patientname, Me.visitno, Me.receiptno, Me.receiptdate, Me.totalamount, Me.paid, Me.unpaid})
+        Me.dgvopdsummary.Location = New System.Drawing.Point(-1, 59)
+        Me.dgvopdsummary.Name = "dgvopdsummary"
+        Me.dgvopdsummary.Size = New System.Drawing.Size(1019, 575)
+        Me.dgvopdsummary.TabIndex = 92
+        '
+        'srno
+        '
+        Me.srno.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.srno.HeaderText = "SrNo"
+        Me.srno.Name = "srno"
+        Me.srno.Width = 56
+        '
+        'familyid
+        '
+        Me.familyid.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.familyid.HeaderText = "FamilyID"
+        Me.familyid.Name = "familyid"
+        Me.familyid.Width = 72
+        '
+        'familyname
+        '
+        Me.familyname.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.familyname.HeaderText = "FamilyName"
+        Me.familyname.Name = "familyname"
+        Me.familyname.Width = 89
+        '
+        'patientname
+        '
+        Me.patientname.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.patientname.HeaderText = "PatientName"
+        Me.patientname.Name = "patientname"
+        Me.patientname.Width = 93
+        '
+        'visitno
+        '
+        Me.visitno.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.visitno.HeaderText = "VisitNo"
+        Me.visitno.Name = "visitno"
+        Me.visitno.Width = 65
+        '
+        'receiptno
+        '
+        Me.receiptno.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.receiptno.HeaderText = "ReceiptNo"
+        Me.receiptno.Name = "receiptno"
+        Me.receiptno.Width = 83
+        '
+        'receiptdate
+        '
+        Me.receiptdate.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.receiptdate.HeaderText = "ReceiptDate"
+        Me.receiptdate.Name = "receiptdate"
+        Me.receiptdate.Width = 92
+        '
+        'totalamount
+        '
+        Me.totalamount.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.totalamount.HeaderText = "TotalAmount"
+        Me.totalamount.Name = "totalamount"
+        Me.totalamount.Width = 92
+        '
+        'paid
+        '
+        Me.paid.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.paid.HeaderText = "Paid"
+        Me.paid.Name = "paid"
+        Me.paid.Width = 53
+        '
+        'unpaid
+        '
+        Me.unpaid.AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.AllCells
+        Me.unpaid.HeaderText = "Unpaid"
+        Me.unpaid.Name = "unpaid"
+        Me.unpaid.Width = 66
+        '
+        'FormFamilyDetails
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.LightBlue
+        Me.ClientSize = New System.Drawing.Size(1016, 646)
+        Me.Controls.Add(Me.LabelFamilyID)
+        Me.Controls.Add(Me.LabelFamily)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ButtonClose)
+        Me.Controls.Add(Me.lbltotal)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.lbldate2)
+        Me.Controls.Add(Me.lbldate1)
+        Me.Controls.Add(Me.btnprint)
+        Me.Controls.Add(Me.btnexport)
+        Me.Controls.Add(Me.dgvopdsummary)
+        Me.KeyPreview = True
+        Me.Name = "FormFamilyDetails"
+        Me.ShowIcon = False
+        Me.Text = "Family Account Details"
+        CType(Me.dgvopdsummary, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents LabelFamilyID As System.Windows.Forms.Label
+    Friend WithEvents LabelFamily As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ButtonClose As System.Windows.Forms.Button
+    Friend WithEvents lbltotal As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lbldate2 As System.Windows.Forms.Label
+    Friend WithEvents lbldate1 As System.Windows.Forms.Label
+    Friend WithEvents btnprint As System.Windows.Forms.Button
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents btnexport As System.Windows.Forms.Button
+    Friend WithEvents dgvopdsummary As System.Windows.Forms.DataGridView
+    Friend WithEvents srno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents familyid As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents familyname As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents patientname As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents visitno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents receiptno As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents receiptdate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents totalamount As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents paid As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents unpaid As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
+End Namespace

@@ -1,0 +1,71 @@
+Namespace gp
+Partial Class OPD
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents pboxoldpatient As System.Windows.Forms.PictureBox
+    Friend WithEvents pboxnewpatient As System.Windows.Forms.PictureBox
+    Friend WithEvents lbloldpatient As System.Windows.Forms.Label
+    Friend WithEvents lblnewpatient As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents lbledit As System.Windows.Forms.Label
+    Friend WithEvents lblsave As System.Windows.Forms.Label
+    Friend WithEvents pboxdelete As System.Windows.Forms.PictureBox
+    Friend WithEvents pboxsave As System.Windows.Forms.PictureBox
+    Friend WithEvents pboxedit As System.Windows.Forms.PictureBox
+    Friend WithEvents lblprint As System.Windows.Forms.Label
+    Friend WithEvents pboxprint As System.Windows.Forms.PictureBox
+    Friend WithEvents lblsummary As System.Windows.Forms.Label
+    Friend WithEvents pboxsummary As System.Windows.Forms.PictureBox
+    Friend WithEvents lblclose As System.Windows.Forms.Label
+    Friend WithEvents pboxclose As System.Windows.Forms.PictureBox
+    Friend WithEvents txtpatientname As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents cmbfamilyname As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbreferedby As System.Windows.Forms.ComboBox
+    Friend WithEvents dtpregdt As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtallergy As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents txtemail As System.Windows.Forms.TextBox
+    Friend WithEvents cmbstate As System.Windows.Forms.ComboBox
+    Friend WithEvents txtcontactno As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtaddress As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents cmbcitytownvillage As System.Windows.Forms.ComboBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtpatientid As System.Windows.Forms.TextBox
+    Friend WithEvents txtfamilyid As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents txtage As System.Windows.Forms.TextBox
+    Friend WithEvents dtpvisitdt As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents cmbvisit As System.Windows.Forms.ComboBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+End Class
+End Namespace

@@ -1,0 +1,76 @@
+Namespace gp
+Partial Class Setting
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtserverpath As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents TabPage11 As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonNew As System.Windows.Forms.Button
+    Friend WithEvents ButtonDelete As System.Windows.Forms.Button
+    Friend WithEvents ButtonSave As System.Windows.Forms.Button
+    Friend WithEvents dgvcop As System.Windows.Forms.DataGridView
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxValueCOP As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxCOPType As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButtonAmount As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonPercentage As System.Windows.Forms.RadioButton
+    Friend WithEvents cmbreferrnalcop As System.Windows.Forms.ComboBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TabPage12 As System.Windows.Forms.TabPage
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents cmnmedtype As System.Windows.Forms.ComboBox
+    Friend WithEvents GlassButton8 As EnhancedGlassButton.GlassButton
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxSMS As System.Windows.Forms.ComboBox
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents TabPage13 As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonReceipt As System.Windows.Forms.Button
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxReceipt As System.Windows.Forms.ComboBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxDefaultRxSMS As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonRxSMSDefault As System.Windows.Forms.Button
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxMedicineSMS As System.Windows.Forms.ComboBox
+    Friend WithEvents GlassButtonImageHeader As EnhancedGlassButton.GlassButton
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxPEID As System.Windows.Forms.TextBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxTemplateID As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSenderID As System.Windows.Forms.TextBox
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxSMSFormat As System.Windows.Forms.ComboBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxCompany As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxAppointment As System.Windows.Forms.TextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxUserHeader As System.Windows.Forms.ComboBox
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxUserMargin As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage14 As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonClearMaster As System.Windows.Forms.Button
+    Friend WithEvents ComboBoxMaster As System.Windows.Forms.ComboBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents ButtonMedicineType As System.Windows.Forms.Button
+    Friend WithEvents ButtonDrugComposition As System.Windows.Forms.Button
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxDrugComposition As System.Windows.Forms.ComboBox
+    Friend WithEvents TabPage15 As System.Windows.Forms.TabPage
+    Friend WithEvents ButtonAutoRemarks As System.Windows.Forms.Button
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxAutoRemarks As System.Windows.Forms.ComboBox
+End Class
+End Namespace
