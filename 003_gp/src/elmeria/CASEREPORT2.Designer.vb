@@ -4,7 +4,7 @@ Imports CrystalDecisions.Shared
 Imports System
 Imports System.ComponentModel
 
-Namespace elmeria
+Namespace gp
 Public Class CASEREPORT2
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
@@ -348,7 +348,7 @@ Public Class CASEREPORT2
 End Class
 End Namespace
 
-Namespace elmeria
+Namespace gp
 <ToolboxBitmapAttribute(GetType(ExportOptions), "report.bmp")> _
 Public Class CachedCASEREPORT2
     Inherits System.ComponentModel.Component

@@ -5,7 +5,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.ReportSource
 Imports CrystalDecisions.Shared
 
-Namespace elmeria
+Namespace gp
 <System.Drawing.ToolboxBitmapAttribute(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
 Public Class Cacheddiwalireport
     Inherits Component

@@ -1,4 +1,4 @@
-Namespace elmeria
+Namespace gp
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Expensereports
     Inherits System.Windows.Forms.Form

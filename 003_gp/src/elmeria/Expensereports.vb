@@ -1,6 +1,6 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class Expensereports
     Dim sqlhe As New SqlHelper
     Private Sub btnsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsearch.Click

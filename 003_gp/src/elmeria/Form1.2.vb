@@ -9,7 +9,7 @@ Imports System.Windows.Forms.VisualStyles
 Imports System.Security.Cryptography
 
 
-Namespace elmeria
+Namespace gp
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

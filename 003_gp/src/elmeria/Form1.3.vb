@@ -4,7 +4,7 @@ Imports System.Runtime.InteropServices
 Imports System.IO.Ports
 Imports HardwareMotherboardID
 Imports System.Management
-Namespace elmeria
+Namespace gp
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,4 +1,4 @@
-Namespace elmeria
+Namespace gp
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,8 +1,8 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.Data.SqlClient
 Imports Excel = Microsoft.Office.Interop.Excel
 
-Namespace elmeria
+Namespace gp
 Public Class Form3CRegister
     Dim objshelper As New SqlHelper
     Private Sub Form3CRegister_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

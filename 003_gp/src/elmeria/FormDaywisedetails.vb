@@ -1,7 +1,7 @@
 Imports System.IO
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class FormDaywisedetails
 
 

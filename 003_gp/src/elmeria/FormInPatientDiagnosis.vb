@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-Namespace elmeria
+Namespace gp
 ''' <summary>
 ''' Lists inpatients discharged between two dates, optionally filtered by final diagnosis, with a
 ''' per-diagnosis summary; either grid can be exported to Excel.

@@ -1,10 +1,10 @@
 Imports System.Data.SqlClient
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.IO 'Importing System.IO namespace 
 Imports Microsoft.Office.Interop.Excel
-Namespace elmeria
+Namespace gp
 Public Class FormInPatientOperation
-    Dim sqlh As New elmeria.vellenix.Data.SqlHelper
+    Dim sqlh As New gp.vellenix.Data.SqlHelper
 #Region "load city in grid"
 
     ''' <summary>

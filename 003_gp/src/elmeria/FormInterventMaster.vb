@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class FormInterventMaster
 
     Dim MN As Integer

@@ -1,6 +1,6 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class FormMRMaster
     Private objsqlhelper As New SqlHelper
     ''' <summary>

@@ -1,7 +1,7 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 
 
-Namespace elmeria
+Namespace gp
 Public Class FormMedicinePurchaseDetails
     Dim objsqlhelper As New vellenix.Data.SqlHelper
     Dim class1 As New Class2

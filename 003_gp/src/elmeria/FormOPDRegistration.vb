@@ -1,9 +1,9 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.Data
 Imports System.Data.SqlClient
 Imports Microsoft.Office.Interop
 Imports System.IO
-Namespace elmeria
+Namespace gp
 Public Class FormOPDRegistration
     Inherits System.Windows.Forms.Form
     Dim objsqlhelper As New SqlHelper

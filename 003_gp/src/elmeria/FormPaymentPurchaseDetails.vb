@@ -1,7 +1,7 @@
-Namespace elmeria
+Namespace gp
 Public Class FormPaymentPurchaseDetails
 
-    Dim objsqlhelper As New elmeria.vellenix.Data.SqlHelper
+    Dim objsqlhelper As New gp.vellenix.Data.SqlHelper
     Dim class1 As New Class2
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click

@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 ''' <summary>
 ''' Receipt dialog. The caller sets pid, and visitno or receiptno, before showing it. Every button
 ''' reads setting row id=6 at click time, so a change to that row applies on the next click without

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports System.Windows.Forms.MessageBox
-Namespace elmeria
+Namespace gp
 Public Class FormPurchaseBillDetails
     Dim objsqlhelper As New vellenix.Data.SqlHelper
     Private Sub FormPurchaseBillDetails_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

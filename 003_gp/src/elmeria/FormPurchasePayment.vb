@@ -1,11 +1,11 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class FormPurchasePayment
 
 
     Dim objclscommonfun
-    Dim objsqlhelper As New elmeria.vellenix.Data.SqlHelper
+    Dim objsqlhelper As New gp.vellenix.Data.SqlHelper
     Dim editflag As Boolean = False
     Public whichfrm As String
     Private class1 As New Class2

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.IO
-Imports elmeria.vellenix.Data
-Namespace elmeria
+Imports gp.vellenix.Data
+Namespace gp
 Public Class FormUserwiseDetail
     Dim sqlh As New SqlHelper
     Private objclscommonfun

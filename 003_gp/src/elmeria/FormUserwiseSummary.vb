@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Math
-Namespace elmeria
+Namespace gp
 Public Class FormUserwiseSummary
     Private sqlh As New vellenix.Data.SqlHelper
     Dim objclscommonfun

@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class FormYearwiseReceipt
     Dim objshelper As New vellenix.Data.SqlHelper
     Private Sub FormYearwiseReceipt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

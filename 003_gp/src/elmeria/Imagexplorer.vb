@@ -1,10 +1,10 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.Windows.Forms
 Imports System.IO
 Imports System.Data.SqlClient
 
 
-Namespace elmeria
+Namespace gp
 Public Class Imagexplorer
     Dim objhelper As New SqlHelper
     Public whichimg As String

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 Imports WinMessage
-Namespace elmeria
+Namespace gp
 Partial Public Class MDIMain
     Inherits System.Windows.Forms.Form
 

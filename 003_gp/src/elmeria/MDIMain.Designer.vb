@@ -1,4 +1,4 @@
-Namespace elmeria
+Namespace gp
 Partial Class MDIMain
     Inherits System.Windows.Forms.Form
 

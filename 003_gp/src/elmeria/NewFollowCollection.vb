@@ -3,7 +3,7 @@ Imports Microsoft.Office.Interop
 Imports System.IO
 Imports System.IO.File
 
-Namespace elmeria
+Namespace gp
 ''' <summary>
 ''' Shows receipts from Viewreceipt for the chosen date range in two grids: visits on the
 ''' registration day on the left, follow-up visits on the right. Each grid can be exported to its
@@ -11,7 +11,7 @@ Namespace elmeria
 ''' </summary>
 Public Class NewFollowCollection
 
-    Dim objshelper As New elmeria.vellenix.Data.SqlHelper
+    Dim objshelper As New gp.vellenix.Data.SqlHelper
     Private Sub btnshow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnshow.Click
         Try
 

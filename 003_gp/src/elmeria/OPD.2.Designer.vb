@@ -1,4 +1,4 @@
-Namespace elmeria
+Namespace gp
 Partial Class OPD
     Inherits System.Windows.Forms.Form
 

@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Imports System.Drawing.Printing
 Imports System.Drawing.Image
 Imports System.Drawing.Imaging
-Namespace elmeria
+Namespace gp
 Partial Public Class OPD
     Inherits System.Windows.Forms.Form
 

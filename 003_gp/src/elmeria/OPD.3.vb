@@ -5,7 +5,7 @@ Imports DirectShowLib
 Imports System.Management
 Imports HardwareMotherboardID
 
-Namespace elmeria
+Namespace gp
 Partial Public Class OPD
     Inherits Form
 

@@ -4,9 +4,9 @@ Option Explicit On
 Imports System.Data.SqlClient
 Imports System.Data
 
-Imports elmeria.arcisinfo.Data
+Imports gp.arcisinfo.Data
 
-Namespace elmeria
+Namespace gp
 Partial Public Class OPD
     Inherits Form
 

@@ -5,7 +5,7 @@ Imports System
 Imports System.Runtime.InteropServices
 
 
-Namespace elmeria
+Namespace gp
 Partial Public Class OPD
     Inherits System.Windows.Forms.Form
 

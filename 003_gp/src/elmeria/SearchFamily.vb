@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class SearchFamily
     Dim sql As String = String.Empty
     Dim objsqlhelper As New vellenix.Data.SqlHelper

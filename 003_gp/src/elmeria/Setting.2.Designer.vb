@@ -1,4 +1,4 @@
-Namespace elmeria
+Namespace gp
 Partial Class Setting
     Inherits System.Windows.Forms.Form
 

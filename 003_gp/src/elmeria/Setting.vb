@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Partial Public Class Setting
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 ''' <summary>
 ''' Master screen for special-note remarks in four languages, with view mode and an Add/Edit mode
 ''' toggled by the buttons.

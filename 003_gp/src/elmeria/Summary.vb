@@ -1,10 +1,10 @@
 Imports System.Data.SqlClient
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports DundasWinChart
 Imports Microsoft.Office.Interop
 Imports system.io
 
-Namespace elmeria
+Namespace gp
 Public Class Summary
   ''' <summary>
   ''' One helper and its connection serve every query on this form, both the list fills and adddate.

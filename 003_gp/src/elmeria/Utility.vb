@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
-Imports elmeria.vellenix.Data
-Namespace elmeria
+Imports gp.vellenix.Data
+Namespace gp
 Public Class Utility
     Dim objshelper As New SqlHelper
     

@@ -3,7 +3,7 @@ Imports CrystalDecisions.ReportSource
 Imports CrystalDecisions.Shared
 Imports System.ComponentModel
 
-Namespace elmeria
+Namespace gp
 <ToolboxBitmapAttribute(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")> _
 Public Class Cachedpatientreceipt
     Inherits Component

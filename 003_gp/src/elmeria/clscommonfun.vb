@@ -1,4 +1,4 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.Configuration
 Imports System
 Imports System.Drawing
@@ -6,7 +6,7 @@ Imports System.Drawing.Color
 Imports System.Drawing.Font
 Imports System.Drawing.FontFamily
 Imports System.Drawing.FontStyle
-Namespace elmeria
+Namespace gp
 Public Class clscommonfun
 
     Dim obj As Object

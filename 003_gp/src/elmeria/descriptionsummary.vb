@@ -1,11 +1,11 @@
 Imports System.Data.SqlClient
 Imports System.IO
 
-Namespace elmeria
+Namespace gp
 Public Class descriptionsummary
-    Dim sqlh As New elmeria.vellenix.Data.SqlHelper
+    Dim sqlh As New gp.vellenix.Data.SqlHelper
     Dim objclscommonfun
-    Dim objsqlhelper As New elmeria.vellenix.Data.SqlHelper
+    Dim objsqlhelper As New gp.vellenix.Data.SqlHelper
     ''' <summary>
     ''' Set these, along with the date labels, before the form loads, because Load runs the query.
     ''' </summary>

@@ -3,9 +3,9 @@ Imports Microsoft.Office.Interop
 Imports System.Runtime.InteropServices.Marshal
 Imports System.IO
 
-Namespace elmeria
+Namespace gp
 Public Class doctoropddetails
-    Dim sqlh As New elmeria.vellenix.Data.SqlHelper
+    Dim sqlh As New gp.vellenix.Data.SqlHelper
 
     Private Sub btnprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnprint.Click
         PrintDocument1.Print()

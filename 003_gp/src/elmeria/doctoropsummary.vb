@@ -7,9 +7,9 @@ Imports System.IO
 Imports Microsoft.Office.Interop
 
 
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 
-Namespace elmeria
+Namespace gp
 Public Class doctoropsummary
 
     Dim sqlh As New SqlHelper

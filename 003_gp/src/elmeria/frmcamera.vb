@@ -1,7 +1,7 @@
 Imports System.Drawing.Imaging
 Imports System.IO
 
-Namespace elmeria
+Namespace gp
 Public Class frmcamera
 
     Private WithEvents cam As New DSCamCapture

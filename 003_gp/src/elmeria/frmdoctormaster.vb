@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class frmdoctormaster
     ''' <summary>
     ''' Declared without a type, so calls on it are late-bound.

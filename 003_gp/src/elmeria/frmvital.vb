@@ -1,4 +1,4 @@
-Namespace elmeria
+Namespace gp
 ''' <summary>
 ''' Popup that fills the vital-sign fields of the active OPD form. Every handler casts
 ''' MDIMain.ActiveMdiChild to OPD, so it must only be used while an OPD child is active. Otherwise

@@ -1,4 +1,4 @@
-Namespace elmeria
+Namespace gp
 Partial Public Class gpDataSet1
     Inherits Global.System.Data.DataSet
     

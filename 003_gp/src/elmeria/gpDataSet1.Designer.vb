@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace elmeria
+Namespace gp
 Partial Public Class gpDataSet1
     Inherits Global.System.Data.DataSet
     

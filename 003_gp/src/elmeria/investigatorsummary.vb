@@ -4,7 +4,7 @@ Imports Microsoft.Office.Interop.Excel
 Imports System.Windows
 Imports System.IO
 
-Namespace elmeria
+Namespace gp
 ''' <summary>
 ''' Report screen over the visit views. Filters are an inclusive visit date range, an investigator
 ''' name ("All" means no filter) and a report type that picks the query and the export layout.

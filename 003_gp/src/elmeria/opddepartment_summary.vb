@@ -1,8 +1,8 @@
-Imports elmeria.vellenix.Data
+Imports gp.vellenix.Data
 Imports System.IO
 Imports System.Data.SqlClient
 Imports Microsoft.Office.Interop
-Namespace elmeria
+Namespace gp
 Public Class opddepartment_summary
     Dim sqlh As New SqlHelper
     Dim objclscommonfun

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 Imports System.Data.SqlClient
-Namespace elmeria
+Namespace gp
 Public Class threeregister
     Dim da As New SqlDataAdapter
     Dim ds As New DataSet

@@ -15,7 +15,7 @@ Imports System.Data.OleDb
 Imports excel = Microsoft.Office.Interop.Excel
 
 
-Namespace elmeria
+Namespace gp
 Public Class visitrecord
 
     Dim sqlh As New vellenix.Data.SqlHelper

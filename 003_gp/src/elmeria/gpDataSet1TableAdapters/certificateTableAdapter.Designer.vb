@@ -1,4 +1,4 @@
-Namespace elmeria.gpDataSet1TableAdapters
+Namespace gp.gpDataSet1TableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

@@ -1,4 +1,4 @@
-Namespace elmeria.gpDataSetTableAdapters
+Namespace gp.gpDataSetTableAdapters
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
