@@ -9,48 +9,6 @@ Partial Public Class gpDataSet1
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnid As Global.System.Data.DataColumn
-        
-        Private columnName As Global.System.Data.DataColumn
-        
-        Private columnDesignation As Global.System.Data.DataColumn
-        
-        Private columnSpecialization As Global.System.Data.DataColumn
-        
-        Private columnAddress As Global.System.Data.DataColumn
-        
-        Private columnCityTownVillage As Global.System.Data.DataColumn
-        
-        Private columnState As Global.System.Data.DataColumn
-        
-        Private columnContactNo As Global.System.Data.DataColumn
-        
-        Private columnFax As Global.System.Data.DataColumn
-        
-        Private columnPin As Global.System.Data.DataColumn
-        
-        Private columnCountry As Global.System.Data.DataColumn
-        
-        Private columnEmail As Global.System.Data.DataColumn
-        
-        Private columnWebsite As Global.System.Data.DataColumn
-        
-        Private columnActionTime As Global.System.Data.DataColumn
-        
-        Private columnDegree As Global.System.Data.DataColumn
-        
-        Private columnRegNo As Global.System.Data.DataColumn
-        
-        Private columndepartment As Global.System.Data.DataColumn
-        
-        Public Event DoctMastRowChanging As DoctMastRowChangeEventHandler
-        
-        Public Event DoctMastRowChanged As DoctMastRowChangeEventHandler
-        
-        Public Event DoctMastRowDeleting As DoctMastRowChangeEventHandler
-        
-        Public Event DoctMastRowDeleted As DoctMastRowChangeEventHandler
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Sub AddDoctMastRow(ByVal row As DoctMastRow)
             Me.Rows.Add(row)

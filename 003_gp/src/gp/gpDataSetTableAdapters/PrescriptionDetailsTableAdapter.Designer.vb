@@ -255,8 +255,7 @@ Namespace gp.gpDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = "Data Source=devserver.example\SQLEXPRESS;AttachDbFilename=|DataDirectory|\bin\Debug\gp.mdf;Int"& _ 
-                "egrated Security=True"
+            Me._connection.ConnectionString = Global.My.MySettings.Default.gpConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

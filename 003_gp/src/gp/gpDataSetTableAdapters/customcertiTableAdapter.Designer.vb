@@ -177,8 +177,7 @@ Namespace gp.gpDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = "Data Source=CALVARIO1\SQLEXPRESS;AttachDbFilename=|DataDirectory|\bin\Debug\gp.mdf;I"& _
-                "ntegrated Security=True"
+            Me._connection.ConnectionString = Global.My.MySettings.Default.gpConnectionString
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
