@@ -36,7 +36,6 @@ Partial Public Class Form1
     Friend WithEvents GlassButton50 As EnhancedGlassButton.GlassButton
     Friend WithEvents GlassButton52 As EnhancedGlassButton.GlassButton
     Friend WithEvents GlassButton53 As EnhancedGlassButton.GlassButton
-    Friend WithEvents TextBox1 As System.Windows.Forms.RichTextBox
     ''' <summary>
     ''' Radio buttons with the same parent form one group, so only one of them is checked at a time.
     ''' </summary>
@@ -58,7 +57,6 @@ Partial Public Class Form1
     Friend WithEvents GlassButton65 As EnhancedGlassButton.GlassButton
 
     Dim I As Integer
-    Public whichfrm As String
 
     Public Declare Function SetActiveWindow Lib "user32" (ByVal hwnd As Long) As Long
     ''' <summary>

@@ -3,10 +3,6 @@ Namespace gp
 Partial Public Class Setting
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Label45 As System.Windows.Forms.Label
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents Label47 As System.Windows.Forms.Label
-    Friend WithEvents ComboBoxCurrency As System.Windows.Forms.ComboBox
 
     ''' <summary>
     ''' After closing, this instance is disposed and cannot be shown again; a new instance is

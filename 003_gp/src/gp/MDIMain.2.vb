@@ -5,7 +5,6 @@ Namespace gp
 Partial Public Class MDIMain
     Inherits System.Windows.Forms.Form
 
-    Dim class1 As Class2
 
     ''' <summary>
     ''' Both menu items check the same "Summary" permission. A denied user gets only the message,

@@ -3,34 +3,6 @@ Namespace gp
 Partial Public Class MDIMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents ReferenceSMSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SpecialNotesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InvestigatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ClinicalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExpenseManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TotalReceivedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RegistrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OPDWiseRegistrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HolidayMasterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents InPatientToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RegistrationToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OperationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DiagnosisToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DashBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OPDToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OPDMaleFemaleTotalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OPDIPDDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PurchaseInvoiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PurchaseInvoiceDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PurchaseMedicineToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PurchasePaymentDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SupplierMedicineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MedicineDetailToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExpiryMedicineDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MedicinePatientBillToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Private Sub ShowNewForm(ByVal sender As Object, ByVal e As EventArgs)
         ' Create a new instance of the form to be created.
