@@ -12,6 +12,14 @@ namespace ACTIVEX3DX3Lib {
     [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4112)))]
     public interface _DActiveX3DX3 {
         
+        [DispId(1)]
+        bool Timer {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            set;
+        }
+        
         /// <summary>
         /// Sends a text command to the control and returns its text reply.
         /// </summary>
