@@ -182,6 +182,7 @@ Public Class Todayspatient
                     str = "http://enterprise.smsgupshup.com/GatewayAPI/rest?method=SendMessage&send_to=" & DataGridViewX1.Rows(i).Cells("contactno").Value & "&msg=" & txtsms.Text & "&msg_type=TEXT&userid=" & ds.Tables(0).Rows(0)("username").ToString & "&auth_scheme=plain&password=" & ds.Tables(0).Rows(0)("password").ToString & "&v=1.1&format=text"
                     serverData = str
                     Dim myHttpWebRequest As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(serverData)
+                    myHttpWebRequest.GetResponse().Close()
                     count = count + 1
                 Next
                 MessageBox.Show(count & " " & "SMS Sent.")
@@ -206,6 +207,7 @@ Public Class Todayspatient
                 For i = 0 To DataGridViewX1.SelectedRows.Count - 1
                     serverData = "http://enterprise.smsgupshup.com/GatewayAPI/rest?method=SendMessage&send_to=" & DataGridViewX1.SelectedRows(i).Cells("contactno").Value & "&msg=" & txtsms.Text & "&msg_type=TEXT&userid=" & ds.Tables(0).Rows(0)("username").ToString & "&auth_scheme=plain&password=" & ds.Tables(0).Rows(0)("password").ToString & "&v=1.1&format=text"
                     Dim myHttpWebRequest As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(serverData)
+                    myHttpWebRequest.GetResponse().Close()
                     count = count + 1
                 Next
                 MessageBox.Show(count & " " & "SMS Sent.")
