@@ -1,0 +1,114 @@
+// Plain stand-in for Crystal Reports (CrystalDecisions.Windows.Forms.CrystalReportViewer) for this
+// program: instead of the rendered layout it shows the rows its report holds in a grid, one table
+// at a time, with Print and Export buttons. See Engine.cs for what the stand-in does.
+using System;
+using System.Data;
+using System.Drawing.Printing;
+using System.Windows.Forms;
+using CrystalDecisions.CrystalReports.Engine;
+using CrystalDecisions.ReportSource;
+using CrystalDecisions.Shared;
+
+namespace CrystalDecisions.Windows.Forms
+{
+    public class CrystalReportViewer : UserControl
+    {
+        private readonly ToolStripButton printButton = new ToolStripButton("Print");
+        private readonly ToolStripButton exportButton = new ToolStripButton("Export");
+        private readonly ToolStripComboBox tableBox = new ToolStripComboBox { DropDownStyle = ComboBoxStyle.DropDownList };
+        private readonly ToolStripLabel titleLabel = new ToolStripLabel();
+        private readonly DataGridView grid = new DataGridView
+        {
+            Dock = DockStyle.Fill, ReadOnly = true, AllowUserToAddRows = false, AllowUserToDeleteRows = false,
+            AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
+        };
+        private object reportSource;
+        private ReportDocument report;
+
+        public CrystalReportViewer()
+        {
+            var bar = new ToolStrip { GripStyle = ToolStripGripStyle.Hidden };
+            bar.Items.AddRange(new ToolStripItem[] { printButton, exportButton, new ToolStripSeparator(), tableBox, titleLabel });
+            Controls.Add(grid);
+            Controls.Add(bar);
+            grid.DataError += (s, e) => e.ThrowException = false;
+            tableBox.SelectedIndexChanged += (s, e) => grid.DataSource = (tableBox.SelectedItem as TableItem)?.Table;
+            printButton.Click += (s, e) => PrintReport();
+            exportButton.Click += (s, e) => ExportReport();
+            ShowReport();
+        }
+
+        // Layout settings of the real viewer that the designers set; this grid has no such parts.
+        public int ActiveViewIndex { get; set; }
+        public bool DisplayGroupTree { get; set; }
+        public bool DisplayStatusBar { get; set; }
+        public bool ShowGroupTreeButton { get; set; }
+        public bool ShowCloseButton { get; set; }
+        public string SelectionFormula { get; set; } = "";
+        public string ViewTimeSelectionFormula { get; set; } = "";
+
+        /// <summary>A ReportDocument, or an ICachedReport that makes one; the viewer shows its rows.</summary>
+        public object ReportSource
+        {
+            get => reportSource;
+            set
+            {
+                reportSource = value;
+                report = value as ReportDocument ?? (value as ICachedReport)?.CreateReport();
+                ShowReport();
+            }
+        }
+
+        /// <summary>Shows the report's rows as they are now.</summary>
+        public void RefreshReport() => ShowReport();
+
+        private void ShowReport()
+        {
+            tableBox.Items.Clear();
+            grid.DataSource = null;
+            titleLabel.Text = report?.Title ?? "";
+            printButton.Enabled = exportButton.Enabled = report != null;
+            if (report == null) return;
+            foreach (DataTable t in report.Tables()) tableBox.Items.Add(new TableItem(t));
+            if (tableBox.Items.Count > 0) tableBox.SelectedIndex = 0;
+            else titleLabel.Text += " (no rows)";
+        }
+
+        private void PrintReport()
+        {
+            try
+            {
+                using PrintDocument doc = report.CreatePrintDocument(0, 0);
+                using var dialog = new PrintDialog { Document = doc, UseEXDialog = true };
+                if (dialog.ShowDialog(this) == DialogResult.OK) doc.Print();
+            }
+            catch (Exception ex)
+            {
+                MessageBox.Show(this, ex.Message, "Print");
+            }
+        }
+
+        private void ExportReport()
+        {
+            using var dialog = new SaveFileDialog { FileName = report.Title, Filter = "CSV file (*.csv)|*.csv|Text file (*.txt)|*.txt" };
+            if (dialog.ShowDialog(this) != DialogResult.OK) return;
+            try
+            {
+                report.ExportToDisk(dialog.FilterIndex == 2 ? ExportFormatType.Text : ExportFormatType.CharacterSeparatedValues, dialog.FileName);
+            }
+            catch (Exception ex)
+            {
+                MessageBox.Show(this, ex.Message, "Export");
+            }
+        }
+
+        private sealed class TableItem
+        {
+            public TableItem(DataTable table) { Table = table; }
+
+            public DataTable Table { get; }
+
+            public override string ToString() => Table.TableName + " (" + Table.Rows.Count + ")";
+        }
+    }
+}
