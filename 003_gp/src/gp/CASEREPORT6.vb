@@ -1,0 +1,40 @@
+Namespace gp
+''' <summary>
+''' Typed report bound to the embedded CASEREPORT6.rpt layout: the sixth case paper layout. frmprint
+''' fills it for "casenew6", through SetDataSource.
+''' </summary>
+Public Class CASEREPORT6
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "CASEREPORT6.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "gp.CASEREPORT6.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+End Class
+End Namespace

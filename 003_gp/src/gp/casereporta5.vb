@@ -1,0 +1,40 @@
+Namespace gp
+''' <summary>
+''' Typed report bound to the embedded casereporta5.rpt layout: the A5 case paper. frmprint fills it
+''' for "casea5", through SetDataSource.
+''' </summary>
+Public Class casereporta5
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "casereporta5.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "gp.casereporta5.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+End Class
+End Namespace
