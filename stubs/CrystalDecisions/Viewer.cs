@@ -4,6 +4,7 @@
 using System;
 using System.Data;
 using System.Drawing.Printing;
+using System.Linq;
 using System.Windows.Forms;
 using CrystalDecisions.CrystalReports.Engine;
 using CrystalDecisions.ReportSource;
@@ -15,12 +16,11 @@ namespace CrystalDecisions.Windows.Forms
     {
         private readonly ToolStripButton printButton = new ToolStripButton("Print");
         private readonly ToolStripButton exportButton = new ToolStripButton("Export");
-        private readonly ToolStripComboBox tableBox = new ToolStripComboBox { DropDownStyle = ComboBoxStyle.DropDownList };
+        private readonly ToolStripComboBox tableBox = new ToolStripComboBox { DropDownStyle = ComboBoxStyle.DropDownList, Width = 220 };
         private readonly ToolStripLabel titleLabel = new ToolStripLabel();
         private readonly DataGridView grid = new DataGridView
         {
-            Dock = DockStyle.Fill, ReadOnly = true, AllowUserToAddRows = false, AllowUserToDeleteRows = false,
-            AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
+            Dock = DockStyle.Fill, ReadOnly = true, AllowUserToAddRows = false, AllowUserToDeleteRows = false
         };
         private object reportSource;
         private ReportDocument report;
@@ -32,7 +32,11 @@ namespace CrystalDecisions.Windows.Forms
             Controls.Add(grid);
             Controls.Add(bar);
             grid.DataError += (s, e) => e.ThrowException = false;
-            tableBox.SelectedIndexChanged += (s, e) => grid.DataSource = (tableBox.SelectedItem as TableItem)?.Table;
+            tableBox.SelectedIndexChanged += (s, e) =>
+            {
+                grid.DataSource = Shown((tableBox.SelectedItem as TableItem)?.Table);
+                grid.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells);
+            };
             printButton.Click += (s, e) => PrintReport();
             exportButton.Click += (s, e) => ExportReport();
             ShowReport();
@@ -100,6 +104,18 @@ namespace CrystalDecisions.Windows.Forms
             {
                 MessageBox.Show(this, ex.Message, "Export");
             }
+        }
+
+        /// <summary>The table as the grid shows it: a picture's bytes as their count.</summary>
+        private static DataTable Shown(DataTable table)
+        {
+            if (table == null || !table.Columns.Cast<DataColumn>().Any(c => c.DataType == typeof(byte[]))) return table;
+            var shown = new DataTable(table.TableName);
+            foreach (DataColumn c in table.Columns)
+                shown.Columns.Add(c.ColumnName, c.DataType == typeof(byte[]) ? typeof(string) : c.DataType);
+            foreach (DataRow r in table.Rows)
+                shown.Rows.Add(r.ItemArray.Select(v => v is byte[] b ? "(" + b.Length + " bytes)" : v).ToArray());
+            return shown;
         }
 
         private sealed class TableItem
