@@ -2,7 +2,7 @@
 // The real engine and its .rpt layouts can't be had here, so nothing is rendered: a report keeps
 // the rows the program hands it (SetDataSource, also on its subreports) and its print margins.
 // The viewer (Viewer.cs) shows those rows in a grid, PrintToPrinter prints them as lines of text
-// through an ordinary PrintDocument, and ExportToDisk writes them as a plain CSV/text file,
+// through an ordinary PrintDocument, and ExportToDisk/ExportToStream write them as plain CSV text,
 // whatever format is asked for. Only the members the program calls are here.
 using System;
 using System.Collections;
@@ -70,6 +70,12 @@ namespace CrystalDecisions.CrystalReports.Engine
         public void ExportToDisk(ExportFormatType formatType, string fileName)
         {
             File.WriteAllLines(fileName, TextLines(), Encoding.UTF8);
+        }
+
+        /// <summary>The report's rows as comma-separated text, whatever the format.</summary>
+        public Stream ExportToStream(ExportFormatType formatType)
+        {
+            return new MemoryStream(Encoding.UTF8.GetBytes(string.Join(Environment.NewLine, TextLines()) + Environment.NewLine));
         }
 
         /// <summary>The report's name: its layout name for a typed report, else its subreport name.</summary>
