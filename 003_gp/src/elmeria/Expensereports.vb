@@ -91,7 +91,7 @@ Public Class Expensereports
         Try
             ' Single quotes are doubled so a category name containing one stays inside the string
             ' literal.
-            sqlhe.fillcobobbox(cmbparticular, "select distinct description from descriptionmaster where category='" & cmbcategory.Text.Replace("'", "''") & "'")
+            sqlhe.cmbfill(cmbparticular, "select distinct description from descriptionmaster where category='" & cmbcategory.Text.Replace("'", "''") & "'")
         Catch ex As Exception
 
         End Try

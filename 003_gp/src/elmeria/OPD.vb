@@ -4,7 +4,7 @@ Option Explicit On
 Imports System.Data.SqlClient
 Imports System.Data
 
-Imports gp.arcisinfo.Data
+Imports gp.vellenix.Data
 
 Namespace gp
 Partial Public Class OPD

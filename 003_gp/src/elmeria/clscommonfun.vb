@@ -220,7 +220,7 @@ Public Class clscommonfun
                 End If
             Next
         Catch ex As Exception
-            objsqlhelper.SaveTextToFile("MakectlEnable" + ex.Message, ConfigurationManager.AppSettings("ConnectionString"), "")
+            objsqlhelper.SaveTextToFile("MakectlEnable" + ex.Message, ConfigurationManager.AppSettings("errorfile"), "")
         End Try
     End Sub
 
@@ -249,7 +249,7 @@ Public Class clscommonfun
             End Select
 
         Catch ex As Exception
-            objsqlhelper.SaveTextToFile("Checkisdigit" + ex.Message, ConfigurationManager.AppSettings("ConnectionString"), "")
+            objsqlhelper.SaveTextToFile("Checkisdigit" + ex.Message, ConfigurationManager.AppSettings("errorfile"), "")
         End Try
         Return result
     End Function

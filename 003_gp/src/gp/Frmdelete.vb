@@ -45,14 +45,14 @@ Public Class frmdelete
 
         Catch ex As Exception
             ' Errors here are written to the log only. The grid keeps whatever it showed before.
-            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("ConnectionString"), "")
+            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("errorfile"), "")
         End Try
     End Sub
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtpname.TextChanged
         Try
             procfindpatientdetails()
         Catch ex As Exception
-            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("ConnectionString"), "")
+            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("errorfile"), "")
         End Try
     End Sub
 #Region "Delete Patient  "
@@ -110,7 +110,7 @@ Public Class frmdelete
         Try
             procfindpatientdetails()
         Catch ex As Exception
-            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("ConnectionString"), "")
+            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("errorfile"), "")
         End Try
     End Sub
     Private Sub btndel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndel.Click

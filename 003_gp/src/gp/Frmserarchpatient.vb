@@ -65,7 +65,7 @@ Public Class Frmserarchpatient
             grdpatientdetails.Columns("status").Visible = True
         Catch ex As Exception
             ' Errors here go to SaveTextToFile and are not shown to the user.
-            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("ConnectionString"), "")
+            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("errorfile"), "")
         End Try
 
     End Sub
@@ -938,7 +938,7 @@ Public Class Frmserarchpatient
                 procfindpatientdetails()
             End If
         Catch ex As Exception
-            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("ConnectionString"), "")
+            objsqlhelper.SaveTextToFile(ex.Message, ConfigurationManager.AppSettings("errorfile"), "")
         End Try
 
     End Sub

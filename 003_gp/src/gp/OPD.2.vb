@@ -1,5 +1,5 @@
 Imports System.Data.SqlClient
-Imports gp.arcisinfo.Data
+Imports gp.vellenix.Data
 Namespace gp
 Partial Public Class OPD
     Inherits System.Windows.Forms.Form

@@ -481,7 +481,7 @@ Public Class frmoldpatient
             grdpatientdetails.Rows(0).Selected = True
             grdpatientdetails.Focus()
         Catch ex As Exception
-            objsqlhelper.SaveTextToFile(ex.Message, System.Configuration.ConfigurationManager.AppSettings("ConnectionString"), "")
+            objsqlhelper.SaveTextToFile(ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
         End Try
     End Sub
 
