@@ -158,7 +158,7 @@ CREATE TABLE vital2 (
 GO
 
 CREATE TABLE visitimage (
-    visitid bigint NOT NULL,
+    visitid bigint NULL,
     patientid bigint NULL,
     com1 nvarchar(max) NULL,
     com2 nvarchar(max) NULL,
@@ -724,7 +724,7 @@ GO
 
 -- medpurchaseid is the number the purchase screen shows and gives (max + 1); id orders the list.
 CREATE TABLE purchasemedicine (
-    medpurchaseid int NOT NULL,
+    medpurchaseid int NULL,
     medid int NULL,
     medicinename nvarchar(100) NULL,
     type nvarchar(50) NULL,
