@@ -234,12 +234,10 @@ Public Class SqlHelper
     ''' </summary>
     Public Sub mailreport(ByVal report As ReportDocument, ByVal subject As String, ByVal mailto As String, ByVal timeout As Integer)
         Try
-            Dim pdffile As String = Path.Combine(Path.GetTempPath(), subject & ".pdf")
-            report.ExportToDisk(ExportFormatType.PortableDocFormat, pdffile)
             Using mail As New MailMessage(ConfigurationManager.AppSettings("mailfrom"), mailto)
                 mail.Subject = subject
                 mail.Body = subject
-                mail.Attachments.Add(New Attachment(pdffile))
+                mail.Attachments.Add(New Attachment(report.ExportToStream(ExportFormatType.PortableDocFormat), subject & ".pdf"))
                 Using smtp As New SmtpClient(ConfigurationManager.AppSettings("smtpserver"), CInt(ConfigurationManager.AppSettings("smtpport")))
                     smtp.Timeout = timeout * 1000
                     smtp.Send(mail)
