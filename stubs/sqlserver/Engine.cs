@@ -34,6 +34,10 @@ sealed class Engine : IDisposable
     /// <summary>Descriptor of the open transaction, 0 when none.</summary>
     public long Transaction;
 
+    /// <summary>Notes the declared type of identity columns that SQLite keeps as INTEGER (bigint, smallint).</summary>
+    public const string IdentityTable = "__identity_types";
+    readonly Dictionary<string, string> identityTypes = new(StringComparer.OrdinalIgnoreCase);
+
     public Engine(string path)
     {
         conn = new SqliteConnection(new SqliteConnectionStringBuilder { DataSource = path, Pooling = false }.ToString());
@@ -42,6 +46,14 @@ sealed class Engine : IDisposable
         Query("PRAGMA journal_mode=WAL", null);
         Query("PRAGMA busy_timeout=15000", null);
         Functions.Register(conn, this);
+        LoadIdentityTypes();
+    }
+
+    void LoadIdentityTypes()
+    {
+        if (Scalar("SELECT count(*) FROM sqlite_master WHERE name = @n", IdentityTable) is 0L) return;
+        foreach (var row in Query($"SELECT tbl, col, type FROM {IdentityTable}", null)[0].rs.Rows)
+            identityTypes[row[0] + "." + row[1]] = (string)row[2];
     }
 
     public void Dispose() => conn.Dispose();
@@ -129,6 +141,7 @@ sealed class Engine : IDisposable
         if (ddl != null)
         {
             foreach (var d in ddl) Query(Expr(d, prms), prms);
+            LoadIdentityTypes();
             sink.Done(0, -1);
             return;
         }
@@ -206,7 +219,10 @@ sealed class Engine : IDisposable
                     // SQL Server leaves an expression without an alias unnamed
                     if (raw.sqlite3_column_origin_name(stmt, i).utf8_to_string() == null && (name.Contains('(') || name.Length > 0 && (char.IsDigit(name[0]) || name[0] == '\'' || name[0] == '-')))
                         name = "";
-                    rs.Columns.Add((name, raw.sqlite3_column_decltype(stmt, i).utf8_to_string()));
+                    string decl = raw.sqlite3_column_decltype(stmt, i).utf8_to_string();
+                    if (identityTypes.Count > 0 && identityTypes.TryGetValue(raw.sqlite3_column_table_name(stmt, i).utf8_to_string() + "." + raw.sqlite3_column_origin_name(stmt, i).utf8_to_string(), out var idType))
+                        decl = idType;
+                    rs.Columns.Add((name, decl));
                 }
                 int rc;
                 while ((rc = raw.sqlite3_step(stmt)) == raw.SQLITE_ROW)
@@ -254,14 +270,16 @@ sealed class Engine : IDisposable
     {
         string msg = raw.sqlite3_errmsg(db).utf8_to_string();
         Console.Error.WriteLine($"error: {msg}\n  in: {sql}");
-        var m = System.Text.RegularExpressions.Regex.Match(msg, @"^(no such table|no such column|no such function|table|UNIQUE constraint failed|NOT NULL constraint failed|near ""([^""]*)"": syntax error)\W*(.*?)( already exists)?$");
+        var m = System.Text.RegularExpressions.Regex.Match(msg, @"^(no such table|no such column|no such function|table \S+ has no column named|table|UNIQUE constraint failed|NOT NULL constraint failed|near ""([^""]*)"": syntax error)\W*(.*?)( already exists)?$");
         string what = m.Groups[3].Value;
+        if (msg == "incomplete input") return new SqlError(102, "Incorrect syntax near the end of the statement.");
         if (!m.Success) return new SqlError(msg.StartsWith("Conversion failed") ? 241 : 50000, msg);
         if (m.Groups[2].Success) return new SqlError(102, $"Incorrect syntax near '{m.Groups[2].Value}'.");
         return m.Groups[1].Value switch
         {
             "no such table" => new SqlError(208, $"Invalid object name '{what}'."),
             "no such column" => new SqlError(207, $"Invalid column name '{what}'."),
+            var k when k.EndsWith("column named") => new SqlError(207, $"Invalid column name '{what}'."),
             "no such function" => new SqlError(195, $"'{what}' is not a recognized built-in function name."),
             "table" => new SqlError(2714, $"There is already an object named '{what}' in the database."),
             "UNIQUE constraint failed" => new SqlError(2627, $"Violation of PRIMARY KEY or UNIQUE KEY constraint. Cannot insert duplicate key ({what})."),

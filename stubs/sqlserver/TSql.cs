@@ -210,6 +210,10 @@ static class TSql
         {
             var t = s[i];
             var next = i + 1 < s.Count ? s[i + 1] : null;
+            // database.schema.table after FROM, INTO, JOIN, UPDATE: there is one database
+            if ((t.Kind is K.Word or K.Ident) && o.Count > 0 && (o[^1].Is("FROM") || o[^1].Is("INTO") || o[^1].Is("JOIN") || o[^1].Is("UPDATE")) &&
+                i + 4 < s.Count && s[i + 1].IsSym(".") && s[i + 2].Kind is K.Word or K.Ident && s[i + 3].IsSym(".") && s[i + 4].Kind is K.Word or K.Ident)
+            { i += 3; continue; }
             // dbo. and [dbo]. prefixes
             if ((t.Kind == K.Word || t.Kind == K.Ident) && string.Equals(t.Text, "dbo", StringComparison.OrdinalIgnoreCase) && next != null && next.IsSym("."))
             { i++; continue; }
@@ -423,6 +427,7 @@ static class TSql
     {
         d = StripStorage(d);
         if (d.Count > 1 && d[1].Kind == K.Ident) d[1] = Node.W(d[1].Text);
+        if (d.Count > 2 && d[2].Kind == K.Group && d[2].Kids.Any(x => x.Is("max"))) d.RemoveAt(2);   // nvarchar(max)
         int typeEnd = d.Count > 2 && d[2].Kind == K.Group ? 3 : 2;
         if (identity)
         {
@@ -476,7 +481,16 @@ static class TSql
             }
             var r = s.Take(g).ToList();
             r.Add(Node.G(Join(outDefs)));
-            return new() { r };
+            var result = new List<List<Node>> { r };
+            // SQLite's identity column must be INTEGER; a bigint or smallint one is noted to report it as such
+            string idType = idDef == null ? null : TypeText(idDef.Skip(1).Take(1).Select(x => Node.W(x.Text)).ToList()).ToLowerInvariant();
+            if (idType is not (null or "int" or "integer"))
+            {
+                result.Add(Parse($"CREATE TABLE IF NOT EXISTS {Engine.IdentityTable} (tbl TEXT, col TEXT, type TEXT)"));
+                result.Add(Parse($"INSERT INTO {Engine.IdentityTable} VALUES"));
+                result[^1].Add(Node.G(Join(new[] { r[g - 1].Text, identity, idType }.Select(x => new List<Node> { Node.S(x) }))));
+            }
+            return result;
         }
         if (s.Count > 2 && s[0].Is("CREATE") && s.Take(4).Any(x => x.Is("INDEX")))
         {

@@ -226,6 +226,8 @@ static class Columns
 
     static object Convert(object v, ST t)
     {
+        if (v is string blank && blank.Trim() == "" && t is not (ST.NVarChar or ST.NVarCharMax))
+            return t is ST.Int or ST.BigInt or ST.SmallInt or ST.TinyInt or ST.Bit ? Convert(0L, t) : t == ST.DateTime ? Dates.Base : null;
         switch (t)
         {
             case ST.Int: case ST.BigInt: case ST.SmallInt: case ST.TinyInt:
