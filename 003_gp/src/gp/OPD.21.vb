@@ -330,7 +330,7 @@ Partial Public Class OPD
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub A5ViewToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub A5ViewToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A5ViewToolStripMenuItem7.Click
         Try
             loadprintreportdata()
             Dim da As New SqlDataAdapter
