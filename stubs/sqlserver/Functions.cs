@@ -13,26 +13,26 @@ static class Functions
     public static void Register(SqliteConnection c, Engine e)
     {
         c.CreateFunction("getdate", () => Dates.Store(DateTime.Now));
-        c.CreateFunction("tconvert", (object[] a) => Convert(Str(a[0]), N(a[1]), a.Length > 2 && N(a[2]) != null ? (int?)ToLong(a[2]) : null, e.DateOrder));
-        c.CreateFunction("datepart", (object p, object d) => Date(d, e) is DateTime x ? DatePart(Part(p), x) : (object)null);
-        c.CreateFunction("datename", (object p, object d) => Date(d, e) is DateTime x ? DateName(Part(p), x) : null);
-        c.CreateFunction("dateadd", (object p, object n, object d) => Date(d, e) is DateTime x && N(n) != null ? Dates.Store(DateAdd(Part(p), (int)ToDouble(n), x)) : null);
-        c.CreateFunction("datediff", (object p, object a, object b) => Date(a, e) is DateTime x && Date(b, e) is DateTime y ? DateDiff(Part(p), x, y) : (object)null);
-        c.CreateFunction("day", (object d) => Date(d, e) is DateTime x ? x.Day : (object)null);
-        c.CreateFunction("month", (object d) => Date(d, e) is DateTime x ? x.Month : (object)null);
-        c.CreateFunction("year", (object d) => Date(d, e) is DateTime x ? x.Year : (object)null);
-        c.CreateFunction("tleft", (object s, object n) => Text(s) is string x && N(n) != null ? x.Substring(0, (int)Math.Clamp(ToLong(n), 0, x.Length)) : null);
-        c.CreateFunction("tright", (object s, object n) => Text(s) is string x && N(n) != null ? x.Substring(x.Length - (int)Math.Clamp(ToLong(n), 0, x.Length)) : null);
-        c.CreateFunction("tlen", (object s) => Text(s) is string x ? x.TrimEnd(' ').Length : (object)null);
+        c.CreateFunction("tconvert", (object[] a) => Convert(Str(a[0]), N(a[1]), a.Length > 2 && N(a[2]) != null ? (int?)ToLong(a[2]) : null, e.DateOrder), isDeterministic: true);
+        c.CreateFunction("datepart", (object p, object d) => Date(d, e) is DateTime x ? DatePart(Part(p), x) : (object)null, isDeterministic: true);
+        c.CreateFunction("datename", (object p, object d) => Date(d, e) is DateTime x ? DateName(Part(p), x) : null, isDeterministic: true);
+        c.CreateFunction("dateadd", (object p, object n, object d) => Date(d, e) is DateTime x && N(n) != null ? Dates.Store(DateAdd(Part(p), (int)ToDouble(n), x)) : null, isDeterministic: true);
+        c.CreateFunction("datediff", (object p, object a, object b) => Date(a, e) is DateTime x && Date(b, e) is DateTime y ? DateDiff(Part(p), x, y) : (object)null, isDeterministic: true);
+        c.CreateFunction("day", (object d) => Date(d, e) is DateTime x ? x.Day : (object)null, isDeterministic: true);
+        c.CreateFunction("month", (object d) => Date(d, e) is DateTime x ? x.Month : (object)null, isDeterministic: true);
+        c.CreateFunction("year", (object d) => Date(d, e) is DateTime x ? x.Year : (object)null, isDeterministic: true);
+        c.CreateFunction("tleft", (object s, object n) => Text(s) is string x && N(n) != null ? x.Substring(0, (int)Math.Clamp(ToLong(n), 0, x.Length)) : null, isDeterministic: true);
+        c.CreateFunction("tright", (object s, object n) => Text(s) is string x && N(n) != null ? x.Substring(x.Length - (int)Math.Clamp(ToLong(n), 0, x.Length)) : null, isDeterministic: true);
+        c.CreateFunction("tlen", (object s) => Text(s) is string x ? x.TrimEnd(' ').Length : (object)null, isDeterministic: true);
         c.CreateFunction("charindex", (object[] a) =>
         {
             if (Text(a[0]) is not string sub || Text(a[1]) is not string s) return null;
             int start = a.Length > 2 && N(a[2]) != null ? (int)Math.Max(1, ToLong(a[2])) : 1;
             if (start > s.Length) return 0;
             return (object)(s.IndexOf(sub, start - 1, StringComparison.OrdinalIgnoreCase) + 1);
-        });
-        c.CreateFunction("tadd", (object a, object b) => Add(N(a), N(b)));
-        c.CreateFunction("tsub", (object a, object b) => Sub(N(a), N(b)));
+        }, isDeterministic: true);
+        c.CreateFunction("tadd", (object a, object b) => Add(N(a), N(b)), isDeterministic: true);
+        c.CreateFunction("tsub", (object a, object b) => Sub(N(a), N(b)), isDeterministic: true);
         c.CreateFunction("tgetvar", (string name) => e.Vars.TryGetValue(name, out var v) ? v : null);
         c.CreateFunction("tsetvar", (string name, object v) => e.Vars[name] = N(v));
         c.CreateFunction("object_id", (string name) => e.Scalar("SELECT rowid FROM sqlite_master WHERE name = @n COLLATE NOCASE AND type IN ('table','view')", name));

@@ -172,13 +172,11 @@ static class TSql
             if (t.Is("SELECT"))
             {
                 if (p is "UNION" or "ALL" or "EXCEPT" or "INTERSECT" or "AS") return true;
-                if (first.Is("INSERT") && !cur.Any(x => x.Is("VALUES") || x.Is("SELECT"))) return true;
-                return first.Is("CREATE") && p == "AS";
+                return first.Is("INSERT") && !cur.Any(x => x.Is("VALUES") || x.Is("SELECT"));
             }
             if (t.Is("SET")) { if (first.Is("UPDATE") && !sawSet) { sawSet = true; return true; } return false; }
             if (t.Is("INSERT") || t.Is("UPDATE") || t.Is("DELETE")) return p == "ON";
             if (t.Is("DROP") || t.Is("ALTER")) return first.Is("ALTER") && cur.Count > 2;
-            if (t.Is("COMMIT") || t.Is("ROLLBACK")) return false;
             return false;
         }
     }
