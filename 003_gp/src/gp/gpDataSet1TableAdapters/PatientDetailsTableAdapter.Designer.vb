@@ -183,7 +183,7 @@ Namespace gp.gpDataSet1TableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Hip", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 18, 0, "Hip", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[PatientDetails] ([PatientID], [Visitid], [Followupdt], [Referred"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[PatientDetails] ([PatientID], [Visitid], [Followupdt], [Reffered"& _ 
                 "To], [Receipt], [Height], [Weight], [BMI], [Pressure], [Plus], [Temp], [Resp], [We"& _ 
                 "ist], [Hip]) VALUES (@PatientID, @Visitid, @Followupdt, @RefferedTo, @Receipt, @H"& _ 
                 "eight, @Weight, @BMI, @Pressure, @Plus, @Temp, @Resp, @Weist, @Hip);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT id, PatientID, Visit"& _ 
