@@ -1245,6 +1245,12 @@ SELECT DISTINCT ReceiptDetails.Patientid, ReceiptDetails.TotalAmount, ReceiptDet
 FROM ReceiptDetails INNER JOIN PatientMast ON ReceiptDetails.Patientid = PatientMast.ID
 GO
 
+-- The typed dataset's spelling of patientreceipt.
+CREATE VIEW PatientReciept AS
+SELECT Patientid, TotalAmount, paid, unpaid, Familyid, Familyname, VisitDate, PatientName, receiptno
+FROM patientreceipt
+GO
+
 CREATE VIEW patientsummary AS
 SELECT paid, unpaid, Familyid, Familyname, VisitDate, TotalAmount, receiptno, visitid, PatientName, Patientid
 FROM patientreceipt
