@@ -358,7 +358,7 @@ Partial Public Class MDIMain
     End Sub
 
     Private Sub PatientWiseToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientWiseToolStripMenuItem1.Click
-        OpenSummary(New frmpatientdetails)
+        ' Patient wise only opens its list of reports, like Certificates.
     End Sub
 
     Private Sub AreawiseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreawiseToolStripMenuItem.Click
@@ -370,7 +370,7 @@ Partial Public Class MDIMain
     End Sub
 
     Private Sub RegistrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegistrationToolStripMenuItem.Click
-        OpenSummary(New FormRegistrationSummary)
+        OpenSummary(New frmpatientdetails)
     End Sub
 
     Private Sub OPDWiseRegistrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OPDWiseRegistrationToolStripMenuItem.Click

@@ -186,7 +186,7 @@ found:
 
     Private Sub PictureBoxApt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxApt.Click
         Try
-            Appointment.ShowDialog()
+            Appointment_New.ShowDialog()
         Catch ex As Exception
 
         End Try
