@@ -409,6 +409,10 @@ Partial Public Class MDIMain
         OpenSummary(New habit_summary_rpt)
     End Sub
 
+    Private Sub OPDDataToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OPDDataToolStripMenuItem.Click
+        ' OPD Data only opens its list of report types, like Certificates.
+    End Sub
+
     Private Sub Type1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Type1ToolStripMenuItem.Click
         OpenSummary(New showall)
     End Sub
