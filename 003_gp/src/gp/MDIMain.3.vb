@@ -501,27 +501,19 @@ Partial Public Class MDIMain
 
     ' ---- Administrator ----
 
+    ''' <summary>
+    ''' The Administrator items open without a ChkUserPermission check, as Change Password does.
+    ''' </summary>
     Private Sub SettingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Administrator", "true") Then
-                Setting.ShowDialog()
-            Else
-                MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
-            End If
+            Setting.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
-        Try
-            If class1.ChkUserPermission(lbluname.Text, "Administrator", "true") Then
-                objfrm = New userpermssion
-                Menucick(objfrm)
-            Else
-                MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
-            End If
-        Catch ex As Exception
-        End Try
+        objfrm = New userpermssion
+        Menucick(objfrm)
     End Sub
 
     ' ---- Utility ----
