@@ -6,6 +6,7 @@ using System;
 using System.Drawing;
 using System.Drawing.Drawing2D;
 using System.Drawing.Imaging;
+using System.IO;
 using System.Windows.Forms;
 
 public class DSCamCapture : IDisposable
@@ -62,7 +63,9 @@ public class DSCamCapture : IDisposable
         if (currentFrame == null) return;
         using (var copy = new Bitmap(currentFrame))
         {
-            copy.Save(path, format);
+            // Through a FileStream, so that Mono's path mapping (MONO_IOMAP) applies to the path.
+            using (var file = new FileStream(path, FileMode.Create, FileAccess.Write))
+                copy.Save(file, format);
             FrameSaved?.Invoke(copy, path);
         }
     }

@@ -159,7 +159,9 @@ namespace Microsoft.Office.Interop.Excel
         private string Format(object value, int column)
         {
             if (value == null || value is DBNull) return "";
-            if (value is DateTime date && ColumnFormats.TryGetValue(column, out string format))
+            // A date, or text that reads as one (as Excel takes it in), is saved in its column's format.
+            if (ColumnFormats.TryGetValue(column, out string format) &&
+                (value is DateTime date || DateTime.TryParse(value as string, CultureInfo.CurrentCulture, DateTimeStyles.None, out date)))
                 return date.ToString(format.Replace('D', 'd').Replace('Y', 'y').Replace('m', 'M'), CultureInfo.InvariantCulture);
             return Convert.ToString(value, CultureInfo.CurrentCulture);
         }
