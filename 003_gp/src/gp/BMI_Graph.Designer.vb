@@ -24,9 +24,9 @@ Partial Class BMI_Graph
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart
+        Me.PanelGraph = New System.Windows.Forms.Panel
         Me.ButtonClose = New System.Windows.Forms.Button
-        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PanelGraph.SuspendLayout()
         Me.SuspendLayout()
         '
         'Label1
@@ -37,13 +37,15 @@ Partial Class BMI_Graph
         Me.Label1.TabIndex = 0
         Me.Label1.Text = ""
         '
-        'Chart1
+        'PanelGraph
         '
-        Me.Chart1.Location = New System.Drawing.Point(12, 45)
-        Me.Chart1.Name = "Chart1"
-        Me.Chart1.Size = New System.Drawing.Size(870, 450)
-        Me.Chart1.TabIndex = 1
-        Me.Chart1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PanelGraph.Location = New System.Drawing.Point(12, 45)
+        Me.PanelGraph.Name = "PanelGraph"
+        Me.PanelGraph.Size = New System.Drawing.Size(870, 450)
+        Me.PanelGraph.TabIndex = 1
+        Me.PanelGraph.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.PanelGraph.BackColor = System.Drawing.Color.White
+        Me.PanelGraph.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         '
         'ButtonClose
         '
@@ -62,20 +64,21 @@ Partial Class BMI_Graph
         Me.BackColor = System.Drawing.Color.LightBlue
         Me.ClientSize = New System.Drawing.Size(900, 560)
         Me.Controls.Add(Me.ButtonClose)
-        Me.Controls.Add(Me.Chart1)
+        Me.Controls.Add(Me.PanelGraph)
         Me.Controls.Add(Me.Label1)
         Me.KeyPreview = True
         Me.Name = "BMI_Graph"
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "BMI Graph"
-        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PanelGraph.ResumeLayout(False)
+        Me.PanelGraph.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents PanelGraph As System.Windows.Forms.Panel
     Friend WithEvents ButtonClose As System.Windows.Forms.Button
 End Class
 End Namespace

@@ -111,7 +111,6 @@ Partial Class Searchcertificate
         Me.id.HeaderText = "ID"
         Me.id.Name = "id"
         Me.id.Visible = False
-        Me.id.Width = 0
         '
         'pid
         '

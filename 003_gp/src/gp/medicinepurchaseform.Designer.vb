@@ -314,7 +314,6 @@ Partial Class medicinepurchaseform
         Me.medid.HeaderText = "ID"
         Me.medid.Name = "medid"
         Me.medid.Visible = False
-        Me.medid.Width = 0
         '
         'medicinename
         '
