@@ -24,4 +24,6 @@ listening 2525 || { python3 "$here/stubs/smtpserver/smtpserver.py" --port 2525 -
 
 cd "$app"
 export MONO_IOMAP=all
+# The program reads and writes dates day-first (dd-MM-yyyy), as on the clinic machines it was made for.
+export LANG=${OPD_LANG:-en_IN.UTF-8}
 if [ -n "$DISPLAY" ]; then exec mono gp.exe; else exec xvfb-run -a mono gp.exe; fi
