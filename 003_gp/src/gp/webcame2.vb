@@ -67,8 +67,11 @@ Public Class webcame2
         Try
             Dim ie As Imagexplorer = explorer()
             If ie Is Nothing OrElse ie.whichimg = "" Then Exit Sub
-            IO.Directory.CreateDirectory(Application.StartupPath & "\temp")
-            cam.SaveCurrentFrame(Application.StartupPath & "\temp\" & ie.whichimg & ".bin", ImageFormat.Bmp)
+            ' The frame is written by the picture library, outside System.IO, so the path is built
+            ' with the system's own separator.
+            Dim folder As String = IO.Path.Combine(Application.StartupPath, "temp")
+            IO.Directory.CreateDirectory(folder)
+            cam.SaveCurrentFrame(IO.Path.Combine(folder, ie.whichimg & ".bin"), ImageFormat.Bmp)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
