@@ -43,8 +43,8 @@ sealed class Engine : IDisposable
         conn = new SqliteConnection(new SqliteConnectionStringBuilder { DataSource = path, Pooling = false }.ToString());
         conn.Open();
         db = conn.Handle;
+        Query("PRAGMA busy_timeout=15000", null);   // first: the journal mode waits too while the last other connection closes
         Query("PRAGMA journal_mode=WAL", null);
-        Query("PRAGMA busy_timeout=15000", null);
         Functions.Register(conn, this);
         LoadIdentityTypes();
     }
@@ -121,6 +121,7 @@ sealed class Engine : IDisposable
             case "COMMIT": Commit(sink); return;
             case "ROLLBACK": Rollback(sink); return;
             case "USE": case "PRINT": case "GO": return;
+            case "BACKUP": case "RESTORE": BackupOrRestore(head == "BACKUP", s, prms); sink.Done(0, -1); return;
             case "EXEC": case "EXECUTE":
                 throw new SqlError(2812, $"Could not find stored procedure '{(s.Count > 1 ? s[1].Text : "")}'.");
             case "TRUNCATE":
@@ -168,6 +169,31 @@ sealed class Engine : IDisposable
         q.AddRange(items.SelectMany((x, i) => i == 0 ? x : new[] { new Node(K.Sym, ",") }.Concat(x)));
         q.AddRange(s.Skip(from));
         Query(Expr(q, prms), prms);
+    }
+
+    /// <summary>
+    /// BACKUP DATABASE x TO DISK = file [WITH INIT] copies the one SQLite file to file; RESTORE DATABASE x
+    /// FROM DISK = file [WITH REPLACE] copies it back. Both go through SQLite's backup API, which takes the
+    /// locks that keep the other connections' reads and writes whole (they wait, then see the restored data).
+    /// </summary>
+    void BackupOrRestore(bool backup, List<Node> s, Dictionary<string, object> prms)
+    {
+        int eq = s.FindIndex(x => x.IsSym("="));
+        var f = eq > 0 && eq + 1 < s.Count ? s[eq + 1] : null;
+        string file = f?.Kind == K.Param && prms.TryGetValue(f.Text, out var v) ? v as string : f?.Kind == K.Str ? f.Text : null;
+        if (s.Count < 2 || !s[1].Is("DATABASE") || string.IsNullOrEmpty(file)) throw new SqlError(102, $"Incorrect syntax near '{s[0].Text}'.");
+        if (!backup && !File.Exists(file)) throw new SqlError(3201, $"Cannot open backup device '{file}'. Operating system error 2(The system cannot find the file specified.).");
+        using var other = new SqliteConnection(new SqliteConnectionStringBuilder
+            { DataSource = file, Pooling = false, Mode = backup ? SqliteOpenMode.ReadWriteCreate : SqliteOpenMode.ReadOnly }.ToString());
+        other.Open();
+        if (backup)
+        {
+            conn.BackupDatabase(other);
+            using var single = other.CreateCommand();   // the backup is one file, without WAL files beside it
+            single.CommandText = "PRAGMA journal_mode=DELETE";
+            single.ExecuteNonQuery();
+        }
+        else { other.BackupDatabase(conn); LoadIdentityTypes(); }
     }
 
     public void Begin(IResults sink)
