@@ -12,6 +12,7 @@ app=$here/003_gp/src/bin/Debug/net48
 sql=$here/stubs/sqlserver/bin/out
 [ -f "$app/gp.exe" ] || dotnet build "$here/003_gp/src/App.vbproj" -nologo -v:q
 [ -f "$sql/SqlServerStandIn.dll" ] || dotnet build "$here/stubs/sqlserver/SqlServerStandIn.csproj" -c Release -o "$sql" -nologo -v:q
+[ -f "$app/libwininet.so" ] || gcc -shared -fPIC -o "$app/libwininet.so" "$here/stubs/wininet/wininet.c"
 
 listening() { (exec 3<>/dev/tcp/127.0.0.1/$1) 2>/dev/null; }
 if ! listening 14333; then

@@ -12,6 +12,7 @@ dotnet build "$here/003_gp/tests/App.Tests.vbproj" -nologo -v:q
 dotnet build "$here/001_AxACTIVEX3DX3Lib/example/Example.csproj" -nologo -v:q
 dotnet build "$here/stubs/sqlserver/SqlServerStandIn.csproj" -c Release -o "$work/sqlserver" -nologo -v:q
 out=$here/003_gp/tests/bin/Debug/net48
+gcc -shared -fPIC -o "$out/libwininet.so" "$here/stubs/wininet/wininet.c"
 sed -i "s/127\.0\.0\.1,[0-9]*/127.0.0.1,$port/g" "$out/App.Tests.dll.config"
 
 dotnet "$work/sqlserver/SqlServerStandIn.dll" --port "$port" --db "$work/gp.sqlite" \

@@ -45,7 +45,7 @@ Public Class help
             ' Only the returned Boolean decides; the flags written into ss are not read.
             Dim st As Boolean = InternetGetConnectedState(ss, 0)
             If st = True Then
-                con.ConnectionString = "Data Source=203.0.113.10;Initial Catalog=gpsupport;User ID=<db-user>;Password=<db-password>"
+                con.ConnectionString = ConfigurationManager.AppSettings("SupportConnectionString")
                 Try
                     con.Open()
                 Catch ex As Exception
