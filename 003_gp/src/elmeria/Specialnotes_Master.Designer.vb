@@ -67,7 +67,6 @@ Partial Class Specialnotes_Master
         Me.grdspnote.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.grdspnote.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.grdspnote.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.grdspnote.BackgroundColor = System.Drawing.Color.White
         Me.grdspnote.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
@@ -81,6 +80,8 @@ Partial Class Specialnotes_Master
         DataGridViewCellStyle11.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.grdspnote.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle11
         Me.grdspnote.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.id, Me.English, Me.Gujarati, Me.Hindi, Me.marathi})
+        ' Set after the columns: Mono's grid sizes the columns over rows that have no cells yet when set before.
+        Me.grdspnote.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

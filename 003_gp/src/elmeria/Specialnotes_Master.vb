@@ -30,6 +30,8 @@ Public Class Specialnotes_Master
 
     Private Sub Specialnotes_Master_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' The saves and the delete run their commands on this connection, which nothing else opens.
+            If objshelper.con.State = ConnectionState.Closed Then objshelper.con.Open()
             fillgrid()
         Catch ex As Exception
 

@@ -111,6 +111,8 @@ Public Class Dosageremark_Master
 
     Private Sub Dosageremark_Master_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' The saves and the delete run their commands on this connection, which nothing else opens.
+            If objshelper.con.State = ConnectionState.Closed Then objshelper.con.Open()
             ' The lists offer only doses and types already stored. A new one has to be typed into
             ' the combo box.
             objshelper.fillcombobox("Select distinct dose from dosageremark", "dose", "dose", cmbdosage)
