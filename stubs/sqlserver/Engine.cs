@@ -148,8 +148,13 @@ sealed class Engine : IDisposable
         }
         byte cmd = head switch { "SELECT" => CmdSelect, "INSERT" => CmdInsert, "DELETE" => CmdDelete, "UPDATE" => CmdUpdate, _ => 0 };
         string sql = Expr(s, prms);
+        var written = head == "SELECT" ? TSql.WrittenNames(s) : null;
         foreach (var (rs, changes) in Query(sql, prms))
         {
+            // SQL Server names a plain column as the select list writes it, SQLite as the table declares it
+            if (rs != null && written?.Count == rs.Columns.Count)
+                for (int i = 0; i < written.Count; i++)
+                    if (string.Equals(rs.Columns[i].Name, written[i], StringComparison.OrdinalIgnoreCase)) rs.Columns[i] = (written[i], rs.Columns[i].Decl);
             if (rs != null) { sink.Rows(rs); continue; }
             sink.Done(cmd, cmd is CmdInsert or CmdDelete or CmdUpdate && !NoCount ? changes : -1);
         }

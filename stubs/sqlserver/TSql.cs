@@ -290,6 +290,16 @@ static class TSql
         return r;
     }
 
+    /// <summary>The name each item of a SELECT's list is written with when it is a plain column (else null); null when an item is a star.</summary>
+    public static List<string> WrittenNames(List<Node> s)
+    {
+        int i = 1, end = s.FindIndex(x => x.Is("FROM") || x.Is("INTO") || x.Is("UNION") || x.Is("EXCEPT") || x.Is("INTERSECT"));
+        while (i < s.Count && (s[i].Is("DISTINCT") || s[i].Is("ALL") || s[i].Is("PERCENT") || s[i].Is("TOP") && ++i > 0 || s[i].Is("WITH") && s.Count > i + 1 && s[i + 1].Is("TIES") && ++i > 0)) i++;
+        var items = SplitArgs(s.GetRange(i, (end < 0 ? s.Count : end) - i));
+        if (items.Any(x => x.Any(t => t.IsSym("*")))) return null;
+        return items.Select(x => (x.Count == 1 || x.Count == 3 && x[1].IsSym(".")) && x[^1].Kind is K.Word or K.Ident ? x[^1].Text : null).ToList();
+    }
+
     /// <summary>SELECT [DISTINCT] TOP n / TOP (n) [PERCENT] becomes LIMIT n at the end of that SELECT.</summary>
     static List<Node> Top(List<Node> s)
     {
