@@ -622,5 +622,22 @@ Partial Public Class MDIMain
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Mono's MDI layout never settles (the windows resize each other forever) when a child docked
+    ''' to fill shares the MDI area with a maximized child, so a child docked to fill is maximized
+    ''' instead, which fills the area the same way.
+    ''' </summary>
+    Private Sub MDIMain_ControlAdded(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles Me.ControlAdded
+        If TypeOf e.Control Is MdiClient Then AddHandler e.Control.ControlAdded, Sub(s, c) AddHandler c.Control.DockChanged, AddressOf MdiChild_DockChanged
+    End Sub
+
+    Private Sub MdiChild_DockChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim frm As Form = CType(sender, Form)
+        If frm.Dock = DockStyle.Fill Then
+            frm.Dock = DockStyle.None
+            frm.WindowState = FormWindowState.Maximized
+        End If
+    End Sub
+
 End Class
 End Namespace

@@ -98,8 +98,9 @@ Public Class Paidunpaid
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono looks grid columns up by name with case.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("Familyid").Visible = True
             grdpatientdetails.Columns("Familyname").Visible = True
         Catch ex As Exception
@@ -305,8 +306,9 @@ Public Class Paidunpaid
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono looks grid columns up by name with case.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("Familyid").Visible = True
             grdpatientdetails.Columns("Familyname").Visible = True
             ' Puts the first hit under the highlight and moves focus to the grid, so Enter there
