@@ -121,6 +121,8 @@ Partial Class SearchFamily
         Me.grdfamily.Location = New System.Drawing.Point(2, 47)
         Me.grdfamily.Name = "grdfamily"
         Me.grdfamily.ReadOnly = True
+        ' A read-only grid has no new row on .NET; Mono shows one, and its auto-sized columns then fail to bind.
+        Me.grdfamily.AllowUserToAddRows = False
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

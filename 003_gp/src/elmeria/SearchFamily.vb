@@ -80,11 +80,12 @@ Public Class SearchFamily
                 grdfamily.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
             grdfamily.Columns("id").Visible = True
-            grdfamily.Columns("name").Visible = True
+            ' The view names it Name; Mono looks grid columns up by name with case.
+            grdfamily.Columns("Name").Visible = True
             grdfamily.Columns("address").Visible = True
             grdfamily.Columns("area").Visible = True
             grdfamily.Columns("id").HeaderText = "ID"
-            grdfamily.Columns("name").HeaderText = "Name"
+            grdfamily.Columns("Name").HeaderText = "Name"
             grdfamily.Columns("address").HeaderText = "Address"
             grdfamily.Columns("area").HeaderText = "Area"
         Catch ex As Exception
