@@ -119,10 +119,8 @@ Public Class FormPaymentPurchaseDetails
                 
             Next
             Dim Rowcount As Integer = 0
-            Rowcount = DataGridViewPayment.Rows.Count - 1
-            ' The last row is the grid's blank new-entry row, because AllowUserToAddRows keeps its
-            ' default. The totals go into that row rather than a new one. With no matches it still
-            ' gets "Total" and zeros.
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            Rowcount = DataGridViewPayment.Rows.Add()
             DataGridViewPayment.Rows(Rowcount).Cells("invoicedate1").Value = "Total"
             DataGridViewPayment.Rows(Rowcount).Cells("totalamount1").Value = totalinvoice
             DataGridViewPayment.Rows(Rowcount).Cells("paidamount").Value = totalpaid

@@ -121,10 +121,8 @@ Public Class FormPurchaseBillDetails
             Next
 
             Dim index As Integer = 0
-            ' With AllowUserToAddRows left at its default, the last row is the empty new-row line.
-            ' Totals land there, and Val of its empty cells adds 0 above. If new rows are turned
-            ' off, this overwrites the last bill.
-            index = DataGridViewInvoice.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            index = DataGridViewInvoice.Rows.Add()
             DataGridViewInvoice.Rows(index).Cells("supplierperson").Value = "Total"
             DataGridViewInvoice.Rows(index).Cells("grossamount").Value = grossamounttotal
             DataGridViewInvoice.Rows(index).Cells("sgst").Value = sgsttotal

@@ -119,8 +119,8 @@ Public Class FormFamilyUnpaidOnly
                 total2 = total2 + Val(DataGridView1.Rows(i).Cells("unpaid").Value)
             Next i
 
-            rowno = DataGridView1.Rows.Count
-            DataGridView1.Rows.Add()
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            rowno = DataGridView1.Rows.Add()
             DataGridView1.Rows(rowno).Cells("FamilyName").Value = "Total"
             DataGridView1.Rows(rowno).Cells("Paid").Value = total1
             DataGridView1.Rows(rowno).Cells("UnPaid").Value = total2

@@ -84,10 +84,8 @@ Public Class FormFamilysummary
             Next
             Dim ik As Integer
             ik = 0
-            ' The grid keeps an empty new-entry row at the bottom, so the last index is that row,
-            ' and the totals are written into it rather than over a family's row. With no results,
-            ' the totals row is index 0.
-            ik = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            ik = dgvopdsummary.Rows.Add()
             lbltotal.Text = total
             dgvopdsummary.Rows(ik).Cells("familyname").Value = "Total"
             dgvopdsummary.Rows(ik).Cells("totalamount").Value = total

@@ -91,10 +91,8 @@ Public Class FormPatientAccountDetails
                 unpaid = unpaid + Val(dgvopdsummary.Rows(i).Cells("unpaid").Value)
             Next
             Dim Rowtotal As Integer = 0
-            ' Rows.Count includes the blank new-row line at the end of the grid, so Rowtotal
-            ' points at it and the totals are written there. With no matching visits, that row
-            ' alone shows totals of 0.
-            Rowtotal = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            Rowtotal = dgvopdsummary.Rows.Add()
             ' The label shows only the total amount, not paid or unpaid.
             lbltotal.Text = total
             dgvopdsummary.Rows(Rowtotal).Cells("receiptno").Value = "Total"

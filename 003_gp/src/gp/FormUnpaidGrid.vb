@@ -427,8 +427,8 @@ Public Class FormUnpaidGrid
                 total1 = total1 + Val(DataGridView1.Rows(i).Cells("paid").Value)
                 total2 = total2 + Val(DataGridView1.Rows(i).Cells("unpaid").Value)
             Next i
-            j = DataGridView1.Rows.Count()
-            Me.DataGridView1.Rows.Add()
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            j = Me.DataGridView1.Rows.Add()
             Me.DataGridView1.Rows(j).Cells("FamilyName").Value = "Total"
             Me.DataGridView1.Rows(j).Cells("Paid").Value = total1
             Me.DataGridView1.Rows(j).Cells("UnPaid").Value = total2

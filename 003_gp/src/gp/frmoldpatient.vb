@@ -323,9 +323,9 @@ Public Class frmoldpatient
                 Me.Close()
             ElseIf Label6.Text = 2 Then
                 Try
-                    ' The query's own spelling: Mono looks grid columns up by name with case.
-                    PatientOPDReceipt.LabelPatientID.Text = Me.grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    PatientOPDReceipt.LabelPatientName.Text = Me.grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    ' Read through the row's cells: Mono's grid finds a column by name only in its own case.
+                    PatientOPDReceipt.LabelPatientID.Text = Me.grdpatientdetails.CurrentRow.Cells("ID").Value.ToString
+                    PatientOPDReceipt.LabelPatientName.Text = Me.grdpatientdetails.CurrentRow.Cells("Patientname").Value.ToString
                 Catch ex As Exception
 
                 End Try
@@ -333,8 +333,8 @@ Public Class frmoldpatient
                 Try
                     CType(MDIMain.ActiveMdiChild, opdreceipt).clear()
                     CType(MDIMain.ActiveMdiChild, opdreceipt).TextBoxReceiptNo.Text = CInt(objsqlhelper.ExecuteScalarValue(vellenix.Data.SqlHelper.strCon, "Select max(receiptno) from receiptdetails")) + 1
-                    CType(MDIMain.ActiveMdiChild, opdreceipt).txtpatientid.Text = Me.grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, opdreceipt).TextBoxName.Text = Me.grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, opdreceipt).txtpatientid.Text = Me.grdpatientdetails.CurrentRow.Cells("ID").Value.ToString
+                    CType(MDIMain.ActiveMdiChild, opdreceipt).TextBoxName.Text = Me.grdpatientdetails.CurrentRow.Cells("Patientname").Value.ToString
                     CType(MDIMain.ActiveMdiChild, opdreceipt).TextBoxVisitNo.Text = 0
                     Me.Close()
                 Catch ex As Exception
