@@ -1114,7 +1114,7 @@ SELECT VisitDetails.id AS visitno, VisitDetails.VisitDate, PatientMast.ID, Patie
     PatientMast.CityTownVillage, PatientMast.State, PatientMast.ContactNo, PatientMast.Area, PatientMast.Pin,
     PatientMast.Country, PatientMast.Email, PatientMast.allergym, PatientMast.Occupation, PatientMast.smoke,
     PatientMast.alcohol, PatientMast.drugabuse, VisitDetails.Height, VisitDetails.Weight, VisitDetails.BMI,
-    VisitDetails.Pressure, VisitDetails.Plus, VisitDetails.Temp, VisitDetails.Resp, VisitDetails.Weist,
+    VisitDetails.Pressure, VisitDetails.Plus, VisitDetails.Temp, VisitDetails.Resp, VisitDetails.spo2, VisitDetails.Weist,
     VisitDetails.Visitcomplaints, VisitDetails.VisitPastMedicalHistory, VisitDetails.VisitInvistigation,
     VisitDetails.VisitFindings, VisitDetails.VisitFianlDiagnosis, VisitDetails.VisitRemarks,
     VisitDetails.Followupdt, VisitDetails.RefferedTo, PrescriptionDetails.Type, PrescriptionDetails.MedicineName,

@@ -54,12 +54,16 @@ Public Class NewFollowCollection
             ' The totals are written into that trailing new-record row. It exists even when the
             ' query returns nothing, so the Total row always appears.
             Dim rowPos = dgvreceipt.Rows.Count - 1
-            dgvreceipt.Rows(rowPos).Cells("receiptno").Value = "Total"
-            dgvreceipt.Rows(rowPos).Cells("paid").Value = receiptpaid
-            dgvreceipt.Rows(rowPos).Cells("unpaid").Value = receiptunpaid
-            dgvreceipt.Rows(rowPos).Cells("TotalAmount").Value = receiptamt
-            dgvreceipt.Rows(rowPos).Cells("grossamount").Value = receiptgross
-            dgvreceipt.Rows(rowPos).Cells("discount").Value = receiptdisc
+            ' Mono throws on values put in a bound grid's empty new-row line; the labels still show the totals.
+            Try
+                dgvreceipt.Rows(rowPos).Cells("receiptno").Value = "Total"
+                dgvreceipt.Rows(rowPos).Cells("paid").Value = receiptpaid
+                dgvreceipt.Rows(rowPos).Cells("unpaid").Value = receiptunpaid
+                dgvreceipt.Rows(rowPos).Cells("TotalAmount").Value = receiptamt
+                dgvreceipt.Rows(rowPos).Cells("grossamount").Value = receiptgross
+                dgvreceipt.Rows(rowPos).Cells("discount").Value = receiptdisc
+            Catch ex As NullReferenceException
+            End Try
             adp.Dispose()
             ds.Dispose()
 
@@ -93,12 +97,16 @@ Public Class NewFollowCollection
             LabelRecords2.Text = "Total Records : " & dgvoutpayment.Rows.Count - 1
             ' Reuses rowPos for the trailing row of the follow-up grid.
             rowPos = dgvoutpayment.Rows.Count - 1
-            dgvoutpayment.Rows(rowPos).Cells("receiptno").Value = "Total"
-            dgvoutpayment.Rows(rowPos).Cells("paid").Value = paid
-            dgvoutpayment.Rows(rowPos).Cells("unpaid").Value = unpaid
-            dgvoutpayment.Rows(rowPos).Cells("TotalAmount").Value = totalamt
-            dgvoutpayment.Rows(rowPos).Cells("grossamount").Value = Gross
-            dgvoutpayment.Rows(rowPos).Cells("discount").Value = disc
+            ' Mono throws on values put in a bound grid's empty new-row line; the labels still show the totals.
+            Try
+                dgvoutpayment.Rows(rowPos).Cells("receiptno").Value = "Total"
+                dgvoutpayment.Rows(rowPos).Cells("paid").Value = paid
+                dgvoutpayment.Rows(rowPos).Cells("unpaid").Value = unpaid
+                dgvoutpayment.Rows(rowPos).Cells("TotalAmount").Value = totalamt
+                dgvoutpayment.Rows(rowPos).Cells("grossamount").Value = Gross
+                dgvoutpayment.Rows(rowPos).Cells("discount").Value = disc
+            Catch ex As NullReferenceException
+            End Try
             adp1.Dispose()
             ds1.Dispose()
 

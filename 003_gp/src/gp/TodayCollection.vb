@@ -32,8 +32,12 @@ Public Class todaycollection
             ' That blank entry row at the end becomes the Total row, so an export also ends with
             ' the total.
             Dim rno As Integer = dgvreceipt.Rows.Count() - 1
-            dgvreceipt.Rows(rno).Cells("receiptno").Value = "Total"
-            dgvreceipt.Rows(rno).Cells("paid").Value = sum1
+            ' Mono throws on values put in a bound grid's empty new-row line; the labels still show the totals.
+            Try
+                dgvreceipt.Rows(rno).Cells("receiptno").Value = "Total"
+                dgvreceipt.Rows(rno).Cells("paid").Value = sum1
+            Catch ex As NullReferenceException
+            End Try
 
             Dim adp1 As New SqlClient.SqlDataAdapter
             Dim ds1 As New DataSet
@@ -52,8 +56,12 @@ Public Class todaycollection
             Next
             LabelTotal2.Text = sum2
             Dim rno1 As Integer = dgvoutpayment.Rows.Count() - 1
-            dgvoutpayment.Rows(rno1).Cells("PatientID").Value = "Total"
-            dgvoutpayment.Rows(rno1).Cells("Paidamount").Value = sum2
+            ' Mono throws on values put in a bound grid's empty new-row line; the labels still show the totals.
+            Try
+                dgvoutpayment.Rows(rno1).Cells("PatientID").Value = "Total"
+                dgvoutpayment.Rows(rno1).Cells("Paidamount").Value = sum2
+            Catch ex As NullReferenceException
+            End Try
             ' The overall figure is receipts plus outstanding payments collected in the range.
             LabelTotal3.Text = sum1 + sum2
 

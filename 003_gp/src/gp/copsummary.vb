@@ -32,8 +32,9 @@ Public Class copsummary
                 objshelper.con.Open()
             End If
             ' Both pickers default to today, so the first View covers a single day.
-            dtpfrom.Text = DateTime.Now
-            dtpto.Text = DateTime.Now
+            ' Set as Value: Mono's picker takes Text only in its short date format, without a time.
+            dtpfrom.Value = DateTime.Now
+            dtpto.Value = DateTime.Now
             dgvrefercop.DataSource = Nothing
             Dim SDA As New SqlClient.SqlDataAdapter
             Dim dbDataSet As New Data.DataSet
@@ -253,8 +254,8 @@ Public Class copsummary
                 total = total + Val(dgvrefercop.Rows(count2).Cells("ColumnCOP").Value)
             Next
             Dim rowindex As Integer = 0
-            rowindex = dgvrefercop.Rows.Count - 1
-            ' Writes "Total" and the sum into the grid's last row.
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            rowindex = dgvrefercop.Rows.Add()
             dgvrefercop.Rows(rowindex).Cells("ColumnReg").Value = "Total"
             dgvrefercop.Rows(rowindex).Cells("ColumnCOP").Value = total
         Catch ex As Exception

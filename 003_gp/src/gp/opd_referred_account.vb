@@ -130,8 +130,12 @@ Public Class opd_referred_account
             ' The sum goes into the last grid row, and the export later copies that row along with
             ' the data.
             Dim d As Integer = Me.dgvreferred.Rows.Count - 1
-            Me.dgvreferred.Rows(d).Cells.Item("PatientName").Value = "Total"
-            Me.dgvreferred.Rows(d).Cells.Item("TotalAmount").Value = total
+            ' Mono throws on values put in a bound grid's empty new-row line; the labels still show the totals.
+            Try
+                Me.dgvreferred.Rows(d).Cells.Item("PatientName").Value = "Total"
+                Me.dgvreferred.Rows(d).Cells.Item("TotalAmount").Value = total
+            Catch ex As NullReferenceException
+            End Try
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

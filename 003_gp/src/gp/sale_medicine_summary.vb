@@ -62,8 +62,9 @@ Public Class sale_medicine_summary
             fillcmb()
             ' Both ends start at today, so a first Show without changes reports only today's
             ' sales.
-            dtpd1.Text = Date.Now
-            dtpd2.Text = Date.Now
+            ' Set as Value: Mono's picker takes Text only in its short date format, without a time.
+            dtpd1.Value = Date.Now
+            dtpd2.Value = Date.Now
             dgvmedicine.Rows.Clear()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -113,11 +114,8 @@ Public Class sale_medicine_summary
                         Grandone += dgvmedicine.Rows(i).Cells("saleamount").Value
                     Next
                     Me.LabelTotal.Text = "Total : " & Grand
-                    ' Rows.Count includes the empty new row the grid keeps at the bottom
-                    ' (AllowUserToAddRows is left at its default), so r points at that row and the
-                    ' totals land below the data. With no results, r is 0 and only the total row
-                    ' appears.
-                    r = dgvmedicine.Rows.Count - 1
+                    ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                    r = dgvmedicine.Rows.Add()
                     dgvmedicine.Rows(r).Cells("dt").Value = "Total"
                     dgvmedicine.Rows(r).Cells("total").Value = Grand
                     dgvmedicine.Rows(r).Cells("saleamount").Value = Grandone
@@ -145,7 +143,8 @@ Public Class sale_medicine_summary
                         Grandone += dgvmedicine.Rows(i).Cells("saleamount").Value
                     Next
                     Me.LabelTotal.Text = "Total : " & Grand
-                    r = dgvmedicine.Rows.Count - 1
+                    ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                    r = dgvmedicine.Rows.Add()
                     ' The Date column is hidden in this view, so the Total caption goes under
                     ' Type.
                     dgvmedicine.Rows(r).Cells("type").Value = "Total"
@@ -181,7 +180,8 @@ Public Class sale_medicine_summary
                         Grandone += dgvmedicine.Rows(i).Cells("saleamount").Value
                     Next
                     Me.LabelTotal.Text = "Total : " & Grand
-                    r = dgvmedicine.Rows.Count - 1
+                    ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                    r = dgvmedicine.Rows.Add()
                     dgvmedicine.Rows(r).Cells("dt").Value = "Total"
                     dgvmedicine.Rows(r).Cells("total").Value = Grand
                     dgvmedicine.Rows(r).Cells("saleamount").Value = Grandone
@@ -210,7 +210,8 @@ Public Class sale_medicine_summary
                         Grandone += dgvmedicine.Rows(i).Cells("saleamount").Value
                     Next
                     Me.LabelTotal.Text = "Total : " & Grand
-                    r = dgvmedicine.Rows.Count - 1
+                    ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                    r = dgvmedicine.Rows.Add()
                     dgvmedicine.Rows(r).Cells("type").Value = "Total"
                     dgvmedicine.Rows(r).Cells("total").Value = Grand
                     dgvmedicine.Rows(r).Cells("saleamount").Value = Grandone
