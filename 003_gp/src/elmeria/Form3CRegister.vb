@@ -103,9 +103,8 @@ Public Class Form3CRegister
                 TotalAmount += dgvreceipt.Rows(j).Cells("amount").Value
             Next
             LabelTotal.Text = TotalAmount
-            ' The last grid row is the placeholder row left after the data rows, and it receives
-            ' the Total line.
-            cnt = dgvreceipt.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            cnt = dgvreceipt.Rows.Add()
             dgvreceipt.Rows(cnt).Cells("description").Value = "Total"
             dgvreceipt.Rows(cnt).Cells("amount").Value = TotalAmount
         Catch ex As Exception

@@ -197,9 +197,8 @@ Public Class FormDaywisedetails
                 unpaid += Val(dgvopdsummary.Rows(n).Cells("unpaid").Value)
             Next
             Dim ID As Integer = 0
-            ' The totals go into the grid's last row. They are summed first, so the Total row
-            ' never counts itself.
-            ID = Me.dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            ID = Me.dgvopdsummary.Rows.Add()
             Me.lbltotal.Text = ctot
             Me.dgvopdsummary.Rows(ID).Cells("receiptdate").Value = "Total"
             Me.dgvopdsummary.Rows(ID).Cells("totalamount").Value = ctot

@@ -166,10 +166,8 @@ Public Class FormUserwiseDetail
             Next
 
             Dim index As Integer = 0
-            index = dgvopdsummary.Rows.Count - 1
-            ' The grid keeps its blank new-row placeholder last, so this index is that row, and
-            ' the totals land in it. The summing loop above read it as 0 because Val of an empty
-            ' cell gives 0.
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            index = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(index).Cells("receiptdate").Value = "Total"
             dgvopdsummary.Rows(index).Cells("totalamount").Value = total
             dgvopdsummary.Rows(index).Cells("grossamount").Value = gross

@@ -138,11 +138,9 @@ Public Class FormUserwiseSummary
             For j As Integer = 0 To dgvopdsummary.Rows.Count - 1
                 sum = sum + Val(dgvopdsummary.Rows(j).Cells("amount").Value)
             Next
-            ' The grid's last row is the trailing new row (AllowUserToAddRows keeps its default),
-            ' so the Total label and sum go there and data rows stay at indexes 0 to n-1. With no
-            ' results, k is 0.
             Dim k As Integer = 0
-            k = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            k = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(k).Cells("description").Value = "Total"
             dgvopdsummary.Rows(k).Cells("amount").Value = sum
 

@@ -65,11 +65,8 @@ Public Class FormYearwiseReceipt
 
                 Dim k As Integer
                 k = 0
-                ' The total goes into the grid's last row, which is the blank new-entry row
-                ' because AllowUserToAddRows keeps its default of True. If that setting is turned
-                ' off, the total overwrites the last year's row, and an empty result gives index
-                ' -1.
-                k = dgvaccount.Rows.Count - 1
+                ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                k = dgvaccount.Rows.Add()
                 dgvaccount.Rows(k).Cells("year").Value = "Total"
                 dgvaccount.Rows(k).Cells("totalamount").Value = total
 
@@ -94,7 +91,8 @@ Public Class FormYearwiseReceipt
                 Next
                 Dim k As Integer
                 k = 0
-                k = dgvaccount.Rows.Count - 1
+                ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                k = dgvaccount.Rows.Add()
                 dgvaccount.Rows(k).Cells("year").Value = "Total"
                 dgvaccount.Rows(k).Cells("totalamount").Value = total
             ElseIf ComboBoxYear.Text = "" Then

@@ -167,9 +167,8 @@ Public Class descriptionsummary
                 total += Val(Me.dgvopdsummary.Rows(i).Cells("amount").Value)
             Next
             Dim i1 As Integer = 0
-            i1 = Me.dgvopdsummary.Rows.Count - 1
-            ' The last grid row is that placeholder. The grand total is written into it, so it
-            ' always exists, even when the query returns nothing, and then it shows a total of 0.
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            i1 = Me.dgvopdsummary.Rows.Add()
             Me.dgvopdsummary.Rows(i1).Cells("description").Value = "Total"
             Me.dgvopdsummary.Rows(i1).Cells("amount").Value = total
         Catch ex As Exception

@@ -151,10 +151,8 @@ Public Class doctoropddetails
                 sum = sum + Val(dgvopdsummary.Rows(i).Cells("amount").Value)
             Next
             Dim j As Integer = 0
-            ' Adding rows is left allowed on this grid, so the last row is the blank new-row
-            ' placeholder. The total lands there, just below the data. With nothing fetched, j is
-            ' 0.
-            j = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            j = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(j).Cells("receipt").Value = "Total"
             dgvopdsummary.Rows(j).Cells("amount").Value = sum
         Catch ex As Exception

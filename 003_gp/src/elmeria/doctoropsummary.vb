@@ -198,7 +198,8 @@ Public Class doctoropsummary
 
             ' The last row takes the "Total" label and the summed amount.
             Dim a As Integer = 0
-            a = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            a = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(a).Cells("doctor").Value = "Total"
             dgvopdsummary.Rows(a).Cells("amount").Value = total
 

@@ -151,11 +151,9 @@ Public Class opddepartment_summary
             For K = 0 To (dgvopdsummary.Rows.Count - 1)
                 sum = sum + Val(dgvopdsummary.Rows(K).Cells("amount").Value)
             Next K
-            ' With the grid's default new-entry row, Rows.Count is at least 1 even when the query
-            ' returns nothing, so this last row always exists and receives the Total label and
-            ' sum.
             ii = 0
-            ii = (dgvopdsummary.Rows.Count - 1)
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            ii = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(ii).Cells("department").Value = "Total"
             dgvopdsummary.Rows(ii).Cells("amount").Value = sum
         Catch ex As Exception

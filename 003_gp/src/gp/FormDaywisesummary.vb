@@ -75,11 +75,9 @@ Public Class FormDaywisesummary
                 tot3 = tot3 + Val(dgvopdsummary.Rows(i).Cells("unpaid").Value)
             Next
             j = 0
-            j = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            j = dgvopdsummary.Rows.Add()
             lbltotal.Text = tot1
-            ' The grid still allows user-added rows, so after the loop the last row is the blank
-            ' new row that follows the data rows. The totals go into that row; with no data rows
-            ' it sits at index 0 and shows zeros.
             dgvopdsummary.Rows(j).Cells("receiptdate").Value = "Total"
             dgvopdsummary.Rows(j).Cells("totalamount").Value = tot1
             dgvopdsummary.Rows(j).Cells("paid").Value = tot2

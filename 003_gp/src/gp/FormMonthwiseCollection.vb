@@ -71,11 +71,9 @@ Public Class FormMonthwiseCollection
                 Next
 
                 Dim id As Integer = 0
-                id = dgvaccount.Rows.Count - 1
+                ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                id = dgvaccount.Rows.Add()
 
-                ' Rows.Count includes the grid's trailing new-entry row (AllowUserToAddRows is
-                ' left on), so this index is the row after the last month and the total goes below
-                ' the data. If that row were turned off, the total would overwrite the last month.
                 dgvaccount.Rows(id).Cells("month").Value = "Total"
                 dgvaccount.Rows(id).Cells("paid").Value = totalreceiptpaid
                 dgvaccount.Rows(id).Cells("outstanding").Value = totaloutstanding
@@ -104,10 +102,9 @@ Public Class FormMonthwiseCollection
                 Next
 
                 Dim id As Integer = 0
-                id = dgvaccount.Rows.Count - 1
+                ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                id = dgvaccount.Rows.Add()
 
-                ' The same total-row rule applies here: the total is written to the trailing
-                ' new-entry row.
                 dgvaccount.Rows(id).Cells("month").Value = "Total"
                 dgvaccount.Rows(id).Cells("paid").Value = totalreceiptpaid
                 dgvaccount.Rows(id).Cells("outstanding").Value = totaloutstanding

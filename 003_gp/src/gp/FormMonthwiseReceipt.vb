@@ -71,9 +71,8 @@ Public Class FormMonthwiseReceipt
                     y = y + Val(dgvaccount.Rows(i).Cells("totalamount").Value)
                 Next
                 Dim s As Integer = 0
-                s = dgvaccount.Rows.Count - 1
-                ' The grid still allows user-added rows, so the last row is the empty new-row
-                ' placeholder, and the total goes there instead of over the last month.
+                ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                s = dgvaccount.Rows.Add()
                 dgvaccount.Rows(s).Cells("month").Value = "Total"
                 dgvaccount.Rows(s).Cells("totalamount").Value = y
                 da.Dispose()
@@ -94,7 +93,8 @@ Public Class FormMonthwiseReceipt
                     y = y + Val(dgvaccount.Rows(i).Cells("totalamount").Value)
                 Next
                 Dim s As Integer = 0
-                s = dgvaccount.Rows.Count - 1
+                ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                s = dgvaccount.Rows.Add()
                 dgvaccount.Rows(s).Cells("month").Value = "Total"
                 dgvaccount.Rows(s).Cells("totalamount").Value = y
                 da.Dispose()

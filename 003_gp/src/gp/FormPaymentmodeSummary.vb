@@ -180,9 +180,8 @@ Public Class FormPaymentmodeSummary
             Next y
             Dim i As Integer
             i = 0
-            ' The last grid row is the one left empty after the fill loop, so the Total label and
-            ' sum go there. The fill loop never writes to it.
-            i = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            i = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(i).Cells("description").Value = "Total"
             dgvopdsummary.Rows(i).Cells("amount").Value = s
 

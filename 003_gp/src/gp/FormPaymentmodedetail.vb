@@ -223,8 +223,8 @@ Public Class FormPaymentmodedetail
                 ttlunpaid = ttlunpaid + Val(dgvopdsummary.Rows(k).Cells("unpaid").Value)
             Next
             cnt = 0
-            ' The totals go into the last grid row, not into a new row added for them.
-            cnt = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            cnt = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(cnt).Cells("receiptdate").Value = "Total"
             dgvopdsummary.Rows(cnt).Cells("totalamount").Value = ttltotalamount
             dgvopdsummary.Rows(cnt).Cells("grossamount").Value = ttlgrosamount

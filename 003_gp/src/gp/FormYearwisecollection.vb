@@ -70,10 +70,8 @@ Public Class FormYearwisecollection
                     outstandingTotal = outstandingTotal + (Val(dgvaccount.Rows(i).Cells("outstanding").Value))
                 Next
                 Dim K As Integer = 0
-                ' AllowUserToAddRows keeps its default, so Rows.Count includes the grid's blank
-                ' new row and the totals are written into it; with that row turned off, K would
-                ' point at the last year and overwrite it.
-                K = dgvaccount.Rows.Count - 1
+                ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                K = dgvaccount.Rows.Add()
                 dgvaccount.Rows(K).Cells("year").Value = "Total"
                 dgvaccount.Rows(K).Cells("paid").Value = paidTotal
                 dgvaccount.Rows(K).Cells("outstanding").Value = outstandingTotal
@@ -97,7 +95,8 @@ Public Class FormYearwisecollection
                     outstandingTotal = outstandingTotal + (Val(dgvaccount.Rows(i).Cells("outstanding").Value))
                 Next
                 Dim K As Integer = 0
-                K = dgvaccount.Rows.Count - 1
+                ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                K = dgvaccount.Rows.Add()
                 dgvaccount.Rows(K).Cells("year").Value = "Total"
                 dgvaccount.Rows(K).Cells("paid").Value = paidTotal
                 dgvaccount.Rows(K).Cells("outstanding").Value = outstandingTotal

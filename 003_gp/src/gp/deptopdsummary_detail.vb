@@ -156,10 +156,8 @@ Public Class deptopdsummary_detail
                 amt = amt + Val(dgvopdsummary.Rows(k).Cells("amount").Value)
             Next
             totalrow = 0
-            totalrow = dgvopdsummary.Rows.Count - 1
-            ' The grid's last row is its blank new-row slot, so the total is written there rather
-            ' than adding a data row. With no results, row 0 becomes the total row with an amount
-            ' of 0.
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            totalrow = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(totalrow).Cells("receipt").Value = "Total"
             dgvopdsummary.Rows(totalrow).Cells("amount").Value = amt
         Catch ex As Exception

@@ -194,7 +194,8 @@ Public Class descriptiondetail
             Next
             ' The last grid row, below every data row, takes the Total label and the sum.
             Dim last As Integer = 0
-            last = dgvopdsummary.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+            last = dgvopdsummary.Rows.Add()
             dgvopdsummary.Rows(last).Cells("Description").Value = "Total"
             dgvopdsummary.Rows(last).Cells("amount").Value = amo
         Catch ex As Exception
