@@ -114,9 +114,8 @@ Public Class FormMedicinePurchaseDetails
                 total = total + Val(DataGridView1.Rows(j).Cells("quantity").Value)
             Next
             Dim lastrow As Integer = 0
-            lastrow = DataGridView1.Rows.Count - 1
-            ' The total goes into the grid's last row, after the fetched rows. When the query
-            ' finds nothing, this is the only row.
+            ' Mono keeps no values in the grid's empty new-row line, so the total gets a row of its own.
+            lastrow = DataGridView1.Rows.Add()
             DataGridView1.Rows(lastrow).Cells("purchaserate").Value = "Total Quantity"
             DataGridView1.Rows(lastrow).Cells("quantity").Value = total
             Label5.Text = "Total Purchase Quantity : " & total

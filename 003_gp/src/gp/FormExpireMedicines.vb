@@ -74,9 +74,8 @@ Public Class FormExpireMedicines
                 qt = qt + Val(DataGridView1.Rows(i).Cells("quantity").Value)
             Next
             Dim c As Integer = 0
-            ' With AllowUserToAddRows left at its default, the last grid row is the empty new-row
-            ' entry, so the total is written there rather than over a data row.
-            c = DataGridView1.Rows.Count - 1
+            ' Mono keeps no values in the grid's empty new-row line, so the total gets a row of its own.
+            c = DataGridView1.Rows.Add()
             DataGridView1.Rows(c).Cells("purchaserate").Value = "Total Quantity"
             DataGridView1.Rows(c).Cells("quantity").Value = qt
             Me.Label5.Text = "Total Purchase Quantity : " & qt
