@@ -1449,8 +1449,9 @@ FROM viewpurchasemedicinetotal
     LEFT OUTER JOIN MedicineMast ON MedicineMast.ID = viewpurchasemedicinetotal.medid
 GO
 
+-- Lines the purchase medicine screen saves carry no purchase rate; they count 0.
 CREATE VIEW medicinepurchasesummary AS
-SELECT purchasedate, medicinename, type, purchaseqnt * purchaserate AS Expr1, purchaseqnt, purchaserate
+SELECT purchasedate, medicinename, type, purchaseqnt * ISNULL(purchaserate, 0) AS Expr1, purchaseqnt, purchaserate
 FROM purchasemedicine
 GO
 

@@ -40,9 +40,9 @@ Public Class FormMedicinePurchaseDetails
                 objsqlhelper.con.Open()
             End If
             ' Both dates start at today, so the first Show lists only today's invoices.
-            invoicedatefrom.Text = Date.Now
-
-            invoicedateto.Text = Date.Now
+            ' Value, not Text: Mono's picker reads only a date in its own format, and a date's text here carries the time.
+            invoicedatefrom.Value = Date.Now
+            invoicedateto.Value = Date.Now
             DataGridView1.Rows.Clear()
         Catch ex As Exception
         End Try

@@ -41,8 +41,9 @@ Public Class FormPaymentPurchaseDetails
                 objsqlhelper.con.Open()
             End If
             Call companydata()
-            invoicedatefrom.Text = DateTime.Now
-            invoicedateto.Text = DateTime.Now
+            ' Value, not Text: Mono's picker reads only a date in its own format, and a date's text here carries the time.
+            invoicedatefrom.Value = DateTime.Now
+            invoicedateto.Value = DateTime.Now
             DataGridViewPayment.Rows.Clear()
         Catch ex As Exception
 

@@ -31,8 +31,9 @@ Public Class FormPurchaseBillDetails
 
             companydata()
             ' Both pickers start on today, so the first Show covers a single day.
-            invoicedatefrom.Text = DateTime.Now
-            invoicedateto.Text = DateTime.Now
+            ' Value, not Text: Mono's picker reads only a date in its own format, and a date's text here carries the time.
+            invoicedatefrom.Value = DateTime.Now
+            invoicedateto.Value = DateTime.Now
             DataGridViewInvoice.Rows.Clear()
         Catch ex As Exception
 

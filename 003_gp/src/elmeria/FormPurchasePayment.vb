@@ -67,7 +67,8 @@ Public Class FormPurchasePayment
             TextBoxRemarks.Text = ""
             TextBoxPaymentNo.Text = ""
             ' Resets the payment date to today.
-            PaymentDate.Text = Date.Now
+            ' Value, not Text: Mono's picker reads only a date in its own format, and a date's text here carries the time.
+            PaymentDate.Value = Date.Now
             TextBoxPaymentAmount.Text = ""
             TextBoxReceivedBy.Text = ""
             ComboBoxPaymentMode.Text = ""

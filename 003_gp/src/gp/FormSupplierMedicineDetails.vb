@@ -31,8 +31,9 @@ Public Class FormSupplierMedicineDetails
             End If
             companydata()
             ' Both pickers start at today, so the first Show covers a single day.
-            Me.invoicedatefrom.Text = DateTime.Now
-            Me.invoicedateto.Text = DateTime.Now
+            ' Value, not Text: Mono's picker reads only a date in its own format, and a date's text here carries the time.
+            Me.invoicedatefrom.Value = DateTime.Now
+            Me.invoicedateto.Value = DateTime.Now
             Me.DataGridView1.Rows.Clear()
         Catch ex As Exception
         End Try

@@ -50,8 +50,9 @@ Public Class purchasereport_medicine
             fillcmb()
             ' Both pickers start at today, so a first Show without changes lists only today's
             ' purchases.
-            dtpd1.Text = Date.Now
-            dtpd2.Text = Date.Now
+            ' Value, not Text: Mono's picker reads only a date in its own format, and a date's text here carries the time.
+            dtpd1.Value = Date.Now
+            dtpd2.Value = Date.Now
             dgvmedicine.Rows.Clear()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -207,7 +208,8 @@ Public Class purchasereport_medicine
                     Dim x As Integer
                     ' The last index is the grid's blank new row below the data. The totals go
                     ' there, and with no results it is the only row.
-                    x = dgvmedicine.Rows.Count - 1
+                    ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
+                    x = dgvmedicine.Rows.Add()
 
                     ' The "Total" caption goes in the date column, which this layout shows.
                     dgvmedicine.Rows(x).Cells("dt").Value = "Total"
@@ -245,7 +247,7 @@ Public Class purchasereport_medicine
                     LabelTotal.Text = "Total : " & medicineTotal
 
                     Dim x As Integer
-                    x = dgvmedicine.Rows.Count - 1
+                    x = dgvmedicine.Rows.Add()
 
                     ' The date column is hidden in this layout, so the caption goes under Type.
                     dgvmedicine.Rows(x).Cells("type").Value = "Total"
@@ -285,7 +287,7 @@ Public Class purchasereport_medicine
                     LabelTotal.Text = "Total : " & medicineTotal
 
                     Dim x As Integer
-                    x = dgvmedicine.Rows.Count - 1
+                    x = dgvmedicine.Rows.Add()
 
                     dgvmedicine.Rows(x).Cells("dt").Value = "Total"
                     dgvmedicine.Rows(x).Cells("total").Value = medicineTotal
@@ -327,7 +329,7 @@ Public Class purchasereport_medicine
                     LabelTotal.Text = "Total : " & medicineTotal
 
                     Dim x As Integer
-                    x = dgvmedicine.Rows.Count - 1
+                    x = dgvmedicine.Rows.Add()
 
                     dgvmedicine.Rows(x).Cells("dt").Value = "Total"
                     dgvmedicine.Rows(x).Cells("total").Value = medicineTotal
@@ -365,7 +367,7 @@ Public Class purchasereport_medicine
                     LabelTotal.Text = "Total : " & medicineTotal
 
                     Dim x As Integer
-                    x = dgvmedicine.Rows.Count - 1
+                    x = dgvmedicine.Rows.Add()
 
                     dgvmedicine.Rows(x).Cells("type").Value = "Total"
                     dgvmedicine.Rows(x).Cells("total").Value = medicineTotal
@@ -404,7 +406,7 @@ Public Class purchasereport_medicine
                     LabelTotal.Text = "Total : " & medicineTotal
 
                     Dim x As Integer
-                    x = dgvmedicine.Rows.Count - 1
+                    x = dgvmedicine.Rows.Add()
 
                     dgvmedicine.Rows(x).Cells("dt").Value = "Total"
                     dgvmedicine.Rows(x).Cells("total").Value = medicineTotal
