@@ -396,8 +396,9 @@ Public Class Imagexplorer
                         If pic1.Image IsNot Nothing Then
                             ' Every picture is stored as BMP whatever format it was loaded from.
                             ' It is written to a temp file first, and that file's bytes become the
-                            ' column value.
-                            pic1.Image.Save(Application.StartupPath & "\temp\sav1.bin", Imaging.ImageFormat.Bmp)
+                            ' column value. The picture library writes outside System.IO, where
+                            ' MONO_IOMAP does not map backslashes, so these paths use the system's.
+                            pic1.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "sav1.bin"), Imaging.ImageFormat.Bmp)
                             Data = Me.ReadFile(Application.StartupPath & "\temp\sav1.bin")
                             Dim sSQL As String = "Update visitimage set img1 = @ImageData Where visitid=@visitid"
                             cmd2 = New SqlCommand(sSQL, objhelper.con)
@@ -414,7 +415,7 @@ Public Class Imagexplorer
 
                         End If
                         If pic2.Image IsNot Nothing Then
-                            pic2.Image.Save(Application.StartupPath & "\temp\sav2.bin", Imaging.ImageFormat.Bmp)
+                            pic2.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "sav2.bin"), Imaging.ImageFormat.Bmp)
                             Data = Me.ReadFile(Application.StartupPath & "\temp\sav2.bin")
                             Dim sSQL As String = "Update visitimage set img2 = @ImageData Where visitid=@visitid"
                             cmd2 = New SqlCommand(sSQL, objhelper.con)
@@ -428,7 +429,7 @@ Public Class Imagexplorer
                             End Try
                         End If
                         If pic3.Image IsNot Nothing Then
-                            pic3.Image.Save(Application.StartupPath & "\temp\sav3.bin", Imaging.ImageFormat.Bmp)
+                            pic3.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "sav3.bin"), Imaging.ImageFormat.Bmp)
                             Data = Me.ReadFile(Application.StartupPath & "\temp\sav3.bin")
                             Dim sSQL As String = "Update visitimage set img3 = @ImageData Where visitid=@visitid"
                             cmd2 = New SqlCommand(sSQL, objhelper.con)
@@ -442,7 +443,7 @@ Public Class Imagexplorer
                             End Try
                         End If
                         If pic4.Image IsNot Nothing Then
-                            pic4.Image.Save(Application.StartupPath & "\temp\sav4.bin", Imaging.ImageFormat.Bmp)
+                            pic4.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "sav4.bin"), Imaging.ImageFormat.Bmp)
                             Data = Me.ReadFile(Application.StartupPath & "\temp\sav4.bin")
                             Dim sSQL As String = "Update visitimage set img4 = @ImageData Where visitid=@visitid"
                             cmd2 = New SqlCommand(sSQL, objhelper.con)
@@ -470,7 +471,7 @@ Public Class Imagexplorer
                     cmd.ExecuteNonQuery()
                     Try
                         If pic1.Image IsNot Nothing Then
-                            pic1.Image.Save(Application.StartupPath & "\temp\sav1.bin", Imaging.ImageFormat.Bmp)
+                            pic1.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "sav1.bin"), Imaging.ImageFormat.Bmp)
                             Data = Me.ReadFile(Application.StartupPath & "\temp\sav1.bin")
                             Dim sSQL As String = "Update visitimage set img1 = @ImageData Where visitid=@visitid"
                             cmd2 = New SqlCommand(sSQL, objhelper.con)
@@ -488,7 +489,7 @@ Public Class Imagexplorer
                             cmd.ExecuteNonQuery()
                         End If
                         If pic2.Image IsNot Nothing Then
-                            pic2.Image.Save(Application.StartupPath & "\temp\sav2.bin", Imaging.ImageFormat.Bmp)
+                            pic2.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "sav2.bin"), Imaging.ImageFormat.Bmp)
                             Data = Me.ReadFile(Application.StartupPath & "\temp\sav2.bin")
                             Dim sSQL As String = "Update visitimage set img2 = @ImageData Where visitid=@visitid"
                             cmd2 = New SqlCommand(sSQL, objhelper.con)
@@ -506,7 +507,7 @@ Public Class Imagexplorer
                             cmd.ExecuteNonQuery()
                         End If
                         If pic3.Image IsNot Nothing Then
-                            pic3.Image.Save(Application.StartupPath & "\temp\sav3.bin", Imaging.ImageFormat.Bmp)
+                            pic3.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "sav3.bin"), Imaging.ImageFormat.Bmp)
                             Data = Me.ReadFile(Application.StartupPath & "\temp\sav3.bin")
                             Dim sSQL As String = "Update visitimage set img3 = @ImageData Where visitid=@visitid"
                             cmd2 = New SqlCommand(sSQL, objhelper.con)
@@ -524,7 +525,7 @@ Public Class Imagexplorer
                             cmd.ExecuteNonQuery()
                         End If
                         If pic4.Image IsNot Nothing Then
-                            pic4.Image.Save(Application.StartupPath & "\temp\sav4.bin", Imaging.ImageFormat.Bmp)
+                            pic4.Image.Save(IO.Path.Combine(Application.StartupPath, "temp", "sav4.bin"), Imaging.ImageFormat.Bmp)
                             Data = Me.ReadFile(Application.StartupPath & "\temp\sav4.bin")
                             Dim sSQL As String = "Update visitimage set img4 = @ImageData Where visitid=@visitid"
                             cmd2 = New SqlCommand(sSQL, objhelper.con)

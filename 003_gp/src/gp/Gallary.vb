@@ -41,13 +41,16 @@ Public Class Gallary
 
         Try
             If sqlherper.con.State = ConnectionState.Closed Then sqlherper.con.Open()
+            ' Mono makes the gallery the active MDI child before its Load, so the OPD that opened it is
+            ' then found among the children.
+            Dim frmopd As OPD = If(TryCast(MDIMain.ActiveMdiChild, OPD), MDIMain.MdiChildren.OfType(Of OPD)().FirstOrDefault())
             Try
                 Dim da As New SqlClient.SqlDataAdapter
                 Dim ds As New DataSet
                 da = New SqlClient.SqlDataAdapter("Select distinct visitdate,id from visitdetails where patientid=@patientid", sqlherper.con)
-                ' The active MDI child must be an OPD form; otherwise the cast throws and the
-                ' visit list stays empty.
-                da.SelectCommand.Parameters.AddWithValue("@patientid", CType(MDIMain.ActiveMdiChild, OPD).txtpatientid.Text)
+                ' Without an open OPD form, frmopd is Nothing, this throws and the visit list
+                ' stays empty.
+                da.SelectCommand.Parameters.AddWithValue("@patientid", frmopd.txtpatientid.Text)
                 ds.Clear()
                 da.Fill(ds)
                 visitlist.Items.Clear()
@@ -62,8 +65,8 @@ Public Class Gallary
             End Try
 
             Try
-                lblpatient.Text = CType(MDIMain.ActiveMdiChild, OPD).txtpatientid.Text
-                lblpatientname.Text = CType(MDIMain.ActiveMdiChild, OPD).txtpatientname.Text
+                lblpatient.Text = frmopd.txtpatientid.Text
+                lblpatientname.Text = frmopd.txtpatientname.Text
             Catch ex As Exception
                 MsgBox(ex.Message)
             End Try

@@ -221,6 +221,16 @@ Partial Public Class OPD
 
     End Sub
     ''' <summary>
+    ''' The "Image" caption under the gallery icon opens the image explorer: the four pictures of the
+    ''' saved visit with their descriptions, from a file or the camera.
+    ''' </summary>
+    Private Sub Label67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label67.Click
+        Try
+            If objsqlhelper.checkexist("id", "visitdetails", txtvisitno.Text) Then Imagexplorer.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+    ''' <summary>
     ''' Sets the stored language to Gujarati, saves or updates the patient, then prints the A5
     ''' prescription.
     ''' </summary>
