@@ -32,6 +32,8 @@ Public Class DeleteUserForm
             ds.Clear()
             da.Fill(ds)
             dgvuser.DataSource = ds.Tables(0)
+            ' The delete reads the cell as dgvuser("username", row): Mono matches that name with case.
+            dgvuser.Columns(0).Name = "username"
         Catch ex As Exception
         End Try
     End Function

@@ -89,7 +89,8 @@ Public Class editholiday
             FormHolidayMaster.txtholidayid.Text = dgvholiday.CurrentRow.Cells("id").Value.ToString
             FormHolidayMaster.cmbdoctor.Text = dgvholiday.CurrentRow.Cells("doctor").Value.ToString
             FormHolidayMaster.txtdesc.Text = dgvholiday.CurrentRow.Cells("description").Value.ToString
-            FormHolidayMaster.dtfrom.Text = dgvholiday.CurrentRow.Cells("leavedate").Value.ToString
+            ' By Value: Mono's picker reads Text only in its own display format, not the stored date's text.
+            FormHolidayMaster.dtfrom.Value = CDate(dgvholiday.CurrentRow.Cells("leavedate").Value)
             Me.Close()
         Catch ex As Exception
 
