@@ -30,6 +30,9 @@ Partial Public Class Setting
             If con.State = ConnectionState.Closed Then con.Open()
             ' The removed tab pages cannot be reached from this screen until the form is created
             ' again.
+            ' Mono leaves the next page hidden when the selected page is removed, so Report Setting is
+            ' selected first.
+            TabControl1.SelectedTab = TabPage2
             TabControl1.TabPages.Remove(TabPage1)
             TabControl1.TabPages.Remove(TabPage8)
 
