@@ -15,11 +15,13 @@ Public Class MasterAdminTests
     End Function
 
     Private Shared Function MainWindow(ByVal user As String) As gp.MDIMain
-        If Db.Scalar("select count(*) from doctmast") = 0 Then Db.Exec("insert into doctmast (name, department) values ('Dr Master', 'General')")
+        ' With no doctor yet, the main window first opens the doctor master.
+        If Db.Scalar("select count(*) from doctmast") = 0 Then Ui.OnDialog(Of gp.frmdoctormaster)(Sub(f) f.Close())
         Dim m As gp.MDIMain = Global.My.MyProject.Forms.MDIMain
         m.lbluname.Text = user
         m.Show()
         Ui.Pump()
+        Ui.Messages.Clear()
         Return m
     End Function
 
@@ -217,6 +219,7 @@ Public Class MasterAdminTests
         Assert.That(h.txtdesc.Text, [Is].EqualTo("Leave " & doctor))
         Assert.That(h.dtfrom.Value.Date, [Is].EqualTo(New Date(2026, 12, 25)))
         Assert.That(Ui.Messages, [Is].EqualTo({"Data Save Successfully"}))
+        Db.Exec("delete from doctmast where name=@p0", doctor)
     End Sub
 
     <Test>
