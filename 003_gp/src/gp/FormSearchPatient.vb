@@ -207,7 +207,8 @@ Public Class FormSearchPatient
                     Dim lastvstid = LastVisitId(CType(MDIMain.ActiveMdiChild, OPD).txtpatientid.Text)
                     ' The DateTimePicker is only used to turn the returned visit date text into a
                     ' Date for the comparison below.
-                    Dim birthdt As New DateTimePicker
+                    ' Short format: Mono's picker reads its Text only in its own format, and the stored visit date is a short date.
+                    Dim birthdt As New DateTimePicker With {.Format = DateTimePickerFormat.Short}
                     birthdt.Text = objsqlhelper.getdata("select visitdate from visitdetails where id=" & lastvstid, "visitdate", 0, 0)
                     ' The visit is marked "Old" when the days since the patient's last visit are
                     ' at or below the limit stored in setting id=4 (language column). For example,

@@ -55,13 +55,14 @@ Public Class Frmserarchpatient
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
             Next i
+            ' The view's own spelling: Mono looks grid columns up by name with case.
             grdpatientdetails.Columns("visitno").Visible = True
-            grdpatientdetails.Columns("visitdate").Visible = True
+            grdpatientdetails.Columns("VisitDate").Visible = True
             grdpatientdetails.Columns("Patientid").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("doctor").Visible = True
-            grdpatientdetails.Columns("Visittime").Visible = True
+            grdpatientdetails.Columns("visittime").Visible = True
             grdpatientdetails.Columns("status").Visible = True
         Catch ex As Exception
             ' Errors here go to SaveTextToFile and are not shown to the user.
@@ -224,10 +225,11 @@ Public Class Frmserarchpatient
                     CType(MDIMain.ActiveMdiChild, OPD).Timer1.Enabled = False
                     CType(MDIMain.ActiveMdiChild, OPD).timeroldpatient.Enabled = False
                     CType(MDIMain.ActiveMdiChild, OPD).editable = True
+                    ' The view's own spelling: Mono looks grid columns up by name with case.
                     CType(MDIMain.ActiveMdiChild, OPD).txtpatientid.Text = grdpatientdetails.Item("Patientid", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).txtpatientname.Text = grdpatientdetails.Item("Patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).txtpatientname.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).dtpregdt.Text = grdpatientdetails.Item("RegDate", grdpatientdetails.CurrentRow.Index).Value.ToString.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).txtage.Text = grdpatientdetails.Item("age", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).txtage.Text = grdpatientdetails.Item("Age", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtdays.Text = grdpatientdetails.Item("days", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtmonth.Text = grdpatientdetails.Item("month", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).CMBGENDER.Text = grdpatientdetails.Item("Gender", grdpatientdetails.CurrentRow.Index).Value.ToString
@@ -242,13 +244,13 @@ Public Class Frmserarchpatient
                     clearadd()
                     CType(MDIMain.ActiveMdiChild, OPD).cmbfamilyname.Text = grdpatientdetails.Item("Familyname", grdpatientdetails.CurrentRow.Index).Value.ToString
 
-                    CType(MDIMain.ActiveMdiChild, OPD).cmbbloodgroup.Text = grdpatientdetails.Item("Bloodgroup", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).txtallergyother.Text = grdpatientdetails.Item("allergy", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).cmbbloodgroup.Text = grdpatientdetails.Item("BloodGroup", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).txtallergyother.Text = grdpatientdetails.Item("Allergy", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtallergy.Text = grdpatientdetails.Item("allergym", grdpatientdetails.CurrentRow.Index).Value.ToString
                     ' The label combines the drug allergy (allergym) and the other allergy
                     ' (allergy) into one line.
-                    CType(MDIMain.ActiveMdiChild, OPD).labelallergy.Text = "Allergy Drug : " & grdpatientdetails.Item("allergym", grdpatientdetails.CurrentRow.Index).Value.ToString & " Allergy Other : " & grdpatientdetails.Item("allergy", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).cmbreferedby.Text = grdpatientdetails.Item("Refby", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).labelallergy.Text = "Allergy Drug : " & grdpatientdetails.Item("allergym", grdpatientdetails.CurrentRow.Index).Value.ToString & " Allergy Other : " & grdpatientdetails.Item("Allergy", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).cmbreferedby.Text = grdpatientdetails.Item("RefBy", grdpatientdetails.CurrentRow.Index).Value.ToString
                     'load patient picture
                     CType(MDIMain.ActiveMdiChild, OPD).getpicture()
 
@@ -263,8 +265,8 @@ Public Class Frmserarchpatient
                 Try
                     CType(MDIMain.ActiveMdiChild, OPD).txtaddress.Text = grdpatientdetails.Item("Address", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).cmbcitytownvillage.Text = grdpatientdetails.Item("CityTownVillage", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).cmbstate.Text = grdpatientdetails.Item("state", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).txtcontactno.Text = grdpatientdetails.Item("Contactno", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).cmbstate.Text = grdpatientdetails.Item("State", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).txtcontactno.Text = grdpatientdetails.Item("ContactNo", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtarea.Text = grdpatientdetails.Item("Area", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtpin.Text = grdpatientdetails.Item("Pin", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtcountry.Text = grdpatientdetails.Item("Country", grdpatientdetails.CurrentRow.Index).Value.ToString
@@ -286,8 +288,8 @@ Public Class Frmserarchpatient
                     ' this block must run before them. If it fails, those queries use whatever the
                     ' box already held.
                     CType(MDIMain.ActiveMdiChild, OPD).txtvisitno.Text = grdpatientdetails.Item("visitno", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).dtpvisitdt.Text = grdpatientdetails.Item("Visitdate", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).cmbvisit.Text = grdpatientdetails.Item("visit", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).dtpvisitdt.Text = grdpatientdetails.Item("VisitDate", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).cmbvisit.Text = grdpatientdetails.Item("Visit", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).TextVisitTime.Text = grdpatientdetails.Item("visittime", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).cmbvisitat.Text = grdpatientdetails.Item("visitat", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtcomplaints.Text = grdpatientdetails.Item("Visitcomplaints", grdpatientdetails.CurrentRow.Index).Value.ToString
@@ -656,9 +658,9 @@ Public Class Frmserarchpatient
                         ' rule as in the OPD path.
                         CType(MDIMain.ActiveMdiChild, opdreceipt).TextBoxReceiptNo.Text = CInt(objsqlhelper.ExecuteScalarValue(SqlHelper.strCon, "Select max(receiptno) from receiptdetails")) + 1
                         CType(MDIMain.ActiveMdiChild, opdreceipt).txtpatientid.Text = grdpatientdetails.Item("Patientid", grdpatientdetails.CurrentRow.Index).Value.ToString
-                        CType(MDIMain.ActiveMdiChild, opdreceipt).TextBoxName.Text = grdpatientdetails.Item("Patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+                        CType(MDIMain.ActiveMdiChild, opdreceipt).TextBoxName.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
                         CType(MDIMain.ActiveMdiChild, opdreceipt).TextBoxVisitNo.Text = grdpatientdetails.Item("visitno", grdpatientdetails.CurrentRow.Index).Value.ToString
-                        CType(MDIMain.ActiveMdiChild, opdreceipt).txtvisitdate.Text = grdpatientdetails.Item("Visitdate", grdpatientdetails.CurrentRow.Index).Value.ToString
+                        CType(MDIMain.ActiveMdiChild, opdreceipt).txtvisitdate.Text = grdpatientdetails.Item("VisitDate", grdpatientdetails.CurrentRow.Index).Value.ToString
                         ' Closing happens only when the receipt screen was filled.
                         Me.Close()
                     End If
@@ -896,13 +898,14 @@ Public Class Frmserarchpatient
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
             Next i
+            ' The view's own spelling: Mono looks grid columns up by name with case.
             grdpatientdetails.Columns("visitno").Visible = True
-            grdpatientdetails.Columns("visitdate").Visible = True
+            grdpatientdetails.Columns("VisitDate").Visible = True
             grdpatientdetails.Columns("Patientid").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("doctor").Visible = True
-            grdpatientdetails.Columns("Visittime").Visible = True
+            grdpatientdetails.Columns("visittime").Visible = True
             grdpatientdetails.Columns("status").Visible = True
         Catch ex As Exception
 

@@ -201,7 +201,8 @@ Public Class frmoldpatient
                     CType(MDIMain.ActiveMdiChild, OPD).dtpvisitdt.Text = System.DateTime.Now.Date()
                     Dim lastVisitId = objsqlhelper.ExecuteScalarValue(vellenix.Data.SqlHelper.strCon, "select max(id) from visitdetails where patientid='" & CType(MDIMain.ActiveMdiChild, OPD).txtpatientid.Text & "'")
 
-                    Dim LastvisitDate As New DateTimePicker
+                    ' Short format: Mono's picker reads its Text only in its own format, and the stored visit date is a short date.
+                    Dim LastvisitDate As New DateTimePicker With {.Format = DateTimePickerFormat.Short}
                     LastvisitDate.Text = objsqlhelper.getdata("select visitdate from visitdetails where id=" & lastVisitId, "visitdate", 0, 0)
                     If DateDiff(DateInterval.Day, LastvisitDate.Value.Date, Now) <= CInt(objsqlhelper.getdata("Select language from setting where id=4", "language", 0, 0)) Then
                         CType(MDIMain.ActiveMdiChild, OPD).cmbvisit.Text = "Old"
