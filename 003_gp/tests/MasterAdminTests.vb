@@ -135,6 +135,8 @@ Public Class MasterAdminTests
         Assert.That(AddEditDelete(New gp.frmdrugmaster, "btn", "txtname", "drugmast", "name", Nothing), [Is].EqualTo(done))
         Dim c As New gp.frmchargesmaster
         Assert.That(AddEditDelete(c, "btn", "txtdescription", "chargesmast", "description", Sub() c.txtamount.Text = "150"), [Is].EqualTo(done))
+        Dim m As New gp.frmmedicinemaster
+        Assert.That(AddEditDelete(m, "pbox", "txtmedicinename", "medicinemast", "name", Sub() m.cmbmedicinetype.Text = "TAB"), [Is].EqualTo(done))
         Dim q As New gp.frmQtyMaster
         Assert.That(AddEditDelete(q, "btn", "txtmedicinename", "medicineqtymast", "medicinename", Sub() q.txtquantity.Text = "10"), [Is].EqualTo(done))
     End Sub
