@@ -540,12 +540,11 @@ CREATE TABLE MedicineQtyMast (
 )
 GO
 
-CREATE TABLE medcinecategory (
-    Name nvarchar(100) NULL,
-    drug nvarchar(250) NULL,
-    MedicineType nvarchar(50) NULL,
-    description nvarchar(max) NULL
-)
+-- Each medicine with its drug and the drug's description (its group): the OPD's drug-wise and
+-- group-wise medicine selection (Medgroup, Medgroup1).
+CREATE VIEW medcinecategory AS
+SELECT MedicineMast.Name, MedicineMast.Drug AS drug, MedicineMast.MedicineType, DrugMast.Description AS description
+FROM MedicineMast LEFT OUTER JOIN DrugMast ON MedicineMast.Drug = DrugMast.Name
 GO
 
 CREATE TABLE VaccineMast (
