@@ -239,6 +239,25 @@ Public Class MasterAdminTests
         Assert.That(c.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).Select(Function(n) n.Text), Has.Member(group))
     End Sub
 
+    <Test>
+    Public Sub DrugwiseAndGroupwiseSelectionListTheMedicinesOfTheDrugMaster()
+        Dim g As String = Unique()
+        Db.Exec("insert into drugmast (name, description) values (@p0, @p1)", "Drug" & g, "Group" & g)
+        Db.Exec("insert into medicinemast (name, drug, medicinetype) values (@p0, @p1, 'TAB')", "Med" & g, "Drug" & g)
+        Dim m As New gp.Medgroup
+        m.Show()
+        Ui.Pump()
+        m.listdrugcat.SelectedItem = ("Drug" & g).ToUpper()
+        Ui.Pump()
+        Assert.That(m.grd1.Rows(0).Cells(0).Value, [Is].EqualTo("Med" & g))
+        Dim m1 As New gp.Medgroup1
+        m1.Show()
+        Ui.Pump()
+        m1.listdrugcat.SelectedItem = m1.listdrugcat.Items.Cast(Of Object).First(Function(i) i.ToString().ToUpper() = ("Group" & g).ToUpper())
+        Ui.Pump()
+        Assert.That(m1.grd1.Rows(0).Cells(0).Value, [Is].EqualTo("Med" & g))
+    End Sub
+
     ' ---- Job 15: administrator ----
 
     <Test>
