@@ -257,6 +257,13 @@ static class TSql
                     rest.Insert(0, new List<Node> { Node.S(args[0][0].Text) });
                     o.AddRange(Node.Call(name.ToLowerInvariant(), rest.ToArray())); i++; continue;
                 }
+                // An int result: with INTEGER affinity it meets text (a parameter) as SQL Server's int does
+                if (name is "YEAR" or "MONTH" or "DAY")
+                {
+                    o.Add(Node.W("CAST"));
+                    o.Add(Node.G(new List<Node> { Node.W(name.ToLowerInvariant()), Node.G(Rewrite(next.Kids, isVariable)), Node.W("AS"), Node.W("INTEGER") }));
+                    i++; continue;
+                }
                 if (name == "OBJECT_ID")
                 {
                     o.AddRange(Node.Call(name.ToLowerInvariant(), args.Select(a => StripDbo(Rewrite(a, isVariable))).ToArray())); i++; continue;
