@@ -38,10 +38,11 @@ Public Class frmdelete
             For i As Integer = 0 To grdpatientdetails.Columns.Count - 1
                 Me.grdpatientdetails.Columns.Item(i).Visible = False
             Next i
+            ' The view's own spelling: Mono looks grid columns up by name with case.
             Me.grdpatientdetails.Columns.Item("visitno").Visible = True
-            Me.grdpatientdetails.Columns.Item("Patientname").Visible = True
+            Me.grdpatientdetails.Columns.Item("PatientName").Visible = True
             Me.grdpatientdetails.Columns.Item("Patientid").Visible = True
-            Me.grdpatientdetails.Columns.Item("VISITDATE").Visible = True
+            Me.grdpatientdetails.Columns.Item("VisitDate").Visible = True
 
         Catch ex As Exception
             ' Errors here are written to the log only. The grid keeps whatever it showed before.

@@ -144,7 +144,8 @@ Partial Public Class OPD
             TextBox221.AutoCompleteSource = AutoCompleteSource.ListItems
             TextBox221.AutoCompleteSource = AutoCompleteSource.ListItems
             autocompletespecialnotes()
-            pboxvaccine.ImageLocation = Application.StartupPath & "\a12df"
+            ' The picture is read outside System.IO (GDI+), where Mono's path mapping does not turn a backslash into a separator.
+            pboxvaccine.ImageLocation = System.IO.Path.Combine(Application.StartupPath, "a12df")
             chknewadded()
             lbltotalcustom.Text = 0
             ' The rows of this table are read by these column names, so renaming one here must be
