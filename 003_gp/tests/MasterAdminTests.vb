@@ -1,7 +1,4 @@
-''' <summary>
-''' Jobs 11 (masters), 15 (administrator), 16 (utility) and 17 (image gallery and explorer), and the
-''' rules they rest on.
-''' </summary>
+''' <summary>Jobs 11 (masters), 15 (administrator), 16 (utility), 17 (images), and the rules they rest on.</summary>
 <TestFixture>
 Public Class MasterAdminTests
 
@@ -48,10 +45,7 @@ Public Class MasterAdminTests
                                                           End Sub)))
     End Sub
 
-    ''' <summary>
-    ''' Add, save, find through the search box, edit and delete on a master screen whose handlers
-    ''' start with prefix ("pbox" or "btn"); returns the rows of table holding the name after each step.
-    ''' </summary>
+    ''' <summary>Add, find, edit, delete on a master screen (handlers prefix + add/save/edit/delete); the rows after each step.</summary>
     Private Shared Function AddEditDelete(ByVal f As Form, ByVal prefix As String, ByVal nameBox As String, ByVal table As String, ByVal column As String, ByVal fill As Action) As String
         Dim name As String = "M" & Unique()
         Dim box As Control = f.Controls.Find(nameBox, True)(0)
