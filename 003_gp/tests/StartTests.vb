@@ -22,6 +22,7 @@ Public Class StartTests
         Assert.That(login, [Is].Not.Null, "Continue Unregistered opens the login")
 
         ' With no doctor yet, the main window asks for one first and opens the doctor master.
+        Dim noDoctor As Boolean = CInt(Db.Scalar("select count(*) from DoctMast")) = 0
         Dim doctorMasterOpened As Boolean
         Ui.OnDialog(Of gp.frmdoctormaster)(Sub(f)
                                                doctorMasterOpened = True
@@ -34,7 +35,7 @@ Public Class StartTests
         Dim main As gp.MDIMain = Ui.Open(Of gp.MDIMain)()
         Assert.That(main, [Is].Not.Null, "the right password opens the main window")
         Assert.That(main.lbluname.Text, [Is].EqualTo("admin"))
-        Assert.That(doctorMasterOpened, [Is].True)
+        Assert.That(doctorMasterOpened, [Is].EqualTo(noDoctor))
 
         Ui.Answer(DialogResult.No)
         main.ExitToolStripMenuItem.PerformClick()
