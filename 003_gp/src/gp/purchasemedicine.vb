@@ -363,13 +363,13 @@ Public Class purchasemedicine
     End Sub
 
     ''' <summary>
-    ''' Unlike the label, this also stops Timer1 and reloads the medicine list.
+    ''' Unlike the label, this also stops Timer1. The medicine list is not reloaded here: that would
+    ''' put the next purchase id in place of the chosen record's and clear its medicine.
     ''' </summary>
     Private Sub pboxedit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pboxedit.Click
         editflag = True
         editrecrods()
         Timer1.Enabled = False
-        checkaddednew()
     End Sub
 
     Private Sub lbledit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbledit.Click
