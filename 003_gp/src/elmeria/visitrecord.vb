@@ -50,21 +50,22 @@ Public Class visitrecord
                 grdpatientdetails.Columns(1).Width = 120
                 ' Every column is hidden first, including the designer's Column1 at index 0. Only
                 ' the named columns below are shown again, and each name must exist in the view or
-                ' the lookup fails and the labels keep their old values.
+                ' the lookup fails and the labels keep their old values. They are spelled as the view
+                ' spells them: Mono looks grid columns up by name with case.
                 For k As Integer = 0 To grdpatientdetails.Columns.Count - 1
                     grdpatientdetails.Columns(k).Visible = False
                     grdpatientdetails.Columns(k).AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
                 Next
 
                 grdpatientdetails.Columns("visitno").Visible = True
-                grdpatientdetails.Columns("visitdate").Visible = True
+                grdpatientdetails.Columns("VisitDate").Visible = True
                 grdpatientdetails.Columns("Patientid").Visible = True
-                grdpatientdetails.Columns("Patientname").Visible = True
+                grdpatientdetails.Columns("PatientName").Visible = True
                 grdpatientdetails.Columns("RegDate").Visible = True
                 grdpatientdetails.Columns("doctor").Visible = True
 
                 grdpatientdetails.Columns("Familyname").Visible = True
-                grdpatientdetails.Columns("Visittime").Visible = True
+                grdpatientdetails.Columns("visittime").Visible = True
 
                 ' AllowUserToAddRows is False, so this count holds only the returned visits and
                 ' has no blank new-row.
@@ -102,14 +103,14 @@ Public Class visitrecord
                     grdpatientdetails.Columns(k).AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
                 Next
                 grdpatientdetails.Columns("visitno").Visible = True
-                grdpatientdetails.Columns("visitdate").Visible = True
+                grdpatientdetails.Columns("VisitDate").Visible = True
                 grdpatientdetails.Columns("Patientid").Visible = True
-                grdpatientdetails.Columns("Patientname").Visible = True
+                grdpatientdetails.Columns("PatientName").Visible = True
                 grdpatientdetails.Columns("RegDate").Visible = True
                 grdpatientdetails.Columns("doctor").Visible = True
 
                 grdpatientdetails.Columns("Familyname").Visible = True
-                grdpatientdetails.Columns("Visittime").Visible = True
+                grdpatientdetails.Columns("visittime").Visible = True
 
                 Label4.Text = grdpatientdetails.Rows.Count
                 Dim o As Integer = 0

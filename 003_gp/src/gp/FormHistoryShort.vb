@@ -37,9 +37,9 @@ Public Class FormHistoryShort
 
         Try
             ' Both pickers start at today, so a Search without changing them shows only today's
-            ' visits.
-            dtpf1.Text = DateTime.Now
-            dtpf2.Text = DateTime.Now
+            ' visits. Value, not Text: Mono's picker reads Text only in its display format.
+            dtpf1.Value = DateTime.Now
+            dtpf2.Value = DateTime.Now
 
             Dim dataadapterpi As New SqlDataAdapter
             Dim datasetpi As New DataSet
@@ -113,8 +113,8 @@ Public Class FormHistoryShort
     Private Sub ButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClear.Click
         ' Clear resets the pickers to today and reloads every visit without the date filter.
         Try
-            dtpf1.Text = DateTime.Now
-            dtpf2.Text = DateTime.Now
+            dtpf1.Value = DateTime.Now
+            dtpf2.Value = DateTime.Now
 
             Dim dataadapterpi As New SqlDataAdapter
             Dim datasetpi As New DataSet

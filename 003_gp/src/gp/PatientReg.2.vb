@@ -221,8 +221,9 @@ Partial Public Class PatientReg
             ' by looking this ID up again.
             txtpatientid.Text = Getid("select max(id) from patientmast")
             txtpatientname.Text = ""
-            dtpregdt.Text = System.DateTime.Now
-            dtpbirthdt.Text = System.DateTime.Now
+            ' Value, not Text: Mono's picker reads Text only in its display format, without the time.
+            dtpregdt.Value = System.DateTime.Now
+            dtpbirthdt.Value = System.DateTime.Now
             ' This runs after the dates are set above and resets the registration date to Now
             ' again.
             clear()

@@ -15,6 +15,8 @@ Public Class Todayspatient
     End Sub
     Private Sub Todayspatient_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            ' Print runs its commands on this connection, which nothing else opens.
+            If objshelper.con.State = ConnectionState.Closed Then objshelper.con.Open()
             filldg(MonthCalendar1.TodayDate.ToString("dd/MM/yyyy"))
             checkcomplete()
             loaddoctor()
