@@ -50,8 +50,9 @@ Public Class FormSupplierSearch
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
-            grdpatientdetails.Columns("ID").Visible = True
-            grdpatientdetails.Columns("ID").HeaderText = "ID"
+            ' CompMast's own spelling: Mono looks grid columns up by name with case.
+            grdpatientdetails.Columns("id").Visible = True
+            grdpatientdetails.Columns("id").HeaderText = "ID"
             grdpatientdetails.Columns("Name").Visible = True
             grdpatientdetails.Columns("ContactPerson").Visible = True
             grdpatientdetails.Columns("ContactNo").Visible = True
@@ -82,11 +83,11 @@ Public Class FormSupplierSearch
             If which = "purchase" Then
                 ' The active MDI child must be this form type, or the cast throws and the empty
                 ' Catch leaves this window open with nothing filled.
-                CType(MDIMain.ActiveMdiChild(), medicinepurchaseform).LabelSupplierid.Text() = grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString()
+                CType(MDIMain.ActiveMdiChild(), medicinepurchaseform).LabelSupplierid.Text() = grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString()
                 CType(MDIMain.ActiveMdiChild(), medicinepurchaseform).TextBoxSupplierName.Text() = grdpatientdetails.Item("Name", grdpatientdetails.CurrentRow.Index).Value.ToString()
 
             ElseIf which = "account" Then
-                CType(MDIMain.ActiveMdiChild(), FormPurchaseAccount).LabelSupplierid.Text() = grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString()
+                CType(MDIMain.ActiveMdiChild(), FormPurchaseAccount).LabelSupplierid.Text() = grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString()
                 CType(MDIMain.ActiveMdiChild(), FormPurchaseAccount).TextBoxSupplierName.Text() = grdpatientdetails.Item("Name", grdpatientdetails.CurrentRow.Index).Value.ToString()
 
             End If
