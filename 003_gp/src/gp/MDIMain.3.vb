@@ -120,7 +120,7 @@ Partial Public Class MDIMain
     Private Sub PurchaseMedicineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseMedicineToolStripMenuItem.Click
         Try
             If class1.ChkUserPermission(lbluname.Text, "Purchase Medicine", "true") Then
-                ' The supplier and medicine pickers write into the default instance.
+                ' A window of its own size: its arrow icons show and hide the list of purchases.
                 purchasemedicine.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -251,7 +251,8 @@ Partial Public Class MDIMain
     Private Sub CustomCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomCertificateToolStripMenuItem.Click
         Try
             If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
-                customecertificate.ShowDialog()
+                ' The custom certificate editor that selectcustompatient, custcertisave and Search_Template fill.
+                frmMain.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
