@@ -138,7 +138,8 @@ Partial Class editmedicalcertificate
         'Patientname
         '
         Me.Patientname.HeaderText = "Patient Name"
-        Me.Patientname.Name = "Patientname"
+        ' The code's spelling: Mono looks grid columns up by name with case.
+        Me.Patientname.Name = "patientname"
         Me.Patientname.ReadOnly = True
         '
         'pid
@@ -155,7 +156,7 @@ Partial Class editmedicalcertificate
         'Certidate
         '
         Me.Certidate.HeaderText = "Certificate Date"
-        Me.Certidate.Name = "Certidate"
+        Me.Certidate.Name = "certidate"
         Me.Certidate.ReadOnly = True
         '
         'dr

@@ -51,6 +51,8 @@ Public Class editmedicalcertificate
             Dim idvalue As Object = dgvcertificate.CurrentRow.Cells("id").Value
             If MsgBox("Do you want to delete this certificate detail", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
                 cmd = New SqlCommand(strsql, objshelper.con)
+                ' The list's adapter leaves the connection closed; ExecuteNonQuery needs it open.
+                If objshelper.con.State = ConnectionState.Closed Then objshelper.con.Open()
                 cmd.Parameters.AddWithValue("@id", idvalue)
                 cmd.ExecuteNonQuery()
                 MsgBox("Deleted Successfully")
@@ -68,12 +70,12 @@ Public Class editmedicalcertificate
         Try
             ' This writes straight into fitnesscertificate2's default instance, so that instance
             ' is the one that shows these values.
-            fitnesscertificate2.edit = dgvcertificate.CurrentRow.Cells("ID").Value
+            fitnesscertificate2.edit = dgvcertificate.CurrentRow.Cells("id").Value
             Dim da As SqlDataAdapter = New SqlDataAdapter
             Dim ds As DataSet = New DataSet
             da = New SqlDataAdapter
             da = New SqlDataAdapter("Select * from certificate2 where id=@id", objshelper.con)
-            da.SelectCommand.Parameters.AddWithValue("@id", dgvcertificate.CurrentRow.Cells("ID").Value)
+            da.SelectCommand.Parameters.AddWithValue("@id", dgvcertificate.CurrentRow.Cells("id").Value)
             ds.Clear()
             da.Fill(ds)
 

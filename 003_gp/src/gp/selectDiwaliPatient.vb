@@ -44,8 +44,9 @@ Public Class selectdiwalipatient
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono looks grid columns up by name with case.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
@@ -71,9 +72,9 @@ Public Class selectdiwalipatient
                 grdpatientdetails.Rows(0).Selected = True
             End If
             ' With no rows, CurrentRow is Nothing. The exception is shown and the form stays open.
-            Diwaliwishes.lblpid.Text = grdpatientdetails("id", grdpatientdetails.CurrentRow.Index).Value.ToString
-            Diwaliwishes.cmbpatientname.Text = grdpatientdetails("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
-            Diwaliwishes.TextBox1.Text = grdpatientdetails("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+            Diwaliwishes.lblpid.Text = grdpatientdetails("ID", grdpatientdetails.CurrentRow.Index).Value.ToString
+            Diwaliwishes.cmbpatientname.Text = grdpatientdetails("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
+            Diwaliwishes.TextBox1.Text = grdpatientdetails("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -58,8 +58,9 @@ Public Class selectcustompatient
             Next
             ' These names must exist in View_SearchPatient1. A missing one throws after every
             ' column is already hidden, and the Catch leaves the grid blank.
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono looks grid columns up by name with case.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
@@ -88,8 +89,8 @@ Public Class selectcustompatient
                 grdpatientdetails.Rows(0).Selected = True
             End If
             ' The ID and name are written straight into frmMain controls before closing.
-            frmMain.lblpid.Text = grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString
-            frmMain.ComboBoxEx1.Text = grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+            frmMain.lblpid.Text = grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString
+            frmMain.ComboBoxEx1.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

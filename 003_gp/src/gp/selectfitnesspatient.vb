@@ -72,8 +72,9 @@ Public Class selectfitnesspatient
                 grdpatientdetails.Columns(cnt).Visible = False
                 grdpatientdetails.Columns(cnt).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono looks grid columns up by name with case.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
@@ -100,21 +101,21 @@ Public Class selectfitnesspatient
             End If
             If what = "fitness" Then
 
-                Fitness_Certificate.lblpid.Text = grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString
-                Fitness_Certificate.cmbpatientname.Text = grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
-                Fitness_Certificate.TextBox2.Text = grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+                Fitness_Certificate.lblpid.Text = grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString
+                Fitness_Certificate.cmbpatientname.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
+                Fitness_Certificate.TextBox2.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
                 Dim v1 As String
                 ' The highest VisitDetails id is taken as the patient's latest visit, and its
                 ' final diagnosis fills TextBox1.
-                v1 = Convert.ToString(funscalarvalue("SELECT max (id) FROM VisitDetails where patientid=@id", grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value))
+                v1 = Convert.ToString(funscalarvalue("SELECT max (id) FROM VisitDetails where patientid=@id", grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value))
                 Fitness_Certificate.TextBox1.Text = Convert.ToString(funscalarvalue("select VisitFianlDiagnosis from visitdetails where id=@id", v1))
 
 
                 Me.Close()
             ElseIf what = "xray" Then
 
-                Formxraycertificate.TextBoxPID.Text = grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString
-                Formxraycertificate.TextBoxPName.Text = grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+                Formxraycertificate.TextBoxPID.Text = grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString
+                Formxraycertificate.TextBoxPName.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
                 Formxraycertificate.TextBoxCNo.Text = objshelper.ExecuteScalarValue(SqlHelper.strCon, "SELECT max(id) FROM certificate")
                 ' The next certificate number is the current maximum plus one, for example 41
                 ' becomes 42.

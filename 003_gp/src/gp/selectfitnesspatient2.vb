@@ -56,10 +56,10 @@ Public Class selectfitnesspatient2
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
-            ' Column lookup by name ignores case. A name missing from the view throws, and the
-            ' empty catch leaves the remaining columns hidden.
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono looks grid columns up by name with case. A name
+            ' missing from the view throws, and the empty catch leaves the remaining columns hidden.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
@@ -102,12 +102,12 @@ Public Class selectfitnesspatient2
             fitnesscertificate2.dtcdate.Text = Now.ToString("dd/MM/yyyy")
             ' This reads the current row, not the highlighted one. With no rows, CurrentRow is
             ' Nothing, the error is shown and the dialog stays open.
-            fitnesscertificate2.lblpid.Text = grdpatientdetails("id", grdpatientdetails.CurrentRow.Index).Value.ToString()
-            fitnesscertificate2.txtpatient.Text = grdpatientdetails("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString()
+            fitnesscertificate2.lblpid.Text = grdpatientdetails("ID", grdpatientdetails.CurrentRow.Index).Value.ToString()
+            fitnesscertificate2.txtpatient.Text = grdpatientdetails("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString()
 
             ' A null age gives "" from ToString, so the age field stays blank.
-            If grdpatientdetails("age", grdpatientdetails.CurrentRow.Index).Value.ToString() <> "" Then
-                fitnesscertificate2.txtage.Text = grdpatientdetails("age", grdpatientdetails.CurrentRow.Index).Value.ToString()
+            If grdpatientdetails("Age", grdpatientdetails.CurrentRow.Index).Value.ToString() <> "" Then
+                fitnesscertificate2.txtage.Text = grdpatientdetails("Age", grdpatientdetails.CurrentRow.Index).Value.ToString()
 
             Else
 

@@ -55,8 +55,9 @@ Public Class selectreferpatient
 
                 grdpatientdetails.Columns(c).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next c
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono looks grid columns up by name with case.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
@@ -80,10 +81,10 @@ Public Class selectreferpatient
             If grdpatientdetails.Rows.Count - 1 = 0 Then
                 grdpatientdetails.Rows(0).Selected = True
             End If
-            Refferingletter.lblpid.Text = grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString
-            Refferingletter.cmbpatientname.Text = grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
-            Refferingletter.TextBox1.Text = grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
-            Dim aj As String = objshelper.ExecuteScalarValue(strCon, "SELECT max (id) FROM VisitDetails where patientid=" + grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString)
+            Refferingletter.lblpid.Text = grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString
+            Refferingletter.cmbpatientname.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
+            Refferingletter.TextBox1.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
+            Dim aj As String = objshelper.ExecuteScalarValue(strCon, "SELECT max (id) FROM VisitDetails where patientid=" + grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString)
             Refferingletter.txtfinaldignosis.Text = objshelper.ExecuteScalarValue(strCon, "select VisitFianlDiagnosis from visitdetails where id=" + aj)
             Me.Close()
 

@@ -63,8 +63,9 @@ Public Class selectsicknesspatient
                 grdpatientdetails.Columns(k).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
 
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono looks grid columns up by name with case.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
@@ -90,12 +91,12 @@ Public Class selectsicknesspatient
                 grdpatientdetails.Rows(0).Selected = True
             End If
             With My.Forms.Sickness
-                .lblpid.Text = grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString
-                .cmbpatientname.Text = grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
-                .TextBox2.Text = grdpatientdetails.Item("patientname", grdpatientdetails.CurrentRow.Index).Value.ToString
+                .lblpid.Text = grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString
+                .cmbpatientname.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
+                .TextBox2.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
                 ' The patient's latest visit is taken to be the VisitDetails row with the highest
                 ' id.
-                Dim dd As String = CStr(objshelper.ExecuteScalarValue(SqlHelper.strCon, "SELECT max (id) FROM VisitDetails where patientid=" & grdpatientdetails.Item("id", grdpatientdetails.CurrentRow.Index).Value.ToString))
+                Dim dd As String = CStr(objshelper.ExecuteScalarValue(SqlHelper.strCon, "SELECT max (id) FROM VisitDetails where patientid=" & grdpatientdetails.Item("ID", grdpatientdetails.CurrentRow.Index).Value.ToString))
                 .TextBox1.Text = CStr(objshelper.ExecuteScalarValue(SqlHelper.strCon, "select VisitFianlDiagnosis from visitdetails where id=" & dd))
 
             End With
