@@ -101,6 +101,8 @@ Public Class Fitness_Certificate
             If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 Dim objcmd As New SqlCommand
                 Dim str As String
+                ' The adapters at load leave the connection closed; ExecuteNonQuery needs it open.
+                If objshelper.con.State = ConnectionState.Closed Then objshelper.con.Open()
                 If edit = "" Then
                     ' The type is fixed to 'Fitness' so these rows can be told apart from other
                     ' certificate types in the same table.

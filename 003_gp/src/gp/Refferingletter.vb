@@ -114,6 +114,8 @@ Public Class Refferingletter
             If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") = True Then
                 Dim comm As New SqlClient.SqlCommand
                 Dim qry As String
+                ' The adapters at load leave the connection closed; ExecuteNonQuery needs it open.
+                If objshelper.con.State = ConnectionState.Closed Then objshelper.con.Open()
                 If edit = "" Then
                     ' The type is always 'Referring', which is how these rows are told apart from
                     ' other certificates in the same table.
