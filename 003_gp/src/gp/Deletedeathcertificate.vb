@@ -67,7 +67,7 @@ Public Class Deletedeathcertificate
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         '------------------- cancel button editdeathcertificate-----------------------------------------
         Try
-            Me.Dispose()
+            ' FormClosed disposes it; disposed before Close, Mono leaves the owner disabled.
             Me.Close()
         Catch ex As Exception
         End Try

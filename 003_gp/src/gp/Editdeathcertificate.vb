@@ -67,7 +67,7 @@ Public Class Editdeathcertificate
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            Me.Dispose()
+            ' FormClosed disposes it; disposed before Close, Mono leaves the owner disabled.
             Me.Close()
         Catch ex As Exception
 
@@ -107,7 +107,7 @@ Public Class Editdeathcertificate
             Deathcertificate.lblcid.Text = ds1.Tables(0).Rows(0)("id")
             Deathcertificate.cmbpregnancy.Text = ds1.Tables(0).Rows(0)("pregnancy")
             Deathcertificate.cmbdelivery.Text = ds1.Tables(0).Rows(0)("delivery")
-            Me.Dispose()
+            ' FormClosed disposes it; disposed before Close, Mono leaves the owner disabled.
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)

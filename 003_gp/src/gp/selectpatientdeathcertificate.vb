@@ -77,6 +77,10 @@ Public Class selectpatientdeathcertificate
         getdata()
     End Sub
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
         Try
             editdata()
@@ -101,7 +105,7 @@ Public Class selectpatientdeathcertificate
             Deathcertificate.txtresident.Text = ds.Tables(0).Rows(0).Item("Address") & ", " & ds.Tables(0).Rows(0).Item("CityTownVillage")
             Deathcertificate.cmbsex.Text = ds.Tables(0).Rows(0).Item("gender")
 
-            Me.Dispose()
+            ' FormClosed disposes it; disposed before Close, Mono leaves the owner disabled.
             Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
