@@ -232,6 +232,24 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub MedicationMenuPrintsOnlyInternalOrExternalMedicines()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Db.Exec("update medicinemast set internalexternal='Internal' where name=@p0", "Cet" & g)
+        Dim opd As gp.OPD = OpenOpd()
+        NewVisit(opd, g)
+        opd.A4ToolStripMenuItem1.PerformClick()
+        Ui.Pump()
+        Dim print As gp.frmprint = Ui.Open(Of gp.frmprint)()
+        For Each choice As ToolStripMenuItem In {print.InternalToolStripMenuItem1, print.ExternalToolStripMenuItem, print.BothToolStripMenuItem}
+            choice.PerformClick()
+            Dim text As String = Rows(print.CrystalReportViewer1.ReportSource)
+            Assert.That(text.Contains("Cet" & g), [Is].EqualTo(choice.Text <> "External"), choice.Text)
+            Assert.That(text.Contains("Para" & g), [Is].EqualTo(choice.Text <> "Internal"), choice.Text)
+        Next
+    End Sub
+
+    <Test>
     Public Sub VisitAndPrescriptionTemplatesSaveLoadAndAskBeforeOverwriting()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)
@@ -386,4 +404,29 @@ Public Class OpdTests
         Ui.Pump()
         Assert.That(text, Does.StartWith("Receiptreport").And.Contain("Dressing " & g).And.Contain("Pat " & g))
     End Sub
+
+    <Test>
+    Public Sub ComplaintAddedToThePickListGoesIntoTheVisit()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Dim opd As gp.OPD = OpenOpd()
+        Ui.OnDialog(Of gp.Complaints)(
+            Sub(c) c.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Ui.OnDialog(Of gp.Visit)(Sub(v)
+                                                 v.cmbgroup.Text = "Headache " & g
+                                                 v.txtdetail.Text = "Severe"
+                                                 v.BeginInvoke(New MethodInvoker(Sub() Ui.CallPrivate(v, "btnsave_Click", Nothing, EventArgs.Empty)))
+                                             End Sub)
+                    Ui.CallPrivate(c, "btnadd_Click", Nothing, EventArgs.Empty)
+                    c.TreeView1.SelectedNode = c.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Headache " & g)
+                    Ui.CallPrivate(c, "TreeView1_DoubleClick", c.TreeView1, EventArgs.Empty)
+                    Ui.CallPrivate(c, "btnok_Click", Nothing, EventArgs.Empty)
+                End Sub)))
+        Ui.CallPrivate(opd, "txtcomplaints_DoubleClick1", opd.txtcomplaints, EventArgs.Empty)
+        Ui.Pump()
+        Assert.That(Db.Scalar("select detail from complaints where groupname=@p0", "Headache " & g), [Is].EqualTo("Severe"))
+        Assert.That(opd.txtcomplaints.Text, [Is].EqualTo("Headache " & g))
+    End Sub
+
 End Class
