@@ -75,8 +75,9 @@ Public Class Appointment
             frm.MdiParent = MDIMain
             frm.Dock = DockStyle.Fill
             frm.reporttext.Text = "appointment"
-            Me.Close()
+            ' Shown before this dialog closes: under Mono the print's menus take the running dialog as owner.
             frm.Show()
+            Me.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

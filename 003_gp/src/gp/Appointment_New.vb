@@ -165,13 +165,12 @@ Public Class Appointment_New
             ' empty birthdate.
             dtpbirthdt.Checked = False
 
-            ' Assigning Date.Now to Text goes through the current culture's date string, which the
-            ' picker parses back to today.
-            dtpapt.Text = Date.Now
-            dgvaptdate.Text = Date.Now
-            dgvaptto.Text = Date.Now
-            Followdate.Text = Date.Now
-            Followto.Text = Date.Now
+            ' By Value: Mono's picker reads Text only in its own display format, not a date's text with its time.
+            dtpapt.Value = Date.Now
+            dgvaptdate.Value = Date.Now
+            dgvaptto.Value = Date.Now
+            Followdate.Value = Date.Now
+            Followto.Value = Date.Now
             txtaptime.Text = ""
             txtaptfor.Text = ""
             txtaddress.Text = ""
@@ -719,8 +718,8 @@ Public Class Appointment_New
     ''' </summary>
     Private Sub ButtonClear_Click(sender As Object, e As EventArgs) Handles ButtonClear.Click
         Try
-            dgvaptdate.Text = Date.Now
-            dgvaptto.Text = Date.Now
+            dgvaptdate.Value = Date.Now
+            dgvaptto.Value = Date.Now
             bindgridview()
         Catch ex As Exception
 
@@ -869,8 +868,8 @@ Public Class Appointment_New
 
     Private Sub ButtonFollowClear_Click(sender As Object, e As EventArgs) Handles ButtonFollowClear.Click
         Try
-            Followdate.Text = Date.Now
-            Followto.Text = Date.Now
+            Followdate.Value = Date.Now
+            Followto.Value = Date.Now
             loadfollowup()
         Catch ex As Exception
 

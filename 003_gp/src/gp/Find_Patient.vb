@@ -123,8 +123,9 @@ Public Class Find_Patient
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
-            grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
+            ' The view's own spelling: Mono finds a grid column by name only in its own case.
+            grdpatientdetails.Columns("ID").Visible = True
+            grdpatientdetails.Columns("PatientName").Visible = True
             grdpatientdetails.Columns("RegDate").Visible = True
             grdpatientdetails.Columns("Familyname").Visible = True
             grdpatientdetails.Columns("Familyid").Visible = True

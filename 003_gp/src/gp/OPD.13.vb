@@ -186,7 +186,8 @@ found:
 
     Private Sub PictureBoxApt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxApt.Click
         Try
-            Appointment_New.ShowDialog()
+            ' View Saved Appointment: the day's appointments of the user's doctor.
+            opdappointmentlist.ShowDialog()
         Catch ex As Exception
 
         End Try

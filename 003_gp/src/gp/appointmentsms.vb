@@ -25,8 +25,9 @@ Public Class appointmentsms
     End Sub
     Private Sub appointmentsms_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            dgvaptdate.Text = System.DateTime.Now
-            aptdateto.Text = System.DateTime.Now
+            ' By Value: Mono's picker reads Text only in its own display format, not a date's text with its time.
+            dgvaptdate.Value = System.DateTime.Now
+            aptdateto.Value = System.DateTime.Now
             LabelWhich.Text = "appoint"
             Label6.Text = "Appointment Patient List"
             filldoctor()
@@ -195,8 +196,8 @@ Public Class appointmentsms
     End Sub
     Private Sub ButtonFollowClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFollowClear.Click
         Try
-            dgvaptdate.Text = System.DateTime.Now
-            aptdateto.Text = System.DateTime.Now
+            dgvaptdate.Value = System.DateTime.Now
+            aptdateto.Value = System.DateTime.Now
             LabelWhich.Text = "appoint"
             Label6.Text = "Appointment Patient List"
             bindgridview()
