@@ -1178,7 +1178,7 @@ WHERE type = 'Referring'
 GO
 
 CREATE VIEW vaccinedetaills_view AS
-SELECT DISTINCT VaccineDetails.Patientid, VaccineDetails.visitid, PatientMast.PatientName
+SELECT DISTINCT VaccineDetails.Patientid AS patientid, VaccineDetails.visitid, PatientMast.PatientName AS patientname
 FROM VaccineDetails INNER JOIN PatientMast ON VaccineDetails.Patientid = PatientMast.ID
 GO
 

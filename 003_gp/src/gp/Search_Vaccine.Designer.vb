@@ -58,6 +58,8 @@ Partial Class Search_Vaccine
         '
         'grdvaccine
         '
+        ' A read-only grid has no new row on .NET; Mono shows one, and its auto-sized columns then fail to bind.
+        Me.grdvaccine.AllowUserToAddRows = False
         Me.grdvaccine.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.grdvaccine.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.grdvaccine.BackgroundColor = System.Drawing.Color.White

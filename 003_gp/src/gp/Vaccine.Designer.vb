@@ -87,7 +87,6 @@ Partial Class Vaccine
         Me.grdvaccine.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.grdvaccine.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         Me.grdvaccine.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.grdvaccine.BackgroundColor = System.Drawing.Color.White
         Me.grdvaccine.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
@@ -101,6 +100,8 @@ Partial Class Vaccine
         DataGridViewCellStyle6.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.grdvaccine.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle6
         Me.grdvaccine.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.VaccineName, Me.DueOn, Me.GivenOn, Me.Weight, Me.Age, Me.Status, Me.id})
+        ' Set after the columns: Mono's grid sizes the columns over rows that have no cells yet when set before.
+        Me.grdvaccine.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle7.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

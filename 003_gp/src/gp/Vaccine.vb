@@ -41,9 +41,9 @@ Public Class Vaccine
             vaccindata()
 
             ' Both pickers are reset to today; bthpatient holds the real birth date only after a
-            ' patient is picked.
-            vaccinedate.Text = Date.Now
-            bthpatient.Text = Date.Now
+            ' patient is picked. By Value: Mono's picker reads Text only in its own display format, not a date's text with its time.
+            vaccinedate.Value = Date.Now
+            bthpatient.Value = Date.Now
             txtvdays.Text = ""
             txtvmonths.Text = ""
             txtvyrs.Text = ""

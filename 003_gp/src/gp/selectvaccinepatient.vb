@@ -60,11 +60,12 @@ Public Class selectvaccinepatient
                 grdpatientdetails.Columns(i).Visible = False
                 grdpatientdetails.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
             Next
+            ' The select list's own spelling: Mono finds a grid column by name only in its own case.
             grdpatientdetails.Columns("id").Visible = True
-            grdpatientdetails.Columns("Patientname").Visible = True
-            grdpatientdetails.Columns("RegDate").Visible = True
-            grdpatientdetails.Columns("Area").Visible = True
-            grdpatientdetails.Columns("Address").Visible = True
+            grdpatientdetails.Columns("patientname").Visible = True
+            grdpatientdetails.Columns("regdate").Visible = True
+            grdpatientdetails.Columns("area").Visible = True
+            grdpatientdetails.Columns("address").Visible = True
         Catch ex As Exception
 
         End Try
@@ -97,7 +98,8 @@ Public Class selectvaccinepatient
 
             ' Assumes the active MDI child is a Vaccine form. Any other child makes the cast
             ' throw, and the outer catch reports it.
-            CType(MDIMain.ActiveMdiChild, Vaccine).vaccinedate.Text = Date.Now
+            ' By Value: Mono's picker reads Text only in its own display format, not a date's text with its time.
+            CType(MDIMain.ActiveMdiChild, Vaccine).vaccinedate.Value = Date.Now
             CType(MDIMain.ActiveMdiChild, Vaccine).txtvdays.Text = ""
             CType(MDIMain.ActiveMdiChild, Vaccine).txtvmonths.Text = ""
             CType(MDIMain.ActiveMdiChild, Vaccine).txtvyrs.Text = ""
