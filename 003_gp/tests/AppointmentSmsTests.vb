@@ -308,6 +308,21 @@ Public Class AppointmentSmsTests
         Assert.That(Ui.Messages.Last(), [Is].EqualTo("1 SMS Sent."))
     End Sub
 
+    <Test>
+    Public Sub PrescriptionSmsOfOpdGoesToThePatientsMobile()
+        SetAccount()
+        Dim name As String = "Rx " & Unique(), contact As String = Mobile()
+        MainWindow().OPDToolStripMenuItem.PerformClick()
+        Ui.Pump()
+        Dim opd As gp.OPD = Ui.Open(Of gp.OPD)()
+        opd.txtpatientname.Text = name : opd.txtcontactno.Text = contact
+        Ui.OnDialog(Of gp.FormSMSRx)(Sub(f) f.BeginInvoke(Sub() f.btnsend.PerformClick()))
+        Ui.CallPrivate(opd, "ButtonSMSRx_Click", Nothing, EventArgs.Empty)
+        Ui.Pump()
+        Assert.That(Sent(contact).Single(), Does.Contain("""text"": ""Patient : " & name & "\r\nRx\r\n"""))
+        Assert.That(Ui.Messages.Last(), [Is].EqualTo("SMS Sent."))
+    End Sub
+
     ' ---- Job 14: vaccination ----
 
     ''' <summary>The vaccine chart as OPD's vaccine button opens it, with the patient picked in it.</summary>
