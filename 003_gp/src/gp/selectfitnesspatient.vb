@@ -118,8 +118,8 @@ Public Class selectfitnesspatient
                 Formxraycertificate.TextBoxPName.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
                 Formxraycertificate.TextBoxCNo.Text = objshelper.ExecuteScalarValue(SqlHelper.strCon, "SELECT max(id) FROM certificate")
                 ' The next certificate number is the current maximum plus one, for example 41
-                ' becomes 42.
-                Formxraycertificate.TextBoxCNo.Text = CInt(Formxraycertificate.TextBoxCNo.Text) + 1
+                ' becomes 42; with no certificate yet the maximum is empty and the first is 1.
+                Formxraycertificate.TextBoxCNo.Text = Val(Formxraycertificate.TextBoxCNo.Text) + 1
                 Me.Close()
 
             End If
