@@ -31,7 +31,7 @@ export MONO_IOMAP=all MONO_REGISTRY_PATH=$work/registry LANG=en_IN.UTF-8 OPD_SMS
 set +e
 cd "$out"
 xvfb-run -a -s "-screen 0 1366x768x24" mono "$HOME/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
-  App.Tests.dll --noresult --inprocess --workers=0 "$@" | tee "$work/nunit.txt"
+  App.Tests.dll --noresult --inprocess --workers=0 --labels=Before "$@" | tee "$work/nunit.txt"
 rc=${PIPESTATUS[0]}
 line=$(grep -E "Test Count:" "$work/nunit.txt" | tail -1)
 passed=$(echo "$line" | sed -nE 's/.*Passed: ([0-9]+).*/\1/p')
