@@ -129,8 +129,8 @@ Public Class FormInPatientDiagnosis
         Try
 
             ' Both pickers start at today, so the first Show lists only today's discharges.
-            date1.Text = Now
-            date2.Text = Now
+            date1.Value = Now
+            date2.Value = Now
             TextBoxDiagnosis.Text = ""
 
         Catch ex As Exception

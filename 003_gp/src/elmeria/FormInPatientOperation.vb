@@ -113,8 +113,8 @@ Public Class FormInPatientOperation
     Private Sub FormInPatientOperation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             ' Both ends start at today, so the first Show lists only today's operations.
-            date1.Text = Date.Now
-            date2.Text = Date.Now
+            date1.Value = Date.Now
+            date2.Value = Date.Now
             TextBoxOperation.Text = ""
         Catch ex As Exception
 

@@ -39,10 +39,10 @@ Public Class FormInPatientSummary
 
     Private Sub FormInPatientSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' Text takes the current date converted to a string. The queries later send these
-            ' strings back to SQL Server as dd-mm-yyyy text.
-            date1.Text = Date.Now
-            date2.Text = Date.Now
+            ' Both pickers start at today. The queries later send their Text back to SQL Server
+            ' as dd-mm-yyyy text.
+            date1.Value = Date.Now
+            date2.Value = Date.Now
             cmbarea.Items.Add("All")
             ' Seeds "All" so the default selection works before the city and area lists are
             ' loaded.

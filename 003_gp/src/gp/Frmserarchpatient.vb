@@ -605,27 +605,27 @@ Public Class Frmserarchpatient
                     CType(MDIMain.ActiveMdiChild, OPD).ComboBoxCourse.Text = ds8.Tables(0).Rows(0)("courseinhospital")
                     CType(MDIMain.ActiveMdiChild, OPD).TextBoxAuthorization.Text = ds8.Tables(0).Rows(0)("authorizationnumber")
                     ' An empty admission date shows the current time in an unchecked picker.
-                    ' Checked is set last so the picker ends unchecked whatever the Text
+                    ' Checked is set last so the picker ends unchecked whatever the date
                     ' assignment does to it. DOO and DOD follow the same rule.
                     If ds8.Tables(0).Rows(0)("doa") <> "" Then
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOA.Checked = True
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOA.Text = ds8.Tables(0).Rows(0)("doa")
                     Else
-                        CType(MDIMain.ActiveMdiChild, OPD).DateDOA.Text = DateTime.Now
+                        CType(MDIMain.ActiveMdiChild, OPD).DateDOA.Value = DateTime.Now
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOA.Checked = False
                     End If
                     If ds8.Tables(0).Rows(0)("doo") <> "" Then
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOO.Checked = True
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOO.Text = ds8.Tables(0).Rows(0)("doo")
                     Else
-                        CType(MDIMain.ActiveMdiChild, OPD).DateDOO.Text = DateTime.Now
+                        CType(MDIMain.ActiveMdiChild, OPD).DateDOO.Value = DateTime.Now
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOO.Checked = False
                     End If
                     If ds8.Tables(0).Rows(0)("dod") <> "" Then
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOD.Checked = True
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOD.Text = ds8.Tables(0).Rows(0)("dod")
                     Else
-                        CType(MDIMain.ActiveMdiChild, OPD).DateDOD.Text = DateTime.Now
+                        CType(MDIMain.ActiveMdiChild, OPD).DateDOD.Value = DateTime.Now
                         CType(MDIMain.ActiveMdiChild, OPD).DateDOD.Checked = False
                     End If
                     da8.Dispose()

@@ -50,8 +50,8 @@ Partial Public Class historysummary
         Try
            
             ' Both pickers start at today's date, and Clear resets them the same way.
-            Me.dtpf1.Text = Date.Now
-            Me.dtpf2.Text = Date.Now
+            Me.dtpf1.Value = Date.Now
+            Me.dtpf2.Value = Date.Now
             myConnection = objsqlhelper.con
             ' Opened only when closed, because SqlConnection.Open throws on a connection that is
             ' already open.
@@ -117,8 +117,8 @@ Partial Public Class historysummary
     Private Sub ButtonClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClear.Click
         Try
             ' Resets the range to today and reloads the full history, the same as Load does.
-            Me.dtpf1.Text = Date.Now
-            Me.dtpf2.Text = Date.Now
+            Me.dtpf1.Value = Date.Now
+            Me.dtpf2.Value = Date.Now
             myConnection = objsqlhelper.con
             If (myConnection.State = ConnectionState.Closed) Then
                 myConnection.Open()
