@@ -210,7 +210,7 @@ Public Class AppointmentSmsTests
         Dim doctor As String = NewDoctor()
         Dim pid As String = NewPatient(name, "", contact)
         NewAppointment(name, pid, Today, doctor, contact)
-        Db.Exec("insert into VisitDetails(VisitDate,Visit,Patientid,Followupdt,doctor) values(@p0,'New',@p1,@p0,@p2)", Day(Today), pid, doctor)
+        Db.Exec("insert into VisitDetails(VisitDate,Visit,Patientid,Followupdt,doctor,status) values(@p0,'New',@p1,@p0,@p2,'Completed')", Day(Today), pid, doctor)
         Dim main As gp.MDIMain = MainWindow()
         main.AppointmentSMSToolStripMenuItem.PerformClick()
         Ui.Pump()

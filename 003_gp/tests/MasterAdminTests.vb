@@ -204,7 +204,8 @@ Public Class MasterAdminTests
         Click(h, "Button1_Click")
         h.cmbdoctor.Text = doctor : h.txtdesc.Text = "Leave " & doctor : h.dtfrom.Value = New Date(2026, 12, 25)
         Click(h, "btnsave_Click")
-        Dim id As String = h.txtholidayid.Text
+        ' The screen shows max(id)+1, which other tests' deleted holidays can put behind the table's identity.
+        Dim id As String = CStr(Db.Scalar("select id from holidaymaster where description=@p0", "Leave " & doctor))
         Assert.That(Db.Scalar("select doctorid from holidaymaster where id=@p0", id), [Is].EqualTo(Db.Scalar("select id from doctmast where name=@p0", doctor)))
         h.txtdesc.Text = "" : h.dtfrom.Value = Today
         Inside(Of gp.editholiday)(Sub(e)
@@ -439,9 +440,9 @@ Public Class MasterAdminTests
     <Test>
     Public Sub ImageExplorerAndGalleryKeepTheSavedVisitsPictures()
         Dim g As String = Unique()
-        Db.Exec("insert into patientmast (patientname, gender, age) values (@p0, 'Male', '30')", "Pat " & g)
+        Db.Exec("insert into patientmast (patientname, gender, age, regdate) values (@p0, 'Male', '30', '14-12-2026')", "Pat " & g)
         Dim pid As String = Db.Scalar("select max(id) from patientmast where patientname=@p0", "Pat " & g).ToString()
-        Db.Exec("insert into visitdetails (visitdate, visit, patientid) values ('14-12-2026', 'New', @p0)", pid)
+        Db.Exec("insert into visitdetails (visitdate, visit, patientid, status) values ('14-12-2026', 'New', @p0, 'Completed')", pid)
         Dim vid As String = Db.Scalar("select max(id) from visitdetails where patientid=@p0", pid).ToString()
         Dim main As gp.MDIMain = MainWindow("admin")
         main.OPDToolStripMenuItem.PerformClick()

@@ -317,9 +317,9 @@ Public Class PatientTests
         st.Show()
         Ui.Pump()
         Dim rows = st.dgvopdsummary.Rows.Cast(Of DataGridViewRow).ToList()
-        Dim mine = rows.First(Function(r) CStr(r.Cells("ptname").Value) = "HIST " & g)
+        Dim mine = rows.First(Function(r) Convert.ToString(r.Cells("ptname").Value) = "HIST " & g)
         Assert.That(mine.Cells("status").Value & " " & Val(mine.Cells("amount").Value) & " " & Val(mine.Cells("paidamount").Value), [Is].EqualTo("Queue 200 150"))
-        Dim queue As Integer = rows.Where(Function(r) CStr(r.Cells("status").Value) = "Queue").Count()
+        Dim queue As Integer = rows.Where(Function(r) Convert.ToString(r.Cells("status").Value) = "Queue").Count()
         Assert.That(st.LabelTotal.Text, Does.StartWith("Total OPD : " & (rows.Count - 1) & "  Queue : " & queue & "  "))
 
         ' History: the patient's visits newest first, with their medicines; the date filter keeps today's.
@@ -331,6 +331,15 @@ Public Class PatientTests
         Assert.That(h.DataGridView1.Rows(0).Cells("medicine").Value, Does.Contain("PARA HIST2 " & g))
         h.ButtonSearch.PerformClick()
         Assert.That(Names(h.DataGridView1, "visitdate").Where(Function(d) d <> ""), [Is].EqualTo({Today.ToString("dd-MM-yyyy")}))
+
+        ' The history summary (OPD's history button) starts on all the patient's visits; the date search keeps today's.
+        Dim hs As New gp.historysummary
+        hs.lblpatientid.Text = pid
+        hs.Show()
+        Ui.Pump()
+        Assert.That(ReportText(hs.CrystalReportViewer1.ReportSource), Does.Contain(Today.AddDays(-10).ToString("dd-MM-yyyy")).And.Contain("PARA HIST2 " & g))
+        hs.ButtonSearch.PerformClick()
+        Assert.That(ReportText(hs.CrystalReportViewer1.ReportSource), Does.Not.Contain(Today.AddDays(-10).ToString("dd-MM-yyyy")).And.Contain("PARA HIST2 " & g))
     End Sub
 
     <Test>
@@ -363,9 +372,9 @@ Public Class PatientTests
         vr.btnshow.PerformClick()
         Dim visible = vr.grdpatientdetails.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Select(Function(c) c.Name)
         Assert.That(visible, [Is].SupersetOf({"visitno", "VisitDate", "PatientName", "visittime"}))
-        Dim rows = vr.grdpatientdetails.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells("PatientName").Value) = "VR " & g)
+        Dim rows = vr.grdpatientdetails.Rows.Cast(Of DataGridViewRow).Where(Function(r) Convert.ToString(r.Cells("PatientName").Value) = "VR " & g)
         Assert.That(rows.Count(), [Is].EqualTo(1))
-        Dim newVisits As Integer = vr.grdpatientdetails.Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells("RegDate").Value) = CStr(r.Cells("VisitDate").Value))
+        Dim newVisits As Integer = vr.grdpatientdetails.Rows.Cast(Of DataGridViewRow).Count(Function(r) Convert.ToString(r.Cells("RegDate").Value) = Convert.ToString(r.Cells("VisitDate").Value))
         Assert.That(vr.LabelNewFollow.Text, [Is].EqualTo("New Visit : " & newVisits & "  And Followup Visit : " & (vr.grdpatientdetails.Rows.Count - newVisits)))
     End Sub
 End Class

@@ -346,7 +346,8 @@ Public Class SummaryTests
     ' Provisional diagnosis: the chosen diagnoses counted over the range.
     <Test>
     Public Sub DiagnosisSummaryCountsTheChosenDiagnosesInTheRange()
-        Assume.That(Db.Scalar("select count(*) from visitdetails where visitfianldiagnosis is null"), [Is].EqualTo(0), "the screen reads each diagnosis as text, as the OPD writes it")
+        ' The screen reads each diagnosis as text, as the OPD writes it; other tests' bare visit rows have none.
+        Db.Exec("update visitdetails set visitfianldiagnosis='' where visitfianldiagnosis is null")
         Dim f As gp.Dignosissummary = Open(Of gp.Dignosissummary)(Function(m) m.FinalDiagnosisToolStripMenuItem)
         For Each d As String In {"Flu", "Sprain"}
             f.ComboBox1.Text = d & " " & g
