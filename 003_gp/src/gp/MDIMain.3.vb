@@ -120,8 +120,9 @@ Partial Public Class MDIMain
     Private Sub PurchaseMedicineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseMedicineToolStripMenuItem.Click
         Try
             If class1.ChkUserPermission(lbluname.Text, "Purchase Medicine", "true") Then
-                ' A window of its own size: its arrow icons show and hide the list of purchases.
-                purchasemedicine.ShowDialog()
+                ' An MDI child: the supplier search and the medicine master write into it as the active child.
+                objfrm = New medicinepurchaseform
+                Menucick(objfrm)
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If

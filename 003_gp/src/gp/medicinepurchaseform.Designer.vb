@@ -76,6 +76,8 @@ Partial Class medicinepurchaseform
         Me.ButtonNew = New System.Windows.Forms.Button
         Me.ButtonSave = New System.Windows.Forms.Button
         Me.ButtonClose = New System.Windows.Forms.Button
+        Me.ButtonPayment = New System.Windows.Forms.Button
+        Me.ButtonAccount = New System.Windows.Forms.Button
         CType(Me.dgvitems, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -484,12 +486,32 @@ Partial Class medicinepurchaseform
         Me.ButtonClose.Text = "Close"
         Me.ButtonClose.UseVisualStyleBackColor = True
         '
+        'ButtonPayment
+        '
+        Me.ButtonPayment.Location = New System.Drawing.Point(12, 545)
+        Me.ButtonPayment.Name = "ButtonPayment"
+        Me.ButtonPayment.Size = New System.Drawing.Size(120, 28)
+        Me.ButtonPayment.TabIndex = 44
+        Me.ButtonPayment.Text = "Payment"
+        Me.ButtonPayment.UseVisualStyleBackColor = True
+        '
+        'ButtonAccount
+        '
+        Me.ButtonAccount.Location = New System.Drawing.Point(140, 545)
+        Me.ButtonAccount.Name = "ButtonAccount"
+        Me.ButtonAccount.Size = New System.Drawing.Size(120, 28)
+        Me.ButtonAccount.TabIndex = 45
+        Me.ButtonAccount.Text = "Supplier Account"
+        Me.ButtonAccount.UseVisualStyleBackColor = True
+        '
         'medicinepurchaseform
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightBlue
         Me.ClientSize = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.ButtonAccount)
+        Me.Controls.Add(Me.ButtonPayment)
         Me.Controls.Add(Me.ButtonClose)
         Me.Controls.Add(Me.ButtonSave)
         Me.Controls.Add(Me.ButtonNew)
@@ -600,5 +622,7 @@ Partial Class medicinepurchaseform
     Friend WithEvents ButtonNew As System.Windows.Forms.Button
     Friend WithEvents ButtonSave As System.Windows.Forms.Button
     Friend WithEvents ButtonClose As System.Windows.Forms.Button
+    Friend WithEvents ButtonPayment As System.Windows.Forms.Button
+    Friend WithEvents ButtonAccount As System.Windows.Forms.Button
 End Class
 End Namespace

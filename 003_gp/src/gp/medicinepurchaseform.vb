@@ -204,6 +204,18 @@ Public Class medicinepurchaseform
         clearall()
     End Sub
 
+    ''' <summary>
+    ''' The payment entry and the supplier account open beside this screen as children of the main
+    ''' window, where the invoice and supplier pickers write into them.
+    ''' </summary>
+    Private Sub ButtonPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPayment.Click
+        MDIMain.Menucick(New FormPurchasePayment)
+    End Sub
+
+    Private Sub ButtonAccount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccount.Click
+        MDIMain.Menucick(New FormPurchaseAccount)
+    End Sub
+
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
         Me.Close()
     End Sub
