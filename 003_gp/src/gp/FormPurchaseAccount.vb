@@ -116,11 +116,10 @@ Public Class FormPurchaseAccount
                 total1 = total1 + Val(DataGridViewInvoice.Rows(i).Cells("totalamount").Value)
             Next i
             
-            ' The last row is the grid's blank entry row, because the designer leaves
-            ' AllowUserToAddRows at its default. The totals go there only after the summing loop,
-            ' so they are never added into themselves.
+            ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of
+            ' their own, added after the summing loop so they are never added into themselves.
             i = 0
-            i = DataGridViewInvoice.Rows.Count - 1
+            i = DataGridViewInvoice.Rows.Add()
             DataGridViewInvoice.Rows(i).Cells("supplierperson").Value = "Total"
 
             DataGridViewInvoice.Rows(i).Cells("grossamount").Value = grossamount
@@ -139,7 +138,7 @@ Public Class FormPurchaseAccount
                 paidamount = paidamount + Val(DataGridViewPayment.Rows(i).Cells("paidamount").Value)
             Next i
             i = 0
-            i = DataGridViewPayment.Rows.Count - 1
+            i = DataGridViewPayment.Rows.Add()
             DataGridViewPayment.Rows(i).Cells("invoicedate1").Value = "Total"
             DataGridViewPayment.Rows(i).Cells("totalamount1").Value = total1
             DataGridViewPayment.Rows(i).Cells("paidamount").Value = paidamount
