@@ -251,104 +251,146 @@ Public Class AccountPurchaseTests
 
     ' ---- Job 8: medicine purchase and stock ----
 
-    ''' <summary>Main > Purchase Medicine: a rate is required; a purchase is added, edited and deleted.</summary>
+    ''' <summary>
+    ''' Main > Purchase Medicine: an invoice from a supplier with a medicine of the master and one
+    ''' added by its "+", part paid in the payment entry; the supplier account, the six Summary >
+    ''' Purchase reports of its dates (not an older invoice) and the current stock show it.
+    ''' </summary>
     <Test>
-    Public Sub PurchaseMedicineScreenAddsEditsAndDeletesAPurchase()
-        Db.Exec("insert into medicinemast (name, medicinetype) values (@p0, 'TAB')", "Med " & g)
-        Dim mid As Object = Db.Scalar("select max(id) from medicinemast where name=@p0", "Med " & g)
-        Dim rows As New List(Of String)
-        ' After the dialog handler returns, so that the screen's messages are answered.
-        Ui.OnDialog(Of gp.purchasemedicine)(
-            Sub(f) f.BeginInvoke(
-                Sub()
-                    f.cmbmed_purchase.SelectedItem = "Med " & g
-                    f.txtmed_qnt.Text = "40"
-                    f.txtmed_mrp.Text = ""
-                    Click(f, "pboxsave_Click")
-                    f.cmbmed_purchase.SelectedItem = "Med " & g
-                    f.txtmed_qnt.Text = "40"
-                    f.txtmed_mrp.Text = "3"
-                    f.txtpono.Text = "PO" & g
-                    f.dtmed_purchase.Value = New Date(2020, 7, 12)
-                    Click(f, "pboxsave_Click")
-                    rows.Add(Db.Table("select medid, type, purchasedate, purchaseqnt, medmrp from purchasemedicine where pono=@p0", "PO" & g).Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)).Single())
-                    f.FillRecToCtl(f.dgvviewall.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells(7).Value) = "PO" & g))
-                    Click(f, "pboxedit_Click")
-                    f.txtmed_qnt.Text = "45"
-                    Click(f, "pboxsave_Click")
-                    rows.Add(CStr(Db.Scalar("select purchaseqnt from purchasemedicine where pono=@p0", "PO" & g)))
-                    f.FillRecToCtl(f.dgvviewall.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells(7).Value) = "PO" & g))
-                    Click(f, "pboxdelete_Click")
-                    rows.Add(CStr(Db.Scalar("select count(*) from purchasemedicine where pono=@p0", "PO" & g)))
-                    f.Close()
-                End Sub))
-        Open(Of Form)(Function(m) m.PurchaseMedicineToolStripMenuItem)
-        Assert.That(Ui.Messages, Has.Some.Contains("Rate can not be blank or 0"))
-        Assert.That(rows, [Is].EqualTo({mid & "|TAB|12-07-2020|40|3.00", "45", "0"}))
-    End Sub
+    Public Sub PurchaseInvoiceIsPartPaidAndShowsInTheSupplierAccountPurchaseReportsAndStock()
+        Dim sup As String = "Sup " & g, syr As String = "Syr " & g, cap As String = "CAP " & g.ToUpper()
+        Db.Exec("insert into compmast (name) values (@p0)", sup)
+        Db.Exec("insert into medicinemast (name, medicinetype) values (@p0, 'SYP')", syr)
+        Dim syrid As Object = Db.Scalar("select max(id) from medicinemast where name=@p0", syr)
+        ' An older invoice of the same supplier, outside the range the reports are asked for.
+        Db.Exec("insert into purchasebill (supplierid, supplier, invoiceno, invoicedate, totalitems, supplierperson, grossamount, sgst, cgst, igst, totalamount, remarks) values (0, @p0, @p1, '10-07-2019', 1, 'Ravi', 90, 0, 0, 0, 90, '')", sup, "I0" & g)
+        Dim old As Object = Db.Scalar("select max(id) from purchasebill where invoiceno=@p0", "I0" & g)
+        Db.Exec("insert into purchasemedicine (medid, medicinename, type, purchasedate, purchaseqnt, medmrp, pono, batch, purchaseid, purchaserate, expiry) values (@p0, @p1, 'SYP', '10-07-2019', 25, 12, @p2, 'B0', @p3, 10, 'E0')", syrid, syr, "I0" & g, old)
+        Db.Exec("insert into purchasepayment (purchaseid, paidamount, paiddate, paymenttype) values (@p0, 90, '10-07-2019', 'Cash')", old)
 
-    ''' <summary>Summary > Purchase: invoices, payments, supplier lines, a medicine's lines, expiry and the purchase report of the range.</summary>
-    <Test>
-    Public Sub PurchaseReportsListTheRangesInvoicesPaymentsAndLines()
-        Db.Exec("insert into compmast (name) values (@p0)", "Sup " & g)
-        Db.Exec("insert into medicinemast (name, medicinetype) values (@p0, 'SYP')", "Syr " & g)
-        For Each bill As Object() In {New Object() {"I1" & g, "10-07-2020", 250, 270}, New Object() {"I0" & g, "10-07-2019", 90, 90}}
-            Db.Exec("insert into purchasebill (supplierid, supplier, invoiceno, invoicedate, totalitems, supplierperson, grossamount, sgst, cgst, igst, totalamount, remarks) values (0, @p0, @p1, @p2, 1, 'Ravi', @p3, 10, 10, 0, @p4, '')",
-                "Sup " & g, bill(0), bill(1), bill(2), bill(3))
-            Dim bid As Object = Db.Scalar("select max(id) from purchasebill where invoiceno=@p0", bill(0))
-            Db.Exec("insert into purchasemedicine (medid, medicinename, type, purchasedate, purchaseqnt, medmrp, pono, batch, purchaseid, purchaserate, expiry) values (0, @p0, 'SYP', @p1, 25, 12, @p2, 'B', @p3, 10, @p4)",
-                "Syr " & g, bill(1), bill(0), bid, "E" & bill(0))
-            Db.Exec("insert into purchasepayment (purchaseid, paidamount, paiddate, paymenttype) values (@p0, 100, @p1, 'Cash')", bid, bill(1))
+        Dim main As gp.MDIMain = Global.My.MyProject.Forms.MDIMain
+        Dim inv As gp.medicinepurchaseform = Open(Of gp.medicinepurchaseform)(Function(m) m.PurchaseMedicineToolStripMenuItem)
+        Assert.That(inv.MdiParent, [Is].SameAs(main))
+        inv.ButtonSave.PerformClick()
+        Assert.That(Ui.Messages.Last(), Does.Contain("Please select the supplier"))
+        Ui.OnDialog(Of gp.FormSupplierSearch)(Sub(f)
+                f.txtcompanyname.Text = sup
+                f.btnok.PerformClick()
+            End Sub)
+        inv.ButtonSupplier.PerformClick()
+        Ui.Pump()
+        Assert.That(inv.TextBoxSupplierName.Text, [Is].EqualTo(sup))
+        ' After the dialog handler returns, so that the master's message is answered.
+        Ui.OnDialog(Of gp.frmmedicinemaster)(Sub(f) f.BeginInvoke(Sub()
+                Click(f, "pboxadd_Click")
+                f.txtmedicinename.Text = cap
+                f.cmbmedicinetype.Text = "CAP"
+                Click(f, "pboxsave_Click")
+                f.Close()
+            End Sub))
+        inv.ButtonNewMedicine.PerformClick()
+        Ui.Pump()
+        Assert.That(inv.cmbmedicine.Items, Has.Member(cap), "the medicine master's save refills the list")
+        For Each line As String() In {New String() {syr, "B1", "E1" & g, "25", "10", "12"}, New String() {cap, "B2", "E2" & g, "10", "5", "8"}}
+            inv.cmbmedicine.SelectedItem = line(0)
+            inv.TextBoxBatch.Text = line(1)
+            inv.TextBoxExpiry.Text = line(2)
+            inv.TextBoxQty.Text = line(3)
+            inv.TextBoxRate.Text = line(4)
+            inv.TextBoxMRP.Text = line(5)
+            inv.ButtonAdd.PerformClick()
         Next
-        ' A line as the purchase medicine screen saves it: no invoice, no purchase rate.
-        Db.Exec("insert into purchasemedicine (medid, medicinename, type, purchasedate, purchaseqnt, medmrp) values (0, @p0, 'SYP', '11-07-2020', 5, 12)", "Syr " & g)
+        inv.TextBoxInvoiceNo.Text = "I1" & g
+        inv.dtpinvoice.Value = New Date(2020, 7, 10)
+        inv.TextBoxPerson.Text = "Ravi"
+        inv.TextBoxSGST.Text = "10"
+        inv.TextBoxCGST.Text = "10"
+        Assert.That(inv.TextBoxTotalAmount.Text, [Is].EqualTo("320"))
+        inv.ButtonSave.PerformClick()
+        Assert.That(Ui.Messages.Last(), [Is].EqualTo("Saved successfully"))
+
+        inv.ButtonPayment.PerformClick()
+        Ui.Pump()
+        Dim pay As gp.FormPurchasePayment = Ui.Open(Of gp.FormPurchasePayment)()
+        Assert.That(pay.MdiParent, [Is].SameAs(main))
+        Ui.OnDialog(Of gp.FormEditPurchaseInvoice)(Sub(f)
+                f.txtinvoice.Text = "I1" & g
+                f.btnselect.PerformClick()
+            End Sub)
+        pay.ButtonSelect.PerformClick()
+        Ui.Pump()
+        Assert.That(pay.TextBoxTotalNetAmount.Text, [Is].EqualTo("320.00"))
+        pay.TextBoxPaymentAmount.Text = "100"
+        pay.PaymentDate.Value = New Date(2020, 7, 12)
+        pay.ComboBoxPaymentMode.Text = "Cash"
+        pay.ButtonSave.PerformClick()
+        Assert.That(Ui.Messages.Last(), [Is].EqualTo("Saved successfully"))
+
+        inv.ButtonAccount.PerformClick()
+        Ui.Pump()
+        Dim acc As gp.FormPurchaseAccount = Ui.Open(Of gp.FormPurchaseAccount)()
+        Assert.That(acc.MdiParent, [Is].SameAs(main))
+        Ui.OnDialog(Of gp.FormSupplierSearch)(Sub(f)
+                f.txtcompanyname.Text = sup
+                f.btnok.PerformClick()
+            End Sub)
+        acc.ButtonSupplierSelect.PerformClick()
+        Ui.Pump()
         Dim from As New Date(2020, 7, 1), [to] As New Date(2020, 7, 31)
-        Dim sup As String = "Sup " & g
+        acc.invoicedatefrom.Value = from : acc.invoicedateto.Value = [to]
+        acc.Button1.PerformClick()
+        Assert.That({acc.TextBoxPurchaseAmount.Text, acc.TextBoxPaidAmount.Text, acc.TextBoxDifference.Text}, [Is].EqualTo({"320", "100", "220"}))
+        Assert.That(Lines(acc.DataGridViewInvoice), Has.Some.StartWith(sup & "|I1" & g & "|10-07-2020|2|Ravi|300").And.None.Contains("I0" & g).And.Some.Contains("|Total|300|10|10|0|320"))
+        Assert.That(Lines(acc.DataGridViewPayment), Has.Some.StartWith(sup & "|I1" & g & "|10-07-2020|320.00|100.00|12-07-2020").And.Some.StartWith("||Total|320|100"))
 
-        Dim inv As gp.FormPurchaseBillDetails = Open(Of gp.FormPurchaseBillDetails)(Function(m) m.PurchaseInvoiceDetailsToolStripMenuItem)
-        inv.invoicedatefrom.Value = from : inv.invoicedateto.Value = [to]
-        inv.ComboBoxCompany.Text = sup
-        inv.Button1.PerformClick()
-        Assert.That(Lines(inv.DataGridViewInvoice), Has.Some.StartWith("Sup " & g & "|I1" & g & "|10-07-2020|1|Ravi|250").And.None.Contains("I0" & g))
-        Assert.That(Lines(inv.DataGridViewInvoice), Has.Some.EqualTo("||||Total|250|10|10|0|270|"))
+        Dim bill As gp.FormPurchaseBillDetails = Open(Of gp.FormPurchaseBillDetails)(Function(m) m.PurchaseInvoiceDetailsToolStripMenuItem)
+        bill.invoicedatefrom.Value = from : bill.invoicedateto.Value = [to]
+        bill.ComboBoxCompany.Text = sup
+        bill.Button1.PerformClick()
+        Assert.That(Lines(bill.DataGridViewInvoice), Has.Some.StartWith(sup & "|I1" & g & "|10-07-2020|2|Ravi|300").And.None.Contains("I0" & g))
+        Assert.That(Lines(bill.DataGridViewInvoice), Has.Some.EqualTo("||||Total|300|10|10|0|320|"))
 
-        Dim pay As gp.FormPaymentPurchaseDetails = Open(Of gp.FormPaymentPurchaseDetails)(Function(m) m.PurchasePaymentDetailsToolStripMenuItem)
-        pay.invoicedatefrom.Value = from : pay.invoicedateto.Value = [to]
-        pay.ComboBoxCompany.Text = sup
-        pay.Button1.PerformClick()
-        Assert.That(pay.Label3.Text, [Is].EqualTo("Total Invoice : 270   Total Paid : 100"))
+        Dim paid As gp.FormPaymentPurchaseDetails = Open(Of gp.FormPaymentPurchaseDetails)(Function(m) m.PurchasePaymentDetailsToolStripMenuItem)
+        paid.invoicedatefrom.Value = from : paid.invoicedateto.Value = [to]
+        paid.ComboBoxCompany.Text = sup
+        paid.Button1.PerformClick()
+        Assert.That(paid.Label3.Text, [Is].EqualTo("Total Invoice : 320   Total Paid : 100"))
 
         Dim sm As gp.FormSupplierMedicineDetails = Open(Of gp.FormSupplierMedicineDetails)(Function(m) m.SupplierMedicineToolStripMenuItem)
         sm.invoicedatefrom.Value = from : sm.invoicedateto.Value = [to]
         sm.ComboBoxCompany.Text = sup
         sm.Button1.PerformClick()
-        Assert.That(Lines(sm.DataGridView1).Where(Function(l) l.Contains(g)), [Is].EqualTo({"Sup " & g & "|10-07-2020|Syr " & g & "|SYP|10.00|25|12.00|B|EI1" & g}))
+        Assert.That(Lines(sm.DataGridView1).Where(Function(l) l.Contains(g) OrElse l.Contains(g.ToUpper())), [Is].EquivalentTo({
+            sup & "|10-07-2020|" & syr & "|SYP|10.00|25|12.00|B1|E1" & g, sup & "|10-07-2020|" & cap & "|CAP|5.00|10|8.00|B2|E2" & g}))
 
         Dim med As gp.FormMedicinePurchaseDetails = Open(Of gp.FormMedicinePurchaseDetails)(Function(m) m.MedicineDetailToolStripMenuItem)
         Ui.OnDialog(Of gp.FormMedicineList)(Sub(f)
-                f.txtmedicinename.Text = "Syr " & g
+                f.txtmedicinename.Text = syr
                 f.btnok.PerformClick()
             End Sub)
         med.Button2.PerformClick()
         Ui.Pump()
-        Assert.That(med.Label2.Text, [Is].EqualTo("Syr " & g))
         med.invoicedatefrom.Value = from : med.invoicedateto.Value = [to]
         med.Button1.PerformClick()
         Assert.That(med.Label5.Text, [Is].EqualTo("Total Purchase Quantity : 25"))
 
         Dim exp As gp.FormExpireMedicines = Open(Of gp.FormExpireMedicines)(Function(m) m.ExpiryMedicineDetailsToolStripMenuItem)
-        exp.TextBoxExpiry.Text = "EI0" & g
+        exp.TextBoxExpiry.Text = "E2" & g
         exp.Button1.PerformClick()
-        Assert.That(Lines(exp.DataGridView1), Has.Some.Contains("10-07-2019").And.Some.Contains("|Total Quantity|25|"))
+        Assert.That(Lines(exp.DataGridView1), Has.Some.Contains("|B2|" & cap & "|").And.Some.Contains("|Total Quantity|10|"))
 
         Dim rpt As gp.purchasereport_medicine = Open(Of gp.purchasereport_medicine)(Function(m) m.PurchaseMedicineToolStripMenuItem1)
-        Assert.That(Ui.Messages, [Is].Empty)
-        rpt.cmbmedicine.Text = "Syr " & g
+        rpt.cmbmedicine.Text = syr
         rpt.ComboBox1.Text = "VIEW3"
         rpt.dtpd1.Value = from : rpt.dtpd2.Value = [to]
         rpt.Button2.PerformClick()
-        Assert.That(Lines(rpt.dgvmedicine), Has.Some.EqualTo("Syr " & g & "|SYP|10-07-2020|10.00|25|250").And.Some.EqualTo("Syr " & g & "|SYP|11-07-2020||5|0"))
+        Assert.That(Lines(rpt.dgvmedicine), Has.Some.EqualTo(syr & "|SYP|10-07-2020|10.00|25|250").And.None.Contains("2019"))
         Assert.That(rpt.LabelTotal.Text, [Is].EqualTo("Total : 250"))
+
+        Dim stock As gp.currentstock = Open(Of gp.currentstock)(Function(m) m.CurrentStockToolStripMenuItem)
+        Dim bought As String() = Report(stock.CrystalReportViewer1).Split({vbLf}, StringSplitOptions.None)
+        Assert.That(bought.Where(Function(l) l.StartsWith(syr & ",") OrElse l.StartsWith(cap & ",")).Select(Function(l) l.Split(","c)(0) & "/" & l.Split(","c)(3)), [Is].EquivalentTo({syr & "/50", cap & "/10"}))
+        Assert.That(Ui.Messages.Where(Function(m) Not m.StartsWith("Saved")), [Is].EqualTo({"Please select the supplier, enter the invoice no and add the medicines"}))
     End Sub
 
     ''' <summary>Medicine patient bill: the medicine amounts of the range's visits and their total.</summary>
