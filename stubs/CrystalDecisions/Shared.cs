@@ -26,8 +26,7 @@ namespace CrystalDecisions.Shared
     /// <summary>The formats a report can be exported to; the stand-in writes plain CSV text for each.</summary>
     public enum ExportFormatType
     {
-        NoFormat, CrystalReport, RichText, WordForWindows, Excel, PortableDocFormat, HTML32, HTML40,
-        ExcelRecord, Text, CharacterSeparatedValues, TabSeperatedText, EditableRTF, Xml, RPTR, ExcelWorkbook
+        PortableDocFormat, Text, CharacterSeparatedValues
     }
 
     /// <summary>Named by the generated report classes' toolbox attribute.</summary>

@@ -5,7 +5,7 @@ namespace SpeechLib
 {
     public enum SpeechRuleState { SGDSInactive = 0, SGDSActive = 1 }
 
-    public enum SpeechRecognitionType { SRTStandard = 0 }
+    public enum SpeechRecognitionType { }
 
     public interface ISpeechPhraseInfo
     {

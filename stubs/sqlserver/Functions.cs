@@ -22,20 +22,11 @@ static class Functions
         c.CreateFunction("month", (object d) => Date(d, e) is DateTime x ? x.Month : (object)null, isDeterministic: true);
         c.CreateFunction("year", (object d) => Date(d, e) is DateTime x ? x.Year : (object)null, isDeterministic: true);
         c.CreateFunction("tleft", (object s, object n) => Text(s) is string x && N(n) != null ? x.Substring(0, (int)Math.Clamp(ToLong(n), 0, x.Length)) : null, isDeterministic: true);
-        c.CreateFunction("tright", (object s, object n) => Text(s) is string x && N(n) != null ? x.Substring(x.Length - (int)Math.Clamp(ToLong(n), 0, x.Length)) : null, isDeterministic: true);
         c.CreateFunction("tlen", (object s) => Text(s) is string x ? x.TrimEnd(' ').Length : (object)null, isDeterministic: true);
-        c.CreateFunction("charindex", (object[] a) =>
-        {
-            if (Text(a[0]) is not string sub || Text(a[1]) is not string s) return null;
-            int start = a.Length > 2 && N(a[2]) != null ? (int)Math.Max(1, ToLong(a[2])) : 1;
-            if (start > s.Length) return 0;
-            return (object)(s.IndexOf(sub, start - 1, StringComparison.OrdinalIgnoreCase) + 1);
-        }, isDeterministic: true);
         c.CreateFunction("tadd", (object a, object b) => Add(N(a), N(b)), isDeterministic: true);
         c.CreateFunction("tsub", (object a, object b) => Sub(N(a), N(b)), isDeterministic: true);
         c.CreateFunction("tgetvar", (string name) => e.Vars.TryGetValue(name, out var v) ? v : null);
         c.CreateFunction("tsetvar", (string name, object v) => e.Vars[name] = N(v));
-        c.CreateFunction("object_id", (string name) => e.Scalar("SELECT rowid FROM sqlite_master WHERE name = @n COLLATE NOCASE AND type IN ('table','view')", name));
     }
 
     static object N(object v) => v is DBNull ? null : v;

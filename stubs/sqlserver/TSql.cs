@@ -195,9 +195,8 @@ static class TSql
 
     static readonly Dictionary<string, string> Renamed = new(StringComparer.OrdinalIgnoreCase)
     {
-        ["ISNULL"] = "ifnull", ["LEN"] = "tlen", ["LEFT"] = "tleft", ["RIGHT"] = "tright", ["SUBSTRING"] = "substr",
-        ["SCOPE_IDENTITY"] = "last_insert_rowid", ["GETDATE"] = "getdate", ["CURRENT_TIMESTAMP"] = "getdate",
-        ["DATALENGTH"] = "length",
+        ["ISNULL"] = "ifnull", ["LEN"] = "tlen", ["LEFT"] = "tleft", ["SUBSTRING"] = "substr",
+        ["SCOPE_IDENTITY"] = "last_insert_rowid", ["GETDATE"] = "getdate",
     };
 
     /// <summary>Rewrites one statement's (or group's) nodes in place, depth first.</summary>
@@ -264,25 +263,17 @@ static class TSql
                     o.Add(Node.G(new List<Node> { Node.W(name.ToLowerInvariant()), Node.G(Rewrite(next.Kids, isVariable)), Node.W("AS"), Node.W("INTEGER") }));
                     i++; continue;
                 }
-                if (name == "OBJECT_ID")
-                {
-                    o.AddRange(Node.Call(name.ToLowerInvariant(), args.Select(a => StripDbo(Rewrite(a, isVariable))).ToArray())); i++; continue;
-                }
                 if (Renamed.TryGetValue(name, out var newName))
                 {
                     o.Add(Node.W(newName)); o.Add(Node.G(Rewrite(next.Kids, isVariable))); i++; continue;
                 }
             }
-            if (t.Is("CURRENT_TIMESTAMP")) { o.AddRange(Node.Call("getdate")); continue; }
             if (t.Kind == K.Group) { o.Add(Node.G(Rewrite(t.Kids, isVariable))); continue; }
             o.Add(t);
         }
         o = Top(o);
         return Arith(o);
     }
-
-    static List<Node> StripDbo(List<Node> a) =>
-        a.Count == 1 && a[0].Kind == K.Str ? new List<Node> { Node.S(System.Text.RegularExpressions.Regex.Replace(a[0].Text, @"^(\[?\w+\]?\.)?\[?dbo\]?\.", "", System.Text.RegularExpressions.RegexOptions.IgnoreCase).Trim('[', ']')) } : a;
 
     public static List<List<Node>> SplitArgs(List<Node> kids)
     {
