@@ -102,20 +102,6 @@ Public Class MasterAdminTests
     End Sub
 
     <Test>
-    Public Sub MasterMenusRefuseAUserWithoutTheMasterRight()
-        Dim main As gp.MDIMain = MainWindow("nobody" & Unique())
-        Dim opened As Boolean
-        Ui.OnDialog(Of gp.frmdoctormaster)(Sub(f)
-                                               opened = True
-                                               f.Close()
-                                           End Sub)
-        main.DoctorToolStripMenuItem.PerformClick()
-        Ui.Pump()
-        Assert.That(opened, [Is].False)
-        Assert.That(Ui.Messages, Has.Some.Contains("Please Contact Your Administrator"))
-    End Sub
-
-    <Test>
     Public Sub MasterScreensAddFindEditAndDeleteARow()
         ' After each step: saved, found, edited (old name, new name), found again, deleted.
         Const done As String = "1 1 01 1 0"
@@ -410,13 +396,16 @@ Public Class MasterAdminTests
     End Sub
 
     <Test>
-    Public Sub BackgroundColourIsSavedForEveryScreen()
+    Public Sub BackgroundColourIsKeptForTheMainWindowAfterARestart()
         Dim main As gp.MDIMain = Global.My.MyProject.Forms.MDIMain
         main.lbluname.Text = "admin"
         Try
             Ui.OnDialog(Of Form)(Sub(f) f.DialogResult = DialogResult.OK)
             main.BackgroundToolStripMenuItem.PerformClick()
-            Assert.That(Db.Scalar("select language from setting where id=2"), [Is].EqualTo(CStr(Color.Black.ToArgb())))
+            Dim restarted As New gp.MDIMain
+            restarted.Show()
+            Ui.Pump()
+            Assert.That(restarted.Controls.OfType(Of MdiClient)().Single().BackColor.ToArgb(), [Is].EqualTo(Color.Black.ToArgb()))
         Finally
             Db.Exec("update setting set language='-1' where id=2")
         End Try

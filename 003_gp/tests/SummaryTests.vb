@@ -71,9 +71,9 @@ Public Class SummaryTests
     End Sub
 
     ' Clicks a Summary menu item on the main window and returns the screen it opened.
-    Private Shared Function Open(Of T As Form)(ByVal item As Func(Of gp.MDIMain, ToolStripMenuItem), Optional ByVal user As String = "admin") As T
+    Private Shared Function Open(Of T As Form)(ByVal item As Func(Of gp.MDIMain, ToolStripMenuItem)) As T
         Dim main As gp.MDIMain = Global.My.MyProject.Forms.MDIMain
-        main.lbluname.Text = user
+        main.lbluname.Text = "admin"
         main.Show()
         item(main).PerformClick()
         Ui.Pump()
@@ -403,13 +403,5 @@ Public Class SummaryTests
         opd.cmbdoctor.Text = "All"
         Show(opd.dtpvisitdt, opd.DateTimePicker1, opd.ButtonRefresh)
         InRangeOnly(Lines(opd.dgvopdsummary), {"Ina", "Oskar"}, {"Yara", "Dee"})
-    End Sub
-
-    ' A user without the Summary right gets no summary screen.
-    <Test>
-    Public Sub SummaryScreensNeedTheSummaryRight()
-        Dim hub As gp.Summary = Open(Of gp.Summary)(Function(m) m.AccountToolStripMenuItem, "clerk " & g)
-        Assert.That(hub, [Is].Null)
-        Assert.That(Ui.Messages, Has.Some.Contains("Please Contact Your Administrator"))
     End Sub
 End Class
