@@ -160,6 +160,42 @@ Public Class SummaryTests
         Assert.That(Ui.Messages, [Is].Empty)
     End Sub
 
+    ' Department, doctor, description, user and payment mode screens, summary and detail: the
+    ' label above the grid shows the grid's Total once.
+    <Test>
+    Public Sub AccountScreensLabelTheirGridsTotalOnce()
+        Dim hub As gp.Summary = Account()
+        For Each combo As ComboBox In {hub.cmbdepart, hub.cmbemp, hub.ComboBoxUser, hub.ComboBoxDescriptionDoctor, hub.cmbdescription, hub.ComboBoxPaymentMode}
+            combo.Text = "All"
+        Next
+        Show(hub.DateTimePicker4, hub.DateTimePicker3, hub)
+        Show(hub.DateTimePicker2, hub.DateTimePicker1, hub)
+        Show(hub.DateTimePickerUser1, hub.DateTimePickerUser2, hub)
+        Show(hub.DateTimePicker6, hub.DateTimePicker5, hub)
+        Show(hub.DateTimePicker8, hub.DateTimePicker7, hub)
+        ' Each subtype's summary and detail screen, with the column its label totals.
+        Dim screens(,) As Object = {{"Departmentwise", GetType(gp.opddepartment_summary), "amount", GetType(gp.deptopdsummary_detail), "amount"},
+            {"Doctorwise", GetType(gp.doctoropsummary), "amount", GetType(gp.doctoropddetails), "amount"},
+            {"Description", GetType(gp.descriptionsummary), "amount", GetType(gp.descriptiondetail), "amount"},
+            {"Userwise", GetType(gp.FormUserwiseSummary), "amount", GetType(gp.FormUserwiseDetail), "totalamount"},
+            {"Paymentmode", GetType(gp.FormPaymentmodeSummary), "amount", GetType(gp.FormPaymentmodedetail), "paid"}}
+        For i As Integer = 0 To screens.GetUpperBound(0)
+            hub.cmbsubtype.Text = CStr(screens(i, 0))
+            For Each t As Integer In {1, 3}
+                hub.cmbtype.Text = If(t = 1, "Summary", "Viewdetails")
+                hub.btnshow.PerformClick()
+                Ui.Pump(100)
+                Dim screen As Type = CType(screens(i, t), Type)
+                Dim f As Form = Application.OpenForms.Cast(Of Form)().First(Function(o) o.GetType() Is screen)
+                Dim grid As DataGridView = CType(f.Controls.Find("dgvopdsummary", True)(0), DataGridView)
+                Dim total As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) "Total".Equals(c.Value)))
+                Dim sum As Double = Val(Convert.ToString(total.Cells(CStr(screens(i, t + 1))).Value))
+                Assert.That(sum, [Is].GreaterThan(0), f.Name)
+                Assert.That(Val(f.Controls.Find("lbltotal", True)(0).Text), [Is].EqualTo(sum), f.Name)
+            Next
+        Next
+    End Sub
+
     ' Monthwise and yearwise receipts group by the year chosen, not by a date range.
     <Test>
     Public Sub MonthwiseAndYearwiseReceiptsGroupByTheChosenYear()

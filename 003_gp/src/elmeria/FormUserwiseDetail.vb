@@ -181,10 +181,10 @@ Public Class FormUserwiseDetail
     Sub total()
         Try
             Dim total As Double = 0
-            ' Stops at RowCount - 2 to skip the last row, which summary filled with column totals.
-            ' Counting it would double the sum. A non-numeric cell makes this throw, and the label
-            ' then keeps its designer text.
-            For i As Integer = 0 To Me.dgvopdsummary.RowCount - 2
+            ' Stops at RowCount - 3 to skip the empty new-row line and the row above it, which summary
+            ' added with column totals. Counting that row would double the sum. A non-numeric cell
+            ' makes this throw, and the label then keeps its designer text.
+            For i As Integer = 0 To Me.dgvopdsummary.RowCount - 3
                 total = total + Me.dgvopdsummary.Rows(i).Cells("totalamount").Value
             Next
             Me.lbltotal.Text = total

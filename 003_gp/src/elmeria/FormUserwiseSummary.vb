@@ -154,9 +154,9 @@ Public Class FormUserwiseSummary
         Try
             Dim sum As Double = 0
             Dim i As Integer
-            ' Stops at RowCount - 2 to skip the last row, which already holds the Total from
-            ' summary() and would otherwise double the figure.
-            For i = 0 To dgvopdsummary.RowCount - 2
+            ' Stops at RowCount - 3 to skip the Total row from summary(), which would otherwise
+            ' double the figure, and the empty new-row line below it.
+            For i = 0 To dgvopdsummary.RowCount - 3
                 sum = sum + dgvopdsummary.Rows(i).Cells("amount").Value
             Next
             lbltotal.Text = sum

@@ -179,9 +179,9 @@ Public Class descriptionsummary
         Try
             Dim total As Double = 0
             Dim i As Integer
-            ' Stops at RowCount - 2 to skip the Total row, so the label shows only the sum of the
-            ' data rows and not double that.
-            For i = 0 To Me.dgvopdsummary.RowCount - 2
+            ' Stops at RowCount - 3 to skip the Total row and the empty new-row line below it, so
+            ' the label shows only the sum of the data rows and not double that.
+            For i = 0 To Me.dgvopdsummary.RowCount - 3
                 total = total + Me.dgvopdsummary.Rows(i).Cells("amount").Value
             Next
             lbltotal.Text = total

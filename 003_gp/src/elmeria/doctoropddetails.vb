@@ -181,9 +181,9 @@ Public Class doctoropddetails
     End Sub
     Sub total()
         Dim sum As Double = 0.0#
-        ' This stops at RowCount - 2 so the last row, which holds the total, is not added again.
-        ' For amounts 100 and 250, the last row holds 350 and the label shows 350, not 700.
-        For i As Integer = 0 To dgvopdsummary.RowCount - 2
+        ' This stops at RowCount - 3 so the Total row and the empty new-row line below it are not
+        ' added. For amounts 100 and 250, the Total row holds 350 and the label shows 350, not 700.
+        For i As Integer = 0 To dgvopdsummary.RowCount - 3
             sum += dgvopdsummary.Rows(i).Cells("amount").Value
         Next
         lbltotal.Text = sum

@@ -210,12 +210,12 @@ Public Class doctoropsummary
     End Sub
 
     ''' <summary>
-    ''' Must run after summary(); stopping at RowCount - 2 leaves out the last row, which holds the
-    ''' Total, so it is not counted twice.
+    ''' Must run after summary(); stopping at RowCount - 3 leaves out the Total row and the empty
+    ''' new-row line below it, so the Total is not counted twice.
     ''' </summary>
     Sub total()
         Dim tot As Double = 0
-        For i As Integer = 0 To dgvopdsummary.RowCount - 2
+        For i As Integer = 0 To dgvopdsummary.RowCount - 3
             tot = tot + dgvopdsummary.Rows(i).Cells("amount").Value
         Next
 

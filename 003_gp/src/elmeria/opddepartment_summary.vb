@@ -184,9 +184,9 @@ Public Class opddepartment_summary
     Sub total()
         Dim I As Integer
         Dim total1 As Double = 0
-        ' Stops one short of the last row because summary() has written the grand total there;
-        ' including it would double the figure.
-        For I = 0 To (dgvopdsummary.RowCount - 2)
+        ' Stops before the grand total row that summary() added and the empty new-row line below
+        ' it; including the total would double the figure.
+        For I = 0 To (dgvopdsummary.RowCount - 3)
             total1 = total1 + dgvopdsummary.Rows(I).Cells("amount").Value
         Next I
         lbltotal.Text = total1

@@ -195,9 +195,9 @@ Public Class FormPaymentmodeSummary
             Dim sum As Double
             sum = 0
             Dim k As Integer
-            ' The loop stops at RowCount - 2 to leave out the Total row that summary() wrote last.
-            ' Without that, the label would show double the amount.
-            For k = 0 To dgvopdsummary.RowCount - 2
+            ' The loop stops at RowCount - 3 to leave out the Total row that summary() added and the
+            ' empty new-row line below it. Without that, the label would show double the amount.
+            For k = 0 To dgvopdsummary.RowCount - 3
                 sum = sum + dgvopdsummary.Rows(k).Cells("amount").Value
             Next k
             lbltotal.Text = sum

@@ -242,9 +242,9 @@ Public Class FormPaymentmodedetail
         Try
             Dim T As Integer
             Dim paidTotal As Double = 0
-            ' Stops at RowCount - 2 so the totals row stays out of the paid sum. For example, with
-            ' 3 receipts plus the totals row, rows 0 to 2 are added.
-            For T = 0 To dgvopdsummary.RowCount - 2
+            ' Stops at RowCount - 3 so the totals row stays out of the paid sum. For example, with
+            ' 3 receipts plus the totals row and the empty new-row line, rows 0 to 2 are added.
+            For T = 0 To dgvopdsummary.RowCount - 3
                 paidTotal = paidTotal + dgvopdsummary.Rows(T).Cells("paid").Value
             Next
             lbltotal.Text = paidTotal

@@ -188,9 +188,9 @@ Public Class deptopdsummary_detail
     End Sub
     Public Sub total()
         Dim amt As Double = 0
-        ' Stops at RowCount - 2 to skip the last row, which summary() has already filled with the
-        ' total. Including it would double the figure.
-        For i As Integer = 0 To dgvopdsummary.RowCount - 2
+        ' Stops at RowCount - 3 to skip the total row that summary() added and the empty new-row
+        ' line below it. Including the total would double the figure.
+        For i As Integer = 0 To dgvopdsummary.RowCount - 3
             amt += dgvopdsummary.Rows(i).Cells("amount").Value
         Next
         lbltotal.Text = amt

@@ -207,10 +207,10 @@ Public Class descriptiondetail
             Dim t As Integer
             Dim total As Double
             total = 0
-            ' Stops at RowCount - 2 to skip that last Total row, so the label is not doubled. Rows
-            ' of 100 and 250 plus the Total row of 350 give RowCount 3, sum rows 0 to 1, and show
-            ' 350.
-            For t = 0 To dgvopdsummary.RowCount - 2
+            ' Stops at RowCount - 3 to skip the Total row and the empty new-row line below it, so
+            ' the label is not doubled. Rows of 100 and 250 plus the Total row of 350 and the new-row
+            ' line give RowCount 4, sum rows 0 to 1, and show 350.
+            For t = 0 To dgvopdsummary.RowCount - 3
                 ' The Object cell value converts to Double implicitly. If a cell will not convert,
                 ' the empty Catch leaves lbltotal with its previous text.
                 total = total + dgvopdsummary.Rows(t).Cells("amount").Value
