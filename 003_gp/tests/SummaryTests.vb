@@ -426,14 +426,15 @@ Public Class SummaryTests
         Assert.That(Ui.Messages, [Is].Empty)
     End Sub
 
-    ' 3C register (receipt lines) and OPD-wise registration (visits) of the range.
+    ' 3C register (receipts, each once with its first line, and their total) and OPD-wise registration (visits) of the range.
     <Test>
     Public Sub ThreeCRegisterAndOpdWiseRegistrationListTheRange()
         Dim reg As gp.Form3CRegister = Open(Of gp.Form3CRegister)(Function(m) m.CRegisterToolStripMenuItem)
         reg.cmbdoctor.Text = "DrA " & g
         Show(reg.dtpf1, reg.dtpf2, reg.btnshow)
         Dim rows As List(Of String) = Lines(reg.dgvreceipt)
-        Assert.That(rows.Where(Function(r) r.Contains("Ina " & g)).Select(Function(r) r.Split("|"c)(4)), [Is].EqualTo({"Consultation", "Dressing"}))
+        Assert.That(rows.Where(Function(r) r.Contains("Ina " & g)).Select(Function(r) r.Split("|"c)(4)), [Is].EqualTo({"Consultation"}))
+        Assert.That(reg.LabelTotal.Text, [Is].EqualTo("500"))
         InRangeOnly(rows, {}, {"Yara", "Oskar"})
         Dim opd As gp.FormOPDRegistration = Open(Of gp.FormOPDRegistration)(Function(m) m.OPDWiseRegistrationToolStripMenuItem)
         opd.cmbdoctor.Text = "All"

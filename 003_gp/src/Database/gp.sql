@@ -1314,11 +1314,13 @@ FROM ReceiptDetails INNER JOIN PatientMast ON ReceiptDetails.Patientid = Patient
     LEFT OUTER JOIN DoctMast ON ReceiptDetails.doctorid = DoctMast.id
 GO
 
+-- One row a receipt, its first line: the 3C register sums TotalAmount, which each line holds for the whole receipt.
 CREATE VIEW view3cregister AS
 SELECT ReceiptDetails.VisitDate, ReceiptDetails.receiptno, ReceiptDetails.TotalAmount, ReceiptDetails.Patientid,
     PatientMast.PatientName, ReceiptDetails.Description, DoctMast.Name
 FROM ReceiptDetails INNER JOIN PatientMast ON ReceiptDetails.Patientid = PatientMast.ID
     LEFT OUTER JOIN DoctMast ON ReceiptDetails.doctorid = DoctMast.id
+WHERE ReceiptDetails.ID IN (SELECT MIN(ID) FROM ReceiptDetails GROUP BY receiptno)
 GO
 
 -- Reads PatientDetails as the 3C register screen fills it (followupdt = receipt number).
