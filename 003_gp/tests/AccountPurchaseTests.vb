@@ -9,7 +9,7 @@ Public Class AccountPurchaseTests
     Private Shared fid As String
     Private Shared firstReceipt As Long
 
-    ''' <summary>Doctor, family Shah (Dev, Esha) and patients Asha, Bhavin, Chetan, Farah, each with a receipt.</summary>
+    ''' <summary>Doctor, family Shah (Dev, Esha), family Iyer (Asha) and patients Bhavin, Chetan, Farah, each with a receipt.</summary>
     <OneTimeSetUp>
     Public Sub Seed()
         Db.Exec("insert into doctmast (name, department) values (@p0, 'Gen')", "Dr " & g)
@@ -28,6 +28,8 @@ Public Class AccountPurchaseTests
             Db.Exec("insert into receiptdetails (receiptno, visitid, patientid, amount, totalamount, paid, unpaid, visitdate) values (@p0, 0, @p1, @p2, @p2, @p3, @p4, '15-06-2021')",
                 firstReceipt + i, pid, rows(i, 2), rows(i, 3), CInt(rows(i, 2)) - CInt(rows(i, 3)))
         Next
+        Db.Exec("insert into familymast (name) values (@p0)", "Iyer " & g)
+        Db.Exec("update patientmast set familyid=(select max(id) from familymast where name=@p0), familyname=@p0 where patientname=@p1", "Iyer " & g, "Asha " & g)
     End Sub
 
     <SetUp>
@@ -63,7 +65,7 @@ Public Class AccountPurchaseTests
 
     ' ---- Job 7: paid / unpaid, accounts, receipts, cash print ----
 
-    ''' <summary>Paid Unpaid: find the patient, open the account, receive part of it, print the cash receipt.</summary>
+    ''' <summary>Paid Unpaid: find the patient, open the account, receive part of it (which her family's unpaid counts), print the cash receipt.</summary>
     <Test>
     Public Sub PaidUnpaidOpensThePatientAccountWhichReceivesAPaymentAndPrintsIt()
         Dim pu As gp.Paidunpaid = Open(Of gp.Paidunpaid)(Function(m) m.PaidUnpaiToolStripMenuItem)
@@ -90,6 +92,9 @@ Public Class AccountPurchaseTests
         Ui.Pump()
         Dim cash As gp.Cash_Print = Ui.Open(Of gp.Cash_Print)()
         Assert.That(Report(cash.CrystalReportViewer1), Does.Contain("part " & g).And.Contain("Asha " & g))
+        Dim family As New gp.FormFamilyUnpaidOnly
+        family.Show()
+        Assert.That(Lines(family.DataGridView1), Has.Some.EndWith("|Iyer " & g & "|450|50"))
     End Sub
 
     ''' <summary>Unpaid report 1: paid and unpaid per patient with receipts and payments, unpaid only, filter, totals, export.</summary>

@@ -2,8 +2,9 @@ Imports System.Data.SqlClient
 Namespace gp
 ''' <summary>
 ''' The account of one patient (txtpid): what is still unpaid of the receipts and earlier payments,
-''' and a payment against it. A payment is a paidunpaid row with paid as received and unpaid as its
-''' negative, as the family account writes them, so the sums drop by the amount paid.
+''' and a payment against it. A payment is a paidunpaid row with paid as received, unpaid as its
+''' negative and fid as the patient's family, as the family account writes them, so the patient's and
+''' the family's sums drop by the amount paid.
 ''' </summary>
 Public Class Cashreceive
     Dim objshelper As New vellenix.Data.SqlHelper
@@ -56,13 +57,12 @@ Public Class Cashreceive
             End If
             If MsgBox("Do you want to receive payment?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 If objshelper.con.State = ConnectionState.Closed Then objshelper.con.Open()
-                Dim cmd As New SqlCommand("insert into paidunpaid (paid,unpaid,pdate,pid,remarks,fid) values(@paid,@unpaid,@pdate,@pid,@remarks,@fid)", objshelper.con)
+                Dim cmd As New SqlCommand("insert into paidunpaid (paid,unpaid,pdate,pid,remarks,fid) values(@paid,@unpaid,@pdate,@pid,@remarks,isnull((select familyid from patientmast where id=@pid),''))", objshelper.con)
                 cmd.Parameters.AddWithValue("@paid", CInt(txtpayingamt.Text))
                 cmd.Parameters.AddWithValue("@unpaid", CInt(txtpayingamt.Text) * -1)
                 cmd.Parameters.AddWithValue("@pdate", pdate.Value.ToString("dd-MM-yyyy"))
                 cmd.Parameters.AddWithValue("@pid", txtpid.Text)
                 cmd.Parameters.AddWithValue("@remarks", txtremarks.Text)
-                cmd.Parameters.AddWithValue("@fid", "")
                 cmd.ExecuteNonQuery()
                 MsgBox("Payment received successfully", MsgBoxStyle.Information)
                 txtremarks.Text = ""
