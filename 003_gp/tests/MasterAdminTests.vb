@@ -235,6 +235,26 @@ Public Class MasterAdminTests
     End Sub
 
     <Test>
+    Public Sub RemarksEchoAndInterventionEditChangeTheChosenDetailInItsGroup()
+        For Each screen As Form In {New gp.Remarks, New gp.FormEchoMaster, New gp.FormInterventMaster}
+            Dim table As String = If(TypeOf screen Is gp.Remarks, "remarks", If(TypeOf screen Is gp.FormEchoMaster, "echomaster", "interventmaster"))
+            Dim u As String = Unique()
+            Db.Exec("insert into " & table & " (groupname, subgroup, detail) values (@p0, 'Sub', @p1)", "Group " & u, "Old " & u)
+            screen.Show()
+            Ui.Pump()
+            CType(screen.Controls.Find("ListBox2", True)(0), ListBox).SelectedItem = "Old " & u
+            Inside(Of gp.Visit)(Sub(v)
+                                    v.txtdetail.Text = "New " & u
+                                    Click(v, "btnsave_Click")
+                                End Sub)
+            Click(screen, "btnedit_Click")
+            Assert.That(Db.Scalar("select groupname + '/' + subgroup from " & table & " where detail=@p0", "New " & u), [Is].EqualTo("Group " & u & "/Sub"), table)
+            Assert.That(Db.Scalar("select count(*) from " & table & " where detail=@p0", "Old " & u), [Is].EqualTo(0), table)
+            screen.Close()
+        Next
+    End Sub
+
+    <Test>
     Public Sub DrugwiseAndGroupwiseSelectionListTheMedicinesOfTheDrugMaster()
         Dim g As String = Unique()
         Db.Exec("insert into drugmast (name, description) values (@p0, @p1)", "Drug" & g, "Group" & g)
