@@ -87,11 +87,8 @@ Public Class AppointmentSmsTests
 
     ' ---- Job 4: appointments ----
 
-    <Test>
-    Public Sub AppointmentIsBookedForARegisteredPatientListedAndUpdated()
-        Dim name As String = "Apt " & Unique()
-        Dim pid As String = NewPatient(name, "", Mobile())
-        Dim doctor As String = NewDoctor()
+    ''' <summary>Main > Appointment, with the registered patient picked from its patient list (a dialog).</summary>
+    Private Shared Function PickPatient(ByVal name As String) As gp.Appointment_New
         MainWindow().ToolStripMenuItem4.PerformClick()
         Ui.Pump()
         Dim apt As gp.Appointment_New = Ui.Open(Of gp.Appointment_New)()
@@ -103,6 +100,16 @@ Public Class AppointmentSmsTests
                                                               End Sub))
         apt.ButtonRegPatient.PerformClick()
         Ui.Pump()
+        Return apt
+    End Function
+
+
+    <Test>
+    Public Sub AppointmentIsBookedForARegisteredPatientListedAndUpdated()
+        Dim name As String = "Apt " & Unique()
+        Dim pid As String = NewPatient(name, "", Mobile())
+        Dim doctor As String = NewDoctor()
+        Dim apt As gp.Appointment_New = PickPatient(name)
         Assert.That(apt.lblpatientid.Text, [Is].EqualTo(pid), "the registered patient is picked")
         apt.cmbdoctor.Text = doctor
         apt.txtaptime.Text = "10:30"
@@ -124,6 +131,24 @@ Public Class AppointmentSmsTests
         Ui.Pump()
         Assert.That(Db.Table("select aptstatus from appointment where pname=@p0", name).Rows.Cast(Of DataRow).Select(Function(r) r(0)), [Is].EqualTo({"Finished"}))
         Assert.That(Ui.Messages, [Is].EqualTo({"Saved Successfully", "Do you want to update the appointment? ", "Updated Successfully"}))
+    End Sub
+
+    ''' <summary>After the patient list, time and blood pressure are typed, each box clicked right of its prompts.</summary>
+    <Test>
+    Public Sub TimeAndBloodPressureAreTypedIntoTheirBoxesAfterThePatientIsPicked()
+        Dim name As String = "Typed " & Unique()
+        Dim pid As String = NewPatient(name, "", Mobile())
+        Dim doctor As String = NewDoctor()
+        Dim apt As gp.Appointment_New = PickPatient(name)
+        apt.cmbdoctor.Text = doctor
+        For Each box As MaskedTextBox In {apt.txtaptime, apt.txtpressure}
+            Ui.Click(box, New Point(box.Width - 3, box.Height \ 2))
+            Assert.That(box.Focused, [Is].True, box.Name & " takes the keys")
+            Ui.Type(box, If(box Is apt.txtaptime, "0840", "120080"))
+        Next
+        apt.ButtonSave.PerformClick()
+        Assert.That(Db.Table("select apttime, bp from appointment where pid=@p0", pid).Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)),
+                    Has.One.Match("^08:40 120\D080$"), String.Join(" / ", Ui.Messages))
     End Sub
 
     <Test>

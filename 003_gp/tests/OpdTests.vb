@@ -136,6 +136,9 @@ Public Class OpdTests
         Assert.That(opd.txtpatientname.Text, [Is].EqualTo("Pat " & g), String.Join(" / ", Ui.Messages))
         Assert.That(opd.cmbvisit.Text, [Is].EqualTo("Old"), "a visit within the setting's days counts as old")
         Assert.That(Global.My.MyProject.Forms.VitalForm.txtfbs.Text, [Is].Empty, "the last visit's vitals are not carried over")
+        Ui.Click(opd.txtpressure, New Point(opd.txtpressure.Width - 3, opd.txtpressure.Height \ 2))
+        Assert.That(opd.txtpressure.Focused, [Is].True, "after the list, the pressure box clicked right of its prompts takes the keys")
+        Ui.Type(opd.txtpressure, "130085")
         opd.cmbdoctor.Text = "Dr " & g
         opd.txtcomplaints.Text = "Review " & g
         AddMedicine(opd, "Cet" & g)
@@ -155,6 +158,7 @@ Public Class OpdTests
         Assert.That(receipts.Rows(1)("receiptno"), [Is].Not.EqualTo(receipts.Rows(0)("receiptno")))
         Assert.That(receipts.Rows(1)("visitid").ToString(), [Is].EqualTo(second.ToString()))
         Assert.That(Db.Scalar("select fbs from vital2 where pid=@p0 and visitid=@p1", pid, second), [Is].EqualTo(""))
+        Assert.That(Db.Scalar("select pressure from visitdetails where id=@p0", second), Does.Match("^130\D085$"))
     End Sub
 
     <Test>

@@ -112,6 +112,20 @@ Public Module Ui
         End Try
     End Function
 
+    ''' <summary>Clicks the control at a point of its own, by the window messages of a mouse click.</summary>
+    Public Sub Click(ByVal c As Control, ByVal at As Point)
+        Dim pos As New IntPtr(at.Y << 16 Or at.X)
+        CallPrivate(c, "WndProc", Message.Create(c.Handle, &H201, New IntPtr(1), pos)) ' WM_LBUTTONDOWN
+        CallPrivate(c, "WndProc", Message.Create(c.Handle, &H202, IntPtr.Zero, pos)) ' WM_LBUTTONUP
+    End Sub
+
+    ''' <summary>Types the text into the control, one WM_CHAR a key.</summary>
+    Public Sub Type(ByVal c As Control, ByVal text As String)
+        For Each ch As Char In text
+            CallPrivate(c, "WndProc", Message.Create(c.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero))
+        Next
+    End Sub
+
     Private Sub Start()
         If ticker Is Nothing Then
             ticker = New Timer With {.Interval = 40}

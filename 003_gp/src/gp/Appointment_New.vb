@@ -837,6 +837,19 @@ Public Class Appointment_New
 
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Under Mono a click gives a masked box the keyboard only while its form is active, which it
+    ''' is not after a dialog such as the patient list, so every key went elsewhere; and it leaves
+    ''' the caret where the mouse was, past the places still empty, where every digit is refused.
+    ''' So the click focuses the box and puts the caret no further than after its last digit.
+    ''' </summary>
+    Private Sub txtaptime_Click(sender As Object, e As EventArgs) Handles txtaptime.Click, txtpressure.Click
+        Dim box As MaskedTextBox = sender
+        Dim free As Integer = box.MaskedTextProvider.LastAssignedPosition + 1
+        box.Focus()
+        If box.SelectionStart > free Then box.Select(free, 0)
+    End Sub
     ''' <summary>
     ''' Returns False when any appointment on the same date text already has the same time and
     ''' A.M./P.M., whatever the doctor. It starts as True, so any error also yields True.

@@ -198,6 +198,18 @@ Partial Public Class OPD
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Under Mono a click gives a masked box the keyboard only while its form is active, which it
+    ''' is not after a dialog such as the patient list, and leaves the caret where the mouse was,
+    ''' past the places still empty, where every digit is refused. So the click focuses the box and
+    ''' puts the caret no further than after its last digit.
+    ''' </summary>
+    Private Sub txtpressure_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtpressure.Click
+        Dim free As Integer = txtpressure.MaskedTextProvider.LastAssignedPosition + 1
+        txtpressure.Focus()
+        If txtpressure.SelectionStart > free Then txtpressure.Select(free, 0)
+    End Sub
+
     Private Sub txttemprature_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txttemprature.DoubleClick
         Try
 
