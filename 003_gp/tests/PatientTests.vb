@@ -198,10 +198,37 @@ Public Class PatientTests
         Assert.That(f.txtfamilyid.Text, [Is].EqualTo(Db.Scalar("select id from familymast where name=@p0", "SRCHFAM" & g).ToString()))
     End Sub
 
-    <Test>
-    Public Sub OldPatientListSendsTheRegistrationSmsAndDeletesThePatientWithItsVisits()
+    Private Shared Sub SmsAccount()
         Db.Exec("update smslogin set username='user', password='pw', senderid='CLINIC', peid='1', company='City Clinic' where id=1")
         If CInt(Db.Scalar("select count(*) from smstemplate where name='registration'")) = 0 Then Db.Exec("insert into smstemplate (name, smstext, templateid) values ('registration', '', 'T1')")
+    End Sub
+
+    ''' <summary>Edit (F3) opens the old-patient list as a dialog; its SMS button sends the chosen patient's SMS, then the list closes.</summary>
+    <Test>
+    Public Sub EditListSendsTheRegistrationSmsOfThePatientChosenInIt()
+        SmsAccount()
+        Dim vid = Visit("SMS " & g, Today, Today, "Completed", 0)
+        Dim pid As String = Db.Scalar("select patientid from visitdetails where id=@p0", vid).ToString()
+        Main()
+        Dim f = Registration()
+        Ui.OnDialog(Of gp.frmoldpatient)(Sub(o)
+                                             o.txtpatientid.Text = pid
+                                             o.ButtonSearch.PerformClick()
+                                             Later(Sub() o.Button3.PerformClick())
+                                         End Sub)
+        Ui.OnDialog(Of gp.PatientRegSMS)(Sub(s) Later(Sub()
+                                                          s.btnnew.PerformClick()
+                                                          s.Close()
+                                                      End Sub))
+        f.btnedit.PerformClick()
+        Assert.That(Ui.Messages.LastOrDefault(), [Is].EqualTo("SMS Sent."))
+        Assert.That(IO.File.ReadAllText(Environment.GetEnvironmentVariable("OPD_SMS_LOG")), Does.Contain("Dear SMS " & g & ", Your registration has been done successfully with PatientID " & pid))
+        Assert.That(Ui.Open(Of gp.frmoldpatient)(), [Is].Null, "the list closed")
+    End Sub
+
+    <Test>
+    Public Sub OldPatientListSendsTheRegistrationSmsAndDeletesThePatientWithItsVisits()
+        SmsAccount()
         Dim vid = Visit("DEL " & g, Today, Today, "Completed", 0)
         Dim pid As String = Db.Scalar("select patientid from visitdetails where id=@p0", vid).ToString()
         ' The screens show max(id) + 1 as the next patient's id: the newest patient stays.

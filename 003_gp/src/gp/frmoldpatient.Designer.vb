@@ -305,7 +305,6 @@ Partial Class frmoldpatient
         '
         'Button3
         '
-        Me.Button3.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.Button3.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button3.Location = New System.Drawing.Point(439, 516)
         Me.Button3.Name = "Button3"
@@ -316,7 +315,6 @@ Partial Class frmoldpatient
         '
         'ButtonAddPatient
         '
-        Me.ButtonAddPatient.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.ButtonAddPatient.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonAddPatient.Location = New System.Drawing.Point(519, 516)
         Me.ButtonAddPatient.Name = "ButtonAddPatient"

@@ -550,6 +550,10 @@ Public Class frmoldpatient
         Catch ex As Exception
 
         End Try
+        ' The list closes after the SMS window. Mono closes a modal form as soon as a button with a
+        ' DialogResult is clicked, before its Click handler, which left the SMS window without the
+        ' list's chosen patient; so the result is set here, once the window is done.
+        DialogResult = DialogResult.Cancel
     End Sub
 
 
@@ -574,6 +578,8 @@ Public Class frmoldpatient
         Catch ex As Exception
 
         End Try
+        ' As for SMS above: the list closes once the registration is done.
+        DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub ButtonExactSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExactSearch.Click
