@@ -118,6 +118,28 @@ Public Class AccountPurchaseTests
         Assert.That(IO.File.ReadAllText("PaidUnpaid_Patient.xls"), Does.Contain("Chetan " & g & ",,,100,0"))
     End Sub
 
+    ''' <summary>Unpaid report 1: Patient A/c and Family A/c open the accounts of the row picked by its header.</summary>
+    <Test>
+    Public Sub UnpaidGridOpensTheAccountsOfTheRowPickedByItsHeader()
+        Dim pu As gp.Paidunpaid = Open(Of gp.Paidunpaid)(Function(m) m.PaidUnpaiToolStripMenuItem)
+        pu.Button7.PerformClick()
+        Ui.Pump()
+        Dim unpaid As gp.FormUnpaidGrid = Ui.Open(Of gp.FormUnpaidGrid)()
+        unpaid.Button1.PerformClick()
+        Dim grid As DataGridView = unpaid.DataGridView1
+        Dim row As Func(Of String, DataGridViewRow) = Function(n) grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells("PatientName").Value) = n & " " & g)
+        grid.CurrentCell = row("Asha").Cells("PatientName")
+        Dim dev As DataGridViewRow = row("Dev")
+        grid.FirstDisplayedScrollingRowIndex = dev.Index
+        Dim header As Rectangle = grid.GetCellDisplayRectangle(-1, dev.Index, False)
+        Ui.Click(grid, New Point(header.X + 5, header.Y + header.Height \ 2))
+        unpaid.ButtonPA.PerformClick()
+        unpaid.ButtonFA.PerformClick()
+        Ui.Pump()
+        Assert.That(Ui.Open(Of gp.Cashreceive)().txtpid.Text, [Is].EqualTo(Pid("Dev")))
+        Assert.That(Ui.Open(Of gp.familyaccount)().TXTFID.Text, [Is].EqualTo(fid))
+    End Sub
+
     ''' <summary>Family account: the members' outstanding, a zero payment refused, the whole paid, printed; family unpaid list.</summary>
     <Test>
     Public Sub FamilyAccountReceivesThePaymentOfEachMemberAndRecordsIt()

@@ -515,8 +515,9 @@ Public Class FormUnpaidGrid
     End Sub
 
     ''' <summary>
-    ''' Opens the patient account screen as an MDI child for the current row. SelectedRows is
-    ''' non-zero only when a whole row is selected, but the values are read from CurrentRow.
+    ''' Opens the patient account screen as an MDI child for the selected row. SelectedRows is
+    ''' non-zero only when a whole row is selected, and the values are read from that row (Mono
+    ''' leaves CurrentRow where it was when a row is picked by its header).
     ''' </summary>
     Private Sub ButtonPA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPA.Click
         Try
@@ -524,8 +525,8 @@ Public Class FormUnpaidGrid
                 Dim f_op7 As New Cashreceive()
                 f_op7.MdiParent = MDIMain
                 f_op7.Dock = DockStyle.Fill
-                f_op7.txtpid.Text = DataGridView1.CurrentRow.Cells("patientid").Value
-                f_op7.txtpname.Text = DataGridView1.CurrentRow.Cells("Patientname").Value
+                f_op7.txtpid.Text = DataGridView1.SelectedRows(0).Cells("patientid").Value
+                f_op7.txtpname.Text = DataGridView1.SelectedRows(0).Cells("Patientname").Value
                 f_op7.Show()
             End If
         Catch ex As Exception
@@ -536,14 +537,14 @@ Public Class FormUnpaidGrid
 
     Private Sub ButtonFA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFA.Click
         Try
-            ' And does not short-circuit, so ToString runs even when no row is selected. A missing
-            ' CurrentRow or an empty familyname cell throws and shows "Please select family".
-            If DataGridView1.SelectedRows.Count > 0 And DataGridView1.CurrentRow.Cells("familyname").Value.ToString <> "" Then
+            ' And does not short-circuit, so ToString runs even when no row is selected. No
+            ' selected row or an empty familyname cell throws and shows "Please select family".
+            If DataGridView1.SelectedRows.Count > 0 And DataGridView1.SelectedRows(0).Cells("familyname").Value.ToString <> "" Then
                 Dim fa As New FamilyAccount
                 fa.MdiParent = MDIMain
                 fa.Dock = DockStyle.Fill
-                fa.TXTFID.Text = DataGridView1.CurrentRow.Cells("fid").Value
-                fa.txtfamilyname.Text = DataGridView1.CurrentRow.Cells("familyname").Value
+                fa.TXTFID.Text = DataGridView1.SelectedRows(0).Cells("fid").Value
+                fa.txtfamilyname.Text = DataGridView1.SelectedRows(0).Cells("familyname").Value
                 fa.Show()
             Else
                 MsgBox("No family account of the selected patient")
