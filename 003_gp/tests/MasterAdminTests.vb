@@ -194,6 +194,21 @@ Public Class MasterAdminTests
         Assert.That(Ui.Messages, Has.Some.Contains("Name is already exist"))
     End Sub
 
+    ''' <summary>Opening the medicine master fills its type, dosage and company lists and hides the inner columns.</summary>
+    <Test>
+    Public Sub MedicineMasterLoadsItsListsAndHidesItsInnerColumns()
+        Dim u As String = Unique()
+        Db.Exec("insert into dosageremark (english, type, dose, value) values (@p0, @p1, @p2, 1)", "Rem " & u, "T" & u, "1-" & u)
+        Db.Exec("insert into compmast (name) values (@p0)", "Co " & u)
+        Dim m As New gp.frmmedicinemaster
+        m.Show()
+        Ui.Pump()
+        Assert.That(m.cmbmedicinetype.Items, Has.Member("T" & u))
+        Assert.That(m.cmbdosage.AutoCompleteCustomSource, Has.Member("1-" & u))
+        Assert.That(m.txtcompnyname.AutoCompleteCustomSource, Has.Member("Co " & u))
+        Assert.That({"DosageRemarks", "Instractiondrug", "OpeningQT", "ActionTime"}.Where(Function(c) m.dgvviewall.Columns(c).Visible), [Is].Empty)
+    End Sub
+
     <Test>
     Public Sub HolidayIsSavedForItsDoctorAndLoadsBackForEdit()
         Dim doctor As String = "Dr " & Unique()

@@ -113,17 +113,18 @@ Public Class frmmedicinemaster
             txtmedicineid.Select()
             cmbdrug.Text = ""
             ' Columns exist only after bindgrid has set the DataSource, so hiding them must follow
-            ' it.
-            dgvviewall.Columns("Dosageremarks").Visible = False
+            ' it. They are named in MedicineMast's spelling: Mono finds a grid column only in its
+            ' own case.
+            dgvviewall.Columns("DosageRemarks").Visible = False
             fillcmbcompany()
             filldosag()
             filltype()
             getnotes()
             ' Kept in its own Try so a missing column does not skip the rest of the load.
             Try
-                dgvviewall.Columns("instractiondrug").Visible = False
-                dgvviewall.Columns("openingqt").Visible = False
-                dgvviewall.Columns("Actiontime").Visible = False
+                dgvviewall.Columns("Instractiondrug").Visible = False
+                dgvviewall.Columns("OpeningQT").Visible = False
+                dgvviewall.Columns("ActionTime").Visible = False
             Catch ex As Exception
 
             End Try
