@@ -397,13 +397,15 @@ Public Class AccountPurchaseTests
         For Each e As Object() In {New Object() {"04-05-2020", "Pens " & g, 120}, New Object() {"20-05-2020", "Milk " & g, 30}, New Object() {"01-06-2020", "Pens " & g, 7}}
             Db.Exec("insert into expense (expdate, particular, qnt, unit, amount, total) values (@p0, @p1, 1, 'no', @p2, @p2)", e(0), e(1), e(2))
         Next
-        Dim f As gp.Expensereports = Open(Of gp.Expensereports)(Function(m) m.ExpenseManagementToolStripMenuItem)
+        Dim f As gp.Expensereports = Nothing
+        Ui.AsTheProgramDraws(Sub() f = Open(Of gp.Expensereports)(Function(m) m.ExpenseManagementToolStripMenuItem))
         f.dtpfrom.Value = New Date(2020, 5, 1)
         f.dtpto.Value = New Date(2020, 5, 31)
         f.cmbcategory.Text = "All"
         f.btnsearch.PerformClick()
         Assert.That(Lines(f.DataGridView1).Where(Function(l) l.Contains(g)).Select(Function(l) l.Split("|"c)(2)), [Is].EquivalentTo({"Pens " & g, "Milk " & g}))
         Assert.That(f.lblamount.Text, [Is].EqualTo("150"))
+        Assert.That(Ui.Inked(f.lblamount), [Is].True, "the total is drawn")
         f.cmbcategory.Text = "Cat " & g
         f.cmbparticular.Text = ""
         f.btnsearch.PerformClick()

@@ -375,8 +375,10 @@ Public Class AppointmentSmsTests
         Db.Exec("insert into VaccineMast(Name,SchedayfromBrithday) values(@p0,0)", "BCG " & u)
         Db.Exec("insert into VaccineMast(Name,SchedayfromBrithday) values(@p0,42)", "OPV " & u)
         Dim main As gp.MDIMain = MainWindow()
-        Dim v As gp.Vaccine = Chart(main, name)
+        Dim v As gp.Vaccine = Nothing
+        Ui.AsTheProgramDraws(Sub() v = Chart(main, name))
         Assert.That(v.patientid.Text, [Is].EqualTo(pid))
+        Assert.That({Ui.Inked(v.patientid), Ui.Inked(v.patienname)}, [Is].EqualTo({True, True}), "the patient's id and name are drawn")
         Assert.That(RowOf(v.grdvaccine, "vaccinename", "OPV " & u).Cells("dueon").Value, [Is].EqualTo(Day(birth.AddDays(42))), "due on the birth date plus the schedule's days")
         v.cmbvaccine.Text = "BCG " & u : v.vaccinedate.Value = birth
         v.Button1.PerformClick()

@@ -189,12 +189,15 @@ Public Class PatientTests
         f.Button3.PerformClick()
         Assert.That(contactRows, [Is].EqualTo(1), "the contact number loaded with the patient finds it")
         f.cmbfamilyname.Text = "srchfam" & g.ToLower()
+        Dim drawn As Boolean
         Ui.OnDialog(Of gp.SearchFamily)(Sub(s)
                                             found = If(s.grdfamily.Columns("Name").Visible, s.grdfamily.Rows.Count, -1)
+                                            drawn = Ui.Inked(s.grdfamily, s.grdfamily.GetCellDisplayRectangle(s.grdfamily.Columns("Name").Index, 0, False))
                                             Later(Sub() s.Button1.PerformClick())
                                         End Sub)
         Ui.CallPrivate(f, "PictureBox1_Click_1", Nothing, EventArgs.Empty)
         Assert.That(found, [Is].EqualTo(1), "the family found, its name shown")
+        Assert.That(drawn, [Is].True, "its name is drawn")
         Assert.That(f.txtfamilyid.Text, [Is].EqualTo(Db.Scalar("select id from familymast where name=@p0", "SRCHFAM" & g).ToString()))
     End Sub
 

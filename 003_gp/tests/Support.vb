@@ -126,6 +126,34 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Runs open as the program draws: its start (Visual Basic's application framework) turns
+    ''' compatible text rendering off, so the controls made in open draw their text with TextRenderer.
+    ''' </summary>
+    Public Sub AsTheProgramDraws(ByVal open As Action)
+        Application.SetCompatibleTextRenderingDefault(False)
+        Try
+            open()
+        Finally
+            Application.SetCompatibleTextRenderingDefault(True)
+        End Try
+    End Sub
+
+    ''' <summary>Whether the control, drawn as it paints itself, puts dark (text) pixels inside the area (less 2 a side; the whole control by default).</summary>
+    Public Function Inked(ByVal c As Control, Optional ByVal area As Rectangle = Nothing) As Boolean
+        If area.IsEmpty Then area = New Rectangle(Point.Empty, c.Size)
+        area.Inflate(-2, -2)
+        Using bmp As New Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(bmp, New Rectangle(Point.Empty, c.Size))
+            For x As Integer = area.Left To area.Right - 1
+                For y As Integer = area.Top To area.Bottom - 1
+                    If bmp.GetPixel(x, y).GetBrightness() < 0.6 Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
+
     Private Sub Start()
         If ticker Is Nothing Then
             ticker = New Timer With {.Interval = 40}

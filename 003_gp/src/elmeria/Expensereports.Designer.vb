@@ -196,6 +196,9 @@ Partial Class Expensereports
         Me.lblamount.Size = New System.Drawing.Size(16, 15)
         Me.lblamount.TabIndex = 3
         Me.lblamount.Text = "0"
+        ' Mono gives an auto-sized label with a border no room for its text when TextRenderer draws
+        ' it (the program's default), and then draws none; drawn with GDI+ it is sized for its text.
+        Me.lblamount.UseCompatibleTextRendering = True
         '
         'Expensereports
         '

@@ -265,6 +265,9 @@ Partial Class Vaccine
         Me.patienname.Name = "patienname"
         Me.patienname.Size = New System.Drawing.Size(2, 17)
         Me.patienname.TabIndex = 3
+        ' Mono gives an auto-sized label with a border no room for its text when TextRenderer draws
+        ' it (the program's default), and then draws none; drawn with GDI+ it is sized for its text.
+        Me.patienname.UseCompatibleTextRendering = True
         '
         'bthpatient
         '
@@ -296,6 +299,7 @@ Partial Class Vaccine
         Me.patientid.Name = "patientid"
         Me.patientid.Size = New System.Drawing.Size(2, 17)
         Me.patientid.TabIndex = 1
+        Me.patientid.UseCompatibleTextRendering = True
         '
         'Label1
         '
