@@ -123,6 +123,28 @@ Public Class AccountPurchaseTests
         Assert.That(IO.File.ReadAllText("PaidUnpaid_Patient.xls"), Does.Contain("Chetan " & g & ",,,100,0"))
     End Sub
 
+    ''' <summary>Unpaid report 1: Patient A/c and Family A/c open the accounts of the row picked by its header.</summary>
+    <Test>
+    Public Sub UnpaidGridOpensTheAccountsOfTheRowPickedByItsHeader()
+        Dim pu As gp.Paidunpaid = Open(Of gp.Paidunpaid)(Function(m) m.PaidUnpaiToolStripMenuItem)
+        pu.Button7.PerformClick()
+        Ui.Pump()
+        Dim unpaid As gp.FormUnpaidGrid = Ui.Open(Of gp.FormUnpaidGrid)()
+        unpaid.Button1.PerformClick()
+        Dim grid As DataGridView = unpaid.DataGridView1
+        Dim row As Func(Of String, DataGridViewRow) = Function(n) grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) Convert.ToString(r.Cells("PatientName").Value) = n & " " & g)
+        grid.CurrentCell = row("Asha").Cells("PatientName")
+        Dim dev As DataGridViewRow = row("Dev")
+        grid.FirstDisplayedScrollingRowIndex = dev.Index
+        Dim header As Rectangle = grid.GetCellDisplayRectangle(-1, dev.Index, False)
+        Ui.Click(grid, New Point(header.X + 5, header.Y + header.Height \ 2))
+        unpaid.ButtonPA.PerformClick()
+        unpaid.ButtonFA.PerformClick()
+        Ui.Pump()
+        Assert.That(Ui.Open(Of gp.Cashreceive)().txtpid.Text, [Is].EqualTo(Pid("Dev")))
+        Assert.That(Ui.Open(Of gp.familyaccount)().TXTFID.Text, [Is].EqualTo(fid))
+    End Sub
+
     ''' <summary>Family account: the members' outstanding, a zero payment refused, the whole paid, printed; family unpaid list.</summary>
     <Test>
     Public Sub FamilyAccountReceivesThePaymentOfEachMemberAndRecordsIt()
@@ -422,13 +444,15 @@ Public Class AccountPurchaseTests
         For Each e As Object() In {New Object() {"04-05-2020", "Pens " & g, 120}, New Object() {"20-05-2020", "Milk " & g, 30}, New Object() {"01-06-2020", "Pens " & g, 7}}
             Db.Exec("insert into expense (expdate, particular, qnt, unit, amount, total) values (@p0, @p1, 1, 'no', @p2, @p2)", e(0), e(1), e(2))
         Next
-        Dim f As gp.Expensereports = Open(Of gp.Expensereports)(Function(m) m.ExpenseManagementToolStripMenuItem)
+        Dim f As gp.Expensereports = Nothing
+        Ui.AsTheProgramDraws(Sub() f = Open(Of gp.Expensereports)(Function(m) m.ExpenseManagementToolStripMenuItem))
         f.dtpfrom.Value = New Date(2020, 5, 1)
         f.dtpto.Value = New Date(2020, 5, 31)
         f.cmbcategory.Text = "All"
         f.btnsearch.PerformClick()
         Assert.That(Lines(f.DataGridView1).Where(Function(l) l.Contains(g)).Select(Function(l) l.Split("|"c)(2)), [Is].EquivalentTo({"Pens " & g, "Milk " & g}))
         Assert.That(f.lblamount.Text, [Is].EqualTo("150"))
+        Assert.That(Ui.Inked(f.lblamount), [Is].True, "the total is drawn")
         f.cmbcategory.Text = "Cat " & g
         f.cmbparticular.Text = ""
         f.btnsearch.PerformClick()

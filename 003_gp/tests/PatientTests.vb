@@ -189,19 +189,49 @@ Public Class PatientTests
         f.Button3.PerformClick()
         Assert.That(contactRows, [Is].EqualTo(1), "the contact number loaded with the patient finds it")
         f.cmbfamilyname.Text = "srchfam" & g.ToLower()
+        Dim drawn As Boolean
         Ui.OnDialog(Of gp.SearchFamily)(Sub(s)
                                             found = If(s.grdfamily.Columns("Name").Visible, s.grdfamily.Rows.Count, -1)
+                                            drawn = Ui.Inked(s.grdfamily, s.grdfamily.GetCellDisplayRectangle(s.grdfamily.Columns("Name").Index, 0, False))
                                             Later(Sub() s.Button1.PerformClick())
                                         End Sub)
         Ui.CallPrivate(f, "PictureBox1_Click_1", Nothing, EventArgs.Empty)
         Assert.That(found, [Is].EqualTo(1), "the family found, its name shown")
+        Assert.That(drawn, [Is].True, "its name is drawn")
         Assert.That(f.txtfamilyid.Text, [Is].EqualTo(Db.Scalar("select id from familymast where name=@p0", "SRCHFAM" & g).ToString()))
+    End Sub
+
+    Private Shared Sub SmsAccount()
+        Db.Exec("update smslogin set username='user', password='pw', senderid='CLINIC', peid='1', company='City Clinic' where id=1")
+        If CInt(Db.Scalar("select count(*) from smstemplate where name='registration'")) = 0 Then Db.Exec("insert into smstemplate (name, smstext, templateid) values ('registration', '', 'T1')")
+    End Sub
+
+    ''' <summary>Edit (F3) opens the old-patient list as a dialog; its SMS button sends the chosen patient's SMS, then the list closes.</summary>
+    <Test>
+    Public Sub EditListSendsTheRegistrationSmsOfThePatientChosenInIt()
+        SmsAccount()
+        Dim vid = Visit("SMS " & g, Today, Today, "Completed", 0)
+        Dim pid As String = Db.Scalar("select patientid from visitdetails where id=@p0", vid).ToString()
+        Main()
+        Dim f = Registration()
+        Ui.OnDialog(Of gp.frmoldpatient)(Sub(o)
+                                             o.txtpatientid.Text = pid
+                                             o.ButtonSearch.PerformClick()
+                                             Later(Sub() o.Button3.PerformClick())
+                                         End Sub)
+        Ui.OnDialog(Of gp.PatientRegSMS)(Sub(s) Later(Sub()
+                                                          s.btnnew.PerformClick()
+                                                          s.Close()
+                                                      End Sub))
+        f.btnedit.PerformClick()
+        Assert.That(Ui.Messages.LastOrDefault(), [Is].EqualTo("SMS Sent."))
+        Assert.That(IO.File.ReadAllText(Environment.GetEnvironmentVariable("OPD_SMS_LOG")), Does.Contain("Dear SMS " & g & ", Your registration has been done successfully with PatientID " & pid))
+        Assert.That(Ui.Open(Of gp.frmoldpatient)(), [Is].Null, "the list closed")
     End Sub
 
     <Test>
     Public Sub OldPatientListSendsTheRegistrationSmsAndDeletesThePatientWithItsVisits()
-        Db.Exec("update smslogin set username='user', password='pw', senderid='CLINIC', peid='1', company='City Clinic' where id=1")
-        If CInt(Db.Scalar("select count(*) from smstemplate where name='registration'")) = 0 Then Db.Exec("insert into smstemplate (name, smstext, templateid) values ('registration', '', 'T1')")
+        SmsAccount()
         Dim vid = Visit("DEL " & g, Today, Today, "Completed", 0)
         Dim pid As String = Db.Scalar("select patientid from visitdetails where id=@p0", vid).ToString()
         ' The screens show max(id) + 1 as the next patient's id: the newest patient stays.
