@@ -53,7 +53,8 @@ Public Class SummaryTests
             Db.Exec("insert into prescriptiondetails (patientid, visitid, medicinename, type, total, price) values (@p0, @p1, @p2, 'TAB', @p3, @p4)",
                     p, vid, visits(v, 8) & " " & g, CStr(visits(v, 9)), CInt(visits(v, 9)) * 2)
             If v <> 1 Then Db.Exec("insert into investigationdata (pid, visitid, investigator) values (@p0, @p1, @p2)", p, vid, "Lab " & g)
-            If v = 4 Then Db.Exec("insert into inpatient (patientid, visitid, doa) values (@p0, @p1, @p2)", p, vid, visits(v, 1))
+            ' Every OPD save writes an inpatient row; only visit 4's has an admission date.
+            Db.Exec("insert into inpatient (patientid, visitid, doa, doo, dod) values (@p0, @p1, @p2, '', '')", p, vid, If(v = 4, visits(v, 1), ""))
         Next
         Db.Exec("insert into paidunpaid (paid, unpaid, pdate, pid) values (100, 0, '20-03-2019', @p0)", CStr(pid(0)))
         Db.Exec("insert into paidunpaid (paid, unpaid, pdate, pid) values (50, 0, '10-03-2018', @p0)", CStr(pid(2)))

@@ -2,7 +2,8 @@ Imports System.Data.SqlClient
 Namespace gp
 ''' <summary>
 ''' OPD and IPD data: per day between two dates, the OPD visits and how many of them were admitted
-''' (an inpatient row for the visit).
+''' (an inpatient row for the visit with an admission date; every OPD save writes an inpatient row,
+''' with no date for a plain visit, as the in-patient summaries read it).
 ''' Dates are kept as dd-MM-yyyy text, as the pickers give them.
 ''' </summary>
 Public Class FormOPDIPDData
@@ -24,7 +25,7 @@ Public Class FormOPDIPDData
 
     Sub summary()
         Try
-            Dim da As New SqlDataAdapter("select VisitDate as Date, count(*) as OPD, sum(case when id in (select visitid from inpatient) then 1 else 0 end) as IPD from VisitDetails where CONVERT(datetime, VisitDate,105) between CONVERT(datetime, @date1,105) and CONVERT(datetime, @date2,105) group by VisitDate order by CONVERT(datetime, VisitDate,105)", objsqlhelper.con)
+            Dim da As New SqlDataAdapter("select VisitDate as Date, count(*) as OPD, sum(case when id in (select visitid from inpatient where DOA <> '') then 1 else 0 end) as IPD from VisitDetails where CONVERT(datetime, VisitDate,105) between CONVERT(datetime, @date1,105) and CONVERT(datetime, @date2,105) group by VisitDate order by CONVERT(datetime, VisitDate,105)", objsqlhelper.con)
             da.SelectCommand.Parameters.AddWithValue("@date1", date1.Text)
             da.SelectCommand.Parameters.AddWithValue("@date2", date2.Text)
             Dim ds As New DataSet
