@@ -190,6 +190,26 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub APlainVisitIsNotAdmittedAndTheNextPatientStartsWithAnEmptyInPatientTab()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Dim opd As gp.OPD = OpenOpd()
+        ' The InPatient tab looked at, not filled in.
+        opd.TabControl1.SelectTab("TabPage9")
+        Ui.Pump(50)
+        Dim pid As Long = NewVisit(opd, g)
+        Dim stays As DataTable = Db.Table("select doa, doo, dod from inpatient where patientid=@p0", pid)
+        Assert.That(stays.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), [Is].EqualTo({"||"}), "no admission, operation or discharge date")
+
+        opd.TextBoxIPNo.Text = "IP " & g
+        opd.TextBoxOperationName.Text = "Appendectomy"
+        opd.DateDOA.Checked = True
+        Ui.CallPrivate(opd, "pboxnewpatient_Click", opd.pboxnewpatient, EventArgs.Empty)
+        Assert.That({opd.TextBoxIPNo.Text, opd.TextBoxOperationName.Text}, [Is].All.Empty)
+        Assert.That({opd.DateDOA.Checked, opd.DateDOO.Checked, opd.DateDOD.Checked}, [Is].All.False)
+    End Sub
+
+    <Test>
     Public Sub EachPrintFormatReachesTheViewerWithTheVisitsRows()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)

@@ -46,9 +46,9 @@ Partial Public Class OPD
     End Function
 
     ''' <summary>
-    ''' Empties the patient and visit fields, the prescription, receipt and investigation grids and
-    ''' the totals, before a new patient or a patient loaded from a search. The doctor, the patient
-    ''' and visit numbers and the option lists are left as they are.
+    ''' Empties the patient and visit fields, the prescription, receipt and investigation grids, the
+    ''' totals and the in-patient tab, before a new patient or a patient loaded from a search. The
+    ''' doctor, the patient and visit numbers and the option lists are left as they are.
     ''' </summary>
     Public Function clear()
         Try
@@ -123,6 +123,24 @@ Partial Public Class OPD
             DataGridViewReceipt.Rows.Clear()
             dgvreceipt.Rows.Clear()
             txtreceipttotal.Text = "0"
+
+            ' The in-patient tab as the search leaves it for a visit with no admission: empty, and
+            ' each date at now and unticked, which inpatientsavedata stores as no date.
+            TextBoxIPNo.Text = ""
+            TextBoxOperationName.Text = ""
+            TextBoxOperationDetails.Text = ""
+            TextBoxFinalDiagnosis.Text = ""
+            TextBoxDischargeDetails.Text = ""
+            TextBoxAdmissionTime.Text = ""
+            TextBoxOPStartTime.Text = ""
+            TextBoxOPEndTime.Text = ""
+            TextBoxDischargeTime.Text = ""
+            ComboBoxCourse.Text = ""
+            TextBoxAuthorization.Text = ""
+            For Each d As DateTimePicker In {DateDOA, DateDOO, DateDOD}
+                d.Value = Now()
+                d.Checked = False
+            Next
         Catch ex As Exception
 
         End Try
