@@ -210,6 +210,18 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub EscapeAnsweredNoKeepsOpdOpenAndDoesNotAskToExitTheProgram()
+        Dim opd As gp.OPD = OpenOpd()
+        Ui.Answer(DialogResult.No, DialogResult.No)
+        ' Escape as the message loop hands it to the focused box: the forms around it preview it in turn.
+        Dim escape As Message = Message.Create(opd.txtpatientname.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+        Ui.CallPrivate(opd.txtpatientname, "ProcessKeyMessage", escape)
+        Ui.Pump()
+        Assert.That(Ui.Messages, [Is].EqualTo({"Are you want to close OPD?"}))
+        Assert.That(opd.Visible, [Is].True)
+    End Sub
+
+    <Test>
     Public Sub EachPrintFormatReachesTheViewerWithTheVisitsRows()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)

@@ -398,11 +398,13 @@ Partial Public Class OPD
 
     ''' <summary>
     ''' KeyPreview is set on load, so Escape reaches here from any control and asks before closing,
-    ''' the same as the close label.
+    ''' the same as the close label. The key ends here, so the main window, whose own Escape asks
+    ''' to exit the program, does not get it too.
     ''' </summary>
     Private Sub OPD_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.Escape Then
+                e.Handled = True
                 Closeform()
             End If
         Catch ex As Exception
