@@ -222,6 +222,29 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub DeleteIsEnabledAgainWhenAPatientIsPickedAfterACancelledSearch()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Dim opd As gp.OPD = OpenOpd()
+        Dim pid As Long = NewVisit(opd, g)
+        Ui.CallPrivate(opd, "pboxnewpatient_Click", opd.pboxnewpatient, EventArgs.Empty)
+        Ui.OnDialog(Of gp.frmoldpatient)(Sub(f) f.BeginInvoke(New MethodInvoker(AddressOf f.btncancel.PerformClick)))
+        Ui.CallPrivate(opd, "pboxoldpatient_Click", opd.pboxoldpatient, EventArgs.Empty)
+        Ui.Pump()
+        Assert.That(opd.pboxdelete.Enabled, [Is].False, "cancelled: no patient to delete from")
+
+        Ui.OnDialog(Of gp.frmoldpatient)(Sub(f)
+                                             f.txtpatientid.Text = pid.ToString()
+                                             f.procfindpatientdetails()
+                                             f.BeginInvoke(New MethodInvoker(AddressOf f.btnok.PerformClick))
+                                         End Sub)
+        Ui.CallPrivate(opd, "pboxoldpatient_Click", opd.pboxoldpatient, EventArgs.Empty)
+        Ui.Pump()
+        Assert.That(opd.txtpatientname.Text, [Is].EqualTo("Pat " & g))
+        Assert.That(opd.pboxdelete.Enabled, [Is].True)
+    End Sub
+
+    <Test>
     Public Sub EachPrintFormatReachesTheViewerWithTheVisitsRows()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)

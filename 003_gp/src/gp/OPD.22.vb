@@ -4,7 +4,8 @@ Partial Public Class OPD
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Set by the patient search screens when they are cancelled, and read after they close.
+    ''' Set by the patient search screens when they are cancelled, and read after they close; a
+    ''' patient they load goes through clear, which sets it back.
     ''' </summary>
     Public Shared CancelFlag As Boolean = False
 
@@ -47,12 +48,14 @@ Partial Public Class OPD
 
     ''' <summary>
     ''' Empties the patient and visit fields, the prescription, receipt and investigation grids, the
-    ''' totals and the in-patient tab, before a new patient or a patient loaded from a search. The
-    ''' doctor, the patient and visit numbers and the option lists are left as they are.
+    ''' totals and the in-patient tab, before a new patient or a patient loaded from a search. A
+    ''' search that gets this far was not cancelled. The doctor, the patient and visit numbers and
+    ''' the option lists are left as they are.
     ''' </summary>
     Public Function clear()
         Try
             editable = False
+            CancelFlag = False
             txtpatientname.Text = ""
             txtage.Text = ""
             txtmonth.Text = ""
