@@ -158,14 +158,15 @@ Public Class OpdTests
     End Sub
 
     <Test>
-    Public Sub EditingAVisitLoadsItAndRewritesItsPrescriptionWithoutDuplicates()
+    Public Sub EditingAVisitLoadsItRewritesItsPrescriptionWithoutDuplicatesAndKeepsItsReceipt()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)
         Dim opd As gp.OPD = OpenOpd()
+        AddCharge(opd, "Dressing", "150")
         Dim pid As Long = NewVisit(opd, g)
         Dim vid As Object = Db.Scalar("select max(id) from visitdetails where patientid=@p0", pid)
-        Ui.CallPrivate(opd, "pboxnewpatient_Click", opd.pboxnewpatient, EventArgs.Empty)
 
+        ' Edited straight after its save, under the shipped receipt setting (BEFORE: the edit loads no receipt lines).
         Ui.OnDialog(Of gp.Frmserarchpatient)(Sub(f)
                                                  f.txtpid.Text = pid.ToString()
                                                  f.txtdate.Text = ""
@@ -187,6 +188,7 @@ Public Class OpdTests
         Assert.That(Db.Scalar("select count(*) from visitdetails where patientid=@p0", pid), [Is].EqualTo(1))
         Assert.That(Db.Scalar("select visitcomplaints from visitdetails where id=@p0", vid), [Is].EqualTo("Fever, better " & g))
         Assert.That(Medicines(vid), [Is].EqualTo("Cet" & g))
+        Assert.That(Db.Scalar("select count(*) from receiptdetails where visitid=@p0", vid), [Is].EqualTo(2), "the receipt's two lines stay")
     End Sub
 
     <Test>

@@ -48,9 +48,11 @@ Partial Public Class OPD
 
     ''' <summary>
     ''' Empties the patient and visit fields, the prescription, receipt and investigation grids, the
-    ''' totals and the in-patient tab, before a new patient or a patient loaded from a search. A
-    ''' search that gets this far was not cancelled. The doctor, the patient and visit numbers and
-    ''' the option lists are left as they are.
+    ''' totals and the in-patient tab, before a new patient or a patient loaded from a search. The
+    ''' receipt number is emptied too, as the receipt screen's clear does, so a save writes no
+    ''' receipt lines under an earlier visit's number until one is given (NewPatient, the search
+    ''' under AFTER, the timers or GENERATEREC). A search that gets this far was not cancelled. The
+    ''' doctor, the patient and visit numbers and the option lists are left as they are.
     ''' </summary>
     Public Function clear()
         Try
@@ -126,6 +128,7 @@ Partial Public Class OPD
             DataGridViewReceipt.Rows.Clear()
             dgvreceipt.Rows.Clear()
             txtreceipttotal.Text = "0"
+            receiptno.Text = ""
 
             ' The in-patient tab as the search leaves it for a visit with no admission: empty, and
             ' each date at now and unticked, which inpatientsavedata stores as no date.
