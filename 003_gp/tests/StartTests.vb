@@ -84,4 +84,42 @@ Public Class StartTests
             End Try
         Next
     End Sub
+
+    <Test>
+    Public Sub RegisteringStoresTheIssuedValuesAndEndsTheProgram()
+        Dim gate As gp.Form2 = Global.My.MyProject.Forms.Form2
+        Ui.OnDialog(Of gp.Form2)(Sub(f) f.BeginInvoke(New MethodInvoker(AddressOf f.unlockbutton.PerformClick)))
+        Ui.OnDialog(Of gp.FormRegisterPassword)(Sub(f)
+                                                    f.txtuserid.Text = "USER0123456789ABCDEF"
+                                                    f.txtkey.Text = "KEY-1"
+                                                    f.txtcompid.Text = "COMP-1"
+                                                    f.BeginInvoke(New MethodInvoker(AddressOf f.btnregister.PerformClick))
+                                                End Sub)
+        ' The gate runs in a message loop that ends with its window, as the program's does; a loop still
+        ' running after 20 seconds is ended here (its window gone, through the loop's spare window).
+        Dim program As New ApplicationContext(gate)
+        Dim hung As Boolean = False
+        Dim guard As New Timer With {.Interval = 20000}
+        AddHandler guard.Tick, Sub()
+                                   hung = True
+                                   program.MainForm = Nothing
+                                   program.ExitThread()
+                               End Sub
+        guard.Start()
+        Try
+            Application.Run(program)
+            Assert.That(Ui.Messages, Has.Member("Registration details saved. Start the program again to complete the registration."))
+            Assert.That(hung, [Is].False, "the program ends")
+            Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\gpplus")
+                Assert.That({key.GetValue("USERID"), key.GetValue("LOCALPATH"), key.GetValue("CompID")}, [Is].EqualTo({"USER0123456789ABCDEF", "KEY-1", "COMP-1"}))
+            End Using
+        Finally
+            guard.Dispose()
+            Using key As RegistryKey = Registry.LocalMachine.CreateSubKey("Software\gpplus")
+                For Each name As String In {"USERID", "LOCALPATH", "CompID"}
+                    key.DeleteValue(name, False)
+                Next
+            End Using
+        End Try
+    End Sub
 End Class

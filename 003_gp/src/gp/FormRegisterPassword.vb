@@ -10,9 +10,21 @@ Public Class FormRegisterPassword
     Dim saved As Boolean = False
 
     Private Sub FormRegisterPassword_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Back to the trial screen, which hid itself for this dialog, unless the program is ending.
-        If Not saved Then Form2.Show()
+        ' Back to the trial screen, which hid itself for this dialog; after a registration the trial
+        ' screen closes instead, and the program ends with its last window.
+        If saved Then AddHandler Application.Idle, AddressOf CloseTrialScreen Else Form2.Show()
         Me.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Closes the trial screen once this dialog's loop is over. On Mono a quit asked for inside the
+    ''' dialog's loop ends only that loop (Application.Exit in Register left the program running with
+    ''' no window), so the close waits for the program's own loop.
+    ''' </summary>
+    Private Sub CloseTrialScreen(ByVal sender As Object, ByVal e As EventArgs)
+        If Modal Then Exit Sub
+        RemoveHandler Application.Idle, AddressOf CloseTrialScreen
+        Form2.Close()
     End Sub
 
     Private Sub FormRegisterPassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -34,7 +46,7 @@ Public Class FormRegisterPassword
             key.Close()
             saved = True
             MsgBox("Registration details saved. Start the program again to complete the registration.", MsgBoxStyle.Information)
-            Application.Exit()
+            Me.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
