@@ -71,7 +71,10 @@ Public Class FormEditReceipt
                 frm.txtvisitdate.Value = Date.ParseExact(r("VisitDate").ToString, "dd-MM-yyyy", Globalization.CultureInfo.InvariantCulture)
             Catch ex As Exception
             End Try
-            frm.cmbdoctor.Text = objsqlhelper.ExecuteScalarValue(vellenix.Data.SqlHelper.strCon, "select name from doctmast where id=" & Val(r("doctorid").ToString))
+            Dim doctor As New SqlCommand("select name from doctmast where id=@id", objsqlhelper.con)
+            doctor.Parameters.AddWithValue("@id", Val(r("doctorid").ToString))
+            If objsqlhelper.con.State = ConnectionState.Closed Then objsqlhelper.con.Open()
+            frm.cmbdoctor.Text = doctor.ExecuteScalar() & ""
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
                 frm.DataGridViewReceipt.Rows.Add(ds.Tables(0).Rows(i)("Description").ToString, Val(ds.Tables(0).Rows(i)("Amount").ToString))
             Next

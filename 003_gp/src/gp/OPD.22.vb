@@ -230,7 +230,12 @@ Partial Public Class OPD
         Try
             Dim followupdate As String = ""
             CHECKREQUIRE()
-            Dim doctorid As Integer = CInt(objsqlhelper.getsingle("select id from doctmast where name='" & cmbdoctor.Text.Replace("'", "''") & "'"))
+            Dim doctorda As New SqlDataAdapter("select id from doctmast where name=@name", objsqlhelper.con)
+            doctorda.SelectCommand.Parameters.AddWithValue("@name", cmbdoctor.Text)
+            Dim doctords As New DataSet
+            doctorda.Fill(doctords)
+            ' An unknown doctor leaves no row, and Rows(0) throws before anything is stored.
+            Dim doctorid As Integer = doctords.Tables(0).Rows(0)("id")
             If CHKBOXFOLLOUPDATE.CheckState = CheckState.Checked Then
                 followupdate = dtpfollowupdt.Text
             End If
@@ -366,7 +371,10 @@ Partial Public Class OPD
     ''' </summary>
     Sub savevisittemplates()
         Try
-            If objsqlhelper.getdata("select Templates from VisitTemplates where Templates='" & cmbvisittemplate.Text.Replace("'", "''") & "'", "Templates", 0, 0) = cmbvisittemplate.Text Then
+            Dim existing As New SqlCommand("select Templates from VisitTemplates where Templates=@Templates", objsqlhelper.con)
+            existing.Parameters.AddWithValue("@Templates", cmbvisittemplate.Text)
+            If objsqlhelper.con.State = ConnectionState.Closed Then objsqlhelper.con.Open()
+            If existing.ExecuteScalar() & "" = cmbvisittemplate.Text Then
                 If MsgBox("Template already exist. Do you want to update this data?", MsgBoxStyle.YesNo, "Visit Template") = MsgBoxResult.Yes Then
                     updatevisittemplates()
                 End If
