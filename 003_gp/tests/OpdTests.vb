@@ -162,14 +162,15 @@ Public Class OpdTests
     End Sub
 
     <Test>
-    Public Sub EditingAVisitLoadsItAndRewritesItsPrescriptionWithoutDuplicates()
+    Public Sub EditingAVisitLoadsItRewritesItsPrescriptionWithoutDuplicatesAndKeepsItsReceipt()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)
         Dim opd As gp.OPD = OpenOpd()
+        AddCharge(opd, "Dressing", "150")
         Dim pid As Long = NewVisit(opd, g)
         Dim vid As Object = Db.Scalar("select max(id) from visitdetails where patientid=@p0", pid)
-        Ui.CallPrivate(opd, "pboxnewpatient_Click", opd.pboxnewpatient, EventArgs.Empty)
 
+        ' Edited straight after its save, under the shipped receipt setting (BEFORE: the edit loads no receipt lines).
         Ui.OnDialog(Of gp.Frmserarchpatient)(Sub(f)
                                                  f.txtpid.Text = pid.ToString()
                                                  f.txtdate.Text = ""
@@ -191,6 +192,62 @@ Public Class OpdTests
         Assert.That(Db.Scalar("select count(*) from visitdetails where patientid=@p0", pid), [Is].EqualTo(1))
         Assert.That(Db.Scalar("select visitcomplaints from visitdetails where id=@p0", vid), [Is].EqualTo("Fever, better " & g))
         Assert.That(Medicines(vid), [Is].EqualTo("Cet" & g))
+        Assert.That(Db.Scalar("select count(*) from receiptdetails where visitid=@p0", vid), [Is].EqualTo(2), "the receipt's two lines stay")
+    End Sub
+
+    <Test>
+    Public Sub APlainVisitIsNotAdmittedAndTheNextPatientStartsWithAnEmptyInPatientTab()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Dim opd As gp.OPD = OpenOpd()
+        ' The InPatient tab looked at, not filled in.
+        opd.TabControl1.SelectTab("TabPage9")
+        Ui.Pump(50)
+        Dim pid As Long = NewVisit(opd, g)
+        Dim stays As DataTable = Db.Table("select doa, doo, dod from inpatient where patientid=@p0", pid)
+        Assert.That(stays.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), [Is].EqualTo({"||"}), "no admission, operation or discharge date")
+
+        opd.TextBoxIPNo.Text = "IP " & g
+        opd.TextBoxOperationName.Text = "Appendectomy"
+        opd.DateDOA.Checked = True
+        Ui.CallPrivate(opd, "pboxnewpatient_Click", opd.pboxnewpatient, EventArgs.Empty)
+        Assert.That({opd.TextBoxIPNo.Text, opd.TextBoxOperationName.Text}, [Is].All.Empty)
+        Assert.That({opd.DateDOA.Checked, opd.DateDOO.Checked, opd.DateDOD.Checked}, [Is].All.False)
+    End Sub
+
+    <Test>
+    Public Sub EscapeAnsweredNoKeepsOpdOpenAndDoesNotAskToExitTheProgram()
+        Dim opd As gp.OPD = OpenOpd()
+        Ui.Answer(DialogResult.No, DialogResult.No)
+        ' Escape as the message loop hands it to the focused box: the forms around it preview it in turn.
+        Dim escape As Message = Message.Create(opd.txtpatientname.Handle, &H100, New IntPtr(Keys.Escape), IntPtr.Zero)
+        Ui.CallPrivate(opd.txtpatientname, "ProcessKeyMessage", escape)
+        Ui.Pump()
+        Assert.That(Ui.Messages, [Is].EqualTo({"Are you want to close OPD?"}))
+        Assert.That(opd.Visible, [Is].True)
+    End Sub
+
+    <Test>
+    Public Sub DeleteIsEnabledAgainWhenAPatientIsPickedAfterACancelledSearch()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Dim opd As gp.OPD = OpenOpd()
+        Dim pid As Long = NewVisit(opd, g)
+        Ui.CallPrivate(opd, "pboxnewpatient_Click", opd.pboxnewpatient, EventArgs.Empty)
+        Ui.OnDialog(Of gp.frmoldpatient)(Sub(f) f.BeginInvoke(New MethodInvoker(AddressOf f.btncancel.PerformClick)))
+        Ui.CallPrivate(opd, "pboxoldpatient_Click", opd.pboxoldpatient, EventArgs.Empty)
+        Ui.Pump()
+        Assert.That(opd.pboxdelete.Enabled, [Is].False, "cancelled: no patient to delete from")
+
+        Ui.OnDialog(Of gp.frmoldpatient)(Sub(f)
+                                             f.txtpatientid.Text = pid.ToString()
+                                             f.procfindpatientdetails()
+                                             f.BeginInvoke(New MethodInvoker(AddressOf f.btnok.PerformClick))
+                                         End Sub)
+        Ui.CallPrivate(opd, "pboxoldpatient_Click", opd.pboxoldpatient, EventArgs.Empty)
+        Ui.Pump()
+        Assert.That(opd.txtpatientname.Text, [Is].EqualTo("Pat " & g))
+        Assert.That(opd.pboxdelete.Enabled, [Is].True)
     End Sub
 
     <Test>

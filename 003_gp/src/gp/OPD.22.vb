@@ -4,7 +4,8 @@ Partial Public Class OPD
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Set by the patient search screens when they are cancelled, and read after they close.
+    ''' Set by the patient search screens when they are cancelled, and read after they close; a
+    ''' patient they load goes through clear, which sets it back.
     ''' </summary>
     Public Shared CancelFlag As Boolean = False
 
@@ -46,13 +47,17 @@ Partial Public Class OPD
     End Function
 
     ''' <summary>
-    ''' Empties the patient and visit fields, the prescription, receipt and investigation grids and
-    ''' the totals, before a new patient or a patient loaded from a search. The doctor, the patient
-    ''' and visit numbers and the option lists are left as they are.
+    ''' Empties the patient and visit fields, the prescription, receipt and investigation grids, the
+    ''' totals and the in-patient tab, before a new patient or a patient loaded from a search. The
+    ''' receipt number is emptied too, as the receipt screen's clear does, so a save writes no
+    ''' receipt lines under an earlier visit's number until one is given (NewPatient, the search
+    ''' under AFTER, the timers or GENERATEREC). A search that gets this far was not cancelled. The
+    ''' doctor, the patient and visit numbers and the option lists are left as they are.
     ''' </summary>
     Public Function clear()
         Try
             editable = False
+            CancelFlag = False
             txtpatientname.Text = ""
             txtage.Text = ""
             txtmonth.Text = ""
@@ -123,6 +128,25 @@ Partial Public Class OPD
             DataGridViewReceipt.Rows.Clear()
             dgvreceipt.Rows.Clear()
             txtreceipttotal.Text = "0"
+            receiptno.Text = ""
+
+            ' The in-patient tab as the search leaves it for a visit with no admission: empty, and
+            ' each date at now and unticked, which inpatientsavedata stores as no date.
+            TextBoxIPNo.Text = ""
+            TextBoxOperationName.Text = ""
+            TextBoxOperationDetails.Text = ""
+            TextBoxFinalDiagnosis.Text = ""
+            TextBoxDischargeDetails.Text = ""
+            TextBoxAdmissionTime.Text = ""
+            TextBoxOPStartTime.Text = ""
+            TextBoxOPEndTime.Text = ""
+            TextBoxDischargeTime.Text = ""
+            ComboBoxCourse.Text = ""
+            TextBoxAuthorization.Text = ""
+            For Each d As DateTimePicker In {DateDOA, DateDOO, DateDOD}
+                d.Value = Now()
+                d.Checked = False
+            Next
         Catch ex As Exception
 
         End Try
@@ -206,7 +230,12 @@ Partial Public Class OPD
         Try
             Dim followupdate As String = ""
             CHECKREQUIRE()
-            Dim doctorid As Integer = CInt(objsqlhelper.getsingle("select id from doctmast where name='" & cmbdoctor.Text.Replace("'", "''") & "'"))
+            Dim doctorda As New SqlDataAdapter("select id from doctmast where name=@name", objsqlhelper.con)
+            doctorda.SelectCommand.Parameters.AddWithValue("@name", cmbdoctor.Text)
+            Dim doctords As New DataSet
+            doctorda.Fill(doctords)
+            ' An unknown doctor leaves no row, and Rows(0) throws before anything is stored.
+            Dim doctorid As Integer = doctords.Tables(0).Rows(0)("id")
             If CHKBOXFOLLOUPDATE.CheckState = CheckState.Checked Then
                 followupdate = dtpfollowupdt.Text
             End If
@@ -342,7 +371,10 @@ Partial Public Class OPD
     ''' </summary>
     Sub savevisittemplates()
         Try
-            If objsqlhelper.getdata("select Templates from VisitTemplates where Templates='" & cmbvisittemplate.Text.Replace("'", "''") & "'", "Templates", 0, 0) = cmbvisittemplate.Text Then
+            Dim existing As New SqlCommand("select Templates from VisitTemplates where Templates=@Templates", objsqlhelper.con)
+            existing.Parameters.AddWithValue("@Templates", cmbvisittemplate.Text)
+            If objsqlhelper.con.State = ConnectionState.Closed Then objsqlhelper.con.Open()
+            If existing.ExecuteScalar() & "" = cmbvisittemplate.Text Then
                 If MsgBox("Template already exist. Do you want to update this data?", MsgBoxStyle.YesNo, "Visit Template") = MsgBoxResult.Yes Then
                     updatevisittemplates()
                 End If
@@ -380,11 +412,13 @@ Partial Public Class OPD
 
     ''' <summary>
     ''' KeyPreview is set on load, so Escape reaches here from any control and asks before closing,
-    ''' the same as the close label.
+    ''' the same as the close label. The key ends here, so the main window, whose own Escape asks
+    ''' to exit the program, does not get it too.
     ''' </summary>
     Private Sub OPD_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.Escape Then
+                e.Handled = True
                 Closeform()
             End If
         Catch ex As Exception
