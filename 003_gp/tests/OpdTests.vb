@@ -216,6 +216,27 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub TheNextPatientsReceiptIsSavedWithoutTheLastPatientsPaymentModeRemarkAndDiscount()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Dim opd As gp.OPD = OpenOpd()
+        AddCharge(opd, "Dressing", "250")
+        opd.TextBoxDiscountPercent.Text = "10"
+        opd.ComboBoxPaymentMode.Text = "CreditCard"
+        opd.TextBoxPaymentRemarks.Text = "Card ending 4242"
+        NewVisit(opd, g)
+        Ui.CallPrivate(opd, "pboxnewpatient_Click", opd.pboxnewpatient, EventArgs.Empty)
+        opd.txtpatientname.Text = "Next " & g
+        opd.cmbdoctor.Text = "Dr " & g
+        AddCharge(opd, "Consultation", "300")
+        Save(opd)
+
+        Dim pid As Object = Db.Scalar("select max(id) from patientmast where patientname=@p0", "Next " & g)
+        Dim receipt As DataRow = Db.Table("select paymentmode, remarks, discountpercent from receiptdetails where patientid=@p0", pid).Rows(0)
+        Assert.That(String.Join("|", receipt.ItemArray), [Is].EqualTo("||0"))
+    End Sub
+
+    <Test>
     Public Sub EscapeAnsweredNoKeepsOpdOpenAndDoesNotAskToExitTheProgram()
         Dim opd As gp.OPD = OpenOpd()
         Ui.Answer(DialogResult.No, DialogResult.No)

@@ -129,6 +129,15 @@ Partial Public Class OPD
             dgvreceipt.Rows.Clear()
             txtreceipttotal.Text = "0"
             receiptno.Text = ""
+            paymenttype.Text = ""
+            txtreceipttotalamt.Text = 0
+            txtpaid.Text = 0
+            txtunpaid.Text = 0
+            TextBoxTotalAmount.Text = 0
+            TextBoxDiscountPercent.Text = 0
+            TextBoxDiscount.Text = 0
+            TextBoxPaymentRemarks.Text = ""
+            ComboBoxPaymentMode.Text = ""
 
             ' The in-patient tab as the search leaves it for a visit with no admission: empty, and
             ' each date at now and unticked, which inpatientsavedata stores as no date.
@@ -143,10 +152,12 @@ Partial Public Class OPD
             TextBoxDischargeTime.Text = ""
             ComboBoxCourse.Text = ""
             TextBoxAuthorization.Text = ""
-            For Each d As DateTimePicker In {DateDOA, DateDOO, DateDOD}
-                d.Value = Now()
-                d.Checked = False
-            Next
+            DateDOA.Value = DateTime.Now
+            DateDOA.Checked = False
+            DateDOO.Value = DateTime.Now
+            DateDOO.Checked = False
+            DateDOD.Value = DateTime.Now
+            DateDOD.Checked = False
         Catch ex As Exception
 
         End Try
