@@ -29,8 +29,8 @@ Public Class FormPaymentmodeSummary
 
     Private Sub FormPaymentmodeSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' summary() must run before total(), because total() assumes the last grid row already
-            ' holds the Total.
+            ' summary() must run before total(), because total() skips the Total row that summary()
+            ' adds above the grid's new-row line.
             summary()
             total()
         Catch ex As Exception

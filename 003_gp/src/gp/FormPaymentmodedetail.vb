@@ -45,8 +45,8 @@ Public Class FormPaymentmodedetail
     Private Sub FormPaymentmodedetail_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             summary()
-            ' total() must run after summary(), because it expects the totals row to be the last
-            ' grid row.
+            ' total() must run after summary(), because it skips the totals row that summary() adds
+            ' above the grid's new-row line.
             total()
         Catch ex As Exception
             MessageBox.Show(ex.Message)

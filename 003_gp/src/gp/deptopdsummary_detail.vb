@@ -178,8 +178,8 @@ Public Class deptopdsummary_detail
 
     Private Sub deptopdsummary_detail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' summary() must run before total(), because total() relies on the last grid row
-            ' already holding the total.
+            ' summary() must run before total(), because total() skips the total row that summary()
+            ' adds above the grid's new-row line.
             summary()
             total()
         Catch ex As Exception
