@@ -223,7 +223,24 @@ Public Class PatientTests
                                                           s.btnnew.PerformClick()
                                                           s.Close()
                                                       End Sub))
-        f.btnedit.PerformClick()
+        ' Should the list or its SMS window stay open, Mono's timers stop, and the loop of a list whose window is gone
+        ' waits for a quit that Mono sends to that window: from the 20th second a guard posts one to the registration
+        ' window every 3 seconds, which ends the loops in turn, and the test fails (its SMS window is let go).
+        Dim hung As Boolean = False, done As Boolean = False
+        Dim window As IntPtr = f.Handle
+        Dim thread As Threading.SynchronizationContext = Threading.SynchronizationContext.Current
+        Dim post As Reflection.MethodInfo = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(Reflection.BindingFlags.Static Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
+        Dim quit As Object = [Enum].ToObject(post.GetParameters()(1).ParameterType, &H12)
+        Using guard As New Threading.Timer(Sub(state) thread.Post(Sub(x)
+                                                                   If done Then Return
+                                                                   hung = True
+                                                                   post.Invoke(Nothing, {window, quit, IntPtr.Zero, IntPtr.Zero})
+                                                               End Sub, Nothing), Nothing, 20000, 3000)
+            f.btnedit.PerformClick()
+            done = True
+        End Using
+        If hung Then Global.My.MyProject.Forms.PatientRegSMS = Nothing
+        Assert.That(hung, [Is].False, "the list and its SMS window close")
         Assert.That(Ui.Messages.LastOrDefault(), [Is].EqualTo("SMS Sent."))
         Assert.That(IO.File.ReadAllText(Environment.GetEnvironmentVariable("OPD_SMS_LOG")), Does.Contain("Dear SMS " & g & ", Your registration has been done successfully with PatientID " & pid))
         Assert.That(Ui.Open(Of gp.frmoldpatient)(), [Is].Null, "the list closed")

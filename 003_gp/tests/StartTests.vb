@@ -110,6 +110,7 @@ Public Class StartTests
             Application.Run(program)
             Assert.That(Ui.Messages, Has.Member("Registration details saved. Start the program again to complete the registration."))
             Assert.That(hung, [Is].False, "the program ends")
+            Assert.That(Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Assembly Is GetType(gp.Form2).Assembly), [Is].Empty, "no window of the program is left open")
             Using key As RegistryKey = Registry.LocalMachine.OpenSubKey("Software\gpplus")
                 Assert.That({key.GetValue("USERID"), key.GetValue("LOCALPATH"), key.GetValue("CompID")}, [Is].EqualTo({"USER0123456789ABCDEF", "KEY-1", "COMP-1"}))
             End Using
