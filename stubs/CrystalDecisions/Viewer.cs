@@ -90,6 +90,8 @@ namespace CrystalDecisions.Windows.Forms
             {
                 MessageBox.Show(this, ex.Message, "Print");
             }
+            // Mono's print status window stays hidden with the keyboard focus; the viewer takes it back.
+            grid.Focus();
         }
 
         private void ExportReport()
