@@ -46,7 +46,8 @@ Public Class Expensereports
 
             End Try
         Catch ex As Exception
-
+            DataGridView1.DataSource = Nothing
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -116,15 +117,16 @@ Public Class Expensereports
             ds.Dispose()
             da.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Function
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim objExcel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
 
-            ' Reruns the search so the export matches the current filters. Search errors are
-            ' swallowed there, so the grid may still hold older rows.
+            ' Reruns the search so the export matches the current filters. A failed search shows
+            ' its error and clears the grid, so nothing stale is exported.
             btnsearch_Click(e, e)
             If DataGridView1.Columns.Count = 0 Or DataGridView1.Rows.Count = 0 Then
                 Exit Sub
@@ -143,7 +145,7 @@ Public Class Expensereports
                 Ds.Tables(0).Rows.Add(dr2)
             Next
 
-            Dim objExcel As New Microsoft.Office.Interop.Excel.ApplicationClass
+            objExcel = New Microsoft.Office.Interop.Excel.ApplicationClass
 
             Dim objWorkBook As Microsoft.Office.Interop.Excel.Workbook = objExcel.Workbooks.Add
             Dim objWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = objWorkBook.ActiveSheet
@@ -171,7 +173,8 @@ Public Class Expensereports
             ' The hidden first grid column is exported too, so column B is the second result
             ' column, which this formats as a date.
             objWorkSheet.[Range]("B:B").NumberFormat = "DD-MM-YYYY"
-            Dim Filename As String = "ExpenseReports.xls"
+            ' Built on Excel's default folder, so the File calls and SaveAs resolve it to the same place.
+            Dim Filename As String = IO.Path.Combine(objExcel.DefaultFilePath, "ExpenseReports.xls")
             Dim IsFileWritable As Boolean = False
             Try
                 Dim Writer As IO.FileStream = IO.File.OpenWrite(Filename)
@@ -191,6 +194,14 @@ Public Class Expensereports
             objExcel.Visible = True
         Catch ex As Exception
             MsgBox(ex.Message)
+            Try
+                If objExcel IsNot Nothing AndAlso Not objExcel.Visible Then
+                    objExcel.DisplayAlerts = False
+                    objExcel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objExcel)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 End Class
