@@ -8,6 +8,8 @@ Namespace gp
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    Private capsToggled As Boolean
+
     ''' <summary>
     ''' Switches the keys to the shifted layout. Digit and punctuation keys get fixed symbol
     ''' captions. Letter keys are upper-cased from their current caption, so calling this twice
@@ -470,9 +472,10 @@ Partial Public Class Form1
 
     Private Sub GlassButton53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton53.Click
         ' This reads the caps lock state of the physical keyboard, which clicking this key does
-        ' not change. The layout shown is the opposite of that state: upper case when caps lock is
-        ' off, lower case when it is on.
-        If My.Computer.Keyboard.CapsLock = True Then
+        ' not change. Each click toggles the on-screen caps lock; while it is on, the layout shown
+        ' is the opposite of the physical state.
+        capsToggled = Not capsToggled
+        If My.Computer.Keyboard.CapsLock = capsToggled Then
             TOLOW()
         Else
             TOUP()
@@ -482,10 +485,10 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' ShiftKeyDown is true only while a physical Shift key is held during the click. A plain mouse
-    ''' click on this key therefore always applies TOLOW.
+    ''' click on this key toggles between the shifted and unshifted layouts.
     ''' </summary>
     Private Sub GlassButton50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton50.Click
-        If My.Computer.Keyboard.ShiftKeyDown = True Then
+        If My.Computer.Keyboard.ShiftKeyDown = True Or GlassButton2.Text <> "!" Then
             TOUP()
         Else
             TOLOW()
@@ -494,12 +497,11 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' On leaving the key, the layout is set to match the physical caps lock state. The branches
-    ''' are the reverse of the click handler's, so the opposite layout chosen on click lasts only
-    ''' while the pointer stays over this key.
+    ''' On leaving the key, the layout is set from the physical caps lock state combined with the
+    ''' on-screen caps lock, so the layout chosen on click stays in effect after the pointer leaves.
     ''' </summary>
     Private Sub GlassButton53_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GlassButton53.MouseLeave
-        If My.Computer.Keyboard.CapsLock = True Then
+        If My.Computer.Keyboard.CapsLock <> capsToggled Then
             TOUP()
         Else
             TOLOW()
