@@ -58,14 +58,14 @@ Partial Public Class Form1
 
     Dim I As Integer
 
-    Public Declare Function SetActiveWindow Lib "user32" (ByVal hwnd As Long) As Long
+    Public Declare Function SetActiveWindow Lib "user32" (ByVal hwnd As IntPtr) As IntPtr
     ''' <summary>
     ''' Each key press sent here needs a matching call with the key-up flag in dwFlags, or Windows
     ''' treats the key as still held down.
     ''' </summary>
-    Public Declare Function keybd_event Lib "user32" _
+    Public Declare Sub keybd_event Lib "user32" _
                 (ByVal bVk As Byte, ByVal bScan As Byte, _
-                 ByVal dwFlags As Long, ByVal dwExtraInfo As Long) As Long
+                 ByVal dwFlags As Integer, ByVal dwExtraInfo As IntPtr)
     ''' <summary>
     ''' The A alias takes ANSI strings, which is how Declare passes String by default. The result is
     ''' an MCI error code, zero on success, and uReturnLength is the size of lpstrReturnString in
@@ -74,7 +74,7 @@ Partial Public Class Form1
     Public Declare Function mciSendString Lib "winmm.dll" _
     Alias "mciSendStringA" _
     (ByVal lpstrCommand As String, ByVal lpstrReturnString As _
-    String, ByVal uReturnLength As Integer, ByVal hwndCallback As Integer) As Integer
+    String, ByVal uReturnLength As Integer, ByVal hwndCallback As IntPtr) As Integer
 
     ''' <summary>
     ''' The WithEvents fields stay Nothing until InitializeComponent runs, so any setup that uses
