@@ -41,6 +41,18 @@ namespace Microsoft.Office.Interop.Excel
             }
         }
 
+        /// <summary>Kept only: the stand-in never asks anything.</summary>
+        public bool DisplayAlerts { get; set; } = true;
+
+        /// <summary>Relative file names are saved against the current directory, as SaveAs does here.</summary>
+        public string DefaultFilePath => Directory.GetCurrentDirectory();
+
+        /// <summary>Ends this Excel: its open workbooks are closed without being saved.</summary>
+        public void Quit()
+        {
+            Workbooks.books.Clear();
+        }
+
         internal Worksheet ActiveWorksheet
         {
             get

@@ -113,6 +113,7 @@ Public Class Form3CRegister
     End Sub
 
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
+        Dim excelApp As Excel.ApplicationClass = Nothing
         Try
             If dgvreceipt.Columns.Count = 0 Or dgvreceipt.Rows.Count = 0 Then
                 Exit Sub
@@ -132,7 +133,7 @@ Public Class Form3CRegister
                 ds.Tables(0).Rows.Add(dr)
             Next
 
-            Dim excelApp As New Excel.ApplicationClass
+            excelApp = New Excel.ApplicationClass
             Dim excelBook As Excel.Workbook = excelApp.Workbooks.Add()
             Dim excelSheet As Excel.Worksheet = excelBook.ActiveSheet()
             Dim dt As DataTable = ds.Tables(0)
@@ -154,15 +155,19 @@ Public Class Form3CRegister
             excelSheet.Columns.AutoFit()
             ' Column C is ReceiptDate, the third grid column.
             excelSheet.Range("C:C").NumberFormat = "DD-MM-YYYY"
-            ' This is a relative path, resolved against the process's current directory.
-            Dim excelFile As String = "3cregisterdata.xls"
+            ' The name is joined to Excel's default folder, so File.Exists, File.Delete and SaveAs
+            ' all refer to the same file.
+            Dim excelFile As String = IO.Path.Combine(excelApp.DefaultFilePath, "3cregisterdata.xls")
             Dim bFileOpen As Boolean = False
             Try
                 Dim fls As IO.FileStream = IO.File.OpenWrite(excelFile)
                 fls.Close()
             Catch ex As Exception
-                bFileOpen = False
+                bFileOpen = True
             End Try
+            If bFileOpen Then
+                Throw New IO.IOException("The file " & excelFile & " cannot be written. Close it if it is open and try again.")
+            End If
             ' An existing file is deleted first so SaveAs writes a new file rather than asking to
             ' replace one.
             If IO.File.Exists(excelFile) Then
@@ -174,7 +179,15 @@ Public Class Form3CRegister
             excelApp.Visible = True
 
         Catch ex As Exception
-
+            Try
+                If excelApp IsNot Nothing AndAlso Not excelApp.Visible Then
+                    excelApp.DisplayAlerts = False
+                    excelApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                End If
+            Catch
+            End Try
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
