@@ -39,6 +39,7 @@ Public Class FormDaywisedetails
             ' form.
             Call summary()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
      
     End Sub
@@ -54,9 +55,11 @@ Public Class FormDaywisedetails
         Dim bm As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
         dgvopdsummary.DrawToBitmap(bm, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
         e.Graphics.DrawImage(bm, 0, 0)
+        bm.Dispose()
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim excelApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             Dim flag As Boolean
             ' With no columns or rows there is nothing to export and Excel is never started.
@@ -78,7 +81,7 @@ Public Class FormDaywisedetails
                 Next
                 dataSetWorksheet.Tables(0).Rows.Add(Row)
             Next
-            Dim excelApp As New Microsoft.Office.Interop.Excel.ApplicationClass()
+            excelApp = New Microsoft.Office.Interop.Excel.ApplicationClass()
             Dim excelWkBk As Microsoft.Office.Interop.Excel.Workbook
             excelWkBk = excelApp.Workbooks.Add
             Dim excelWkSht As Microsoft.Office.Interop.Excel.Worksheet
@@ -109,8 +112,8 @@ Public Class FormDaywisedetails
             ' Column E is ReceiptDate, the fifth grid column. Reordering the grid columns moves
             ' this format onto another field.
             excelWkSht.Range("E:E").NumberFormat = "DD-MM-YYYY"
-            ' This relative path resolves against the process's current directory.
-            Dim path As String = "dayrwiseaccountdetails.xls"
+            ' Built on Excel's default folder, so the File calls and SaveAs resolve it to the same place.
+            Dim path As String = System.IO.Path.Combine(excelApp.DefaultFilePath, "dayrwiseaccountdetails.xls")
 
             flag = False
             Try
@@ -133,6 +136,15 @@ Public Class FormDaywisedetails
             excelApp.Visible = True
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If excelApp IsNot Nothing AndAlso Not excelApp.Visible Then
+                    excelApp.DisplayAlerts = False
+                    excelApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                End If
+            Catch
+            End Try
 
         End Try
     End Sub
