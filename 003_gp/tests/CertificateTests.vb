@@ -446,6 +446,9 @@ Public Class CertificateTests
         d.TextBoxDiagnosis.Text = name
         d.btnshow.PerformClick()
         Assert.That(Column(d.dgvpatient, "finaldiagnosis").Where(Function(n) n <> ""), [Is].EqualTo({"Hernia " & name}))
+        d.TextBoxDiagnosis.Text = name & " "
+        d.btnshow.PerformClick()
+        Assert.That(Column(d.dgvcity, "finaldiagnosis").Where(Function(n) n <> "").Count(), [Is].EqualTo(2), "the totals trim the name as the list does")
     End Sub
 
     <Test>

@@ -11,8 +11,7 @@ Public Class FormInPatientDiagnosis
 
     Private Sub btnshow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnshow.Click
 
-        ' Any failure is swallowed, so the grids keep their previous contents and no message is
-        ' shown.
+        ' Any failure is reported in a message, and the grids keep their previous contents.
         Try
 
             Dim cmdload As New SqlDataAdapter
@@ -62,7 +61,7 @@ Public Class FormInPatientDiagnosis
             ds.Dispose()
             cmdload.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -87,7 +86,7 @@ Public Class FormInPatientDiagnosis
             ElseIf TextBoxDiagnosis.Text <> "" Then
 
                 cmdload = New SqlDataAdapter("select count(FinalDiagnosis) As Total, FinalDiagnosis from ViewInPatientSummary where FinalDiagnosis like '%' + @diagnosis + '%' and DOD <> '' group by FinalDiagnosis", sqlh.con)
-                cmdload.SelectCommand.Parameters.AddWithValue("@diagnosis", TextBoxDiagnosis.Text)
+                cmdload.SelectCommand.Parameters.AddWithValue("@diagnosis", TextBoxDiagnosis.Text.Trim)
                 ds.Clear()
                 cmdload.Fill(ds)
                 dgvcity.DataSource = Nothing
@@ -97,7 +96,7 @@ Public Class FormInPatientDiagnosis
             cmdload.Dispose()
             ds.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -140,6 +139,7 @@ Public Class FormInPatientDiagnosis
     End Sub
 
     Private Sub ButtonExport1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport1.Click
+        Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             ' The placeholder row is counted, so this check does not stop an export of an empty
             ' result.
@@ -160,6 +160,7 @@ Public Class FormInPatientDiagnosis
             Next
             'Adding Rows to the Datatable of the dataset same as the Datagridview
             For row As Integer = 0 To dgvpatient.RowCount - 1
+                If dgvpatient.Rows(row).IsNewRow Then Continue For
                 Dim dr As System.Data.DataRow
                 dr = ds.Tables(0).NewRow
                 For col As Integer = 0 To dgvpatient.Columns.Count - 1
@@ -168,7 +169,6 @@ Public Class FormInPatientDiagnosis
                 ds.Tables(0).Rows.Add(dr)
             Next
 
-            Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass
             xlApp = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook
             Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet
@@ -212,9 +212,9 @@ Public Class FormInPatientDiagnosis
 
             'Save File
             Dim filena As String
-            ' The relative name is resolved against the process's current directory by the File
-            ' calls.
-            filena = "InPatientDiagnosisData.xls"
+            ' Built on Excel's default folder, so the File calls and SaveAs resolve it to the
+            ' same place.
+            filena = System.IO.Path.Combine(xlApp.DefaultFilePath, "InPatientDiagnosisData.xls")
 
             Dim bol As Boolean = False
             Try
@@ -231,7 +231,7 @@ Public Class FormInPatientDiagnosis
             'deleting the file
             If System.IO.File.Exists(filena) Then
                 ' Removing an existing copy stops SaveAs from halting on Excel's overwrite prompt.
-                ' If the file is locked, Delete throws and the export ends silently.
+                ' If the file is locked, Delete throws and the export ends with a message.
                 System.IO.File.Delete(filena)
             End If
 
@@ -243,13 +243,22 @@ Public Class FormInPatientDiagnosis
             xlApp.Visible = True
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If xlApp IsNot Nothing AndAlso Not xlApp.Visible Then
+                    xlApp.DisplayAlerts = False
+                    xlApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
 
 
     Private Sub ButtonExport2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport2.Click
+        Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvcity.Columns.Count = 0 Or dgvcity.Rows.Count = 0 Then
                 Exit Sub
@@ -266,6 +275,7 @@ Public Class FormInPatientDiagnosis
             Next
             'Adding Rows to the Datatable of the dataset same as the Datagridview
             For row As Integer = 0 To dgvcity.RowCount - 1
+                If dgvcity.Rows(row).IsNewRow Then Continue For
                 Dim dr As System.Data.DataRow
                 dr = ds.Tables(0).NewRow
                 For col As Integer = 0 To dgvcity.Columns.Count - 1
@@ -274,7 +284,6 @@ Public Class FormInPatientDiagnosis
                 ds.Tables(0).Rows.Add(dr)
             Next
 
-            Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass
             xlApp = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook
             Dim xlWorkSheet As Microsoft.Office.Interop.Excel.Worksheet
@@ -310,7 +319,7 @@ Public Class FormInPatientDiagnosis
             Dim filena As String
             ' This name differs from the patient export, so the two exports do not overwrite each
             ' other.
-            filena = "InPatientDiagnosiswise.xls"
+            filena = System.IO.Path.Combine(xlApp.DefaultFilePath, "InPatientDiagnosiswise.xls")
 
             Dim bol As Boolean = False
             Try
@@ -336,7 +345,15 @@ Public Class FormInPatientDiagnosis
             xlApp.Visible = True
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If xlApp IsNot Nothing AndAlso Not xlApp.Visible Then
+                    xlApp.DisplayAlerts = False
+                    xlApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 End Class
