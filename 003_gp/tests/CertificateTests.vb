@@ -440,6 +440,9 @@ Public Class CertificateTests
         o.btnshow.PerformClick()
         Assert.That(Column(o.dgvpatient, "operationname").Where(Function(n) n <> ""), [Is].EqualTo({"Appendectomy " & name}))
         Assert.That(Column(o.dgvcity, "operationname").Where(Function(n) n <> "").Count(), [Is].EqualTo(2), "the totals cover every date")
+        o.TextBoxOperation.Text = name & " "
+        o.btnshow.PerformClick()
+        Assert.That(Column(o.dgvcity, "operationname").Where(Function(n) n <> "").Count(), [Is].EqualTo(2), "the totals trim the name as the list does")
         Dim d As New gp.FormInPatientDiagnosis
         d.Show() : Ui.Pump()
         d.date1.Value = New Date(2030, 12, 1) : d.date2.Value = New Date(2030, 12, 31)

@@ -74,7 +74,7 @@ Public Class FormInPatientOperation
                 dgvcity.DataSource = ds.Tables(0)
             ElseIf TextBoxOperation.Text <> "" Then
                 da = New SqlDataAdapter("select count(OperationName) As Total, OperationName from ViewInPatientSummary where OperationName like " & "'%' + @operation + '%'" & " and DOO <> '' group by OperationName", sqlh.con)
-                da.SelectCommand.Parameters.AddWithValue("@operation", TextBoxOperation.Text)
+                da.SelectCommand.Parameters.AddWithValue("@operation", TextBoxOperation.Text.Trim)
                 ds.Clear()
                 da.Fill(ds)
                 dgvcity.DataSource = Nothing
@@ -124,6 +124,7 @@ Public Class FormInPatientOperation
 #Region "Exporting the data to an excel sheet"
 
     Private Sub ButtonExport1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport1.Click
+        Dim excelApp As ApplicationClass = Nothing
         Try
             If (dgvpatient.Columns.Count = 0 Or dgvpatient.Rows.Count = 0) Then
                 Exit Sub
@@ -135,6 +136,7 @@ Public Class FormInPatientOperation
                 dt.Tables(0).Columns.Add(dgvpatient.Columns(i).HeaderText)
             Next
             For j As Integer = 0 To dgvpatient.RowCount - 1
+                If dgvpatient.Rows(j).IsNewRow Then Continue For
                 Dim dtr As DataRow
                 dtr = dt.Tables(0).NewRow()
                 For k As Integer = 0 To dgvpatient.Columns.Count - 1
@@ -144,9 +146,9 @@ Public Class FormInPatientOperation
             Next
 
 
-            ' The Excel instance is left running and made visible for the user. Nothing here quits
-            ' or releases it.
-            Dim excelApp As New ApplicationClass()
+            ' The Excel instance is left running and made visible for the user. On success nothing
+            ' here quits or releases it.
+            excelApp = New ApplicationClass()
             Dim excelBook As Workbook = excelApp.Workbooks.Add(Type.Missing)
             Dim excelWorksheet As Worksheet = CType(excelBook.ActiveSheet, Worksheet)
 
@@ -177,9 +179,9 @@ Public Class FormInPatientOperation
             excelWorksheet.Range("H:H").NumberFormat = "DD-MM-YYYY"
             excelWorksheet.Range("N:N").NumberFormat = "DD-MM-YYYY"
 
-            ' A relative name, so the File calls resolve it against the process's current
-            ' directory.
-            Dim fileName As String = "InPatientOperationData.xls"
+            ' Built on Excel's default folder, so the File calls and SaveAs resolve it to the
+            ' same place.
+            Dim fileName As String = System.IO.Path.Combine(excelApp.DefaultFilePath, "InPatientOperationData.xls")
             Dim Overwrite As Boolean = False
             Dim fle As FileStream
             Try
@@ -199,7 +201,14 @@ Public Class FormInPatientOperation
             excelApp.Workbooks.Open(fileName)
             excelApp.Visible = True
         Catch ex As Exception
-
+            Try
+                If excelApp IsNot Nothing AndAlso Not excelApp.Visible Then
+                    excelApp.DisplayAlerts = False
+                    excelApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
@@ -223,6 +232,7 @@ Public Class FormInPatientOperation
                 dt.Tables(0).Columns.Add(dgvcity.Columns(i).HeaderText)
             Next
             For j As Integer = 0 To dgvcity.RowCount - 1
+                If dgvcity.Rows(j).IsNewRow Then Continue For
                 Dim dtr As DataRow
                 dtr = dt.Tables(0).NewRow()
                 For k As Integer = 0 To dgvcity.Columns.Count - 1
