@@ -180,6 +180,10 @@ Public Class FormInterventMaster
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If OBJSHELPER.con.State <> ConnectionState.Closed Then
+                OBJSHELPER.con.Close()
+            End If
         End Try
     End Sub
 
