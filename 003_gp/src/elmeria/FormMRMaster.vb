@@ -45,7 +45,7 @@ Public Class FormMRMaster
             filldoctor()
             loaddata()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -78,6 +78,7 @@ Public Class FormMRMaster
                 ' Only the "All" setting fills the doctor lists. Any other setting leaves both
                 ' lists empty and just puts the default doctor's name in them as text.
                 da = New SqlClient.SqlDataAdapter("Select name from doctmast order by name asc", objsqlhelper.con)
+                ds = New DataSet
                 da.Fill(ds)
                 cmbdoctor.Items.Clear()
                 cmbdoctor2.Items.Clear()
@@ -384,7 +385,7 @@ Public Class FormMRMaster
         Try
             Dim senderComboBox As ComboBox = DirectCast(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
             Dim newWidth As Integer
             For Each s As String In DirectCast(sender, ComboBox).Items
@@ -393,6 +394,7 @@ Public Class FormMRMaster
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
