@@ -139,8 +139,9 @@ Public Class FormMedicinePurchaseDetails
     Private Sub ButtonExport1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonExport1.Click
 
 
-        ' Any failure below, including Excel not being available, ends the export without a
+        ' Any failure below, including Excel not being available, ends the export with a
         ' message.
+        Dim oExcel As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             If DataGridView1.Columns.Count = 0 Or DataGridView1.Rows.Count = 0 Then
                 Exit Sub
@@ -169,7 +170,7 @@ Public Class FormMedicinePurchaseDetails
                 ds.Tables(0).Rows.Add(r)
             Next
 
-            Dim oExcel As New Microsoft.Office.Interop.Excel.Application
+            oExcel = New Microsoft.Office.Interop.Excel.Application
             Dim oBook As Microsoft.Office.Interop.Excel.Workbook
             Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet
             oBook = oExcel.Workbooks.Add
@@ -208,7 +209,7 @@ Public Class FormMedicinePurchaseDetails
             ' first three columns.
             oSheet.Range("D:D").NumberFormat = "DD-MM-YYYY"
 
-            Dim appname As String = "MedicineDetails.xls"
+            Dim appname As String = System.IO.Path.Combine(oExcel.DefaultFilePath, "MedicineDetails.xls")
             Dim lResult As Boolean = False
 
             Try
@@ -230,6 +231,15 @@ Public Class FormMedicinePurchaseDetails
             oExcel.Workbooks.Open(appname)
             oExcel.Visible = True
         Catch ex As Exception
+            If oExcel IsNot Nothing Then
+                Try
+                    oExcel.DisplayAlerts = False
+                    oExcel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(oExcel)
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
 
         End Try
 
