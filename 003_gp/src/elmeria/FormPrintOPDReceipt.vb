@@ -121,6 +121,7 @@ Public Class FormPrintOPDReceipt
                 ds.Dispose()
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -159,6 +160,7 @@ Public Class FormPrintOPDReceipt
                     ' page 0 mean all pages. recreport is the object the "rec" load fills, so the
                     ' report object must match reporttext.
                     frm.recreport.PrintToPrinter(1, False, 0, 0)
+                    frm.Dispose()
 
 
 
@@ -172,6 +174,7 @@ Public Class FormPrintOPDReceipt
                     frm.reporttext.Text = "rec"
                     frm.CrystalReportViewer1_Load(e, e)
                     frm.recreport.PrintToPrinter(1, False, 0, 0)
+                    frm.Dispose()
 
                 End If
                 frmadp.Dispose()
@@ -180,6 +183,7 @@ Public Class FormPrintOPDReceipt
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -212,6 +216,7 @@ Public Class FormPrintOPDReceipt
                     ' recreporta5 matches reporttext "reca5". Printing a different report object
                     ' would print one the load call did not fill.
                     frm.recreporta5.PrintToPrinter(1, False, 0, 0)
+                    frm.Dispose()
 
 
                 ElseIf ds.Tables(0).Rows(0)("language") = "BEFORE" Then
@@ -224,6 +229,7 @@ Public Class FormPrintOPDReceipt
                     frm.reporttext.Text = "reca5"
                     frm.CrystalReportViewer1_Load(e, e)
                     frm.recreporta5.PrintToPrinter(1, False, 0, 0)
+                    frm.Dispose()
 
 
                 End If
@@ -233,6 +239,7 @@ Public Class FormPrintOPDReceipt
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -315,6 +322,7 @@ Public Class FormPrintOPDReceipt
                     frm.CrystalReportViewer1_Load(e, e)
                     ' ReceiptA8Page is the object that the "receipta8" load fills.
                     frm.ReceiptA8Page.PrintToPrinter(1, False, 0, 0)
+                    frm.Dispose()
 
 
                 ElseIf ds.Tables(0).Rows(0)("language") = "BEFORE" Then
@@ -327,6 +335,7 @@ Public Class FormPrintOPDReceipt
                     frm.reporttext.Text = "receipta8"
                     frm.CrystalReportViewer1_Load(e, e)
                     frm.ReceiptA8Page.PrintToPrinter(1, False, 0, 0)
+                    frm.Dispose()
 
                 End If
                 frmadp.Dispose()
@@ -335,6 +344,7 @@ Public Class FormPrintOPDReceipt
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -416,6 +426,7 @@ Public Class FormPrintOPDReceipt
                     frm.CrystalReportViewer1_Load(e, e)
                     ' recthermalrpt matches reporttext "recthermal".
                     frm.recthermalrpt.PrintToPrinter(1, False, 0, 0)
+                    frm.Dispose()
 
                 ElseIf ds.Tables(0).Rows(0)("language") = "BEFORE" Then
                     Dim frm As New frmprint
@@ -427,6 +438,7 @@ Public Class FormPrintOPDReceipt
                     frm.reporttext.Text = "recthermal"
                     frm.CrystalReportViewer1_Load(e, e)
                     frm.recthermalrpt.PrintToPrinter(1, False, 0, 0)
+                    frm.Dispose()
 
                 End If
                 frmadp.Dispose()
@@ -434,7 +446,7 @@ Public Class FormPrintOPDReceipt
 
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
