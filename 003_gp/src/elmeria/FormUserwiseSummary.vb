@@ -20,12 +20,14 @@ Public Class FormUserwiseSummary
     ''' page origin.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim bmp As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
-        dgvopdsummary.DrawToBitmap(bmp, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
-        e.Graphics.DrawImage(bmp, 0, 0)
+        Using bmp As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
+            dgvopdsummary.DrawToBitmap(bmp, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
+            e.Graphics.DrawImage(bmp, 0, 0)
+        End Using
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim app As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -45,7 +47,7 @@ Public Class FormUserwiseSummary
                 ds.Tables(0).Rows.Add(r)
             Next
 
-            Dim app As New Microsoft.Office.Interop.Excel.Application
+            app = New Microsoft.Office.Interop.Excel.Application
             Dim workBook As Microsoft.Office.Interop.Excel.Workbook = app.Workbooks.Add(Type.Missing)
             Dim workSheet As Microsoft.Office.Interop.Excel.Worksheet = workBook.ActiveSheet
             Dim table As DataTable = ds.Tables(0)
@@ -65,7 +67,7 @@ Public Class FormUserwiseSummary
                 Next
             Next
             workSheet.Columns.AutoFit()
-            Dim file As String = "userwise_receiptsummary.xls"
+            Dim file As String = System.IO.Path.Combine(app.DefaultFilePath, "userwise_receiptsummary.xls")
             Dim result As Boolean = False
             Dim fs As System.IO.FileStream
             Try
@@ -82,6 +84,15 @@ Public Class FormUserwiseSummary
             app.Workbooks.Open(file)
             app.Visible = True
         Catch ex As Exception
+            If app IsNot Nothing Then
+                Try
+                    app.DisplayAlerts = False
+                    app.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
