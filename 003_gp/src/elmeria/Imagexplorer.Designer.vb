@@ -566,7 +566,7 @@ Partial Class Imagexplorer
         'opfd
         '
         Me.opfd.FileName = "OpenFileDialog1"
-        Me.opfd.Filter = "*.bmp|*.jpg|*.jpeg|*.png|*.gif|"
+        Me.opfd.Filter = "Image Files (*.bmp;*.jpg;*.jpeg;*.png;*.gif)|*.bmp;*.jpg;*.jpeg;*.png;*.gif|Bitmap (*.bmp)|*.bmp|JPEG (*.jpg;*.jpeg)|*.jpg;*.jpeg|PNG (*.png)|*.png|GIF (*.gif)|*.gif"
         Me.opfd.Title = "Browse Image"
         '
         'Timer1
