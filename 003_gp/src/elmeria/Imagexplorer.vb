@@ -9,8 +9,8 @@ Public Class Imagexplorer
     Dim objhelper As New SqlHelper
     Public whichimg As String
     ''' <summary>
-    ''' fs, fs1, fs2 and fs3 belong to slots 1 to 4. chkimg opens each one and only its clear code
-    ''' closes it.
+    ''' fs, fs1, fs2 and fs3 belong to slots 1 to 4. chkimg opens each one, and its clear code or
+    ''' the form closing closes it. Reloading a slot also closes its previous stream.
     ''' </summary>
     Public fs As FileStream
     Public fs1 As FileStream
@@ -40,7 +40,9 @@ Public Class Imagexplorer
             If a = DialogResult.OK Then
                 ' Image.FromFile keeps the chosen file locked until the image is disposed.
                 ' Cancelling the dialog leaves the slot unchanged.
+                Dim oldimg As Image = pic1.Image
                 pic1.Image = Image.FromFile(opfd.FileName)
+                If oldimg IsNot Nothing Then oldimg.Dispose()
             End If
         Catch ex As Exception
 
@@ -53,7 +55,9 @@ Public Class Imagexplorer
 
             Dim a As DialogResult = opfd.ShowDialog()
             If a = DialogResult.OK Then
+                Dim oldimg As Image = pic2.Image
                 pic2.Image = Image.FromFile(opfd.FileName)
+                If oldimg IsNot Nothing Then oldimg.Dispose()
             End If
         Catch ex As Exception
 
@@ -66,7 +70,9 @@ Public Class Imagexplorer
         Try
             Dim a As DialogResult = opfd.ShowDialog()
             If a = DialogResult.OK Then
+                Dim oldimg As Image = pic3.Image
                 pic3.Image = Image.FromFile(opfd.FileName)
+                If oldimg IsNot Nothing Then oldimg.Dispose()
             End If
         Catch ex As Exception
         End Try
@@ -76,7 +82,9 @@ Public Class Imagexplorer
         Try
             Dim a As DialogResult = opfd.ShowDialog()
             If a = DialogResult.OK Then
+                Dim oldimg As Image = pic4.Image
                 pic4.Image = Image.FromFile(opfd.FileName)
+                If oldimg IsNot Nothing Then oldimg.Dispose()
             End If
         Catch ex As Exception
         End Try
@@ -216,6 +224,10 @@ Public Class Imagexplorer
     ''' </summary>
     Private Sub Imagexplorer_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         clear()
+        If fs IsNot Nothing Then fs.Close()
+        If fs1 IsNot Nothing Then fs1.Close()
+        If fs2 IsNot Nothing Then fs2.Close()
+        If fs3 IsNot Nothing Then fs3.Close()
         Me.Dispose()
     End Sub
 
@@ -298,47 +310,63 @@ Public Class Imagexplorer
         Try
 
 
-            ' The stream goes in a field and is not closed here, because Image.FromStream needs
+            ' The new stream goes in a field and is not closed here, because Image.FromStream needs
             ' its stream open for as long as the image is in use.
             If which = 1 Then
+                Dim oldfs As FileStream = fs
                 fs = New FileStream(Application.StartupPath & "\temp\img1.bin", FileMode.Open, FileAccess.Read)
                 pic1.Image = Image.FromStream(fs)
+                If oldfs IsNot Nothing Then oldfs.Close()
             End If
             If which = 10 Then
                 ' The picture is cleared before the stream is closed and the file deleted, so the
                 ' slot is empty even when the Close or Delete after it throws.
+                Dim oldimg As Image = pic1.Image
                 pic1.Image = Nothing
+                If oldimg IsNot Nothing Then oldimg.Dispose()
                 fs.Close()
                 System.IO.File.Delete(Application.StartupPath & "\temp\img1.bin")
             End If
 
             If which = 2 Then
+                Dim oldfs As FileStream = fs1
                 fs1 = New FileStream(Application.StartupPath & "\temp\img2.bin", FileMode.Open, FileAccess.Read)
                 pic2.Image = Image.FromStream(fs1)
+                If oldfs IsNot Nothing Then oldfs.Close()
             End If
             If which = 20 Then
+                Dim oldimg As Image = pic2.Image
                 pic2.Image = Nothing
+                If oldimg IsNot Nothing Then oldimg.Dispose()
                 fs1.Close()
                 System.IO.File.Delete(Application.StartupPath & "\temp\img2.bin")
             End If
 
 
             If which = 3 Then
+                Dim oldfs As FileStream = fs2
                 fs2 = New FileStream(Application.StartupPath & "\temp\img3.bin", FileMode.Open, FileAccess.Read)
                 pic3.Image = Image.FromStream(fs2)
+                If oldfs IsNot Nothing Then oldfs.Close()
             End If
             If which = 30 Then
+                Dim oldimg As Image = pic3.Image
                 pic3.Image = Nothing
+                If oldimg IsNot Nothing Then oldimg.Dispose()
                 fs2.Close()
                 System.IO.File.Delete(Application.StartupPath & "\temp\img3.bin")
             End If
 
             If which = 4 Then
+                Dim oldfs As FileStream = fs3
                 fs3 = New FileStream(Application.StartupPath & "\temp\img4.bin", FileMode.Open, FileAccess.Read)
                 pic4.Image = Image.FromStream(fs3)
+                If oldfs IsNot Nothing Then oldfs.Close()
             End If
             If which = 40 Then
+                Dim oldimg As Image = pic4.Image
                 pic4.Image = Nothing
+                If oldimg IsNot Nothing Then oldimg.Dispose()
                 fs3.Close()
                 System.IO.File.Delete(Application.StartupPath & "\temp\img4.bin")
             End If
@@ -457,7 +485,7 @@ Public Class Imagexplorer
                             End Try
                         End If
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
                 Else
@@ -543,11 +571,11 @@ Public Class Imagexplorer
                             cmd.ExecuteNonQuery()
                         End If
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 End If
             Catch ex As Exception
-
+                Throw
             End Try
             WinMessage.ClsWinMessage.ShowWinMessage("Image Save successfully", "Imageviewer", MessageBoxIcon.Information, MessageBoxButtons.OK, MessageBoxDefaultButton.Button1)
         Catch ex As Exception
