@@ -417,7 +417,7 @@ Public Class MasterAdminTests
         Db.Exec("update setting set language='English' where id=1")
         Dim main As gp.MDIMain = MainWindow("admin")
         main.HindiToolStripMenuItem.PerformClick()
-        Assert.That(Db.Scalar("select language from setting where id=1"), [Is].EqualTo("English"), "without an OPD open nothing changes")
+        Assert.That(Db.Scalar("select language from setting where id=1"), [Is].EqualTo("Hindi"), "saved without an OPD open too")
         main.OPDToolStripMenuItem.PerformClick()
         Ui.Pump()
         For Each lang As String In {"Hindi", "Gujarati", "Marathi", "English"}

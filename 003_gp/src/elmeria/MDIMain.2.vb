@@ -201,10 +201,9 @@ Partial Public Class MDIMain
             If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 Dim Com As New SqlCommand
 
-                ' The database update below runs only when the active MDI child is an OPD form.
-                ' With no child or another form active, this line throws first, the catch ends the
-                ' handler silently, and the saved language and ticks stay as they were.
-                CType(Me.ActiveMdiChild, OPD).whichlauguage = "Hindi"
+                ' The open OPD form, if it is the active MDI child, takes the new language. The
+                ' database update below runs whichever child is active.
+                If TypeOf Me.ActiveMdiChild Is OPD Then CType(Me.ActiveMdiChild, OPD).whichlauguage = "Hindi"
                 Dim strinsert As String
                 ' Only the setting row with id 1 is written.
                 strinsert = "update setting set language='Hindi' where id=1"
@@ -221,12 +220,14 @@ Partial Public Class MDIMain
                 ' After the default language is saved, the open OPD window reloads its remarks and
                 ' notes. The medicine master combos are emptied so they refill from the new
                 ' language lists.
+                If TypeOf Me.ActiveMdiChild Is OPD Then
                 CType(Me.ActiveMdiChild, OPD).dgvprescription.RefreshEdit()
                 CType(Me.ActiveMdiChild, OPD).autocompletespecialnotes()
                 CType(Me.ActiveMdiChild, OPD).getdosageremarks2()
                 CType(Me.ActiveMdiChild, OPD).filldosageremark2()
                 CType(Me.ActiveMdiChild, OPD).getnotes()
                 CType(Me.ActiveMdiChild, OPD).TextBox22.Text = Frmserarchpatient.SPNOTE(CType(Me.ActiveMdiChild, OPD).TextBox22.Text)
+                End If
                 frmmedicinemaster.getdosageremarks()
                 frmmedicinemaster.getnotes()
                 frmmedicinemaster.cmbdosage.Text = ""
@@ -246,9 +247,7 @@ Partial Public Class MDIMain
             If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 Dim Com As New SqlCommand
 
-                ' The setting update only happens with an OPD child active; otherwise this line
-                ' throws and the catch skips everything after it.
-                CType(Me.ActiveMdiChild, OPD).whichlauguage = "Gujarati"
+                If TypeOf Me.ActiveMdiChild Is OPD Then CType(Me.ActiveMdiChild, OPD).whichlauguage = "Gujarati"
                 Dim strinsert As String
                 strinsert = "update setting set language='Gujarati' where id=1"
                 Com = New SqlCommand(strinsert, objhelper.con)
@@ -259,12 +258,14 @@ Partial Public Class MDIMain
                 MarathiToolStripMenuItem.Image = Nothing
                 ClsWinMessage.ShowWinMessage("Default Language Gujarati Selected", "Language", MessageBoxIcon.Information, MessageBoxButtons.OK)
 
+                If TypeOf Me.ActiveMdiChild Is OPD Then
                 CType(Me.ActiveMdiChild, OPD).dgvprescription.RefreshEdit()
                 CType(Me.ActiveMdiChild, OPD).autocompletespecialnotes()
                 CType(Me.ActiveMdiChild, OPD).getdosageremarks2()
                 CType(Me.ActiveMdiChild, OPD).filldosageremark2()
                 CType(Me.ActiveMdiChild, OPD).getnotes()
                 CType(Me.ActiveMdiChild, OPD).TextBox22.Text = Frmserarchpatient.SPNOTE(CType(Me.ActiveMdiChild, OPD).TextBox22.Text)
+                End If
                 frmmedicinemaster.getdosageremarks()
                 frmmedicinemaster.getnotes()
                 frmmedicinemaster.cmbdosage.Text = ""
@@ -283,9 +284,7 @@ Partial Public Class MDIMain
             If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 Dim Com As New SqlCommand
 
-                ' The setting update only happens with an OPD child active; otherwise this line
-                ' throws and the catch skips everything after it.
-                CType(Me.ActiveMdiChild, OPD).whichlauguage = "English"
+                If TypeOf Me.ActiveMdiChild Is OPD Then CType(Me.ActiveMdiChild, OPD).whichlauguage = "English"
                 Dim strinsert As String
                 strinsert = "update setting set language='English' where id=1"
                 Com = New SqlCommand(strinsert, objhelper.con)
@@ -297,12 +296,14 @@ Partial Public Class MDIMain
                 EnglishToolStripMenuItem.Image = My.Resources.tickmark
                 MarathiToolStripMenuItem.Image = Nothing
 
+                If TypeOf Me.ActiveMdiChild Is OPD Then
                 CType(Me.ActiveMdiChild, OPD).dgvprescription.RefreshEdit()
                 CType(Me.ActiveMdiChild, OPD).autocompletespecialnotes()
                 CType(Me.ActiveMdiChild, OPD).getdosageremarks2()
                 CType(Me.ActiveMdiChild, OPD).filldosageremark2()
                 CType(Me.ActiveMdiChild, OPD).getnotes()
                 CType(Me.ActiveMdiChild, OPD).TextBox22.Text = Frmserarchpatient.SPNOTE(CType(Me.ActiveMdiChild, OPD).TextBox22.Text)
+                End If
                 frmmedicinemaster.getdosageremarks()
                 frmmedicinemaster.getnotes()
                 frmmedicinemaster.cmbdosage.Text = ""
@@ -318,20 +319,28 @@ Partial Public Class MDIMain
 
     Private Function checktick()
         Try
-            ' Each branch runs its query again. A stored value other than these three leaves every
-            ' tick as the designer set it, and the Marathi item is never ticked here.
+            ' Each branch runs its query again. A stored value other than these four leaves every
+            ' tick as the designer set it.
             If objhelper.getdata("select * from setting", "language", 0, 0) = "English" Then
                 GujaratiToolStripMenuItem.Image = Nothing
                 HindiToolStripMenuItem.Image = Nothing
                 EnglishToolStripMenuItem.Image = My.Resources.tickmark
+                MarathiToolStripMenuItem.Image = Nothing
             ElseIf objhelper.getdata("select * from setting", "language", 0, 0) = "Gujarati" Then
                 GujaratiToolStripMenuItem.Image = My.Resources.tickmark
                 HindiToolStripMenuItem.Image = Nothing
                 EnglishToolStripMenuItem.Image = Nothing
+                MarathiToolStripMenuItem.Image = Nothing
             ElseIf objhelper.getdata("select * from setting", "language", 0, 0) = "Hindi" Then
                 GujaratiToolStripMenuItem.Image = Nothing
                 HindiToolStripMenuItem.Image = My.Resources.tickmark
                 EnglishToolStripMenuItem.Image = Nothing
+                MarathiToolStripMenuItem.Image = Nothing
+            ElseIf objhelper.getdata("select * from setting", "language", 0, 0) = "Marathi" Then
+                GujaratiToolStripMenuItem.Image = Nothing
+                HindiToolStripMenuItem.Image = Nothing
+                EnglishToolStripMenuItem.Image = Nothing
+                MarathiToolStripMenuItem.Image = My.Resources.tickmark
             End If
 
         Catch ex As Exception
