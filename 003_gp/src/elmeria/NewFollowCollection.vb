@@ -119,9 +119,11 @@ Public Class NewFollowCollection
     End Sub
 
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
+        Dim excelreceipt As Excel.ApplicationClass = Nothing
+        Dim excelFollowup As Excel.ApplicationClass = Nothing
         Try
             ' Exit Sub leaves the whole handler, so an empty receipt grid also skips the follow-up
-            ' export. An exception in this Try is swallowed and the follow-up export still runs.
+            ' export. An exception in this Try is reported and the follow-up export still runs.
             If dgvreceipt.Columns.Count = 0 Or dgvreceipt.Rows.Count = 0 Then
                 Exit Sub
             End If
@@ -142,7 +144,7 @@ Public Class NewFollowCollection
                 dsreceipt.Tables(0).Rows.Add(drow) 'add rows in table of dataset
             Next
 
-            Dim excelreceipt As New Excel.ApplicationClass
+            excelreceipt = New Excel.ApplicationClass
             Dim wbReceipt As Excel.Workbook
             wbReceipt = excelreceipt.Workbooks.Add
             Dim wsReceipt As Excel.Worksheet = wbReceipt.ActiveSheet
@@ -168,13 +170,14 @@ Public Class NewFollowCollection
             End With
 
             wsReceipt.Columns.AutoFit()
-            wsReceipt.Range("B:B").NumberFormat = "DD-MM-YYYY"
+            wsReceipt.Range("A:A").NumberFormat = "DD-MM-YYYY"
             wsReceipt.Range("L:L").NumberFormat = "DD-MM-YYYY"
-            Dim NewFile As String = "NewReg_OPDCollection.xls"
+            ' Built on Excel's default folder, so the File calls and SaveAs resolve it to the same place.
+            Dim NewFile As String = System.IO.Path.Combine(excelreceipt.DefaultFilePath, "NewReg_OPDCollection.xls")
             Dim isFileExist As Boolean = False
             ' OpenWrite creates the file when it is missing, so the Exists check below always
             ' finds it and the file is deleted before saving. If the file is locked, the error is
-            ' ignored here and Delete throws instead, which ends this export without a message.
+            ' ignored here and Delete throws instead, which ends this export with a message.
             Try
                 ' Attempt to open the file.
                 Dim fs As FileStream = OpenWrite(NewFile)
@@ -194,6 +197,15 @@ Public Class NewFollowCollection
             excelreceipt.Workbooks.Open(NewFile) 'open in a new file
             excelreceipt.Visible = True 'show the excel
         Catch ex As Exception
+            If excelreceipt IsNot Nothing Then
+                Try
+                    excelreceipt.DisplayAlerts = False
+                    excelreceipt.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelreceipt)
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
         'For Followups
         Try
@@ -216,7 +228,7 @@ Public Class NewFollowCollection
             Next
 
             ' Each export starts its own Excel instance.
-            Dim excelFollowup As New Excel.ApplicationClass
+            excelFollowup = New Excel.ApplicationClass
             Dim wbFollowup As Excel.Workbook
             wbFollowup = excelFollowup.Workbooks.Add
             Dim wsFollowup As Excel.Worksheet = wbFollowup.ActiveSheet
@@ -240,9 +252,9 @@ Public Class NewFollowCollection
             End With
 
             wsFollowup.Columns.AutoFit()
-            wsFollowup.Range("B:B").NumberFormat = "DD-MM-YYYY"
+            wsFollowup.Range("A:A").NumberFormat = "DD-MM-YYYY"
             wsFollowup.Range("L:L").NumberFormat = "DD-MM-YYYY"
-            Dim Follow As String = "Followup_OPDCollection.xls"
+            Dim Follow As String = System.IO.Path.Combine(excelFollowup.DefaultFilePath, "Followup_OPDCollection.xls")
             Dim isFileExist As Boolean = False
             Try
                 ' Attempt to open the file.
@@ -261,6 +273,15 @@ Public Class NewFollowCollection
             excelFollowup.Workbooks.Open(Follow) 'open in a new file
             excelFollowup.Visible = True 'show the excel
         Catch ex As Exception
+            If excelFollowup IsNot Nothing Then
+                Try
+                    excelFollowup.DisplayAlerts = False
+                    excelFollowup.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelFollowup)
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
