@@ -61,8 +61,8 @@ Partial Public Class OPD
                     End If
 
                     ' A found row is compared with the typed ID; an unknown ID leaves no rows, so
-                    ' Rows(0) throws and the Catch below saves a new patient.
-                    If ds.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
+                    ' a new patient is saved.
+                    If ds.Tables(0).Rows.Count > 0 AndAlso ds.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
 
                         updatepatient1()
 
@@ -83,8 +83,7 @@ Partial Public Class OPD
                 MessageBox.Show("Please Contact Your Administrator")
             End If
         Catch ex As Exception
-            ' An unknown patient ID leaves the lookup with no rows, which ends up here.
-            Call SavePatient()
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -324,11 +323,9 @@ Partial Public Class OPD
                                 If test(x).ToString <> "None" Then
                                     Dim result As Boolean
                                     result = (MsgBox("PATIENT HAD ALLERGY AGAINST " + test(x).ToString + " DO YOU WANT TO ADD MEDICINE", MsgBoxStyle.YesNo) = MsgBoxResult.Yes)
-                                    If result = True Then
-                                        check = 0
-                                    Else
-                                        ' check keeps only the latest answer, so the last prompted
-                                        ' allergy decides whether the medicine is added.
+                                    If result = False Then
+                                        ' Any declined allergy prompt keeps the medicine from
+                                        ' being added.
                                         check = 1
                                     End If
                                 End If
