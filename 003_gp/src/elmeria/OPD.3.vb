@@ -20,7 +20,7 @@ Partial Public Class OPD
                 Dim dosagerm As String = dgvprescription.Rows.Item(rowno).Cells("DOSAGEREMARKS").Value
                 ' When the matching dosage remark has isone = "true", the total is a single unit
                 ' no matter how long the duration is.
-                If (getdosagedata("Select isone from dosageremark where DOSE=@dose and type=@type and english=@remark or hindi=@remark or gujarati=@remark or marathi=@remark", "isone", dgvprescription.Rows.Item(rowno).Cells("dosage").Value.ToString, dgvprescription.Rows.Item(rowno).Cells("type").Value.ToString, If(dosagerm, "")) = "true") Then
+                If (getdosagedata("Select isone from dosageremark where DOSE=@dose and type=@type and (english=@remark or hindi=@remark or gujarati=@remark or marathi=@remark)", "isone", dgvprescription.Rows.Item(rowno).Cells("dosage").Value.ToString, dgvprescription.Rows.Item(rowno).Cells("type").Value.ToString, If(dosagerm, "")) = "true") Then
                     ' The label text is converted to a number for this comparison, so text that is
                     ' not a number throws and the row is skipped.
                     If (lbltotalcustom.Text = 0) Then
@@ -156,7 +156,7 @@ Partial Public Class OPD
                 printForm.prescthermal.PrintToPrinter(1, False, 0, 0)
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
         End Try
@@ -515,7 +515,7 @@ Partial Public Class OPD
                 MessageBox.Show("Please select Procedure Template")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -529,13 +529,18 @@ Partial Public Class OPD
             senderObject = CType(sender, ComboBox)
             Dim i As Integer = senderObject.DropDownWidth
             Dim sizeF As System.Drawing.SizeF
-            Dim myGraphic As System.Drawing.Graphics = senderObject.CreateGraphics()
+            Using myGraphic As System.Drawing.Graphics = senderObject.CreateGraphics()
             Dim objFont As System.Drawing.Font = senderObject.Font
             ' The Gujarati font is set before measuring, so the widths match the font the items
             ' are drawn in.
             If whichlauguage = "Gujarati" Then
                 objFont = New Font("Gujrati Saral-4", 10, FontStyle.Bold, GraphicsUnit.Point, 0)
-                senderObject.Font = New Font("Gujrati Saral-4", 10, FontStyle.Bold, GraphicsUnit.Point, 0)
+                If senderObject.Font.Equals(objFont) Then
+                    objFont.Dispose()
+                    objFont = senderObject.Font
+                Else
+                    senderObject.Font = objFont
+                End If
             End If
 
             Dim s As String
@@ -547,6 +552,7 @@ Partial Public Class OPD
                     i = j
                 End If
             Next
+            End Using
             senderObject.DropDownWidth = i
         Catch ex As Exception
 
