@@ -90,6 +90,7 @@ Partial Public Class OPD
                 End If
             Next
             CType(sender, ComboBox).DropDownWidth = width
+            g.Dispose()
         Catch ex As Exception
 
         End Try
@@ -154,13 +155,14 @@ Partial Public Class OPD
             ' Only the first matching template is used. When nothing matches, the visit fields
             ' keep their current text.
             If reader.Read Then
-                txtcomplaints.Text = reader.Item("Visitcomplaints")
-                txtpastmedicalhistory.Text = reader.Item("VisitPastMedicalHistory")
-                txtinvistigation.Text = reader.Item("VisitInvistigation")
-                txtfindings.Text = reader.Item("VisitFindings")
-                txtfinaldiagnosis.Text = reader.Item("VisitFianlDiagnosis")
-                txtvisitremarks.Text = reader.Item("VisitRemarks")
+                txtcomplaints.Text = reader.Item("Visitcomplaints").ToString()
+                txtpastmedicalhistory.Text = reader.Item("VisitPastMedicalHistory").ToString()
+                txtinvistigation.Text = reader.Item("VisitInvistigation").ToString()
+                txtfindings.Text = reader.Item("VisitFindings").ToString()
+                txtfinaldiagnosis.Text = reader.Item("VisitFianlDiagnosis").ToString()
+                txtvisitremarks.Text = reader.Item("VisitRemarks").ToString()
             End If
+            reader.Close()
             Cursor.Current = Cursors.Arrow
 
         Catch ex As Exception
@@ -201,10 +203,10 @@ Partial Public Class OPD
                                 ' An allergy entry matches when it equals the whole drug string or
                                 ' contains any one component. With allergies "Aspirin,Caffeine",
                                 ' the Caffeine entry matches "Paracetamol+Caffeine".
-                                If arr(j).ToString() = objsqlhelper.getdata("SELECT drug from medicinemast where name='" & myDS.Tables("medicinemast").Rows(ii)("medicinename").ToString().Replace("'", "''") & "'", "drug", 0, 0) Or arr(j).ToString().Contains(med1(i).ToString()) Then
+                                If arr(j).ToString() = objsqlhelper.getdata("SELECT drug from medicinemast where name='" & myDS.Tables("medicinemast").Rows(ii)("medicinename").ToString().Replace("'", "''") & "'", "drug", 0, 0) Or (med1(i).ToString() <> "" AndAlso arr(j).ToString().Contains(med1(i).ToString())) Then
                                     ' A "None" entry still counts as a match, but it prompts no
                                     ' question and leaves the flag as it is.
-                                    If Not arr(j).ToString() = "None" Then
+                                    If Not arr(j).ToString() = "None" AndAlso flag <> 1 Then
                                         If MsgBox("PATIENT HAD ALLERGY AGAINST " & arr(j).ToString() & " DO YOU WANT TO ADD MEDICINE", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
                                             flag = 0
@@ -216,8 +218,8 @@ Partial Public Class OPD
 
                                     ' This leaves the component loop after the first match, so
                                     ' each allergy entry prompts at most once. Later allergy
-                                    ' entries are still checked, and the last answer sets the
-                                    ' flag.
+                                    ' entries are still checked, and a No answer sets the flag
+                                    ' for this medicine.
                                     GoTo endfor
                                 End If
 
@@ -440,6 +442,7 @@ endfor:
                 End If
             Next
             CType(sender, ComboBox).DropDownWidth = width
+            g.Dispose()
         Catch ex As Exception
 
         End Try
@@ -474,7 +477,7 @@ endfor:
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             Else
                 Dim frmse As New Frmserarchpatient()
-                frmse.Show()
+                frmse.ShowDialog()
 
                 If Not CancelFlag Then
                     Label20.Enabled = True
