@@ -52,8 +52,8 @@ Partial Public Class OPD
             adp.Fill(dssearch)
 
             Dim doctorid As Integer
-            ' With no doctor of that name, Rows(0) throws and the empty Catch means no report
-            ' opens. If several doctors share a name, the first row returned is used.
+            ' With no doctor of that name, Rows(0) throws and the Catch shows the error, so no
+            ' report opens. If several doctors share a name, the first row returned is used.
             doctorid = dssearch.Tables(0).Rows(0)("id")
 
             Dim newMDIChild As New frmprint
@@ -72,7 +72,7 @@ Partial Public Class OPD
             ContextMenuStrip1.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -332,6 +332,7 @@ Partial Public Class OPD
             newMDIChild.CrystalReportViewer1_Load(e, e)
             ' One copy, not collated. Start and end page 0 print the whole report.
             newMDIChild.rptcase6.PrintToPrinter(1, False, 0, 0)
+            newMDIChild.Dispose()
 
         Catch ex As Exception
 
@@ -438,6 +439,7 @@ Partial Public Class OPD
             newMDIChild.CrystalReportViewer1_Load(e, e)
             ' One copy, not collated, all pages.
             newMDIChild.rptcasenew7.PrintToPrinter(1, False, 0, 0)
+            newMDIChild.Dispose()
         Catch ex As Exception
 
         End Try
@@ -460,7 +462,7 @@ Partial Public Class OPD
             ' Starting from the current DropDownWidth means the list only ever widens to fit the
             ' longest item, in pixels, and never shrinks.
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
             ' Each item is read as a String. An item that is not a String throws, the Catch skips
             ' the resize, and the list stays at its current width.
@@ -470,6 +472,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -505,15 +508,16 @@ Partial Public Class OPD
     Private Sub ButtonAddReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddReceipt.Click
         Try
             DataGridViewReceipt.Rows.Add(ComboBoxReceiptDescription.Text, TextBoxReceiptAmount.Text)
-            txtreceipttotalamt.Text = 0
+            Dim grossamt As Integer = 0
             ' The gross is rebuilt from every grid row rather than added to, so it always matches
             ' the rows shown.
             For q As Integer = 0 To DataGridViewReceipt.Rows.Count - 1
                 ' CInt rounds half to even, so 12.5 adds 12. A non-numeric amount throws partway
-                ' through the loop. The Catch then leaves the running partial sum in the gross,
-                ' and the total and paid boxes keep their old values.
-                txtreceipttotalamt.Text = (CInt(DataGridViewReceipt.Rows(q).Cells("amount").Value) + CInt(txtreceipttotalamt.Text))
+                ' through the loop. The Catch then shows a message, and the gross, total and
+                ' paid boxes keep their old values.
+                grossamt = CInt(DataGridViewReceipt.Rows(q).Cells("amount").Value) + grossamt
             Next
+            txtreceipttotalamt.Text = grossamt
             txtreceipttotal.Text = txtreceipttotalamt.Text
 
             ' Net is reset to the gross. Any discount already applied drops out until Enter is
@@ -523,7 +527,7 @@ Partial Public Class OPD
             txtpaid.Text = txtreceipttotalamt.Text
             ComboBoxReceiptDescription.Focus()
         Catch ex As Exception
-
+            MessageBox.Show("Please enter proper amount")
         End Try
     End Sub
 
@@ -543,14 +547,15 @@ Partial Public Class OPD
         Try
             ' Column 2 of the receipt grid acts as the delete column. The totals below are then
             ' rebuilt exactly as in ButtonAddReceipt_Click.
-            If e.ColumnIndex = 2 Then
+            If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
                 ' This removes the current row, not e.RowIndex, so it relies on the click having
                 ' made the clicked row current.
                 DataGridViewReceipt.Rows.RemoveAt(DataGridViewReceipt.CurrentRow.Index)
-                txtreceipttotalamt.Text = 0
+                Dim grossamt As Integer = 0
                 For q As Integer = 0 To DataGridViewReceipt.Rows.Count - 1
-                    txtreceipttotalamt.Text = (CInt(DataGridViewReceipt.Rows(q).Cells("amount").Value) + CInt(txtreceipttotalamt.Text))
+                    grossamt = CInt(DataGridViewReceipt.Rows(q).Cells("amount").Value) + grossamt
                 Next
+                txtreceipttotalamt.Text = grossamt
                 txtreceipttotal.Text = txtreceipttotalamt.Text
 
                 TextBoxTotalAmount.Text = txtreceipttotalamt.Text
