@@ -37,8 +37,9 @@ Public Class SearchFamily
             Dim regBrush As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
             ' The gradient's end color is read from setting id=2 as an ARGB integer on every
             ' repaint. If it fails, the plain SkyBlue background stays.
-            Dim cntrlGradient As New System.Drawing.Drawing2D.LinearGradientBrush(regBrush, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(cntrlGradient, regBrush)
+            Using cntrlGradient As New System.Drawing.Drawing2D.LinearGradientBrush(regBrush, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(cntrlGradient, regBrush)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -68,6 +69,7 @@ Public Class SearchFamily
             da = New SqlDataAdapter(STRQUERY, objsqlhelper.con)
             da.SelectCommand.Parameters.AddRange(parameters)
             ds.Clear()
+            grdfamily.DataSource = Nothing
             da.Fill(ds)
             grdfamily.DataSource = ds.Tables(0)
             grdfamily.Columns(1).Width = 120
@@ -89,6 +91,7 @@ Public Class SearchFamily
             grdfamily.Columns("address").HeaderText = "Address"
             grdfamily.Columns("area").HeaderText = "Area"
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
