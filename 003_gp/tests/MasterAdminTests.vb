@@ -502,4 +502,18 @@ Public Class MasterAdminTests
         Assert.That(IO.File.Exists(folder & "/report.pdf"), [Is].False)
         Assert.That(Ui.Messages, [Is].EqualTo({"Image Save successfully"}))
     End Sub
+
+    <Test>
+    Public Sub SavingAHeaderKeepsTheSavedMargins()
+        Dim user As String = "m" & Unique()
+        Db.Exec("insert into reportheader (header1, header2, header3, topm, bottomm, leftm, rightm, state, page, username) values ('', '', '', 0, 0, 0, 0, 'enable', 'A4', @p0)", user)
+        Dim st As New gp.Setting
+        st.Show()
+        Ui.Pump()
+        st.ComboBoxUserMargin.Text = user : st.cmbpage.Text = "A4" : st.topmargin.Value = 3
+        Click(st, "GlassButton5_Click")
+        st.ComboBoxUserHeader.Text = user : st.cmbpageheader.Text = "A4" : st.RadioButton1.Checked = True : st.TextBox1.Text = "Clinic"
+        Click(st, "GlassButton3_Click")
+        Assert.That(Db.Table("select header1, topm from reportheader where username=@p0", user).Rows(0).ItemArray, [Is].EqualTo({"Clinic", 3.0}))
+    End Sub
 End Class

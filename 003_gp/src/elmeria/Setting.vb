@@ -170,7 +170,7 @@ Partial Public Class Setting
             ds2.Dispose()
             ds.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -187,6 +187,7 @@ Partial Public Class Setting
             ' transparent black. The query runs on every repaint.
             b = New Drawing2D.LinearGradientBrush(rect1, Color.Beige, Color.FromArgb(getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(b, rect1)
+            b.Dispose()
         Catch ex As Exception
 
         End Try
@@ -213,7 +214,7 @@ Partial Public Class Setting
             c.ExecuteNonQuery()
             MsgBox("Data Saved Successfully")
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -269,15 +270,15 @@ Partial Public Class Setting
 
 
                             Dim comm As New SqlClient.SqlCommand
-                            str = "update reportheader set header1=@header1, header2=@header2, header3=@header3, topm=@topm, bottomm=@bottomm, leftm=@leftm, rightm=@rightm, state=@state where page='A4' and username=@username"
+                            str = "update reportheader set header1=@header1, header2=@header2, header3=@header3, state=@state where page='A4' and username=@username"
                             comm.CommandType = CommandType.Text
                             comm.Connection = con
                             comm.CommandText = str
                             comm.Parameters.Add("@header1", SqlDbType.NVarChar).Value = TextBox1.Text.Trim
                             comm.Parameters.Add("@header2", SqlDbType.NVarChar).Value = TextBox2.Text.Trim
                             comm.Parameters.Add("@header3", SqlDbType.NVarChar).Value = TextBox3.Text.Trim
-                            ' Saving a header always writes 0 to all four margins of that user's
-                            ' row, so margins must be saved after the header or they are lost.
+                            ' Saving a header leaves the stored margins of that user's row as they
+                            ' are; the margin parameters are not used by this update.
                             comm.Parameters.Add("@topm", SqlDbType.Float).Value = 0
                             comm.Parameters.Add("@bottomm", SqlDbType.Float).Value = 0
                             comm.Parameters.Add("@leftm", SqlDbType.Float).Value = 0
@@ -367,7 +368,7 @@ Partial Public Class Setting
 
 
                             Dim comm As New SqlClient.SqlCommand
-                            str = "update reportheader set header1=@header1, header2=@header2, header3=@header3, topm=@topm, bottomm=@bottomm, leftm=@leftm, rightm=@rightm, state=@state where page='A5' and username=@username"
+                            str = "update reportheader set header1=@header1, header2=@header2, header3=@header3, state=@state where page='A5' and username=@username"
                             comm.CommandType = CommandType.Text
                             comm.Connection = con
                             comm.CommandText = str
@@ -462,7 +463,6 @@ Partial Public Class Setting
                     MessageBox.Show("Saved Successfully")
                 ElseIf stati = 0 Then
                     MessageBox.Show("Note Saved")
-                    MessageBox.Show(ex.Message)
 
                 End If
             End Try
@@ -485,8 +485,8 @@ Partial Public Class Setting
         Dim ex As Exception = Nothing
         Try
 
-            ' stati is set to 1 before validation. The empty-input branch sets it back to 0, so
-            ' Finally shows "Note Saved" instead of success.
+            ' stati is set to 1 before validation. The empty-input branch, or an update that finds
+            ' no row, sets it back to 0, so Finally shows "Note Saved" instead of success.
             stati = 1
 
 
@@ -514,7 +514,7 @@ Partial Public Class Setting
                 cmd.Parameters.Add("@bottomm", SqlDbType.NVarChar).Value = bottommargin.Text
                 cmd.Parameters.Add("@leftm", SqlDbType.NVarChar).Value = leftmargin.Text
                 cmd.Parameters.Add("@username", SqlDbType.NVarChar).Value = ComboBoxUserMargin.Text.Trim
-                cmd.ExecuteNonQuery()
+                If cmd.ExecuteNonQuery() = 0 Then stati = 0
             ElseIf cmbpage.Text = "A5" Then
                 str = "update reportheader set topm = @topm,bottomm = @bottomm, leftm = @leftm, rightm = '0' where page='A5' and username=@username"
                 cmd = New SqlCommand(str, con)
@@ -522,7 +522,7 @@ Partial Public Class Setting
                 cmd.Parameters.Add("@bottomm", SqlDbType.NVarChar).Value = bottommargin.Text
                 cmd.Parameters.Add("@leftm", SqlDbType.NVarChar).Value = leftmargin.Text
                 cmd.Parameters.Add("@username", SqlDbType.NVarChar).Value = ComboBoxUserMargin.Text.Trim
-                cmd.ExecuteNonQuery()
+                If cmd.ExecuteNonQuery() = 0 Then stati = 0
             End If
 
         Catch exx As Exception
