@@ -46,6 +46,7 @@ Public Class Specialnotes_Master
             ' swallowed and leaves the background unpainted.
             Dim bush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rec, Color.Beige, Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(bush, rec)
+            bush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -84,6 +85,18 @@ Public Class Specialnotes_Master
 
         End Try
     End Sub
+
+    Private Sub grdspnote_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdspnote.KeyUp
+        Try
+            id1.Text = grdspnote.CurrentRow.Cells("id").Value
+            txtenglish.Text = grdspnote.CurrentRow.Cells("english").Value
+            txtgujarati.Text = grdspnote.CurrentRow.Cells("gujarati").Value
+            txthindi.Text = grdspnote.CurrentRow.Cells("hindi").Value
+            txtmarathi.Text = grdspnote.CurrentRow.Cells("marathi").Value
+        Catch ex As Exception
+
+        End Try
+    End Sub
     Public Function fillgrid()
         Try
             ' The rows are cleared first so that the grid row at index i lines up with table row
@@ -104,7 +117,7 @@ Public Class Specialnotes_Master
                 grdspnote.Rows(i).Cells("marathi").Value = ds.Tables(0).Rows(i)("spmarathi")
             Next
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Function
     Private Sub btndelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
@@ -118,7 +131,7 @@ Public Class Specialnotes_Master
                 fillgrid()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -131,12 +144,20 @@ Public Class Specialnotes_Master
                 ch = save()
                 If ch = True Then
                     MsgBox("Record Saved Successfully")
+                Else
+                    MsgBox("Record Not Saved")
                 End If
             Else
                 ch = update()
                 If ch = True Then
                     MsgBox("Record Updated Successfully")
+                Else
+                    MsgBox("Record Not Updated")
                 End If
+            End If
+            If ch = True Then
+                fillgrid()
+                btncacel_Click(sender, e)
             End If
 
         Catch ex As Exception
@@ -194,7 +215,7 @@ Public Class Specialnotes_Master
     End Sub
 
     ''' <summary>
-    ''' Returns False on any failure, and the caller only shows a message on True. The new id is not
+    ''' Returns False on any failure, and the caller then says it was not saved. The new id is not
     ''' read back into id1.
     ''' </summary>
     Public Function save() As Boolean
@@ -271,6 +292,7 @@ Public Class Specialnotes_Master
     Private Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button1.Click
         Try
             Form1.whichfrm = "specialnotesg"
+            Form1.RadioButton1.Visible = True
             Form1.RadioButton1.Checked = True
             Form1.RadioButton2.Visible = False
             Form1.RadioButton3.Visible = False
@@ -283,6 +305,7 @@ Public Class Specialnotes_Master
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         Try
             Form1.whichfrm = "specialnoteh"
+            Form1.RadioButton2.Visible = True
             Form1.RadioButton2.Checked = True
             Form1.RadioButton1.Visible = False
             Form1.RadioButton3.Visible = False
@@ -295,6 +318,7 @@ Public Class Specialnotes_Master
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         Try
             Form1.whichfrm = "specialnotemh"
+            Form1.RadioButton3.Visible = True
             Form1.RadioButton3.Checked = True
             Form1.RadioButton1.Visible = False
             Form1.RadioButton2.Visible = False
