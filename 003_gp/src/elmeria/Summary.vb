@@ -106,8 +106,8 @@ Public Class Summary
   End Sub
 
   ''' <summary>
-  ''' Each list gets an "All" entry first, then the names in query order. Any failure is swallowed,
-  ''' and the lists not yet reached stay empty, without even "All".
+  ''' Each list gets an "All" entry first, then the names in query order. Any failure is shown in a
+  ''' message box, and the lists not yet reached stay empty, without even "All".
   ''' </summary>
   Public Function fillcmb()
     Try
@@ -207,6 +207,7 @@ Public Class Summary
       cmd.Dispose()
       ds.Dispose()
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
 
     End Try
   End Function
@@ -298,7 +299,7 @@ Public Class Summary
           f.Dock = DockStyle.Fill
           f.lbldate1.Text = DateTimePicker6.Text
           f.lbldate2.Text = DateTimePicker5.Text
-          f.lbldept.Text = cmbemp.Text
+          f.lbldept.Text = cmbdescription.Text
           ' The description summary takes the doctor and description as properties rather than as
           ' label text.
           f.doctor = ComboBoxDescriptionDoctor.Text
@@ -538,7 +539,7 @@ Public Class Summary
 
 
     Catch ex As Exception
-      ' This is the only handler here that reports an error. The others swallow exceptions
+      ' This handler and the one in fillcmb report errors. The others swallow exceptions
       ' silently.
       MessageBox.Show(ex.Message)
     End Try
