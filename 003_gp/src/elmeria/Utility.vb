@@ -74,6 +74,8 @@ Public Class Utility
                 objshelper.con.Open()
             End If
         Catch ex As Exception
+            TextBox1.Text = vbNewLine & vbNewLine & "********************GP ERROR**************"
+            TextBox1.Text = TextBox1.Text & vbNewLine & ex.Message
 
         End Try
 
