@@ -20,9 +20,11 @@ Public Class descriptionsummary
         Dim b As New System.Drawing.Bitmap(Me.dgvopdsummary.Width, Me.dgvopdsummary.Height)
         Me.dgvopdsummary.DrawToBitmap(b, New Rectangle(0, 0, Me.dgvopdsummary.Width, Me.dgvopdsummary.Height))
         e.Graphics.DrawImage(b, 0, 0)
+        b.Dispose()
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim objExcel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             'validation check
             If Me.dgvopdsummary.Columns.Count = 0 Or Me.dgvopdsummary.Rows.Count = 0 Then Exit Sub
@@ -48,7 +50,7 @@ Public Class descriptionsummary
             Next
 
             'Create Excel Object
-            Dim objExcel As New Microsoft.Office.Interop.Excel.ApplicationClass
+            objExcel = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim objWorkBook As Microsoft.Office.Interop.Excel.Workbook
             Dim objWorkSheet As Microsoft.Office.Interop.Excel.Worksheet
 
@@ -75,7 +77,7 @@ Public Class descriptionsummary
             'Fit the size of the Excel cell
             objWorkSheet.Columns.AutoFit()
             'Export to excel and show
-            Dim filename As String = "description_summary.xls"
+            Dim filename As String = Path.Combine(objExcel.DefaultFilePath, "description_summary.xls")
             'Check if file not exist. If not then create
             Dim fileblock As Boolean = False
             Try
@@ -84,7 +86,7 @@ Public Class descriptionsummary
             Catch ex As Exception
                 fileblock = False
             End Try
-            ' The old file is removed so SaveAs writes a fresh file under the same relative name.
+            ' The old file is removed so SaveAs writes a fresh file in Excel's own folder.
             If System.IO.File.Exists(filename) Then
                 System.IO.File.Delete(filename)
             End If
@@ -92,7 +94,15 @@ Public Class descriptionsummary
             objExcel.Workbooks.Open(filename)
             objExcel.Visible = True
         Catch ex As Exception
-
+            If objExcel IsNot Nothing Then
+                Try
+                    objExcel.DisplayAlerts = False
+                    objExcel.Quit()
+                Catch
+                End Try
+                releaseObject(objExcel)
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
