@@ -155,6 +155,8 @@ Public Class SummaryTests
         Assert.That(Lines(Ui.Open(Of gp.opddepartment_summary)().dgvopdsummary), Has.Some.EqualTo("DeptA " & g & "|500").And.Some.EqualTo("DeptB " & g & "|250"))
         Dim doctor As List(Of String) = Lines(Ui.Open(Of gp.doctoropddetails)().dgvopdsummary)
         InRangeOnly(doctor, {"Oskar"}, {"Ina", "Yara", "Dee"})
+        Ui.Open(Of gp.doctoropddetails)().btnexport.PerformClick()
+        Assert.That(IO.File.ReadAllText("doctorwise_opd_detail.xls"), Does.Contain("Oskar " & g))
         Assert.That(Lines(Ui.Open(Of gp.FormUserwiseSummary)().dgvopdsummary), Has.Some.StartWith("user " & g & "|500|DrA").And.Some.StartWith("user " & g & "|250|DrB"))
         Dim description As List(Of String) = Lines(Ui.Open(Of gp.descriptiondetail)().dgvopdsummary)
         Assert.That(description.Where(Function(r) r.Contains(g)).Select(Function(r) r.Split("|"c)(3)), [Is].EquivalentTo({"Consultation", "Dressing"}))

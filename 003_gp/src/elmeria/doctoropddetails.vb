@@ -19,6 +19,7 @@ Public Class doctoropddetails
     End Sub
     '------------excelexport
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim myExcel As Excel.ApplicationClass = Nothing
         Try
             ' With no columns or no rows there is nothing to export, and Excel is never started.
             If (dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0) Then
@@ -36,7 +37,7 @@ Public Class doctoropddetails
                 Next
                 ds.Tables(0).Rows.Add(dr)
             Next
-            Dim myExcel As New Excel.ApplicationClass
+            myExcel = New Excel.ApplicationClass
             Dim workBook As Excel.Workbook = myExcel.Workbooks.Add
             Dim workSheet As Excel.Worksheet = workBook.ActiveSheet
             Dim table As DataTable = ds.Tables(0)
@@ -65,8 +66,8 @@ Public Class doctoropddetails
             ' Column D is the fourth grid column, visitdate, matching the column order set in the
             ' designer.
             workSheet.Range("D:D").NumberFormat = "DD-MM-YYYY"
-            ' A relative name resolves against the process's current directory.
-            Dim filepath As String = "doctorwise_opd_detail.xls"
+            ' The name is made absolute against Excel's own folder, where SaveAs puts a bare name.
+            Dim filepath As String = Path.Combine(myExcel.DefaultFilePath, "doctorwise_opd_detail.xls")
 
             Dim temp As Boolean = False
             Try
@@ -85,7 +86,15 @@ Public Class doctoropddetails
             myExcel.Visible = True
 
         Catch ex As Exception
-
+            If myExcel IsNot Nothing Then
+                Try
+                    myExcel.DisplayAlerts = False
+                    myExcel.Quit()
+                Catch
+                End Try
+                releaseObject(myExcel)
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub releaseObject(ByVal obj As Object)
