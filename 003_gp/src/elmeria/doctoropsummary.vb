@@ -35,11 +35,13 @@ Public Class doctoropsummary
         Me.dgvopdsummary.DrawToBitmap(bm, New Rectangle(0, 0, dgvopdsummary.Width, Me.dgvopdsummary.Height))
 
         e.Graphics.DrawImage(bm, 0, 0)
+        bm.Dispose()
 
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
 
+        Dim xlapp As Excel.ApplicationClass = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -62,7 +64,7 @@ Public Class doctoropsummary
             Next
 
 
-            Dim xlapp As New Excel.ApplicationClass
+            xlapp = New Excel.ApplicationClass
             Dim xlworkbook1 As Excel.Workbook
             Dim xlWorkSheet1 As Excel.Worksheet
 
@@ -99,8 +101,8 @@ Public Class doctoropsummary
             xlWorkSheet1.Columns.AutoFit()
 
 
-            ' A relative path, resolved against the current working directory.
-            Dim FilePath As String = "doctorwise_opd_summary.xls"
+            ' The name is made absolute against Excel's own folder, where SaveAs puts a bare name.
+            Dim FilePath As String = Path.Combine(xlapp.DefaultFilePath, "doctorwise_opd_summary.xls")
 
             Dim IsOpen As Boolean = False
 
@@ -122,7 +124,15 @@ Public Class doctoropsummary
 
             xlapp.Visible = True
         Catch ex As Exception
-
+            If xlapp IsNot Nothing Then
+                Try
+                    xlapp.DisplayAlerts = False
+                    xlapp.Quit()
+                Catch
+                End Try
+                releaseObject(xlapp)
+            End If
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
