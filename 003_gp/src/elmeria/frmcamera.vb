@@ -123,7 +123,7 @@ Public Class frmcamera
             Dim imgpath As String = IO.Path.Combine(path, imgfile)
             cam.SaveCurrentFrame(imgpath, ImageFormat.Jpeg)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -133,14 +133,16 @@ Public Class frmcamera
 
     Private Sub cam_FrameSaved(ByVal capImage As System.Drawing.Bitmap, ByVal imgPath As String) Handles cam.FrameSaved
         Try
+            If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
             PictureBox2.Image = New Bitmap(capImage)
             Dim fileStream = File.OpenRead(path & LabelPatientID.Text & ".jpg")
             Dim image As Image
             Using (fileStream)
                 image = Image.FromStream(fileStream)
             End Using
+            If PictureBox3.Image IsNot Nothing Then PictureBox3.Image.Dispose()
             PictureBox3.Image = image
-            Label2.Text = "Saved As - " & IO.Path.GetFileName(path & PatientReg.txtpatientid.Text & ".jpg")
+            Label2.Text = "Saved As - " & IO.Path.GetFileName(imgPath)
             Label3.Text = "Image Size - " & PictureBox2.Image.Size.ToString
             ' The opener sets LabelWhich: 1 refreshes the registration screen, 2 refreshes the
             ' active MDI child as OPD. Any other child makes the cast throw, and the Catch
