@@ -107,9 +107,10 @@ Public Class frmdoctormaster
             End If
 
         Catch ex As Exception
-            ' If the lookup fails, the Boolean is converted to Integer, so this returns -1 when
-            ' the scalar came back empty and 0 otherwise.
-            Return (mstring = "")
+            ' If the lookup fails, the error is logged and passed on to the caller, so no id is
+            ' returned.
+            objsqlhelper.SaveTextToFile("Error In Getid Of  frmdoctormaster:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), (""))
+            Throw
         End Try
     End Function
 
@@ -227,6 +228,7 @@ Public Class frmdoctormaster
                 ' id; VisitDetails rows are matched on the id still shown for the record just
                 ' saved.
                 updatedoctors()
+                objsqlhelper.con.Close()
                 AddDocmastRec()
                 bindgrid()
                 If editflag = True Then editflag = False
