@@ -209,13 +209,15 @@ Public Class frmvital
                 ' values with a dash.
                 CType(MDIMain.ActiveMdiChild, OPD).txtpressure.Text = str & "-" & str1
             End If
-            flag = flag + 1
+            flag = (flag + 1) Mod 2
         Catch ex As Exception
 
         End Try
 
     End Sub
     Private Sub dgvpressure_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvpressure.CellDoubleClick
+        ' A double-click that gave only the first value keeps the popup open for the second.
+        If flag = 1 Then Return
         Try
             If flag = 0 Then
                 str = CType(dgvpressure.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, Integer).ToString("D3")
