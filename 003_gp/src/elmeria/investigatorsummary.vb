@@ -44,6 +44,7 @@ Public Class investigatorsummary
             date2.Value = DateTime.Now
             loaddoctor()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -159,6 +160,7 @@ Public Class investigatorsummary
                 MessageBox.Show("Please select report type")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -167,6 +169,7 @@ Public Class investigatorsummary
     ''' applies the date format to whatever column sits at that letter.
     ''' </summary>
     Private Sub btnexport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim xlaRun As Excel.Application = Nothing
         Try
             If ComboBoxType.Text = "Summary" Then
                 Dim r, c, i As Integer
@@ -192,6 +195,7 @@ Public Class investigatorsummary
                     sqlds.Tables(0).Rows.Add(rw)
                 Next r
                 Dim xla As New Excel.ApplicationClass
+                xlaRun = xla
                 Dim xlb As Excel.Workbook = xla.Workbooks.Add
                 Dim xlc As Excel.Worksheet = DirectCast(xlb.ActiveSheet, Excel.Worksheet)
                 Dim dt As System.Data.DataTable = sqlds.Tables(0)
@@ -215,7 +219,7 @@ Public Class investigatorsummary
                 Next
                 ' AutoFit runs after every cell is written so widths fit the full content.
                 xlc.Columns.AutoFit()
-                Dim strFile As String = "Investigator.xls"
+                Dim strFile As String = System.IO.Path.Combine(xla.DefaultFilePath, "Investigator.xls")
                 Dim FileOK As Boolean = False
                 Try
                     Dim MyFileStream As FileStream = File.OpenWrite(strFile)
@@ -251,6 +255,7 @@ Public Class investigatorsummary
                     sqlds.Tables(0).Rows.Add(rw)
                 Next r
                 Dim xla As New Excel.ApplicationClass
+                xlaRun = xla
                 Dim xlb As Excel.Workbook = xla.Workbooks.Add
                 Dim xlc As Excel.Worksheet = DirectCast(xlb.ActiveSheet, Excel.Worksheet)
                 Dim dt As System.Data.DataTable = sqlds.Tables(0)
@@ -274,7 +279,7 @@ Public Class investigatorsummary
                 ' In the Detail layout column D is VisitDate (PatientID, PatientName,
                 ' Investigator, VisitDate).
                 xlc.Range("D:D").NumberFormat = "DD-MM-YYYY"
-                Dim strFile As String = "InvestigatorDetail.xls"
+                Dim strFile As String = System.IO.Path.Combine(xla.DefaultFilePath, "InvestigatorDetail.xls")
                 Dim FileOK As Boolean = False
                 Try
                     Dim MyFileStream As FileStream = File.OpenWrite(strFile)
@@ -306,6 +311,7 @@ Public Class investigatorsummary
                     sqlds.Tables(0).Rows.Add(rw)
                 Next r
                 Dim xla As New Excel.ApplicationClass
+                xlaRun = xla
                 Dim xlb As Excel.Workbook = xla.Workbooks.Add
                 Dim xlc As Excel.Worksheet = DirectCast(xlb.ActiveSheet, Excel.Worksheet)
                 Dim dt As System.Data.DataTable = sqlds.Tables(0)
@@ -328,7 +334,7 @@ Public Class investigatorsummary
                 xlc.Columns.AutoFit()
                 ' In the All layout column H is VisitDate, the eighth selected column.
                 xlc.Range("H:H").NumberFormat = "DD-MM-YYYY"
-                Dim strFile As String = "InvestigatorAll.xls"
+                Dim strFile As String = System.IO.Path.Combine(xla.DefaultFilePath, "InvestigatorAll.xls")
                 Dim FileOK As Boolean = False
                 Try
                     Dim MyFileStream As FileStream = File.OpenWrite(strFile)
@@ -344,6 +350,15 @@ Public Class investigatorsummary
                 xla.Visible = True
             End If
         Catch ex As Exception
+            If xlaRun IsNot Nothing Then
+                Try
+                    xlaRun.DisplayAlerts = False
+                    xlaRun.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlaRun)
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
