@@ -20,6 +20,7 @@ Public Class opddepartment_summary
         bmp = New Bitmap(Me.dgvopdsummary.Width, Me.dgvopdsummary.Height)
         Me.dgvopdsummary.DrawToBitmap(bmp, New Rectangle(0, 0, Me.dgvopdsummary.Width, Me.dgvopdsummary.Height))
         e.Graphics.DrawImage(bmp, 0, 0)
+        bmp.Dispose()
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
@@ -74,8 +75,8 @@ Public Class opddepartment_summary
                 Next
             Next
             WorkSheet.Columns.AutoFit()
-            ' A relative name, resolved against the process's current directory.
-            Dim fileName As String = "opddepartmentwisesummary.xls"
+            ' The name is made absolute against Excel's own folder, where SaveAs puts a bare name.
+            Dim fileName As String = Path.Combine(Excl.DefaultFilePath, "opddepartmentwisesummary.xls")
             Dim fileOK As Boolean = False
             Try
                 Dim fs As FileStream = File.OpenWrite(fileName)
@@ -94,6 +95,7 @@ Public Class opddepartment_summary
             Excl.Workbooks.Open(fileName)
             Excl.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
