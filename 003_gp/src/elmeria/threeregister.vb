@@ -9,6 +9,7 @@ Public Class threeregister
     Public fromdate, todate As String
 
     Private Sub threeregister_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        objashelper.con.Close()
         Me.Dispose()
     End Sub
     Private Sub threeregister_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -57,8 +58,8 @@ Public Class threeregister
                 cmd.Parameters.AddWithValue("@total", total)
                 cmd.ExecuteNonQuery()
             Next
-            ' Errors from here on are swallowed; only errors from the rebuild above reach the
-            ' message box.
+            ' Errors from here on are shown in their own message box, like errors from the
+            ' rebuild above.
             Try
                 Me.ds.Clear()
                 ' Style 105 reads dd-mm-yyyy, so fromdate, todate and visitdate must use that
@@ -75,9 +76,9 @@ Public Class threeregister
                 DataGridView1.DataSource = Nothing
                 DataGridView1.DataSource = Me.ds.Tables(0)
 
-                ' Val returns Double, but each sum is rounded back into an Integer, so 10.5 gives
-                ' 10 and then 10 + 2.5 gives 12.
-                Dim rep_total As Integer = 0
+                ' Val returns Double, and each sum is kept as a Double, so 10.5 + 2.5 gives
+                ' 13.
+                Dim rep_total As Double = 0
                 For irow As Integer = 0 To DataGridView1.Rows.Count - 1
                     'ALL COLUMN VAL
                     rep_total = rep_total + Microsoft.VisualBasic.Val(DataGridView1.Rows(irow).Cells("Amount").Value)
@@ -86,6 +87,7 @@ Public Class threeregister
                 Me.ds.Dispose()
                 Me.da.Dispose()
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         Catch ex As Exception
             MsgBox(ex.Message)
