@@ -125,7 +125,7 @@ Public Class visitrecord
                 LabelNewFollow.Text = "New Visit : " & o & "  And Followup Visit : " & p
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub visitrecord_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -178,11 +178,12 @@ Public Class visitrecord
             date2.Value = System.DateTime.Now
             loaddoctor()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim xlApp As Excel.ApplicationClass = Nothing
         Try
             If grdpatientdetails.Columns.Count = 0 Or grdpatientdetails.Rows.Count = 0 Then
                 Exit Sub
@@ -203,7 +204,7 @@ Public Class visitrecord
                 ds.Tables(0).Rows.Add(dRow)
             Next
 
-            Dim xlApp As New Excel.ApplicationClass()
+            xlApp = New Excel.ApplicationClass()
             Dim xlWorkBook As Excel.Workbook
             Dim xlWorkSheet As Excel.Worksheet
 
@@ -237,7 +238,7 @@ Public Class visitrecord
             xlWorkSheet.Range("B:B").NumberFormat = ("DD-MM-YYYY")
             xlWorkSheet.Range("K:K").NumberFormat = ("DD-MM-YYYY")
 
-            Dim strFileName As String = "OPDDATA_TYPE2.xls"
+            Dim strFileName As String = System.IO.Path.Combine(xlApp.DefaultFilePath, "OPDDATA_TYPE2.xls")
             Dim fileExists As Boolean = False
             Try
                 Dim fs As FileStream = File.OpenWrite(strFileName)
@@ -258,6 +259,14 @@ Public Class visitrecord
             xlApp.Workbooks.Open(strFileName, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing)
             xlApp.Visible = True
         Catch ex As Exception
+            If xlApp IsNot Nothing Then
+                Try
+                    xlApp.DisplayAlerts = False
+                    xlApp.Quit()
+                Catch
+                End Try
+                releaseObject(xlApp)
+            End If
             MessageBox.Show(ex.Message)
         End Try
     End Sub
