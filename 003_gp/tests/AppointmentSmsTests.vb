@@ -218,12 +218,15 @@ Public Class AppointmentSmsTests
             "There is a holiday on appointment date. Please choose other appointment date."}))
 
         ' A time already given on that day (whatever the doctor) is refused when the time is left.
-        NewAppointment("Other " & Unique(), "0", holiday.AddDays(1), NewDoctor(), Mobile())
+        Dim other As Object = NewAppointment("Other " & Unique(), "0", holiday.AddDays(1), NewDoctor(), Mobile())
         apt.dtpapt.Value = holiday.AddDays(1) : apt.txtaptime.Text = "10:30"
         Ui.CallPrivate(apt, "txtaptime_Leave", apt.txtaptime, EventArgs.Empty)
         apt.txtampm.Text = "P.M."
         Assert.That(apt.checkavailable(), [Is].True, "10:30 P.M. is free")
         Assert.That(Ui.Messages.Last(), [Is].EqualTo("This is already alloted. Please choose other appointment time"))
+        ' That appointment, loaded for editing, does not clash with its own time.
+        apt.txtappno.Text = other.ToString() : apt.lblpatientid.Text = "0" : apt.txtampm.Text = "A.M."
+        Assert.That(apt.checkavailable(), [Is].True, "its own time")
     End Sub
 
     ' ---- Jobs 4 and 9: appointment SMS, the account of the settings ----

@@ -91,6 +91,7 @@ Public Class Appointment_New
     ''' rather than this one.
     ''' </summary>
     Private Sub Appointment_New_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        objsqlhelper.con.Close()
         Me.Dispose()
     End Sub
 
@@ -152,7 +153,7 @@ Public Class Appointment_New
             checksmsaccount()
             txtname.Focus()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub clear()
@@ -532,7 +533,7 @@ Public Class Appointment_New
                 MessageBox.Show("Please Contact Your Administrator")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -564,6 +565,7 @@ Public Class Appointment_New
                 myHttpWebRequest = CType(WebRequest.Create(cstring), HttpWebRequest)
                 myHttpWebResponse = CType(myHttpWebRequest.GetResponse(), HttpWebResponse)
                 MessageBox.Show("Response:  " + myHttpWebResponse.StatusDescription + " : SMS is sent.")
+                myHttpWebResponse.Close()
             End If
 
 
@@ -852,7 +854,8 @@ Public Class Appointment_New
     End Sub
     ''' <summary>
     ''' Returns False when any appointment on the same date text already has the same time and
-    ''' A.M./P.M., whatever the doctor. It starts as True, so any error also yields True.
+    ''' A.M./P.M., whatever the doctor, other than the one loaded (same aptid and patient). It
+    ''' starts as True, so any error also yields True.
     ''' </summary>
     Function checkavailable() As Boolean
         Dim dta As SqlDataAdapter
@@ -864,8 +867,10 @@ Public Class Appointment_New
             ds = New DataSet
             ' Here aptdate is compared as plain text, not converted, so it must match the stored
             ' text exactly.
-            dta = New SqlDataAdapter("SELECT apttime,apttime1  FROM [appointment] where aptdate=@aptdate", objshelper.con)
+            dta = New SqlDataAdapter("SELECT apttime,apttime1  FROM [appointment] where aptdate=@aptdate and not (aptid=@aptid and pid=@pid)", objshelper.con)
             dta.SelectCommand.Parameters.AddWithValue("@aptdate", dtpapt.Text)
+            dta.SelectCommand.Parameters.AddWithValue("@aptid", txtappno.Text)
+            dta.SelectCommand.Parameters.AddWithValue("@pid", lblpatientid.Text)
             ds.Clear()
             dta.Fill(ds)
             For cnt = 0 To ds.Tables(0).Rows.Count - 1
