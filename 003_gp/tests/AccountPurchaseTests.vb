@@ -88,6 +88,8 @@ Public Class AccountPurchaseTests
         Assert.That(row.Rows.Count, [Is].EqualTo(1))
         Assert.That({CInt(row.Rows(0)(0)), CInt(row.Rows(0)(1))}, [Is].EqualTo({150, -150}))
         Assert.That(acc.txtunpaidamt.Text, [Is].EqualTo("50"), "the outstanding drops by the payment")
+        ' Another patient's later payment: her receipt still shows her own.
+        Db.Exec("insert into paidunpaid (paid, unpaid, pid, remarks) values (0, 0, @p0, 'other')", Pid("Bhavin"))
         acc.btnprint.PerformClick()
         Ui.Pump()
         Dim cash As gp.Cash_Print = Ui.Open(Of gp.Cash_Print)()

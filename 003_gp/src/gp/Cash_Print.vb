@@ -45,8 +45,9 @@ Public Class Cash_Print
                 myda.SelectCommand.Parameters.AddWithValue("@pid", If(pid, ""))
                 myda.Fill(myds, "Patientmast")
 
-                ' Only the one paidunpaid row with the largest id is loaded, whatever pid is.
-                myda = New SqlDataAdapter("SELECT * from paidunpaid where id=(select MAX(id) from paidunpaid)", objshelper.con)
+                ' Only the one paidunpaid row with the largest id for this pid is loaded.
+                myda = New SqlDataAdapter("SELECT * from paidunpaid where id=(select MAX(id) from paidunpaid where pid=@pid)", objshelper.con)
+                myda.SelectCommand.Parameters.AddWithValue("@pid", If(pid, ""))
                 myda.Fill(myds, "Paidunpaid")
 
                 ' The receipt uses the A5 header and the summary uses A4. Both are chosen per user
@@ -86,18 +87,21 @@ Public Class Cash_Print
                 da = New SqlDataAdapter("select paid,unpaid,patientid from patientreceipt", objshelper.con)
                 ds.Clear()
                 da.Fill(ds)
-                Try
-                    For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                        ' Values are written straight into the SQL text. A null paid, unpaid or
-                        ' patient id leaves an empty slot, so that insert throws and the Catch
-                        ' ends the loop. Rows already inserted stay.
-                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(j)("paid") & "," & ds.Tables(0).Rows(j)("unpaid") & "," & ds.Tables(0).Rows(j)("patientid") & ")"
+                For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
+                    ' Values are passed as parameters, so a null paid, unpaid or patient id is
+                    ' stored as NULL. Each insert has its own Try, so one failing row does not
+                    ' stop the rest.
+                    Try
+                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)"
                         cmd = New SqlCommand(str, objshelper.con)
+                        cmd.Parameters.AddWithValue("@paid", ds.Tables(0).Rows(j)("paid"))
+                        cmd.Parameters.AddWithValue("@unpaid", ds.Tables(0).Rows(j)("unpaid"))
+                        cmd.Parameters.AddWithValue("@pid", ds.Tables(0).Rows(j)("patientid"))
                         cmd.ExecuteNonQuery()
-                    Next
-                Catch ex As Exception
+                    Catch ex As Exception
 
-                End Try
+                    End Try
+                Next
                 ' Adds one summed row per patient from paidunpaid on top of the per-receipt rows
                 ' above. For example, paidunpaid rows (100, 50) and (200, 0) for pid 7 insert a
                 ' single row (300, 50, 7).
@@ -106,8 +110,11 @@ Public Class Cash_Print
                 da.Fill(ds)
                 Try
                     For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(j)("paid") & "," & ds.Tables(0).Rows(j)("unpaid") & "," & ds.Tables(0).Rows(j)("pid") & ")"
+                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)"
                         cmd = New SqlCommand(str, objshelper.con)
+                        cmd.Parameters.AddWithValue("@paid", ds.Tables(0).Rows(j)("paid"))
+                        cmd.Parameters.AddWithValue("@unpaid", ds.Tables(0).Rows(j)("unpaid"))
+                        cmd.Parameters.AddWithValue("@pid", ds.Tables(0).Rows(j)("pid"))
                         cmd.ExecuteNonQuery()
                     Next
                 Catch ex As Exception
@@ -130,7 +137,7 @@ Public Class Cash_Print
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -207,8 +214,11 @@ Public Class Cash_Print
                 da.Fill(ds)
                 Try
                     For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(j)("paid") & "," & ds.Tables(0).Rows(j)("unpaid") & "," & ds.Tables(0).Rows(j)("patientid") & ")"
+                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)"
                         cmd = New SqlCommand(str, objshelper.con)
+                        cmd.Parameters.AddWithValue("@paid", ds.Tables(0).Rows(j)("paid"))
+                        cmd.Parameters.AddWithValue("@unpaid", ds.Tables(0).Rows(j)("unpaid"))
+                        cmd.Parameters.AddWithValue("@pid", ds.Tables(0).Rows(j)("patientid"))
                         cmd.ExecuteNonQuery()
                     Next
                 Catch ex As Exception
@@ -220,8 +230,11 @@ Public Class Cash_Print
                 da.Fill(ds)
                 Try
                     For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(j)("paid") & "," & ds.Tables(0).Rows(j)("unpaid") & "," & ds.Tables(0).Rows(j)("pid") & ")"
+                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)"
                         cmd = New SqlCommand(str, objshelper.con)
+                        cmd.Parameters.AddWithValue("@paid", ds.Tables(0).Rows(j)("paid"))
+                        cmd.Parameters.AddWithValue("@unpaid", ds.Tables(0).Rows(j)("unpaid"))
+                        cmd.Parameters.AddWithValue("@pid", ds.Tables(0).Rows(j)("pid"))
                         cmd.ExecuteNonQuery()
                     Next
                 Catch ex As Exception
@@ -296,8 +309,11 @@ Public Class Cash_Print
                 da.Fill(ds1)
                 Try
                     For j As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds1.Tables(0).Rows(j)("paid") & "," & ds1.Tables(0).Rows(j)("unpaid") & "," & ds1.Tables(0).Rows(j)("patientid") & ")"
+                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)"
                         cmd = New SqlCommand(str, objshelper.con)
+                        cmd.Parameters.AddWithValue("@paid", ds1.Tables(0).Rows(j)("paid"))
+                        cmd.Parameters.AddWithValue("@unpaid", ds1.Tables(0).Rows(j)("unpaid"))
+                        cmd.Parameters.AddWithValue("@pid", ds1.Tables(0).Rows(j)("patientid"))
                         cmd.ExecuteNonQuery()
                     Next
                 Catch ex As Exception
@@ -311,8 +327,11 @@ Public Class Cash_Print
                 da.Fill(ds1)
                 Try
                     For j As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds1.Tables(0).Rows(j)("paid") & "," & ds1.Tables(0).Rows(j)("unpaid") & "," & ds1.Tables(0).Rows(j)("pid") & ")"
+                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)"
                         cmd = New SqlCommand(str, objshelper.con)
+                        cmd.Parameters.AddWithValue("@paid", ds1.Tables(0).Rows(j)("paid"))
+                        cmd.Parameters.AddWithValue("@unpaid", ds1.Tables(0).Rows(j)("unpaid"))
+                        cmd.Parameters.AddWithValue("@pid", ds1.Tables(0).Rows(j)("pid"))
                         cmd.ExecuteNonQuery()
                     Next
                 Catch ex As Exception
@@ -353,8 +372,11 @@ Public Class Cash_Print
                 da.Fill(ds)
                 Try
                     For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(j)("paid") & "," & ds.Tables(0).Rows(j)("unpaid") & "," & ds.Tables(0).Rows(j)("patientid") & ")"
+                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)"
                         cmd = New SqlCommand(str, objshelper.con)
+                        cmd.Parameters.AddWithValue("@paid", ds.Tables(0).Rows(j)("paid"))
+                        cmd.Parameters.AddWithValue("@unpaid", ds.Tables(0).Rows(j)("unpaid"))
+                        cmd.Parameters.AddWithValue("@pid", ds.Tables(0).Rows(j)("patientid"))
                         cmd.ExecuteNonQuery()
                     Next
                 Catch ex As Exception
@@ -365,8 +387,11 @@ Public Class Cash_Print
                 da.Fill(ds)
                 Try
                     For j As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                        str = "INSERT INTO temppaidunpaid ([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(j)("paid") & "," & ds.Tables(0).Rows(j)("unpaid") & "," & ds.Tables(0).Rows(j)("pid") & ")"
+                        str = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)"
                         cmd = New SqlCommand(str, objshelper.con)
+                        cmd.Parameters.AddWithValue("@paid", ds.Tables(0).Rows(j)("paid"))
+                        cmd.Parameters.AddWithValue("@unpaid", ds.Tables(0).Rows(j)("unpaid"))
+                        cmd.Parameters.AddWithValue("@pid", ds.Tables(0).Rows(j)("pid"))
                         cmd.ExecuteNonQuery()
                     Next
                 Catch ex As Exception
