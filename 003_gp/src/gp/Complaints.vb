@@ -46,7 +46,7 @@ Public Class Complaints
                 If TextBox1.Text = "" Then
                     ' Adds one entry per duration unit, all with the same number, including the
                     ' empty first unit.
-                    TextBox1.Text = s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items(i) + ","
+                    TextBox1.Text = s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items(i)
                 Else
                     TextBox1.Text = TextBox1.Text + "," + s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items(i)
                 End If
@@ -165,8 +165,9 @@ Public Class Complaints
             Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
             ' The gradient end colour is read as an ARGB integer from the setting table on every
             ' repaint. Any error leaves the form unpainted by this handler.
-            Dim lgBrush As Brush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(objshelper.getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(lgBrush, rect)
+            Using lgBrush As Brush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(objshelper.getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(lgBrush, rect)
+            End Using
         Catch ex As Exception
 
         End Try
