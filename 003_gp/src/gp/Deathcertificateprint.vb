@@ -32,13 +32,13 @@ Public Class Deathcertificateprint
                 pm.topMargin = CType(topcmd.ExecuteScalar(), Double) * 1440
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             Else
-                pm.topMargin = wrpt.PrintOptions.PageMargins.bottomMargin
+                pm.topMargin = wrpt.PrintOptions.PageMargins.topMargin
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             End If
         Catch ex As Exception
@@ -115,6 +115,7 @@ Public Class Deathcertificateprint
                 MsgBox("Please check email address")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -152,11 +153,13 @@ Public Class Deathcertificateprint
                 myConnection.Open()
             End If
             Dim s As String
-            s = "update reportheader set state='disable' where id=1"
+            s = "update reportheader set state='disable' where page='A4' and username=@username"
             setcmd = New SqlCommand(s, objsqlhelper.con)
+            setcmd.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             setcmd.ExecuteNonQuery()
-            s = "update reportheader set topm=@topm where id=1"
+            s = "update reportheader set topm=@topm where page='A4' and username=@username"
             setcmd = New SqlCommand(s, objsqlhelper.con)
+            setcmd.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             ' The text is saved as entered, and setheader reads it back as inches.
             setcmd.Parameters.AddWithValue("@topm", TextBoxTop.Text)
             setcmd.ExecuteNonQuery()
@@ -165,6 +168,7 @@ Public Class Deathcertificateprint
             CrystalReportViewer1.ReportSource = deathcert
             CrystalReportViewer1.RefreshReport()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
