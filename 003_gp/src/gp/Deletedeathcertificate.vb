@@ -14,6 +14,10 @@ Public Class Deletedeathcertificate
         Me.Dispose()
     End Sub
 
+    Private Sub Deletedeathcertificate_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        sqlhe.con.Close()
+    End Sub
+
     Private Sub Editdeathcertificate_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.Escape Then
@@ -28,10 +32,11 @@ Public Class Deletedeathcertificate
         Try
             ' The connection stays open for the life of the form because the delete command needs
             ' it open. Fill would open and close it itself, but ExecuteNonQuery does not. If
-            ' opening fails the error is swallowed and the grid stays empty.
+            ' opening fails the error is shown and the grid stays empty.
             sqlhe.con.Open()
             getdata()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Function getdata()
