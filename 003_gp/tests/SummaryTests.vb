@@ -444,4 +444,13 @@ Public Class SummaryTests
         Show(opd.dtpvisitdt, opd.DateTimePicker1, opd.ButtonRefresh)
         InRangeOnly(Lines(opd.dgvopdsummary), {"Ina", "Oskar"}, {"Yara", "Dee"})
     End Sub
+
+    ' Final diagnosis: a visit without a diagnosis doesn't stop the rebuild, and a blank piece adds no diagnosis.
+    <Test>
+    Public Sub DiagnosisRebuildGoesPastVisitsWithoutADiagnosisAndSkipsBlankPieces()
+        Db.Exec("insert into visitdetails (visitdate, visit, patientid) values ('06-03-2017', 'Old', 0)")
+        Db.Exec("insert into visitdetails (visitdate, visit, patientid, visitfianldiagnosis) values ('06-03-2017', 'Old', 0, @p0)", "Gout " & g & ", ,")
+        Dim f As gp.Dignosissummary = Open(Of gp.Dignosissummary)(Function(m) m.FinalDiagnosisToolStripMenuItem)
+        Assert.That(f.ComboBox1.Items.Cast(Of Object)().Select(Function(o) Convert.ToString(o)), Has.Member("Gout " & g).And.No.Member(""))
+    End Sub
 End Class

@@ -86,15 +86,15 @@ Public Class Dignosissummary
 
             For j = 0 To ds.Tables(0).Rows.Count - 1
 
-                ' A DBNull diagnosis cannot be assigned to a String, so the outer catch ends the
-                ' loop there. Rows already inserted stay in the table.
-                fulltext = ds.Tables(0).Rows(j)("VisitFianlDiagnosis")
+                ' A DBNull diagnosis is read as an empty string, so that visit adds no rows and
+                ' the loop goes on.
+                fulltext = "" & ds.Tables(0).Rows(j)("VisitFianlDiagnosis")
                 ' Example: "Fever, Cough," splits into "Fever", " Cough" and "". The empty piece
                 ' is skipped and " Cough" is stored trimmed as "Cough".
                 fulltextsplit = fulltext.Split(",")
                 For k = 0 To fulltextsplit.Length - 1
 
-                    If fulltextsplit(k).ToString <> "" Then
+                    If fulltextsplit(k).ToString.Trim <> "" Then
 
 
                         ListBox1.Items.Add(fulltextsplit(k).ToString).ToString.Trim()
@@ -155,6 +155,7 @@ Public Class Dignosissummary
                Drawing2D.LinearGradientBrush(MyRectangle, Color.Beige, _
                Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(MyBrush, MyRectangle)
+            MyBrush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -192,7 +193,7 @@ Public Class Dignosissummary
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
         Try
-            If ComboBox1.Text <> "" Then
+            If ComboBox1.Text <> "" AndAlso ComboBox1.Items.IndexOf(ComboBox1.Text) >= 0 Then
                 ListBox4.Items.Add(ComboBox1.Text)
                 ' Moving the pick out of the combo keeps the same disease from being added twice.
                 ComboBox1.Items.RemoveAt(ComboBox1.Items.IndexOf(ComboBox1.Text))
