@@ -67,7 +67,7 @@ Public Class Dosage2
 
                     ' The font can only be set after binding, because Columns(1) exists only once
                     ' the DataSource has generated the columns.
-                    grd1.Columns(1).CellTemplate.Style.Font = New Font("Gujrati Saral-3", 9.5, FontStyle.Regular, GraphicsUnit.Point, 0)
+                    grd1.Columns(1).DefaultCellStyle.Font = New Font("Gujrati Saral-3", 9.5, FontStyle.Regular, GraphicsUnit.Point, 0)
                     grd1.Refresh()
                     adp.Dispose()
                     ds.Dispose()
@@ -143,7 +143,7 @@ Public Class Dosage2
                     grd1.Rows.Clear()
                     grd1.DataSource = ds.Tables(0)
                     ' Notes have a single column, so the font goes on column 0.
-                    grd1.Columns(0).CellTemplate.Style.Font = New Font("Gujrati Saral-3", 9.5, FontStyle.Regular, GraphicsUnit.Point, 0)
+                    grd1.Columns(0).DefaultCellStyle.Font = New Font("Gujrati Saral-3", 9.5, FontStyle.Regular, GraphicsUnit.Point, 0)
                     grd1.Refresh()
                     adp.Dispose()
                     ds.Dispose()
@@ -175,6 +175,7 @@ Public Class Dosage2
     ''' to 5.
     ''' </summary>
     Private Sub grd1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grd1.CellClick
+        If e.RowIndex < 0 Then Exit Sub
         Try
             If field = 2 Then
                 ' Dosage and remarks come from the current row, while codes 3 to 5 take the single
