@@ -38,7 +38,7 @@ Public Class Dosageremark_Master
                 grddosage.Rows(i).Cells("value1").Value = ds.Tables(0).Rows(i).Item("value").ToString()
                 grddosage.Rows(i).Cells("isone").Value = ds.Tables(0).Rows(i).Item("isone").ToString()
             Next
-            grddosage.Rows.RemoveAt(i)
+            If i < grddosage.Rows.Count AndAlso Not grddosage.Rows(i).IsNewRow Then grddosage.Rows.RemoveAt(i)
             grddosage.AllowUserToAddRows = False
         Catch ex As Exception
 
@@ -68,10 +68,10 @@ Public Class Dosageremark_Master
                 grddosage.Rows(i).Cells("value1").Value = ds.Tables(0).Rows(i).Item("value").ToString()
                 grddosage.Rows(i).Cells("isone").Value = ds.Tables(0).Rows(i).Item("isone").ToString()
             Next
-            grddosage.Rows.RemoveAt(i)
+            If i < grddosage.Rows.Count AndAlso Not grddosage.Rows(i).IsNewRow Then grddosage.Rows.RemoveAt(i)
             grddosage.AllowUserToAddRows = False
         Catch ex As Exception
-
+            Throw
         End Try
     End Function
 
@@ -191,6 +191,7 @@ Public Class Dosageremark_Master
             ' stays unpainted.
             brush = New System.Drawing.Drawing2D.LinearGradientBrush(region, Color.Beige, Color.FromArgb(objshelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, region)
+            brush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -232,7 +233,7 @@ Public Class Dosageremark_Master
     End Sub
     ''' <summary>
     ''' Rewrites every field of the row whose id is in id1. Returns False on any error, and the
-    ''' caller then shows nothing.
+    ''' caller then says the record was not updated.
     ''' </summary>
     Public Function update() As Boolean
         Try
@@ -341,10 +342,14 @@ Public Class Dosageremark_Master
             If objshelper.getdata("Select * from dosageremark where id=" & id1.Text, "id", 0, 0) = "" Then
                 If save() Then
                     MsgBox("Record Saved Successfully")
+                Else
+                    MsgBox("Record Not Saved")
                 End If
             Else
                 If update() Then
                     MsgBox("Record Updated Successfully")
+                Else
+                    MsgBox("Record Not Updated")
                 End If
             End If
             ' After saving, only the medicine master's lists are refreshed. This grid is not
