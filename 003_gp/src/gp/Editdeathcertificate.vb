@@ -9,6 +9,10 @@ Public Class Editdeathcertificate
         Me.Dispose()
     End Sub
 
+    Private Sub Editdeathcertificate_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        sqlhe.con.Close()
+    End Sub
+
     Private Sub Editdeathcertificate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             ' Escape reaches the form even when a text box has focus, because KeyPreview is True.
@@ -25,12 +29,12 @@ Public Class Editdeathcertificate
         Try
 
 
-            ' The connection is opened once here and left open; getdata and editdata both run on
-            ' it.
+            ' The connection is opened once here and left open until the form is disposed; getdata
+            ' and editdata both run on it.
             sqlhe.con.Open()
             getdata()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Function getdata()
@@ -89,24 +93,24 @@ Public Class Editdeathcertificate
             Dim ds1 As New DataSet
             ds1.Clear()
             da1.Fill(ds1)
-            ' A null column throws here, leaving the fields already assigned on the form.
-            Deathcertificate.LabelPatientid.Text = ds1.Tables(0).Rows(0)("pid")
-            Deathcertificate.txtage.Text = ds1.Tables(0).Rows(0)("age")
-            Deathcertificate.txtname.Text = ds1.Tables(0).Rows(0)("pname")
-            Deathcertificate.ComboBoxRelation.Text = ds1.Tables(0).Rows(0)("relation")
-            Deathcertificate.txtpname.Text = ds1.Tables(0).Rows(0)("psname")
-            Deathcertificate.txtresident.Text = ds1.Tables(0).Rows(0)("resident")
-            Deathcertificate.cmbcause.Text = ds1.Tables(0).Rows(0)("causeofdeath")
-            Deathcertificate.cmbdoctor.Text = ds1.Tables(0).Rows(0)("doctor")
-            Deathcertificate.cmbmanner.Text = ds1.Tables(0).Rows(0)("manner")
-            Deathcertificate.cmbsex.Text = ds1.Tables(0).Rows(0)("sex")
-            Deathcertificate.dtpdeath.Text = ds1.Tables(0).Rows(0)("deathdate")
-            Deathcertificate.TextBoxDeathTime.Text = ds1.Tables(0).Rows(0)("deathtime")
-            Deathcertificate.dtpfrom.Text = ds1.Tables(0).Rows(0)("datefrom")
-            Deathcertificate.dtpto.Text = ds1.Tables(0).Rows(0)("dateto")
-            Deathcertificate.lblcid.Text = ds1.Tables(0).Rows(0)("id")
-            Deathcertificate.cmbpregnancy.Text = ds1.Tables(0).Rows(0)("pregnancy")
-            Deathcertificate.cmbdelivery.Text = ds1.Tables(0).Rows(0)("delivery")
+            ' A null column is copied as empty text.
+            Deathcertificate.LabelPatientid.Text = ds1.Tables(0).Rows(0)("pid") & ""
+            Deathcertificate.txtage.Text = ds1.Tables(0).Rows(0)("age") & ""
+            Deathcertificate.txtname.Text = ds1.Tables(0).Rows(0)("pname") & ""
+            Deathcertificate.ComboBoxRelation.Text = ds1.Tables(0).Rows(0)("relation") & ""
+            Deathcertificate.txtpname.Text = ds1.Tables(0).Rows(0)("psname") & ""
+            Deathcertificate.txtresident.Text = ds1.Tables(0).Rows(0)("resident") & ""
+            Deathcertificate.cmbcause.Text = ds1.Tables(0).Rows(0)("causeofdeath") & ""
+            Deathcertificate.cmbdoctor.Text = ds1.Tables(0).Rows(0)("doctor") & ""
+            Deathcertificate.cmbmanner.Text = ds1.Tables(0).Rows(0)("manner") & ""
+            Deathcertificate.cmbsex.Text = ds1.Tables(0).Rows(0)("sex") & ""
+            Deathcertificate.dtpdeath.Text = ds1.Tables(0).Rows(0)("deathdate") & ""
+            Deathcertificate.TextBoxDeathTime.Text = ds1.Tables(0).Rows(0)("deathtime") & ""
+            Deathcertificate.dtpfrom.Text = ds1.Tables(0).Rows(0)("datefrom") & ""
+            Deathcertificate.dtpto.Text = ds1.Tables(0).Rows(0)("dateto") & ""
+            Deathcertificate.lblcid.Text = ds1.Tables(0).Rows(0)("id") & ""
+            Deathcertificate.cmbpregnancy.Text = ds1.Tables(0).Rows(0)("pregnancy") & ""
+            Deathcertificate.cmbdelivery.Text = ds1.Tables(0).Rows(0)("delivery") & ""
             ' FormClosed disposes it; disposed before Close, Mono leaves the owner disabled.
             Me.Close()
         Catch ex As Exception
