@@ -29,10 +29,10 @@ Public Class Find_Patient
             Dim tblcolstyle As New DataGridTextBoxColumn()
             Dim name As String
             name = txtpname.Text.Trim()
-            ' The name is split on single spaces and up to three words are used. Each word must
+            ' The name is split on spaces and up to three words are used. Each word must
             ' appear somewhere in PatientName, in any order: "Ram Kumar" needs both "Ram" and
             ' "Kumar".
-            Dim Names() As String = name.Split(" ")
+            Dim Names() As String = name.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
             Dim cnt As Integer = 0
             For Each strname As String In Names
                 cnt = cnt + 1
@@ -49,16 +49,17 @@ Public Class Find_Patient
                 mname = Names(1).ToString
             End If
 
-            If cnt = 3 Then
+            If cnt >= 3 Then
                 fname = Names(0).ToString
                 mname = Names(1).ToString
                 lname = Names(2).ToString
             End If
 
             ' Branches are tried in order, so a name search ignores the other boxes, and a contact
-            ' number is matched exactly only when ID, family ID and name are all empty. These
-            ' tests use the untrimmed text, so a box holding only spaces counts as filled.
-            If txtpid.Text = "" And txtfid.Text = "" And txtpname.Text <> "" Then
+            ' number is matched exactly only when ID, family ID and name are all empty. Apart
+            ' from the name, these tests use the untrimmed text, so a box holding only spaces
+            ' counts as filled.
+            If txtpid.Text = "" And txtfid.Text = "" And name <> "" Then
                 ' In VB a string left as Nothing compares equal to "", so unset name parts count
                 ' as empty here.
                 If fname <> "" And mname = "" And lname = "" Then
@@ -213,10 +214,10 @@ Public Class Find_Patient
                 MessageBox.Show(ex.Message)
             End Try
 
-            DirectCast(MDIMain.ActiveMdiChild, Appointment_New).txtaddress.Text = grdpatientdetails.CurrentRow.Cells("address").Value
-            DirectCast(MDIMain.ActiveMdiChild, Appointment_New).txtarea.Text = grdpatientdetails.CurrentRow.Cells("area").Value
-            DirectCast(MDIMain.ActiveMdiChild, Appointment_New).cmbcitytownvillage.Text = grdpatientdetails.CurrentRow.Cells("CityTownVillage").Value
-            DirectCast(MDIMain.ActiveMdiChild, Appointment_New).txtcontact.Text = grdpatientdetails.CurrentRow.Cells("contactno").Value
+            DirectCast(MDIMain.ActiveMdiChild, Appointment_New).txtaddress.Text = Convert.ToString(grdpatientdetails.CurrentRow.Cells("address").Value)
+            DirectCast(MDIMain.ActiveMdiChild, Appointment_New).txtarea.Text = Convert.ToString(grdpatientdetails.CurrentRow.Cells("area").Value)
+            DirectCast(MDIMain.ActiveMdiChild, Appointment_New).cmbcitytownvillage.Text = Convert.ToString(grdpatientdetails.CurrentRow.Cells("CityTownVillage").Value)
+            DirectCast(MDIMain.ActiveMdiChild, Appointment_New).txtcontact.Text = Convert.ToString(grdpatientdetails.CurrentRow.Cells("contactno").Value)
             DirectCast(MDIMain.ActiveMdiChild, Appointment_New).lblpatientid.Text = grdpatientdetails.CurrentRow.Cells("id").Value
             ' Visit fields are cleared first so nothing from an earlier patient remains; height
             ' and weight stay blank when the patient has no appointment.
