@@ -516,4 +516,22 @@ Public Class MasterAdminTests
         Click(st, "GlassButton3_Click")
         Assert.That(Db.Table("select header1, topm from reportheader where username=@p0", user).Rows(0).ItemArray, [Is].EqualTo({"Clinic", 3.0}))
     End Sub
+
+    ''' <summary>Deleting a finding's detail in one subgroup keeps the same detail in the group's other subgroups.</summary>
+    <Test>
+    Public Sub FindingDeletedInOneSubgroupStaysInTheOther()
+        Dim g As String = "Eye " & Unique()
+        For Each subgroup As String In {"Lid", "Lens"}
+            Db.Exec("insert into findings (groupname, subgroup, detail) values (@p0, @p1, 'Red')", g, subgroup)
+        Next
+        Dim f As New gp.Findings
+        f.Show()
+        Ui.Pump()
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = g)
+        f.ListBox1.SelectedItem = "Lid"
+        f.ListBox2.SelectedItem = "Red"
+        Click(f, "btndel_Click")
+        Assert.That(Db.Scalar("select subgroup from findings where groupname=@p0", g), [Is].EqualTo("Lens"))
+        f.Close()
+    End Sub
 End Class

@@ -61,7 +61,11 @@ Public Class Findings
                     ' new group adds the full phrase.
                     If TextBox1.Text.Contains(s) Then
                         If TextBox1.Text.Contains(ListBox1.SelectedItem) Then
-                            TextBox1.Text = TextBox1.Text + " " + ListBox2.SelectedItem
+                            Dim p As Integer = TextBox1.Text.IndexOf(CStr(ListBox1.SelectedItem), TextBox1.Text.IndexOf(s))
+                            If p < 0 Then p = TextBox1.Text.Length
+                            Dim q As Integer = TextBox1.Text.IndexOf(",", p)
+                            If q < 0 Then q = TextBox1.Text.Length
+                            TextBox1.Text = TextBox1.Text.Insert(q, " " + ListBox2.SelectedItem)
                         Else
                             If TextBox1.Text.Contains(s) Then
                                 TextBox1.Text = TextBox1.Text + ", " + ListBox1.SelectedItem + " " + ListBox2.SelectedItem
@@ -98,7 +102,7 @@ Public Class Findings
             ' Adds every detail in the list with no duplicate check.
             For a As Integer = 0 To ListBox2.Items.Count - 1
                 If TextBox1.Text = "" Then
-                    TextBox1.Text = s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items.Item(a) + ","
+                    TextBox1.Text = s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items.Item(a)
                 Else
                     TextBox1.Text = TextBox1.Text + "," + s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items.Item(a)
 
@@ -124,7 +128,7 @@ Public Class Findings
 
     Private Sub btnok_Click(sender As System.Object, e As System.EventArgs) Handles btnok.Click
         Try
-            ' The active MDI child must be an OPD form; if not, the error is swallowed and this
+            ' The active MDI child must be an OPD form; if not, the error is shown and this
             ' form stays open.
             If CType(My.Forms.MDIMain.ActiveMdiChild, OPD).txtfindings.Text <> "" Then
                 CType(My.Forms.MDIMain.ActiveMdiChild, OPD).txtfindings.Text = CType(My.Forms.MDIMain.ActiveMdiChild, OPD).txtfindings.Text & "," & TextBox1.Text
@@ -133,7 +137,7 @@ Public Class Findings
             End If
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -160,9 +164,8 @@ Public Class Findings
 
     Private Sub btndel_Click(sender As System.Object, e As System.EventArgs) Handles btndel.Click
         Try
-            ' Rows match on detail and group only, so the same detail under every subgroup of this
-            ' group is deleted together.
-            Dim delstr As String = "delete from findings where detail=@detail and groupname=@groupname"
+            ' Rows match on detail, group and subgroup, so only the selected entry is deleted.
+            Dim delstr As String = "delete from findings where detail=@detail and groupname=@groupname and subgroup=@subgroup"
             Dim command As New SqlCommand
             ' The shared connection is opened only when closed and is left open afterwards.
             If OBJSHELPER.con.State = ConnectionState.Closed Then
@@ -172,6 +175,7 @@ Public Class Findings
                 command = New SqlCommand(delstr, OBJSHELPER.con)
                 command.Parameters.AddWithValue("@detail", If(CStr(ListBox2.SelectedItem), ""))
                 command.Parameters.AddWithValue("@groupname", If(s, ""))
+                command.Parameters.AddWithValue("@subgroup", If(CStr(ListBox1.SelectedItem), ""))
                 command.ExecuteNonQuery()
                 ListBox2.Items.Remove(ListBox2.SelectedItem)
                 Try
@@ -258,6 +262,7 @@ Public Class Findings
             ' failure leaves the plain background.
             gradientBrush = New Drawing2D.LinearGradientBrush(rec, Color.Beige, Color.FromArgb(CInt(OBJSHELPER.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(gradientBrush, rec)
+            gradientBrush.Dispose()
         Catch ex As Exception
         End Try
     End Sub
