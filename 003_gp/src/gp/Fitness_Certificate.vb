@@ -51,7 +51,7 @@ Public Class Fitness_Certificate
             objds.Clear()
             objadp.Fill(objds)
             ' Rows(0) assumes the logged-in user has a defaultdata row; without one the catch
-            ' swallows the error and the edit details are never loaded.
+            ' shows the error and the edit details are never loaded.
             If objds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
                 Dim objadpD As New SqlDataAdapter
                 Dim objdsD As New DataSet
@@ -73,7 +73,7 @@ Public Class Fitness_Certificate
                 editdetial()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Fitness_Certificate_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
@@ -81,8 +81,9 @@ Public Class Fitness_Certificate
             Dim rectangle As New Rectangle(0, 0, Me.Width, Me.Height)
             ' The setting value is read as an ARGB integer on every repaint; if the read fails,
             ' the gradient is skipped and the plain background stays.
-            Dim brush As Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rectangle, Color.Beige, Color.FromArgb(objshelper.getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(brush, rectangle)
+            Using brush As Drawing.Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rectangle, Color.Beige, Color.FromArgb(objshelper.getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(brush, rectangle)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -150,7 +151,7 @@ Public Class Fitness_Certificate
                 Exit Sub
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
