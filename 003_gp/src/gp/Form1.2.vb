@@ -188,27 +188,29 @@ Partial Public Class Form1
             If whichfrm = "dosg" Then
 
                 ' Opened writable because SetValue below throws on a read-only key. If the CharMap
-                ' key does not exist, root is Nothing, and that failure ends in the message box in
-                ' the Catch, the same as a failed process start.
-                Dim root As Microsoft.Win32.RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\CharMap", True)
+                ' key does not exist, it is created here.
+                Dim root As Microsoft.Win32.RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\CharMap")
                 Dim tmpVal As String = root.GetValue("Font", "")
                 ' Written before charmap.exe is started, so this font is already stored under
                 ' Character Map's own settings key when it opens.
                 root.SetValue("Font", "Gujrati Saral-4")
+                root.Close()
                 Dim myProcess As System.Diagnostics.Process
                 ' The full system-directory path starts the Windows charmap.exe rather than a copy
                 ' found through the working directory or PATH.
                 myProcess = System.Diagnostics.Process.Start(System.Environment.SystemDirectory & "\charmap.exe")
             ElseIf whichfrm = "dosh" Then
-                Dim root As Microsoft.Win32.RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\CharMap", True)
+                Dim root As Microsoft.Win32.RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\CharMap")
                 Dim tmpVal As String = root.GetValue("Font", "")
                 root.SetValue("Font", "Hindi Saral-4")
+                root.Close()
                 Dim myProcess As System.Diagnostics.Process
                 myProcess = System.Diagnostics.Process.Start(System.Environment.SystemDirectory & "\charmap.exe")
             ElseIf whichfrm = "dosmh" Then
-                Dim root As Microsoft.Win32.RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\CharMap", True)
+                Dim root As Microsoft.Win32.RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\CharMap")
                 Dim tmpVal As String = root.GetValue("Font", "")
                 root.SetValue("Font", "Marathi-Saras")
+                root.Close()
                 Dim myProcess As System.Diagnostics.Process
                 myProcess = System.Diagnostics.Process.Start(System.Environment.SystemDirectory & "\charmap.exe")
 
