@@ -104,20 +104,20 @@ Public Class Form4
     Public Function setheader(ByVal wrpt As CrystalDecisions.CrystalReports.Engine.ReportDocument)
         Try
             ' Letterhead settings decide the top margin only when the stored bottomm is "0";
-            ' otherwise the report's own bottom margin is reused as its top margin.
+            ' otherwise the report keeps its own margins.
             If objsqlhelper.getdata("Select bottomm from reportheader where id=1", "bottomm", 0, 0) = "0" Then
                 ' Crystal page margins are in twips, 1440 per inch, so a stored topm of 1.5 gives
                 ' 2160.
                 pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where id=1", "topm", 0, 0) * 1440
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightmargin = wrpt.PrintOptions.PageMargins.rightmargin
-                pm.leftmargin = wrpt.PrintOptions.PageMargins.rightmargin
+                pm.leftmargin = wrpt.PrintOptions.PageMargins.leftmargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             Else
-                pm.topMargin = wrpt.PrintOptions.PageMargins.bottomMargin
+                pm.topMargin = wrpt.PrintOptions.PageMargins.topMargin
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightmargin = wrpt.PrintOptions.PageMargins.rightmargin
-                pm.leftmargin = wrpt.PrintOptions.PageMargins.rightmargin
+                pm.leftmargin = wrpt.PrintOptions.PageMargins.leftmargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             End If
 
