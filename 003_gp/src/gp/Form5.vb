@@ -26,6 +26,7 @@ Public Class Form5
             objshelper.con.Open()
             fillcmb()
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -73,6 +74,7 @@ Public Class Form5
             CrystalReportViewer1.ReportSource = msummary
             CrystalReportViewer1.RefreshReport()
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
 
         End Try
        
@@ -116,6 +118,7 @@ Public Class Form5
             CrystalReportViewer1.ReportSource = msummary
             CrystalReportViewer1.RefreshReport()
         Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -140,6 +143,7 @@ Public Class Form5
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         Try
+            If RadioButton1.Checked = False Then Exit Sub
             grpmedicine.Visible = False
             grdday.Visible = False
             Dim da As New Data.SqlClient.SqlDataAdapter
@@ -149,7 +153,7 @@ Public Class Form5
             da.Fill(myds, "MedicineDetail")
             da = New Data.SqlClient.SqlDataAdapter("select * from tempdate", objshelper.con)
             da.Fill(myds, "tempdate")
-            da = New Data.SqlClient.SqlDataAdapter("select * from reportheader", objshelper.con)
+            da = New Data.SqlClient.SqlDataAdapter("select * from reportheader where id=1", objshelper.con)
             da.Fill(myds, "reportheader")
             msummary.SetDataSource(myds)
             CrystalReportViewer1.ReportSource = msummary
