@@ -176,7 +176,7 @@ Public Class FormCertiicateList
 
             ' Index 4 is the View Report link column, from its place in the designer's column
             ' list; reordering the columns changes this index.
-            If e.ColumnIndex = 4 Then
+            If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 Then
 
                 ' The type text picks the print form and its mode. A type not listed here does
                 ' nothing.
