@@ -482,4 +482,20 @@ Public Class AccountPurchaseTests
         Assert.That(d.ChartRegistration.Series.Select(Function(s) s.Name), [Is].EqualTo({"Paid", "OutStandingPaid"}))
         Assert.That(d.Label2.Text, Does.StartWith("Total Collection Yearwise"))
     End Sub
+
+    ''' <summary>Dashboard: the week's receipt total keeps the paise of each day's sum.</summary>
+    <Test>
+    Public Sub DashboardWeekReceiptTotalKeepsFractionalAmounts()
+        Dim d As gp.FormDashboard = Open(Of gp.FormDashboard)(Function(m) m.DashBoardToolStripMenuItem)
+        d.ButtonReceipt.PerformClick()
+        d.ComboBoxPeriod.Text = "This Week"
+        d.ButtonShow.PerformClick()
+        Dim before As Double = Val(d.Label2.Text.Replace("Total Receipt ", ""))
+        For Each day As Date In {Date.Today, Date.Today.AddDays(-1)}
+            Db.Exec("insert into receiptdetails (receiptno, visitid, patientid, description, amount, totalamount, paid, unpaid, visitdate) values (-1, 0, 0, @p0, 100.25, 100.25, 100.25, 0, @p1)", "Dash " & g, day.ToString("dd-MM-yyyy"))
+        Next
+        d.ButtonShow.PerformClick()
+        Db.Exec("delete from receiptdetails where description=@p0", "Dash " & g)
+        Assert.That(Val(d.Label2.Text.Replace("Total Receipt ", "")) - before, [Is].EqualTo(200.5))
+    End Sub
 End Class

@@ -47,7 +47,7 @@ Public Class FormDashboard
                     ' onto that Sunday. On a Wednesday the start is the Sunday three days earlier;
                     ' on a Tuesday, two days earlier. On a Monday it is eight days earlier, and on
                     ' a Sunday seven. There is no upper bound, so any later date also matches.
-                    sdaSqlAdapter = New SqlClient.SqlDataAdapter("SELECT count(*) as Total, RegDate, LEFT(Datename(weekday, convert(datetime,RegDate,105)), 10) Day FROM PatientMast WHERE convert(datetime,RegDate,105) >= dateadd(week, datediff(d, -1, getdate()-2)/7, -1) GROUP BY RegDate ORDER BY RegDate", objsqlhelper.con)
+                    sdaSqlAdapter = New SqlClient.SqlDataAdapter("SELECT count(*) as Total, RegDate, LEFT(Datename(weekday, convert(datetime,RegDate,105)), 10) Day FROM PatientMast WHERE convert(datetime,RegDate,105) >= dateadd(week, datediff(d, -1, getdate()-2)/7, -1) GROUP BY RegDate ORDER BY convert(datetime,RegDate,105) asc", objsqlhelper.con)
 
                     dstDataSet.Clear()
 
@@ -226,7 +226,7 @@ Public Class FormDashboard
 
                     ' Same week window and dd-mm-yyyy parsing as the registration query, applied
                     ' to VisitDate. Each row counts the visits for one stored date.
-                    sdaSqlAdapter = New SqlClient.SqlDataAdapter("SELECT count(*) as Total, VisitDate, LEFT(Datename(weekday, convert(datetime,VisitDate,105)), 10) Day FROM VisitDetails WHERE convert(datetime,VisitDate,105) >= dateadd(week, datediff(d, -1, getdate()-2)/7, -1) GROUP BY VisitDate ORDER BY VisitDate", objsqlhelper.con)
+                    sdaSqlAdapter = New SqlClient.SqlDataAdapter("SELECT count(*) as Total, VisitDate, LEFT(Datename(weekday, convert(datetime,VisitDate,105)), 10) Day FROM VisitDetails WHERE convert(datetime,VisitDate,105) >= dateadd(week, datediff(d, -1, getdate()-2)/7, -1) GROUP BY VisitDate ORDER BY convert(datetime,VisitDate,105) asc", objsqlhelper.con)
                     dstDataSet.Clear()
 
                     sdaSqlAdapter.Fill(dstDataSet)
@@ -379,11 +379,11 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotal As Integer
+                    Dim intSubTotal As Double
 
                     ' This query sums totalamount per visit date instead of counting rows, so
                     ' Label2 shows an amount, not a count.
-                    sdaSqlAdapter = New SqlClient.SqlDataAdapter("SELECT sum(totalamount) as Total, VisitDate, LEFT(Datename(weekday, convert(datetime,VisitDate,105)), 10) Day FROM ReceiptDetails WHERE convert(datetime,VisitDate,105) >= dateadd(week, datediff(d, -1, getdate()-2)/7, -1) GROUP BY VisitDate ORDER BY VisitDate", objsqlhelper.con)
+                    sdaSqlAdapter = New SqlClient.SqlDataAdapter("SELECT sum(totalamount) as Total, VisitDate, LEFT(Datename(weekday, convert(datetime,VisitDate,105)), 10) Day FROM ReceiptDetails WHERE convert(datetime,VisitDate,105) >= dateadd(week, datediff(d, -1, getdate()-2)/7, -1) GROUP BY VisitDate ORDER BY convert(datetime,VisitDate,105) asc", objsqlhelper.con)
 
                     dstDataSet.Clear()
 
@@ -402,9 +402,8 @@ Public Class FormDashboard
                     intSubTotal = 0
 
                     For intIndex2 = 0 To dstDataSet.Tables(0).Rows.Count - 1
-                        ' The receipt sum is converted back to an Integer at every step, with .5
-                        ' going to the even number. Rows of 100.50 and 200.50 give 100 after the
-                        ' first row and 300 after the second.
+                        ' The receipt sum is kept as a Double, so fractional amounts are carried
+                        ' through. Rows of 100.50 and 200.50 give 301 in total.
                         intSubTotal = intSubTotal + Val(dstDataSet.Tables(0).Rows(intIndex2).Item("Total"))
                     Next
 
@@ -422,7 +421,7 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotal As Integer
+                    Dim intSubTotal As Double
 
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select sum(totalamount) as Total, VisitDate from ReceiptDetails where datepart(month,convert(datetime,VisitDate,105)) = datepart(month,getdate()) and datepart(year,convert(datetime,VisitDate,105)) = datepart(year,getdate()) group by VisitDate", objsqlhelper.con)
 
@@ -460,7 +459,7 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotal As Integer
+                    Dim intSubTotal As Double
 
                     ' Months are ordered by their number, as in the OPD year query. The series
                     ' binds Month for X and Total for Y.
@@ -500,7 +499,7 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotal As Integer
+                    Dim intSubTotal As Double
 
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select sum(totalamount) as Total, datename(year,convert(datetime,VisitDate,105)) as Year from ReceiptDetails group by datename(year,convert(datetime,VisitDate,105)) order by datename(year,convert(datetime,VisitDate,105)) asc", objsqlhelper.con)
 
@@ -761,8 +760,8 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotalPaid As Integer
-                    Dim intSubTotalOutStandingPaid As Integer
+                    Dim intSubTotalPaid As Double
+                    Dim intSubTotalOutStandingPaid As Double
 
                     ' Positive paidreceipt values are summed as Paid. Negative ones are summed and
                     ' then negated, so OutStandingPaid comes out positive. For rows 500, -200, 300
@@ -819,8 +818,8 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotalPaid As Integer
-                    Dim intSubTotalOutStandingPaid As Integer
+                    Dim intSubTotalPaid As Double
+                    Dim intSubTotalOutStandingPaid As Double
 
                     ' Same Paid and OutStandingPaid split as the week query, limited to the
                     ' current month and year and ordered by the converted date.
@@ -873,8 +872,8 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotalPaid As Integer
-                    Dim intSubTotalOutStandingPaid As Integer
+                    Dim intSubTotalPaid As Double
+                    Dim intSubTotalOutStandingPaid As Double
 
                     ' Same split again, grouped by month. The month number orders the rows, and
                     ' the name labels the X axis.
@@ -927,8 +926,8 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotalPaid As Integer
-                    Dim intSubTotalOutStandingPaid As Integer
+                    Dim intSubTotalPaid As Double
+                    Dim intSubTotalOutStandingPaid As Double
 
                     ' Grouped by the Year column that ViewPaidUnpaidGraph supplies. The Paid and
                     ' OutStandingPaid rule is the same as in the other periods.
@@ -985,7 +984,7 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotal As Integer
+                    Dim intSubTotal As Double
 
                     'Patient Registration
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("SELECT count(*) as Total, RegDate, LEFT(Datename(weekday, convert(datetime,RegDate,105)), 10) Day FROM PatientMast WHERE convert(datetime,RegDate,105) >= dateadd(week, datediff(d, -1, getdate()-2)/7, -1) GROUP BY RegDate ORDER BY RegDate", objsqlhelper.con)
@@ -999,7 +998,7 @@ Public Class FormDashboard
                     For intIndex2 = 0 To dstDataSet.Tables(0).Rows.Count - 1
                         intSubTotal = intSubTotal + Val(dstDataSet.Tables(0).Rows(intIndex2).Item("Total"))
                     Next
-                    ' An Integer assigned to Text becomes its plain decimal digits, with no
+                    ' A Double assigned to Text becomes its plain digits, with no
                     ' grouping separators.
                     LabelRegistration.Text = intSubTotal
                     'End Patient Registration
@@ -1042,8 +1041,8 @@ Public Class FormDashboard
                     LabelFollowupOPD.Text = intSubTotal + intSubTotalFollowupCase
                     'End New/Followup OPD
                     'Paid Unpaid
-                    Dim intSubTotalPaid As Integer
-                    Dim intSubTotalOutStandingPaid As Integer
+                    Dim intSubTotalPaid As Double
+                    Dim intSubTotalOutStandingPaid As Double
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select sum(case when paidreceipt>0 then paidreceipt else 0 end) as Paid,sum(case when paidreceipt<0 then paidreceipt else 0 end) * -1 as OutStandingPaid,VisitDate, LEFT(Datename(weekday, convert(datetime,VisitDate,105)), 10) Day FROM ViewPaidUnpaidGraph WHERE convert(datetime,VisitDate,105) >= dateadd(week, datediff(d, -1, getdate()-2)/7, -1) GROUP BY VisitDate ORDER BY convert(datetime,VisitDate,105) asc", objsqlhelper.con)
                     dstDataSet.Clear()
                     sdaSqlAdapter.Fill(dstDataSet)
@@ -1073,7 +1072,7 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotal As Integer
+                    Dim intSubTotal As Double
 
                     'Patient Registration
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select count(*) as Total, RegDate from PatientMast where datepart(month,convert(datetime,RegDate,105)) = datepart(month,getdate()) and datepart(year,convert(datetime,RegDate,105)) = datepart(year,getdate()) group by RegDate", objsqlhelper.con)
@@ -1124,8 +1123,8 @@ Public Class FormDashboard
                     LabelFollowupOPD.Text = intSubTotal + intSubTotalFollowupCase
                     'End New/Followup OPD
                     'Paid Unpaid
-                    Dim intSubTotalPaid As Integer
-                    Dim intSubTotalOutStandingPaid As Integer
+                    Dim intSubTotalPaid As Double
+                    Dim intSubTotalOutStandingPaid As Double
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select sum(case when paidreceipt>0 then paidreceipt else 0 end) as Paid,sum(case when paidreceipt<0 then paidreceipt else 0 end) * -1 as OutStandingPaid,VisitDate from ViewPaidUnpaidGraph where datepart(month,convert(datetime,VisitDate,105)) = datepart(month,getdate()) and datepart(year,convert(datetime,VisitDate,105)) = datepart(year,getdate()) group by VisitDate order by convert(datetime,VisitDate,105)", objsqlhelper.con)
                     dstDataSet.Clear()
                     sdaSqlAdapter.Fill(dstDataSet)
@@ -1149,7 +1148,7 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotal As Integer
+                    Dim intSubTotal As Double
 
                     'Patient Registration
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select count(*) as Total, datename(month,convert(datetime,RegDate,105)) as Month, month(convert(datetime,RegDate,105)) from PatientMast where datepart(year,convert(datetime,RegDate,105)) = datepart(year,getdate()) group by datename(month,convert(datetime,RegDate,105)), month(convert(datetime,RegDate,105)) order by month(convert(datetime,RegDate,105)) asc", objsqlhelper.con)
@@ -1198,8 +1197,8 @@ Public Class FormDashboard
                     LabelFollowupOPD.Text = intSubTotal + intSubTotalFollowupCase
                     'End New/Followup OPD
                     'Paid Unpaid
-                    Dim intSubTotalPaid As Integer
-                    Dim intSubTotalOutStandingPaid As Integer
+                    Dim intSubTotalPaid As Double
+                    Dim intSubTotalOutStandingPaid As Double
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select sum(case when paidreceipt>0 then paidreceipt else 0 end) as Paid,sum(case when paidreceipt<0 then paidreceipt else 0 end) * -1 as OutStandingPaid,datename(month,convert(datetime,VisitDate,105)) as Month, month(convert(datetime,VisitDate,105)) as M from viewpaidunpaidgraph where datepart(year,convert(datetime,VisitDate,105)) = datepart(year,getdate()) group by datename(month,convert(datetime,VisitDate,105)), month(convert(datetime,VisitDate,105)) order by month(convert(datetime,VisitDate,105)) asc", objsqlhelper.con)
                     dstDataSet.Clear()
                     sdaSqlAdapter.Fill(dstDataSet)
@@ -1223,7 +1222,7 @@ Public Class FormDashboard
                     Dim sdaSqlAdapter As New SqlClient.SqlDataAdapter
                     Dim dstDataSet As New DataSet
                     Dim intIndex2 As Integer
-                    Dim intSubTotal As Integer
+                    Dim intSubTotal As Double
 
                     'Patient Registration
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select count(*) as Total, datename(year,convert(datetime,RegDate,105)) as Year from PatientMast group by datename(year,convert(datetime,RegDate,105)) order by datename(year,convert(datetime,RegDate,105)) asc", objsqlhelper.con)
@@ -1272,8 +1271,8 @@ Public Class FormDashboard
                     LabelFollowupOPD.Text = intSubTotal + intSubTotalFollowupCase
                     'End New/Followup OPD
                     'Paid Unpaid
-                    Dim intSubTotalPaid As Integer
-                    Dim intSubTotalOutStandingPaid As Integer
+                    Dim intSubTotalPaid As Double
+                    Dim intSubTotalOutStandingPaid As Double
                     sdaSqlAdapter = New SqlClient.SqlDataAdapter("select sum(case when paidreceipt>0 then paidreceipt else 0 end) as Paid,sum(case when paidreceipt<0 then paidreceipt else 0 end) * -1 as OutStandingPaid,Year from ViewPaidUnpaidGraph group by Year order by Year", objsqlhelper.con)
                     dstDataSet.Clear()
                     sdaSqlAdapter.Fill(dstDataSet)
@@ -1306,6 +1305,9 @@ Public Class FormDashboard
     ''' </summary>
     Private Sub FormDashboard_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
+            If objsqlhelper.con.State <> ConnectionState.Closed Then
+                objsqlhelper.con.Close()
+            End If
             Dispose()
         Catch ex As Exception
 
