@@ -32,7 +32,7 @@ Public Class FormDaywisesummary
             End If
             Call summary()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -100,6 +100,7 @@ Public Class FormDaywisesummary
         Dim bm As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
         dgvopdsummary.DrawToBitmap(bm, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
         e.Graphics.DrawImage(bm, 0, 0)
+        bm.Dispose()
 
     End Sub
 
@@ -112,6 +113,7 @@ Public Class FormDaywisesummary
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim ExcelApplication As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -136,7 +138,7 @@ Public Class FormDaywisesummary
             Next
 
 
-            Dim ExcelApplication As New Microsoft.Office.Interop.Excel.ApplicationClass
+            ExcelApplication = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim ExcelWorkBook As Microsoft.Office.Interop.Excel.Workbook = ExcelApplication.Workbooks.Add
             Dim ExcelWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(ExcelWorkBook.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
 
@@ -171,9 +173,9 @@ Public Class FormDaywisesummary
             ' Column B holds ReceiptDate.
             ExcelWorksheet.Range("B:B").NumberFormat = "DD-MM-YYYY"
 
-            ' The name has no folder, so File.Exists and File.Delete resolve it against the
-            ' process's current directory.
-            Dim strFileName As String = "daywiseaccountsummarydata.xls"
+            ' The name is joined to Excel's default folder, so File.Exists, File.Delete and Excel all
+            ' use the same full path.
+            Dim strFileName As String = System.IO.Path.Combine(ExcelApplication.DefaultFilePath, "daywiseaccountsummarydata.xls")
 
             Dim Successful As Boolean = False
 
@@ -217,7 +219,17 @@ Missing.Value, Missing.Value, Missing.Value, Missing.Value, Missing.Value, Missi
 
 
         Catch ex As Exception
-
+            If ExcelApplication IsNot Nothing Then
+                Try
+                    If Not ExcelApplication.Visible Then
+                        ExcelApplication.DisplayAlerts = False
+                        ExcelApplication.Quit()
+                        System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelApplication)
+                    End If
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
