@@ -151,14 +151,14 @@ Public Class FormEchoMaster
     End Sub
 
     Private Sub btndel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndel.Click
+        Dim cdel As SqlClient.SqlCommand = Nothing
         Try
             Dim delr As String
             delr = "delete from echomaster where detail=@detail"
-            Dim cdel As New SqlClient.SqlCommand
+            If ListBox2.SelectedItem Is Nothing Then Exit Sub
             If OBJSHELPER.con.State = ConnectionState.Closed Then OBJSHELPER.con.Open()
             If MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
                 cdel = New SqlClient.SqlCommand(delr, OBJSHELPER.con)
-                ' With no selection the parameter gets an empty string rather than Nothing.
                 cdel.Parameters.AddWithValue("@detail", If(ListBox2.SelectedItem, ""))
                 cdel.ExecuteNonQuery()
                 ' The list shows distinct details, so one entry can stand for several rows. The
@@ -170,6 +170,9 @@ Public Class FormEchoMaster
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If cdel IsNot Nothing Then cdel.Dispose()
+            If OBJSHELPER.con.State <> ConnectionState.Closed Then OBJSHELPER.con.Close()
         End Try
     End Sub
 
@@ -209,7 +212,7 @@ Public Class FormEchoMaster
             ' ListBox1 is filled first because the next query reads its selected item.
             i.FILLLIST1(Me.ListBox1, "select * from echomaster where groupname=" & SqlLiteral(TreeView1.SelectedNode.Text), "subgroup", TreeView1.SelectedNode.Text)
             i.FILLLIST2(Me.ListBox2, "select * from echomaster where groupname=" & SqlLiteral(TreeView1.SelectedNode.Text) & " and subgroup=" & SqlLiteral(Convert.ToString(ListBox1.SelectedItem)), "Detail", TreeView1.SelectedNode.Text)
-            ListBox1.SetSelected(k, True)
+            If k >= 0 Then ListBox1.SetSelected(k, True)
             ListBox2.SetSelected(z, True)
         Catch ex As Exception
 
