@@ -87,6 +87,7 @@ Public Class FormExpireMedicines
     End Sub
 
     Private Sub ButtonExport1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport1.Click
+        Dim exapp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If (Me.DataGridView1.Columns.Count = 0 Or Me.DataGridView1.Rows.Count = 0) Then
                 Exit Sub
@@ -114,7 +115,7 @@ Public Class FormExpireMedicines
                 gds.Tables(0).Rows.Add(dr)
             Next
 
-            Dim exapp As New Microsoft.Office.Interop.Excel.ApplicationClass()
+            exapp = New Microsoft.Office.Interop.Excel.ApplicationClass()
             Dim ex_wb As Microsoft.Office.Interop.Excel.Workbook = exapp.Workbooks.Add
             Dim ex_ws As Microsoft.Office.Interop.Excel.Worksheet = ex_wb.ActiveSheet
 
@@ -141,7 +142,7 @@ Public Class FormExpireMedicines
             ' the date format onto other data.
             ex_ws.Range("F:F").NumberFormat = "DD-MM-YYYY"
             Dim theStream As System.IO.FileStream
-            Dim stringForSave As String = "ExpireMedicineDetails.xls"
+            Dim stringForSave As String = System.IO.Path.Combine(exapp.DefaultFilePath, "ExpireMedicineDetails.xls")
             Dim Opened As Boolean = False
 
             Try
@@ -160,6 +161,15 @@ Public Class FormExpireMedicines
             exapp.Workbooks.Open(stringForSave)
             exapp.Visible = True
         Catch ex As Exception
+            If exapp IsNot Nothing Then
+                Try
+                    exapp.DisplayAlerts = False
+                    exapp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(exapp)
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
