@@ -119,10 +119,12 @@ Public Class FormFamilyDetails
 
         dgvopdsummary.DrawToBitmap(bmp, New Drawing.Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
         e.Graphics.DrawImage(bmp, 0, 0)
+        bmp.Dispose()
 
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim oexcel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If (dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0) Then Exit Sub
             Dim ds As DataSet = New DataSet
@@ -144,7 +146,7 @@ Public Class FormFamilyDetails
 
             Next
 
-            Dim oexcel As New Microsoft.Office.Interop.Excel.ApplicationClass
+            oexcel = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim obook As Microsoft.Office.Interop.Excel.Workbook
             Dim osheet As Microsoft.Office.Interop.Excel.Worksheet
             obook = oexcel.Workbooks.Add
@@ -181,16 +183,18 @@ Public Class FormFamilyDetails
             osheet.Range(secondColumn).NumberFormat = "DD-MM-YYYY"
 
             Dim doc As String
-            doc = "familyaccountdetaildata.xls"
+            doc = IO.Path.Combine(oexcel.DefaultFilePath, "familyaccountdetaildata.xls")
 
 
             Dim valid As Boolean = False
             Try
                 Dim fs As IO.FileStream = IO.File.OpenWrite(doc)
                 fs.Close()
+                valid = True
             Catch ex As Exception
                 valid = False
             End Try
+            If Not valid Then Throw New IOException("The export file " & doc & " cannot be written.")
             ' An existing file is deleted first so SaveAs does not stop on an overwrite prompt.
             If IO.File.Exists(doc) Then
                 IO.File.Delete(doc)
@@ -205,6 +209,17 @@ Public Class FormFamilyDetails
             oexcel.Visible = True
 
         Catch ex As Exception
+            If oexcel IsNot Nothing Then
+                Try
+                    If Not oexcel.Visible Then
+                        oexcel.DisplayAlerts = False
+                        oexcel.Quit()
+                        System.Runtime.InteropServices.Marshal.ReleaseComObject(oexcel)
+                    End If
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
