@@ -57,6 +57,7 @@ Public Class FormFamilyUnpaidOnly
                     mycom.ExecuteNonQuery()
                 Next
             Catch ex As Exception
+                Throw
             End Try
 
 
@@ -75,7 +76,7 @@ Public Class FormFamilyUnpaidOnly
                     mycom.ExecuteNonQuery()
                 Next
             Catch ex As Exception
-
+                Throw
             End Try
             myds.Clear()
             ' Grouping again merges a family's receipt rows with its paidunpaid row into one line,
@@ -104,8 +105,8 @@ Public Class FormFamilyUnpaidOnly
     ''' </summary>
     Sub total()
         Try
-            Dim total1 As Integer
-            Dim total2 As Integer
+            Dim total1 As Double
+            Dim total2 As Double
             Dim rowno As Integer
             Dim i As Integer
 
@@ -113,8 +114,7 @@ Public Class FormFamilyUnpaidOnly
             total2 = 0
             'total include all rows except total row
             For i = 0 To DataGridView1.Rows.Count - 1
-                ' Val gives 0 for empty or null cells, and each running sum is rounded to Integer
-                ' after every addition.
+                ' Val gives 0 for empty or null cells.
                 total1 = total1 + Val(DataGridView1.Rows(i).Cells("paid").Value)
                 total2 = total2 + Val(DataGridView1.Rows(i).Cells("unpaid").Value)
             Next i
@@ -131,6 +131,7 @@ Public Class FormFamilyUnpaidOnly
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If DataGridView1.Columns.Count = 0 Or DataGridView1.Rows.Count = 0 Then
                 Exit Sub
@@ -158,7 +159,7 @@ Public Class FormFamilyUnpaidOnly
             Next
 
             'open excel
-            Dim xlApp As New Microsoft.Office.Interop.Excel.ApplicationClass
+            xlApp = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim xlWorkBook As Microsoft.Office.Interop.Excel.Workbook
             Dim xlWorkSheet1 As Microsoft.Office.Interop.Excel.Worksheet
 
@@ -186,8 +187,8 @@ Public Class FormFamilyUnpaidOnly
 
             xlWorkSheet1.Columns.AutoFit()
 
-            ' A relative name resolves against the current working directory.
-            Dim SaveFile As String = "PaidUnpaid_Family.xls"
+            ' The name is joined to Excel's default folder, where SaveAs puts a bare name.
+            Dim SaveFile As String = IO.Path.Combine(xlApp.DefaultFilePath, "PaidUnpaid_Family.xls")
             Dim isOpenfile As Boolean = False
 
             Try
@@ -207,6 +208,17 @@ Public Class FormFamilyUnpaidOnly
             xlApp.Workbooks.Open(SaveFile)
             xlApp.Visible = True
         Catch ex As Exception
+            If xlApp IsNot Nothing Then
+                Try
+                    If Not xlApp.Visible Then
+                        xlApp.DisplayAlerts = False
+                        xlApp.Quit()
+                        System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                    End If
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
