@@ -32,6 +32,7 @@ Public Class FormFamilysummary
             End If
             Call summary()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub summary()
@@ -108,6 +109,7 @@ Public Class FormFamilysummary
         Dim bmp As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
         dgvopdsummary.DrawToBitmap(bmp, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
         e.Graphics.DrawImage(bmp, 0, 0)
+        bmp.Dispose()
 
     End Sub
 
