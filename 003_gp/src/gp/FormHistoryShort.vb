@@ -162,14 +162,14 @@ Public Class FormHistoryShort
             Dim dataadapterpi As New SqlDataAdapter
             Dim datasetpi As New DataSet
 
-            ' Style 105 reads text as dd-mm-yyyy on both sides, so the pickers' Short text must
-            ' come out in day-month-year order under the current culture. BETWEEN keeps visits on
+            ' Style 105 reads text as dd-mm-yyyy on both sides, so the pickers' values are passed
+            ' as dd-MM-yyyy text whatever the current culture. BETWEEN keeps visits on
             ' both end days.
             Dim strreadpi As String = "SELECT * FROM viewhistorysummary WHERE Patientid = @patientid and CONVERT(datetime, visitdate,105) between CONVERT(datetime, @fromdate,105) and CONVERT(datetime, @todate,105) order by id desc"
             dataadapterpi = New SqlDataAdapter(strreadpi, objsqlhelper.con)
             dataadapterpi.SelectCommand.Parameters.AddWithValue("@patientid", Me.lblpatientid.Text)
-            dataadapterpi.SelectCommand.Parameters.AddWithValue("@fromdate", dtpf1.Text)
-            dataadapterpi.SelectCommand.Parameters.AddWithValue("@todate", dtpf2.Text)
+            dataadapterpi.SelectCommand.Parameters.AddWithValue("@fromdate", dtpf1.Value.ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
+            dataadapterpi.SelectCommand.Parameters.AddWithValue("@todate", dtpf2.Value.ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
             datasetpi.Clear()
             dataadapterpi.Fill(datasetpi)
             Me.DataGridView1.Rows.Clear()
@@ -204,6 +204,7 @@ Public Class FormHistoryShort
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim ObjApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             ' Export stops when the grid has no columns or no rows.
             If DataGridView1.Columns.Count = 0 Or DataGridView1.Rows.Count = 0 Then Return
@@ -229,7 +230,7 @@ Public Class FormHistoryShort
                 dataset.Tables(0).Rows.Add(dr)
             Next
 
-            Dim ObjApp As New Microsoft.Office.Interop.Excel.Application()
+            ObjApp = New Microsoft.Office.Interop.Excel.Application()
             Dim ObjWorkBook As Microsoft.Office.Interop.Excel.Workbook
             ObjWorkBook = ObjApp.Workbooks.Add
             Dim ObjSheet As Microsoft.Office.Interop.Excel.Worksheet
@@ -265,7 +266,7 @@ Public Class FormHistoryShort
             ObjSheet.Range("A:A").NumberFormat = "DD-MM-YYYY"
 
 
-            Dim pathFilename As String = "PatientHistoryData.xls"
+            Dim pathFilename As String = Path.Combine(ObjApp.DefaultFilePath, "PatientHistoryData.xls")
             Dim e_File_Saving_Result As Boolean = False
             Try
                 File.OpenWrite(pathFilename).Close()
@@ -286,6 +287,17 @@ Public Class FormHistoryShort
             ObjApp.Visible = True
 
         Catch ex As Exception
+            If ObjApp IsNot Nothing Then
+                Try
+                    If Not ObjApp.Visible Then
+                        ObjApp.DisplayAlerts = False
+                        ObjApp.Quit()
+                        System.Runtime.InteropServices.Marshal.ReleaseComObject(ObjApp)
+                    End If
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
