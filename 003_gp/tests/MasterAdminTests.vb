@@ -534,4 +534,23 @@ Public Class MasterAdminTests
         Assert.That(Db.Scalar("select subgroup from findings where groupname=@p0", g), [Is].EqualTo("Lens"))
         f.Close()
     End Sub
+
+    ''' <summary>A second Save of a new holiday updates it, also when deleted holidays put the table's identity ahead of max(id).</summary>
+    <Test>
+    Public Sub HolidaySavedTwiceStaysOneRow()
+        Dim doctor As String = "Dr " & Unique()
+        Db.Exec("insert into doctmast (name, department) values (@p0, 'General')", doctor)
+        Db.Exec("insert into holidaymaster (description, doctor) values ('Gone', @p0)", doctor)
+        Db.Exec("delete from holidaymaster where doctor=@p0", doctor)
+        Dim h As New gp.FormHolidayMaster
+        h.Show()
+        Ui.Pump()
+        Click(h, "Button1_Click")
+        h.cmbdoctor.Text = doctor : h.txtdesc.Text = "Leave " & doctor
+        Click(h, "btnsave_Click")
+        Click(h, "btnsave_Click")
+        Assert.That(Db.Scalar("select count(*) from holidaymaster where doctor=@p0", doctor), [Is].EqualTo(1))
+        h.Close()
+        Db.Exec("delete from doctmast where name=@p0", doctor)
+    End Sub
 End Class

@@ -21,6 +21,7 @@ Public Class FormHolidayMaster
         Try
             txtholidayid.Text = Getid("Select max(id) from holidaymaster")
         Catch ex As Exception
+            txtholidayid.Text = ""
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -36,7 +37,7 @@ Public Class FormHolidayMaster
             End If
             Return CInt(str) + 1
         Catch ex As Exception
-            Return CInt(str = "")
+            Throw
         End Try
     End Function
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
@@ -68,14 +69,14 @@ Public Class FormHolidayMaster
                         executecommand(cmd)
                         MsgBox("Data Updated Successfully")
                     Else
-                        ' The insert sends no id, so the stored id comes from the table. The
-                        ' number shown is only max plus one at the time it was proposed.
-                        Dim cmd As New SqlClient.SqlCommand("Insert into [holidaymaster]([description],[leavedate],[doctor],[doctorid]) values (@description,@leavedate,@doctor,@doctorid)", objsqlhelper.con)
+                        ' The insert sends no id, so the stored id comes from the table and is
+                        ' shown in place of the proposed one, so a second Save updates this row.
+                        Dim cmd As New SqlClient.SqlCommand("Insert into [holidaymaster]([description],[leavedate],[doctor],[doctorid]) values (@description,@leavedate,@doctor,@doctorid); select scope_identity()", objsqlhelper.con)
                         cmd.Parameters.AddWithValue("@description", txtdesc.Text)
                         cmd.Parameters.AddWithValue("@leavedate", newdate)
                         cmd.Parameters.AddWithValue("@doctor", cmbdoctor.Text)
                         cmd.Parameters.AddWithValue("@doctorid", id)
-                        executecommand(cmd)
+                        txtholidayid.Text = executecommand(cmd).ToString()
                         MsgBox("Data Save Successfully")
                     End If
                 Else
@@ -95,20 +96,20 @@ Public Class FormHolidayMaster
     ''' Opens the connection only if it is closed, and closes it only if it opened it here. A
     ''' connection the helper already holds open stays open.
     ''' </summary>
-    Private Sub executecommand(ByVal cmd As SqlClient.SqlCommand)
+    Private Function executecommand(ByVal cmd As SqlClient.SqlCommand) As Object
         Dim opened As Boolean = False
         If cmd.Connection.State = ConnectionState.Closed Then
             cmd.Connection.Open()
             opened = True
         End If
         Try
-            cmd.ExecuteNonQuery()
+            Return cmd.ExecuteScalar()
         Finally
             If opened Then
                 cmd.Connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
     Private Sub btnsearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsearch.Click
         Try
