@@ -34,7 +34,7 @@ Public Class FormINPatientHistory
     End Function
     Private Sub FormINPatientHistory_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
-
+            If myConnection IsNot Nothing Then myConnection.Close()
             Dispose()
         Catch ex As Exception
 
@@ -149,14 +149,14 @@ Public Class FormINPatientHistory
                 pm.topMargin = CInt(CDbl(objsqlhelper.getdata("Select topm from reportheader where page='A4'", "topm", 0, 0)) * 1440)
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
 
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             Else
-                pm.topMargin = wrpt.PrintOptions.PageMargins.bottomMargin
+                pm.topMargin = wrpt.PrintOptions.PageMargins.topMargin
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
 
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             End If
