@@ -66,6 +66,8 @@ Public Class FormImageReportPreview
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            If myConnection IsNot Nothing Then myConnection.Close()
         End Try
     End Sub
 End Class
