@@ -87,6 +87,7 @@ Public Class FormInPatientSummary
             cmbarea.Items.Add("All")
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -114,12 +115,12 @@ Public Class FormInPatientSummary
             da = New SqlDataAdapter()
             ds = New DataSet
             If cmbcity.Text = "All" And cmbarea.Text = "All" Then
-                ' Style 105 is dd-mm-yyyy, so the picker's short-date text must come out in that
-                ' order for the range to match. BETWEEN includes both end dates. Example:
+                ' Style 105 is dd-mm-yyyy, so the picker's date is sent as text in that order for
+                ' the range to match. BETWEEN includes both end dates. Example:
                 ' 01-03-2024 to 01-03-2024 returns that single day.
                 da = New SqlDataAdapter("SELECT * from ViewInPatientSummary where CONVERT(datetime, DOA,105) between CONVERT(datetime, @date1,105) and CONVERT(datetime, @date2,105) order by PatientId,CONVERT(datetime, DOA,105) asc", sqlh.con)
-                da.SelectCommand.Parameters.AddWithValue("@date1", date1.Text)
-                da.SelectCommand.Parameters.AddWithValue("@date2", date2.Text)
+                da.SelectCommand.Parameters.AddWithValue("@date1", Date.Parse(date1.Text).ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
+                da.SelectCommand.Parameters.AddWithValue("@date2", Date.Parse(date2.Text).ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 ds.Clear()
                 da.Fill(ds)
                 dgvpatient.DataSource = Nothing
@@ -128,8 +129,8 @@ Public Class FormInPatientSummary
 
             ElseIf cmbcity.Text <> "All" And cmbarea.Text = "All" Then
                 da = New SqlDataAdapter("SELECT * from ViewInPatientSummary where CONVERT(datetime, DOA,105) between CONVERT(datetime, @date1,105) and CONVERT(datetime, @date2,105) and CityTownVillage=@city order by PatientId,CONVERT(datetime, DOA,105) asc", sqlh.con)
-                da.SelectCommand.Parameters.AddWithValue("@date1", date1.Text)
-                da.SelectCommand.Parameters.AddWithValue("@date2", date2.Text)
+                da.SelectCommand.Parameters.AddWithValue("@date1", Date.Parse(date1.Text).ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
+                da.SelectCommand.Parameters.AddWithValue("@date2", Date.Parse(date2.Text).ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 da.SelectCommand.Parameters.AddWithValue("@city", cmbcity.Text)
                 ds.Clear()
                 da.Fill(ds)
@@ -138,8 +139,8 @@ Public Class FormInPatientSummary
 
             ElseIf cmbcity.Text = "All" And cmbarea.Text <> "All" Then
                 da = New SqlDataAdapter("SELECT * from ViewInPatientSummary where CONVERT(datetime, DOA,105) between CONVERT(datetime, @date1,105) and CONVERT(datetime, @date2,105) and Area=@area order by PatientId,CONVERT(datetime, DOA,105) asc", sqlh.con)
-                da.SelectCommand.Parameters.AddWithValue("@date1", date1.Text)
-                da.SelectCommand.Parameters.AddWithValue("@date2", date2.Text)
+                da.SelectCommand.Parameters.AddWithValue("@date1", Date.Parse(date1.Text).ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
+                da.SelectCommand.Parameters.AddWithValue("@date2", Date.Parse(date2.Text).ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 da.SelectCommand.Parameters.AddWithValue("@area", cmbarea.Text)
                 ds.Clear()
                 da.Fill(ds)
@@ -147,8 +148,8 @@ Public Class FormInPatientSummary
                 dgvpatient.DataSource = ds.Tables(0)
             ElseIf cmbcity.Text <> "All" And cmbarea.Text <> "All" Then
                 da = New SqlDataAdapter("SELECT * from ViewInPatientSummary where CONVERT(datetime, DOA,105) between CONVERT(datetime, @date1,105) and CONVERT(datetime, @date2,105) and CityTownVillage=@city and Area=@area order by PatientId,CONVERT(datetime, DOA,105) asc", sqlh.con)
-                da.SelectCommand.Parameters.AddWithValue("@date1", date1.Text)
-                da.SelectCommand.Parameters.AddWithValue("@date2", date2.Text)
+                da.SelectCommand.Parameters.AddWithValue("@date1", Date.Parse(date1.Text).ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
+                da.SelectCommand.Parameters.AddWithValue("@date2", Date.Parse(date2.Text).ToString("dd-MM-yyyy", System.Globalization.CultureInfo.InvariantCulture))
                 da.SelectCommand.Parameters.AddWithValue("@city", cmbcity.Text)
                 da.SelectCommand.Parameters.AddWithValue("@area", cmbarea.Text)
                 ds.Clear()
@@ -167,6 +168,7 @@ Public Class FormInPatientSummary
             Call loadareasummary()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -252,10 +254,11 @@ Public Class FormInPatientSummary
 
     ''' <summary>
     ''' Copies the patient grid into a DataTable, writes it to a new Excel workbook, saves it under
-    ''' a fixed name and shows Excel. Any failure is swallowed and nothing is shown.
+    ''' a fixed name and shows Excel. A failure is shown and a still hidden Excel is quit.
     ''' </summary>
     Private Sub ButtonExport1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonExport1.Click
         Dim fileOK As Boolean
+        Dim app As Excel.ApplicationClass = Nothing
         Try
             If dgvpatient.Columns.Count = 0 Or dgvpatient.Rows.Count = 0 Then
                 Exit Sub
@@ -271,6 +274,7 @@ Public Class FormInPatientSummary
 
             ' Popluates the table with data from DataGridView.   
             For i As Integer = 0 To dgvpatient.RowCount - 1
+                If dgvpatient.Rows(i).IsNewRow Then Continue For
                 Dim row As DataRow = ds.Tables(0).NewRow()
                 For j As Integer = 0 To dgvpatient.Columns.Count - 1
                     row(j) = dgvpatient.Rows(i).Cells(j).Value
@@ -278,7 +282,7 @@ Public Class FormInPatientSummary
                 ds.Tables(0).Rows.Add(row)
             Next
 
-            Dim app As New Excel.ApplicationClass()
+            app = New Excel.ApplicationClass()
             Dim workbooK As Excel.Workbook = app.Workbooks.Add(System.Reflection.Missing.Value)
 
             Dim worksheeT As Excel.Worksheet = workbooK.ActiveSheet
@@ -309,7 +313,7 @@ Public Class FormInPatientSummary
             worksheeT.Range("H:H").NumberFormat = "DD-MM-YYYY"
             worksheeT.Range("N:N").NumberFormat = "DD-MM-YYYY"
             ' The same file name is used every time, so each export replaces the previous one.
-            Dim FileName As String = "INPATIENTREGDATA.xls"
+            Dim FileName As String = Path.Combine(app.DefaultFilePath, "INPATIENTREGDATA.xls")
             fileOK = False
             Try
                 Dim filestr As FileStream = File.OpenWrite(FileName)
@@ -326,7 +330,15 @@ Public Class FormInPatientSummary
             ' Excel becomes visible only after the save, so the user sees the saved workbook.
             app.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            If app IsNot Nothing AndAlso Not app.Visible Then
+                Try
+                    app.DisplayAlerts = False
+                    app.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
+                Catch
+                End Try
+            End If
         End Try
     End Sub
 
@@ -336,6 +348,7 @@ Public Class FormInPatientSummary
     ''' </summary>
     Private Sub ButtonExport2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonExport2.Click
         Dim fileOK As Boolean
+        Dim app As Excel.ApplicationClass = Nothing
         Try
             If dgvcity.Columns.Count = 0 Or dgvcity.Rows.Count = 0 Then
                 Exit Sub
@@ -349,6 +362,7 @@ Public Class FormInPatientSummary
 
             ' Popluates the table with data from DataGridView.   
             For i As Integer = 0 To dgvcity.RowCount - 1
+                If dgvcity.Rows(i).IsNewRow Then Continue For
                 Dim row As DataRow = ds.Tables(0).NewRow()
                 For j As Integer = 0 To dgvcity.Columns.Count - 1
                     row(j) = dgvcity.Rows(i).Cells(j).Value
@@ -356,7 +370,7 @@ Public Class FormInPatientSummary
                 ds.Tables(0).Rows.Add(row)
             Next
 
-            Dim app As New Excel.ApplicationClass()
+            app = New Excel.ApplicationClass()
             Dim workbooK As Excel.Workbook = app.Workbooks.Add(System.Reflection.Missing.Value)
 
             Dim worksheeT As Excel.Worksheet = workbooK.ActiveSheet
@@ -377,7 +391,7 @@ Public Class FormInPatientSummary
                 Next
             Next
             worksheeT.Columns.AutoFit()
-            Dim FileName As String = "INPATIENTREGDATACITYWISE.xls"
+            Dim FileName As String = Path.Combine(app.DefaultFilePath, "INPATIENTREGDATACITYWISE.xls")
             fileOK = False
             Try
                 Dim filestr As FileStream = File.OpenWrite(FileName)
@@ -392,7 +406,15 @@ Public Class FormInPatientSummary
             app.Workbooks.Open(FileName)
             app.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            If app IsNot Nothing AndAlso Not app.Visible Then
+                Try
+                    app.DisplayAlerts = False
+                    app.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
+                Catch
+                End Try
+            End If
         End Try
     End Sub
 
@@ -402,6 +424,7 @@ Public Class FormInPatientSummary
     ''' </summary>
     Private Sub ButtonExport3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonExport3.Click
         Dim fileOK As Boolean
+        Dim app As Excel.ApplicationClass = Nothing
         Try
             If dgvarea.Columns.Count = 0 Or dgvarea.Rows.Count = 0 Then
                 Exit Sub
@@ -415,6 +438,7 @@ Public Class FormInPatientSummary
 
             ' Popluates the table with data from DataGridView.   
             For i As Integer = 0 To dgvarea.RowCount - 1
+                If dgvarea.Rows(i).IsNewRow Then Continue For
                 Dim row As DataRow = ds.Tables(0).NewRow()
                 For j As Integer = 0 To dgvarea.Columns.Count - 1
                     row(j) = dgvarea.Rows(i).Cells(j).Value
@@ -422,7 +446,7 @@ Public Class FormInPatientSummary
                 ds.Tables(0).Rows.Add(row)
             Next
 
-            Dim app As New Excel.ApplicationClass()
+            app = New Excel.ApplicationClass()
             Dim workbooK As Excel.Workbook = app.Workbooks.Add(System.Reflection.Missing.Value)
 
             Dim worksheeT As Excel.Worksheet = workbooK.ActiveSheet
@@ -443,7 +467,7 @@ Public Class FormInPatientSummary
                 Next
             Next
             worksheeT.Columns.AutoFit()
-            Dim FileName As String = "INPATIENTREGDATAAREAWISE.xls"
+            Dim FileName As String = Path.Combine(app.DefaultFilePath, "INPATIENTREGDATAAREAWISE.xls")
             fileOK = False
             Try
                 Dim filestr As FileStream = File.OpenWrite(FileName)
@@ -458,7 +482,15 @@ Public Class FormInPatientSummary
             app.Workbooks.Open(FileName)
             app.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            If app IsNot Nothing AndAlso Not app.Visible Then
+                Try
+                    app.DisplayAlerts = False
+                    app.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
+                Catch
+                End Try
+            End If
         End Try
     End Sub
 End Class
