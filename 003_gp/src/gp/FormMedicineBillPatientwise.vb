@@ -83,8 +83,8 @@ Public Class FormMedicineBillPatientwise
                 objsqlhelper.con.Open()
             End If
             DataGridView1.Rows.Clear()
-            invoicedatefrom.Text = DateTime.Now.ToString("dd-MM-yyyy")
-            invoicedateto.Text = DateTime.Now.ToString("dd-MM-yyyy")
+            invoicedatefrom.Value = DateTime.Now
+            invoicedateto.Value = DateTime.Now
         Catch ex As Exception
         End Try
     End Sub
@@ -180,6 +180,7 @@ Public Class FormMedicineBillPatientwise
             oXL.Workbooks.Open(fileName)
             oXL.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
