@@ -71,7 +71,7 @@ Public Class FormMedicineList
             Me.grdpatientdetails.Columns("Name").Visible = True
             Me.grdpatientdetails.Columns("MedicineType").Visible = True
         Catch Exp As Exception
-
+            MessageBox.Show(Exp.Message)
         End Try
     End Sub
 
