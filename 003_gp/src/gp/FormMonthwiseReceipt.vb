@@ -112,7 +112,7 @@ Public Class FormMonthwiseReceipt
 
     ''' <summary>
     ''' Copies the grid, Total row included, into a new workbook, saves it as MonthwiseReceipt.xls
-    ''' and shows Excel. Any failure is ignored.
+    ''' and shows Excel. Any failure is shown in a message box.
     ''' </summary>
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
         Try
@@ -180,7 +180,7 @@ Public Class FormMonthwiseReceipt
             app.Workbooks.Open(strName)
             app.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
