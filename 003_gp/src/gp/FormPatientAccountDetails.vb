@@ -11,6 +11,9 @@ Public Class FormPatientAccountDetails
 
     Private Sub FormPatientAccountDetails_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
+            If objshelper.con.State <> ConnectionState.Closed Then
+                objshelper.con.Close()
+            End If
             Me.Dispose()
         Catch ex As Exception
         End Try
@@ -33,7 +36,7 @@ Public Class FormPatientAccountDetails
             End If
             summary()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -118,6 +121,7 @@ Public Class FormPatientAccountDetails
         Dim bm As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
         dgvopdsummary.DrawToBitmap(bm, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
         e.Graphics.DrawImage(bm, 0, 0)
+        bm.Dispose()
     End Sub
 
     'export
