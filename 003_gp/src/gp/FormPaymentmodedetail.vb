@@ -68,10 +68,14 @@ Public Class FormPaymentmodedetail
         Dim bm As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
         dgvopdsummary.DrawToBitmap(bm, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
         e.Graphics.DrawImage(bm, 0, 0)
+        bm.Dispose()
     End Sub
 
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim objexcel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
+        Dim wb As Microsoft.Office.Interop.Excel.Workbook = Nothing
+        Dim ws As Microsoft.Office.Interop.Excel.Worksheet = Nothing
         Try
  
             ' The export takes every grid row, including the totals row.
@@ -97,9 +101,9 @@ Public Class FormPaymentmodedetail
 
             Next
 
-            Dim objexcel As New Microsoft.Office.Interop.Excel.ApplicationClass
-            Dim wb As Microsoft.Office.Interop.Excel.Workbook = objexcel.Workbooks.Add
-            Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.ActiveSheet
+            objexcel = New Microsoft.Office.Interop.Excel.ApplicationClass
+            wb = objexcel.Workbooks.Add
+            ws = wb.ActiveSheet
             Dim table As DataTable = ds.Tables(0)
             Dim column As DataColumn
             Dim row As DataRow
@@ -125,7 +129,7 @@ Public Class FormPaymentmodedetail
             ' query dates.
             ws.Range("C:C").NumberFormat = "DD-MM-YYYY"
 
-            Dim sSaveFile As String = "payememtmode_receiptdetail.xls"
+            Dim sSaveFile As String = IO.Path.Combine(objexcel.DefaultFilePath, "payememtmode_receiptdetail.xls")
             Dim bFileOpen As Boolean = False
 
             Try
@@ -145,13 +149,18 @@ Public Class FormPaymentmodedetail
             objexcel.Visible = True
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+        Finally
+            If ws IsNot Nothing Then releaseObject(ws)
+            If wb IsNot Nothing Then releaseObject(wb)
+            If objexcel IsNot Nothing Then releaseObject(objexcel)
         End Try
     End Sub
 
     Private Sub releaseObject(ByVal obj As Object)
         Try
-            System.Runtime.InteropServices.Marshal.ReleaseComObject(obj)
+            ' Only a COM object has a reference to release; another object is left to the collector.
+            If System.Runtime.InteropServices.Marshal.IsComObject(obj) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(obj)
             obj = Nothing
         Catch ex As Exception
             obj = Nothing
