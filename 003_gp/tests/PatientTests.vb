@@ -424,4 +424,24 @@ Public Class PatientTests
         Dim newVisits As Integer = vr.grdpatientdetails.Rows.Cast(Of DataGridViewRow).Count(Function(r) Convert.ToString(r.Cells("RegDate").Value) = Convert.ToString(r.Cells("VisitDate").Value))
         Assert.That(vr.LabelNewFollow.Text, [Is].EqualTo("New Visit : " & newVisits & "  And Followup Visit : " & (vr.grdpatientdetails.Rows.Count - newVisits)))
     End Sub
+
+    <Test>
+    Public Sub OpdSearchMarksAPatientWithoutVisitsNew()
+        Db.Exec("delete from visitdetails where id=@p0", Visit("NOVISIT " & g, Today, Today, "Completed", 0))
+        Dim m = Main()
+        m.OPDToolStripMenuItem.PerformClick()
+        Ui.Pump()
+        Dim opd = Ui.Open(Of gp.OPD)()
+        opd.txtpatientname.Text = "NOVISIT " & g
+        Dim taken As Boolean
+        Ui.OnDialog(Of gp.FormSearchPatient)(Sub(s) Later(Sub()
+                                                              s.Button1.PerformClick()
+                                                              taken = s.IsDisposed
+                                                              If Not taken Then s.Close()
+                                                          End Sub))
+        opd.ButtonSearch.PerformClick()
+        Ui.Pump()
+        Assert.That(taken, String.Join(" / ", Ui.Messages))
+        Assert.That(opd.cmbvisit.Text, [Is].EqualTo("New"), "a patient with no visit yet")
+    End Sub
 End Class

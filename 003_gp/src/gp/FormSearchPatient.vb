@@ -209,12 +209,13 @@ Public Class FormSearchPatient
                     ' Date for the comparison below.
                     ' Short format: Mono's picker reads its Text only in its own format, and the stored visit date is a short date.
                     Dim birthdt As New DateTimePicker With {.Format = DateTimePickerFormat.Short}
-                    birthdt.Text = objsqlhelper.getdata("select visitdate from visitdetails where id=" & lastvstid, "visitdate", 0, 0)
+                    If Not IsDBNull(lastvstid) Then birthdt.Text = objsqlhelper.getdata("select visitdate from visitdetails where id=" & lastvstid, "visitdate", 0, 0)
                     ' The visit is marked "Old" when the days since the patient's last visit are
                     ' at or below the limit stored in setting id=4 (language column). For example,
                     ' with a limit of 15, a visit 10 days ago gives Old and one 20 days ago gives
-                    ' New. FirstDayOfWeek has no effect on a Day interval.
-                    If DateDiff(DateInterval.Day, birthdt.Value.Date, Now, FirstDayOfWeek.Monday) <= CInt(objsqlhelper.getdata("Select language from setting where id=4", "language", 0, 0)) Then
+                    ' New. FirstDayOfWeek has no effect on a Day interval. A patient with no
+                    ' earlier visit is New.
+                    If Not IsDBNull(lastvstid) AndAlso DateDiff(DateInterval.Day, birthdt.Value.Date, Now, FirstDayOfWeek.Monday) <= CInt(objsqlhelper.getdata("Select language from setting where id=4", "language", 0, 0)) Then
                         CType(MDIMain.ActiveMdiChild, OPD).cmbvisit.Text = "Old"
                     Else
                         CType(MDIMain.ActiveMdiChild, OPD).cmbvisit.Text = "New"
@@ -245,13 +246,15 @@ Public Class FormSearchPatient
                     ' "YES".
                     Dim idlastvst = LastVisitId(CType(MDIMain.ActiveMdiChild, OPD).txtpatientid.Text)
 
-                    CType(MDIMain.ActiveMdiChild, OPD).txtpastmedicalhistory.Text = objsqlhelper.getdata("select VisitPastMedicalHistory from visitdetails where id=" & idlastvst, "VisitPastMedicalHistory", 0, 0)
-                    CType(MDIMain.ActiveMdiChild, OPD).txtheight.Text = objsqlhelper.getdata("select height from visitdetails where id=" & idlastvst, "height", 0, 0)
-                    CType(MDIMain.ActiveMdiChild, OPD).txtweight.Text = objsqlhelper.getdata("select weight from visitdetails where id=" & idlastvst, "weight", 0, 0)
-                    CType(MDIMain.ActiveMdiChild, OPD).txtbmi.Text = objsqlhelper.getdata("select bmi from visitdetails where id=" & idlastvst, "bmi", 0, 0)
+                    If Not IsDBNull(idlastvst) Then
+                        CType(MDIMain.ActiveMdiChild, OPD).txtpastmedicalhistory.Text = objsqlhelper.getdata("select VisitPastMedicalHistory from visitdetails where id=" & idlastvst, "VisitPastMedicalHistory", 0, 0)
+                        CType(MDIMain.ActiveMdiChild, OPD).txtheight.Text = objsqlhelper.getdata("select height from visitdetails where id=" & idlastvst, "height", 0, 0)
+                        CType(MDIMain.ActiveMdiChild, OPD).txtweight.Text = objsqlhelper.getdata("select weight from visitdetails where id=" & idlastvst, "weight", 0, 0)
+                        CType(MDIMain.ActiveMdiChild, OPD).txtbmi.Text = objsqlhelper.getdata("select bmi from visitdetails where id=" & idlastvst, "bmi", 0, 0)
 
-                    If CType(MDIMain.ActiveMdiChild, OPD).autoremarks = "YES" Then
-                        CType(MDIMain.ActiveMdiChild, OPD).txtvisitremarks.Text = objsqlhelper.getdata("select VisitRemarks from visitdetails where id=" & idlastvst, "VisitRemarks", 0, 0)
+                        If CType(MDIMain.ActiveMdiChild, OPD).autoremarks = "YES" Then
+                            CType(MDIMain.ActiveMdiChild, OPD).txtvisitremarks.Text = objsqlhelper.getdata("select VisitRemarks from visitdetails where id=" & idlastvst, "VisitRemarks", 0, 0)
+                        End If
                     End If
 
                     ' Extra patient details that the OPD form has no fields for are gathered into
