@@ -72,7 +72,7 @@ Public Class FormSelectRefer
             Me.grdpatientdetails.Columns("ContactNo").Visible = True
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
