@@ -8,6 +8,9 @@ Public Class FormSupplierMedicineDetails
     Dim class1 As New Class2
     Private Sub FormSupplierMedicineDetails_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
+            If objsqlhelper.con.State <> ConnectionState.Closed Then
+                objsqlhelper.con.Close()
+            End If
             Me.Dispose()
         Catch ex As Exception
         End Try
@@ -111,6 +114,7 @@ Public Class FormSupplierMedicineDetails
     End Sub
 
     Private Sub ButtonExport1_Click(sender As Object, e As EventArgs) Handles ButtonExport1.Click
+        Dim oExcel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If Me.DataGridView1.Columns.Count = 0 Or Me.DataGridView1.Rows.Count = 0 Then Return
 
@@ -136,7 +140,7 @@ Public Class FormSupplierMedicineDetails
             Next
 
             ' Open the Excel application..
-            Dim oExcel As New Microsoft.Office.Interop.Excel.ApplicationClass()
+            oExcel = New Microsoft.Office.Interop.Excel.ApplicationClass()
             Dim oBook As Microsoft.Office.Interop.Excel.Workbook = oExcel.Workbooks.Add(System.Reflection.Missing.Value)
 
             Dim oSheet As Microsoft.Office.Interop.Excel.Worksheet = oBook.ActiveSheet()
@@ -169,8 +173,8 @@ Public Class FormSupplierMedicineDetails
             ' this format onto another column.
             oSheet.Range("B:B").NumberFormat = "DD-MM-YYYY"
 
-            ' A bare file name resolves against the process's current directory.
-            Dim strFile As String = "SupplierItemDetails.xls"
+            ' The file goes into Excel's default folder, so the delete and the save use the same path.
+            Dim strFile As String = System.IO.Path.Combine(oExcel.DefaultFilePath, "SupplierItemDetails.xls")
             Dim bFileOK As Boolean = False
 
             Try
@@ -189,7 +193,15 @@ Public Class FormSupplierMedicineDetails
             ' Excel is left running and visible for the user, and nothing here closes it.
             oExcel.Visible = True
         Catch ex As Exception
-
+            If oExcel IsNot Nothing Then
+                Try
+                    oExcel.DisplayAlerts = False
+                    oExcel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(oExcel)
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
