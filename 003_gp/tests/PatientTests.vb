@@ -444,4 +444,21 @@ Public Class PatientTests
         Assert.That(taken, String.Join(" / ", Ui.Messages))
         Assert.That(opd.cmbvisit.Text, [Is].EqualTo("New"), "a patient with no visit yet")
     End Sub
+
+    <Test>
+    Public Sub TodaysOpdShowsAVisitOnceWithTheSumOfItsReceipts()
+        Dim r As Integer = 820000 + Now.Millisecond
+        Dim vid = Visit("TWO " & g, Today, Today, "Queue", r)
+        Dim pid = Db.Scalar("select patientid from visitdetails where id=@p0", vid)
+        ' A second receipt of two lines: each line repeats the receipt's total and paid.
+        For Each line As String In {"Consultation", "Dressing"}
+            Db.Exec("insert into receiptdetails (receiptno, visitid, patientid, description, amount, totalamount, paid, unpaid, visitdate, type) values (@p0, @p1, @p2, @p3, 150, 300, 300, 0, @p4, 'OPD')", r + 1, vid, pid, line, Today.ToString("dd-MM-yyyy"))
+        Next
+        Main()
+        Dim st As New gp.FormTodayOPD
+        st.Show()
+        Ui.Pump()
+        Dim mine = st.dgvopdsummary.Rows.Cast(Of DataGridViewRow).Where(Function(x) Convert.ToString(x.Cells("ptname").Value) = "TWO " & g)
+        Assert.That(mine.Select(Function(x) Val(x.Cells("amount").Value) & "/" & Val(x.Cells("paidamount").Value)), [Is].EqualTo({"500/450"}))
+    End Sub
 End Class

@@ -64,20 +64,21 @@ Public Class FormTodayOPD
             Dim pending As Integer
             Dim last As Integer
             Dim queue As Integer
-            Dim ta As Integer
-            Dim tp As Integer
+            Dim ta As Double
+            Dim tp As Double
             pending = 0
             j = 0
             queue = 0
             ta = 0
             tp = 0
-            ' The outer join keeps visits without a receipt, and ISNULL shows them as 0. A visit
-            ' with receipts of different amounts appears once for each distinct pair.
+            ' The outer join keeps visits without a receipt, and ISNULL shows them as 0. The
+            ' receipts of a visit are summed into one row; patientreceipt holds each receipt once,
+            ' as every line of a receipt repeats its TotalAmount and paid.
             ad = New SqlDataAdapter("SELECT dbo.PatientMast.PatientName as PatientName, dbo.VisitDetails.status as status, dbo.VisitDetails.VisitDate as VisitDate, dbo.VisitDetails.Patientid as Patientid, " & _
-                                    "dbo.VisitDetails.id as id, ISNULL(dbo.ReceiptDetails.TotalAmount,'0') AS TotalAmount, ISNULL(dbo.ReceiptDetails.paid,'0') AS paid " & _
-                                    "FROM dbo.VisitDetails INNER JOIN dbo.PatientMast ON dbo.VisitDetails.Patientid = dbo.PatientMast.ID LEFT OUTER JOIN dbo.ReceiptDetails ON dbo.VisitDetails.id = dbo.ReceiptDetails.visitid where dbo.VisitDetails.VisitDate=@visitdate" & _
+                                    "dbo.VisitDetails.id as id, ISNULL(SUM(dbo.patientreceipt.TotalAmount),0) AS TotalAmount, ISNULL(SUM(dbo.patientreceipt.paid),0) AS paid " & _
+                                    "FROM dbo.VisitDetails INNER JOIN dbo.PatientMast ON dbo.VisitDetails.Patientid = dbo.PatientMast.ID LEFT OUTER JOIN dbo.patientreceipt ON dbo.VisitDetails.id = dbo.patientreceipt.visitid where dbo.VisitDetails.VisitDate=@visitdate" & _
                                     " GROUP BY dbo.PatientMast.PatientName, dbo.VisitDetails.status, dbo.VisitDetails.VisitDate, dbo.VisitDetails.Patientid, " & _
-                                    "dbo.VisitDetails.id, dbo.ReceiptDetails.TotalAmount, dbo.ReceiptDetails.paid order by dbo.VisitDetails.id desc", objsqlhelper.con)
+                                    "dbo.VisitDetails.id order by dbo.VisitDetails.id desc", objsqlhelper.con)
             ad.SelectCommand.Parameters.AddWithValue("@visitdate", dtpvisitdt.Text)
             ds.Clear()
             ad.Fill(ds)
@@ -106,8 +107,8 @@ Public Class FormTodayOPD
 
                 ''for total field
                 ta = ta + Val(dgvopdsummary.Rows(i).Cells("amount").Value)
-                ' Val turns an empty or non-numeric cell into 0. Both sums are Integer, so each
-                ' step rounds the Double result: adding 12.5 to 0 gives 12.
+                ' Val turns an empty or non-numeric cell into 0. Both sums are Double, so
+                ' fractional amounts are kept.
                 tp = tp + Val(dgvopdsummary.Rows(i).Cells("paidamount").Value)
 
             Next
@@ -147,6 +148,7 @@ Public Class FormTodayOPD
     End Sub
 
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
+        Dim xlapp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -168,7 +170,7 @@ Public Class FormTodayOPD
                 ds.Tables(0).Rows.Add(row)
             Next
             'create excel application object
-            Dim xlapp As New Microsoft.Office.Interop.Excel.ApplicationClass
+            xlapp = New Microsoft.Office.Interop.Excel.ApplicationClass
             'create new work book
             Dim xlbk As Microsoft.Office.Interop.Excel.Workbook = xlapp.Workbooks.Add()
             'Declare new sheet 
@@ -196,7 +198,7 @@ Public Class FormTodayOPD
             Next
             xlsht.Columns.AutoFit()
             '-----------------------------------------
-            Dim a As String = "OPDStatus.xls"
+            Dim a As String = System.IO.Path.Combine(xlapp.DefaultFilePath, "OPDStatus.xls")
             Dim filCreated As Boolean = False
             Try
                 ' OpenWrite creates the file if it is missing. It is deleted below before saving.
@@ -212,6 +214,15 @@ Public Class FormTodayOPD
             xlapp.Workbooks.Open(a)
             xlapp.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            If xlapp IsNot Nothing Then
+                Try
+                    xlapp.DisplayAlerts = False
+                    xlapp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlapp)
+                Catch
+                End Try
+            End If
         End Try
     End Sub
 End Class
