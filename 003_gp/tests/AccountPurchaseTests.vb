@@ -498,4 +498,19 @@ Public Class AccountPurchaseTests
         Db.Exec("delete from receiptdetails where description=@p0", "Dash " & g)
         Assert.That(Val(d.Label2.Text.Replace("Total Receipt ", "")) - before, [Is].EqualTo(200.5))
     End Sub
+
+    ''' <summary>Unpaid report 1: a receipt without a paid amount keeps the receipts after it in the list.</summary>
+    <Test>
+    Public Sub UnpaidGridListsThePatientsAfterAReceiptWithoutPaidAmount()
+        For Each name As String In {"Hari", "Indu"}
+            Db.Exec("insert into patientmast (patientname, regdate, familyid, familyname, contactno, area, address, referenceid) values (@p0, '15-06-2010', '', '', '', '', '', '')", name & " " & g)
+            Db.Exec("insert into receiptdetails (receiptno, visitid, patientid, amount, totalamount, paid, unpaid, visitdate) values (0, 0, @p0, 90, 90, " & If(name = "Hari", "NULL", "50") & ", 40, '15-06-2010')", Pid(name))
+        Next
+        Dim pu As gp.Paidunpaid = Open(Of gp.Paidunpaid)(Function(m) m.PaidUnpaiToolStripMenuItem)
+        pu.Button7.PerformClick()
+        Ui.Pump()
+        Dim grid As gp.FormUnpaidGrid = Ui.Open(Of gp.FormUnpaidGrid)()
+        grid.Button1.PerformClick()
+        Assert.That(Lines(grid.DataGridView1), Has.Some.StartWith(Pid("Indu") & "|Indu " & g & "|||50|40").And.Some.Contains("|Total|"))
+    End Sub
 End Class

@@ -117,14 +117,10 @@ Public Class FormUnpaidGrid
                 ds.Clear()
                 da.Fill(ds)
                 Try
-                    ' Values are pasted into the SQL unquoted, so paid, unpaid and patientid must
-                    ' be numeric. A NULL gives ",," and that statement fails. The Try wraps the
-                    ' whole loop, so the first failing row ends it and the rows after it are never
-                    ' inserted.
+                    ' The Try wraps the whole loop, so a failing row would end it and the rows after
+                    ' it would never be inserted; inserttemp keeps a NULL from failing.
                     For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                        st = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(i)("paid") & "," & ds.Tables(0).Rows(i)("unpaid") & "," & ds.Tables(0).Rows(i)("patientid") & ")"
-                        cmd = New SqlCommand(st, objshelper.con)
-                        cmd.ExecuteNonQuery()
+                        inserttemp(ds.Tables(0).Rows(i), "patientid")
                     Next i
                 Catch ex As Exception
 
@@ -136,9 +132,7 @@ Public Class FormUnpaidGrid
                 da.Fill(ds)
                 Try
                     For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                        st = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(i)("paid") & "," & ds.Tables(0).Rows(i)("unpaid") & "," & ds.Tables(0).Rows(i)("pid") & ")"
-                        cmd = New SqlCommand(st, objshelper.con)
-                        cmd.ExecuteNonQuery()
+                        inserttemp(ds.Tables(0).Rows(i), "pid")
                     Next i
                 Catch ex As Exception
 
@@ -181,9 +175,7 @@ Public Class FormUnpaidGrid
                 da1.Fill(ds1)
                 Try
                     For i As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                        st1 = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds1.Tables(0).Rows(i)("paid") & "," & ds1.Tables(0).Rows(i)("unpaid") & "," & ds1.Tables(0).Rows(i)("patientid") & ")"
-                        cmd1 = New SqlCommand(st1, objshelper.con)
-                        cmd1.ExecuteNonQuery()
+                        inserttemp(ds1.Tables(0).Rows(i), "patientid")
                     Next i
                 Catch ex As Exception
 
@@ -194,9 +186,7 @@ Public Class FormUnpaidGrid
                 da1.Fill(ds1)
                 Try
                     For i As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                        st1 = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds1.Tables(0).Rows(i)("paid") & "," & ds1.Tables(0).Rows(i)("unpaid") & "," & ds1.Tables(0).Rows(i)("pid") & ")"
-                        cmd1 = New SqlCommand(st1, objshelper.con)
-                        cmd1.ExecuteNonQuery()
+                        inserttemp(ds1.Tables(0).Rows(i), "pid")
                     Next i
                 Catch ex As Exception
 
@@ -236,9 +226,7 @@ Public Class FormUnpaidGrid
                 da1.Fill(ds1)
                 Try
                     For i As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                        st1 = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds1.Tables(0).Rows(i)("paid") & "," & ds1.Tables(0).Rows(i)("unpaid") & "," & ds1.Tables(0).Rows(i)("patientid") & ")"
-                        cmd1 = New SqlCommand(st1, objshelper.con)
-                        cmd1.ExecuteNonQuery()
+                        inserttemp(ds1.Tables(0).Rows(i), "patientid")
                     Next i
                 Catch ex As Exception
 
@@ -248,9 +236,7 @@ Public Class FormUnpaidGrid
                 da1.Fill(ds1)
                 Try
                     For i As Integer = 0 To ds1.Tables(0).Rows.Count - 1
-                        st1 = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds1.Tables(0).Rows(i)("paid") & "," & ds1.Tables(0).Rows(i)("unpaid") & "," & ds1.Tables(0).Rows(i)("pid") & ")"
-                        cmd1 = New SqlCommand(st1, objshelper.con)
-                        cmd1.ExecuteNonQuery()
+                        inserttemp(ds1.Tables(0).Rows(i), "pid")
                     Next i
                 Catch ex As Exception
 
@@ -272,7 +258,7 @@ Public Class FormUnpaidGrid
                 total()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -302,9 +288,7 @@ Public Class FormUnpaidGrid
             da.Fill(ds)
             Try
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    st = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(i)("paid") & "," & ds.Tables(0).Rows(i)("unpaid") & "," & ds.Tables(0).Rows(i)("patientid") & ")"
-                    cmd = New SqlCommand(st, objshelper.con)
-                    cmd.ExecuteNonQuery()
+                    inserttemp(ds.Tables(0).Rows(i), "patientid")
                 Next i
             Catch ex As Exception
 
@@ -314,9 +298,7 @@ Public Class FormUnpaidGrid
             da.Fill(ds)
             Try
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    st = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(i)("paid") & "," & ds.Tables(0).Rows(i)("unpaid") & "," & ds.Tables(0).Rows(i)("pid") & ")"
-                    cmd = New SqlCommand(st, objshelper.con)
-                    cmd.ExecuteNonQuery()
+                    inserttemp(ds.Tables(0).Rows(i), "pid")
                 Next i
             Catch ex As Exception
 
@@ -370,9 +352,7 @@ Public Class FormUnpaidGrid
             da.Fill(ds)
             Try
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    st = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(i)("paid") & "," & ds.Tables(0).Rows(i)("unpaid") & "," & ds.Tables(0).Rows(i)("patientid") & ")"
-                    cmd = New SqlCommand(st, objshelper.con)
-                    cmd.ExecuteNonQuery()
+                    inserttemp(ds.Tables(0).Rows(i), "patientid")
                 Next i
             Catch ex As Exception
 
@@ -382,9 +362,7 @@ Public Class FormUnpaidGrid
             da.Fill(ds)
             Try
                 For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                    st = "INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(" & ds.Tables(0).Rows(i)("paid") & "," & ds.Tables(0).Rows(i)("unpaid") & "," & ds.Tables(0).Rows(i)("pid") & ")"
-                    cmd = New SqlCommand(st, objshelper.con)
-                    cmd.ExecuteNonQuery()
+                    inserttemp(ds.Tables(0).Rows(i), "pid")
                 Next i
             Catch ex As Exception
 
@@ -412,20 +390,32 @@ Public Class FormUnpaidGrid
     End Sub
 
     ''' <summary>
+    ''' Adds one row to temppaidunpaid. The values go in as parameters, so a NULL amount or id is
+    ''' stored as NULL instead of making the statement fail.
+    ''' </summary>
+    Sub inserttemp(ByVal row As DataRow, ByVal pidcolumn As String)
+        Dim cmd As New SqlCommand("INSERT INTO temppaidunpaid([paid],[unpaid],[pid])VALUES(@paid,@unpaid,@pid)", objshelper.con)
+        cmd.Parameters.AddWithValue("@paid", row("paid"))
+        cmd.Parameters.AddWithValue("@unpaid", row("unpaid"))
+        cmd.Parameters.AddWithValue("@pid", row(pidcolumn))
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    ''' <summary>
     ''' Appends the totals row. It must run after the grid is filled and be added after the summing
     ''' loop, so its own values are not counted.
     ''' </summary>
     Sub total()
         Try
-            ' The sums are Integer, so each addition of a Double from Val is rounded to a whole
-            ' number using banker's rounding: 12 + 0.5 gives 12, while 13 + 0.5 gives 14.
-            Dim total1 As Integer = 0
-            Dim total2 As Integer = 0
+            ' The sums are Double, so fractional amounts returned by Val are kept.
+            Dim total1 As Double = 0
+            Dim total2 As Double = 0
             Dim j As Integer
             For i As Integer = 0 To DataGridView1.Rows.Count - 1
-                ' Val turns an empty or non-numeric cell into 0, so blank cells add nothing.
-                total1 = total1 + Val(DataGridView1.Rows(i).Cells("paid").Value)
-                total2 = total2 + Val(DataGridView1.Rows(i).Cells("unpaid").Value)
+                ' Val turns an empty or non-numeric cell into 0, so blank cells add nothing; a NULL
+                ' sum from the view becomes empty text first, as Val refuses DBNull.
+                total1 = total1 + Val(Convert.ToString(DataGridView1.Rows(i).Cells("paid").Value))
+                total2 = total2 + Val(Convert.ToString(DataGridView1.Rows(i).Cells("unpaid").Value))
             Next i
             ' Mono keeps no values in the grid's empty new-row line, so the totals get a row of their own.
             j = Me.DataGridView1.Rows.Add()
@@ -439,10 +429,11 @@ Public Class FormUnpaidGrid
 
     ''' <summary>
     ''' Copies every grid row, including the totals row, into a DataTable whose column names are the
-    ''' header texts, then writes it cell by cell into a new Excel workbook. Any error is swallowed,
-    ''' so a failed export shows nothing.
+    ''' header texts, then writes it cell by cell into a new Excel workbook. A failure is shown and
+    ''' the hidden Excel is quit.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Dim xssapp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If DataGridView1.Columns.Count = 0 Or DataGridView1.Rows.Count = 0 Then
                 Exit Sub
@@ -463,7 +454,7 @@ Public Class FormUnpaidGrid
                 Next
                 ds.Tables(0).Rows.Add(newRow)
             Next i
-            Dim xssapp As New Microsoft.Office.Interop.Excel.ApplicationClass
+            xssapp = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim xsswb As Microsoft.Office.Interop.Excel.Workbook = xssapp.Workbooks.Add
             Dim xsswh As Microsoft.Office.Interop.Excel.Worksheet = xsswb.ActiveSheet
 
@@ -487,9 +478,9 @@ Public Class FormUnpaidGrid
             xsswh.Columns.AutoFit()
 
             Dim MyFileName As String
-            ' This is a relative name, so File.Exists and File.Delete resolve it against the
-            ' process's current directory.
-            MyFileName = "PaidUnpaid_Patient.xls"
+            ' The name is joined to Excel's default folder, so File.Exists, File.Delete and
+            ' SaveAs all refer to the same file.
+            MyFileName = Path.Combine(xssapp.DefaultFilePath, "PaidUnpaid_Patient.xls")
 
             Dim Exists As Boolean = False
             Try
@@ -508,7 +499,16 @@ Public Class FormUnpaidGrid
             ' Excel runs hidden until this line. After that, the user owns the Excel instance.
             xssapp.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            If xssapp IsNot Nothing Then
+                Try
+                    xssapp.DisplayAlerts = False
+                    xssapp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xssapp)
+                Catch ex2 As Exception
 
+                End Try
+            End If
         End Try
 
 
