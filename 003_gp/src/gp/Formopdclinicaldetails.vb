@@ -69,6 +69,7 @@ Public Class FormOPDCLINICALDETAILS
     End Sub
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles ButtonExport.Click
         ' Any failure during export, including Excel being unavailable, ends without a message.
+        Dim excelObj As Excel.ApplicationClass = Nothing
         Try
             ' Rows.Count counts only data rows here, because the grid has no blank new row.
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then Exit Sub
@@ -92,7 +93,7 @@ Public Class FormOPDCLINICALDETAILS
                 dst.Tables(0).Rows.Add(datarowExport)
             Next
 
-            Dim excelObj As New Excel.ApplicationClass
+            excelObj = New Excel.ApplicationClass
             'Adding new WorkBook
             Dim workbook As Excel.Workbook = excelObj.Workbooks.Add()
 
@@ -126,9 +127,9 @@ Public Class FormOPDCLINICALDETAILS
             worksheet.Range("B:B").NumberFormat = "DD-MM-YYYY"
             'save file
             Dim fullname As String
-            ' With no folder in the name, File.Exists and File.Delete look in the process's
-            ' current directory.
-            fullname = "OPDDataShortFormat.xls"
+            ' The name is joined to Excel's default folder, so File.Exists, File.Delete and
+            ' SaveAs all use the same folder.
+            fullname = Path.Combine(excelObj.DefaultFilePath, "OPDDataShortFormat.xls")
             Dim ex As Boolean = False
             Try
                 Dim fsChk As FileStream = File.OpenWrite(fullname)
@@ -141,6 +142,14 @@ Public Class FormOPDCLINICALDETAILS
             excelObj.Workbooks.Open(fullname)
             excelObj.Visible = True
         Catch exp As Exception
+            Try
+                If excelObj IsNot Nothing AndAlso Not excelObj.Visible Then
+                    excelObj.DisplayAlerts = False
+                    excelObj.Quit()
+                    ReleaseComObject(excelObj)
+                End If
+            Catch exQuit As Exception
+            End Try
         End Try
     End Sub
 
