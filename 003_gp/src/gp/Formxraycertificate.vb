@@ -105,8 +105,7 @@ Public Class Formxraycertificate
                     Dim sqlstring As String
                     ' An existing certificate is updated only when TextBoxCNo holds an id already
                     ' in the table. Selecting a patient blanks it, so the next Save inserts. The
-                    ' insert does not write the new id back, so pressing Save again inserts
-                    ' another row.
+                    ' insert writes the new id back, so pressing Save again updates that row.
                     If ds.Tables(0).Rows.Count > 0 Then
                         ' referto stores the X-ray name and dieasesname stores the findings, as
                         ' getdataxray reads them back. Type is fixed to 'xray' and gender is left
@@ -127,7 +126,7 @@ Public Class Formxraycertificate
                         MessageBox.Show("Updated successfully")
 
                     Else
-                        sqlstring = "INSERT INTO [certificate]([pname],[type],[fromdate],[todate],[certificatedate],[dieasesname],[gender],[drname],[referto],[pid])VALUES(@pname,'xray',@certidate,@certidate,@certidate,@dieasesname,'',@drname,@referto,@pid)"
+                        sqlstring = "INSERT INTO [certificate]([pname],[type],[fromdate],[todate],[certificatedate],[dieasesname],[gender],[drname],[referto],[pid])VALUES(@pname,'xray',@certidate,@certidate,@certidate,@dieasesname,'',@drname,@referto,@pid); SELECT SCOPE_IDENTITY()"
                         cmd = New SqlCommand(sqlstring, objshelper.con)
                         cmd.Parameters.AddWithValue("@pname", TextBoxPName.Text)
                         cmd.Parameters.AddWithValue("@certidate", certidate.Text)
@@ -135,7 +134,7 @@ Public Class Formxraycertificate
                         cmd.Parameters.AddWithValue("@drname", cmbdoctor.Text)
                         cmd.Parameters.AddWithValue("@referto", TextBoxXray.Text)
                         cmd.Parameters.AddWithValue("@pid", TextBoxPID.Text)
-                        cmd.ExecuteNonQuery()
+                        TextBoxCNo.Text = Convert.ToString(cmd.ExecuteScalar())
                         MessageBox.Show("Saved successfully")
 
                     End If
@@ -150,8 +149,8 @@ Public Class Formxraycertificate
         End Try
     End Sub
     ''' <summary>
-    ''' Loads the certificate whose id is in edit. If no row matches, or a column is DBNull, the
-    ''' exception is swallowed and the fields keep whatever was already set. Nothing is returned.
+    ''' Loads the certificate whose id is in edit. If no row matches, the error is shown and the
+    ''' fields keep whatever was already set. DBNull columns load as blank. Nothing is returned.
     ''' </summary>
     Public Function getdataxray()
         Try
@@ -161,17 +160,18 @@ Public Class Formxraycertificate
             Dim ds As New DataSet()
             ds.Clear()
             sqlcmdrecg.Fill(ds)
-            TextBoxCNo.Text = ds.Tables(0).Rows(0)("id")
-            TextBoxPID.Text = ds.Tables(0).Rows(0)("pid")
-            TextBoxPName.Text = ds.Tables(0).Rows(0)("pname")
-            certidate.Text = ds.Tables(0).Rows(0)("certificatedate")
-            TextBoxDetail.Text = ds.Tables(0).Rows(0)("dieasesname")
-            cmbdoctor.Text = ds.Tables(0).Rows(0)("drname")
-            TextBoxXray.Text = ds.Tables(0).Rows(0)("referto")
+            TextBoxCNo.Text = ds.Tables(0).Rows(0)("id").ToString
+            TextBoxPID.Text = ds.Tables(0).Rows(0)("pid").ToString
+            TextBoxPName.Text = ds.Tables(0).Rows(0)("pname").ToString
+            certidate.Text = ds.Tables(0).Rows(0)("certificatedate").ToString
+            TextBoxDetail.Text = ds.Tables(0).Rows(0)("dieasesname").ToString
+            cmbdoctor.Text = ds.Tables(0).Rows(0)("drname").ToString
+            TextBoxXray.Text = ds.Tables(0).Rows(0)("referto").ToString
             sqlcmdrecg.Dispose()
             ds.Dispose()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Function
     Private Sub btnedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnedit.Click
@@ -188,8 +188,8 @@ Public Class Formxraycertificate
 
     Private Sub btnprint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnprint.Click
         Try
-            ' TextBoxCNo is filled only when a certificate was loaded through edit. Otherwise the
-            ' print form gets a blank id.
+            ' TextBoxCNo is filled when a certificate was loaded through edit or saved. Otherwise
+            ' the print form gets a blank id.
             certificate_print.ID = TextBoxCNo.Text
             certificate_print.whichs = "xray"
             certificate_print.ShowDialog()
@@ -311,7 +311,7 @@ Public Class Formxraycertificate
         Try
             Dim senderComboBox = DirectCast(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
             For Each s As String In DirectCast(sender, ComboBox).Items
                 Dim newWidth As Integer = CInt(g.MeasureString(s, font).Width)
@@ -320,6 +320,7 @@ Public Class Formxraycertificate
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
         End Try
