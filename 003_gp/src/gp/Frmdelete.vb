@@ -145,6 +145,7 @@ Public Class frmdelete
             ' failed read is swallowed, and the form keeps its BackColor.
             myBrush = New Drawing2D.LinearGradientBrush(r, Color.Beige, Color.FromArgb(CType(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0), Integer)), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(myBrush, r)
+            myBrush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -166,7 +167,7 @@ Public Class frmdelete
                 Return s
             End If
         Catch ex As Exception
-            Return s = ""
+            Return 1
         End Try
     End Function
 End Class
