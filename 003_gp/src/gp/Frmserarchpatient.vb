@@ -682,6 +682,7 @@ Public Class Frmserarchpatient
             ' integer. This query runs on every repaint.
             Dim gBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(x, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(gBrush, x)
+            gBrush.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -700,9 +701,9 @@ Public Class Frmserarchpatient
             a = spdata.Replace("'", "''").Split("|")
             Dim i As Integer = 0
             For i = 0 To a.Length - 1
-                ' Only the first part is tested for emptiness. If it is empty, no part is
-                ' converted and the result is Nothing.
-                If Not a(0).ToString = "" Then
+                ' Empty parts are skipped. If every part is empty, no part is converted and
+                ' the result is Nothing.
+                If Not a(i).ToString = "" Then
                     ' The setting table is queried again for every part and for every language
                     ' check.
                     If objsqlhelper.getdata("select * from setting", "language", 0, 0) = "Gujarati" Then
