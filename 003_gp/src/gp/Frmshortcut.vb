@@ -22,6 +22,7 @@ Public Class Frmshortcut
             ' the empty Catch leaves the gradient unpainted.
             backbrush = New LinearGradientBrush(rec, Color.Beige, Color.FromArgb(CInt(OBJSHELPER.getdata("Select language from setting where id=2", "language", 0, 0))), LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(backbrush, rec)
+            backbrush.Dispose()
         Catch ex As Exception
         End Try
     End Sub
