@@ -192,7 +192,7 @@ Public Class FormInPatientOperation
             End Try
 
             ' The old file is removed first so SaveAs does not meet an existing file. If the file
-            ' is open elsewhere, Delete throws and the export silently stops.
+            ' is open elsewhere, Delete throws and the export stops with the error shown.
             If System.IO.File.Exists(fileName) Then
                 System.IO.File.Delete(fileName)
             End If
@@ -201,6 +201,7 @@ Public Class FormInPatientOperation
             excelApp.Workbooks.Open(fileName)
             excelApp.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Try
                 If excelApp IsNot Nothing AndAlso Not excelApp.Visible Then
                     excelApp.DisplayAlerts = False
@@ -221,6 +222,7 @@ Public Class FormInPatientOperation
     ''' Same steps as the patient export, without date formatting, written to its own file name.
     ''' </summary>
     Private Sub ButtonExport2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport2.Click
+        Dim excelApp As ApplicationClass = Nothing
         Try
             If (dgvcity.Columns.Count = 0 Or dgvcity.Rows.Count = 0) Then
                 Exit Sub
@@ -242,7 +244,7 @@ Public Class FormInPatientOperation
             Next
 
 
-            Dim excelApp As New ApplicationClass()
+            excelApp = New ApplicationClass()
             Dim excelBook As Workbook = excelApp.Workbooks.Add(Type.Missing)
             Dim excelWorksheet As Worksheet = CType(excelBook.ActiveSheet, Worksheet)
 
@@ -264,7 +266,7 @@ Public Class FormInPatientOperation
             Next
             excelWorksheet.Columns.AutoFit()
 
-            Dim fileName As String = "InPatientOperationwise.xls"
+            Dim fileName As String = System.IO.Path.Combine(excelApp.DefaultFilePath, "InPatientOperationwise.xls")
             Dim Overwrite As Boolean = False
             Dim fle As FileStream
             Try
@@ -282,7 +284,15 @@ Public Class FormInPatientOperation
             excelApp.Workbooks.Open(fileName)
             excelApp.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If excelApp IsNot Nothing AndAlso Not excelApp.Visible Then
+                    excelApp.DisplayAlerts = False
+                    excelApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApp)
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
