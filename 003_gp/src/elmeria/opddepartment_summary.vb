@@ -24,6 +24,7 @@ Public Class opddepartment_summary
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim Excl As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -48,7 +49,6 @@ Public Class opddepartment_summary
                 ds.Tables(0).Rows.Add(dr)
             Next
             ' --------------------------------Now Export
-            Dim Excl As Microsoft.Office.Interop.Excel.ApplicationClass
             Excl = New Excel.ApplicationClass()
             Dim Workbook As Excel.Workbook
             Dim WorkSheet As Excel.Worksheet
@@ -95,6 +95,14 @@ Public Class opddepartment_summary
             Excl.Workbooks.Open(fileName)
             Excl.Visible = True
         Catch ex As Exception
+            If Excl IsNot Nothing Then
+                Try
+                    Excl.DisplayAlerts = False
+                    Excl.Quit()
+                Catch
+                End Try
+                releaseObject(Excl)
+            End If
             MessageBox.Show(ex.Message)
         End Try
 
