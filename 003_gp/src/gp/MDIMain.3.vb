@@ -525,9 +525,7 @@ Partial Public Class MDIMain
             If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 Dim Com As New SqlCommand
 
-                ' The setting update only happens with an OPD child active; otherwise this line
-                ' throws and the catch skips everything after it.
-                CType(Me.ActiveMdiChild, OPD).whichlauguage = "Marathi"
+                If TypeOf Me.ActiveMdiChild Is OPD Then CType(Me.ActiveMdiChild, OPD).whichlauguage = "Marathi"
                 Dim strinsert As String
                 strinsert = "update setting set language='Marathi' where id=1"
                 Com = New SqlCommand(strinsert, objhelper.con)
@@ -539,12 +537,14 @@ Partial Public Class MDIMain
                 EnglishToolStripMenuItem.Image = Nothing
                 MarathiToolStripMenuItem.Image = My.Resources.tickmark
 
+                If TypeOf Me.ActiveMdiChild Is OPD Then
                 CType(Me.ActiveMdiChild, OPD).dgvprescription.RefreshEdit()
                 CType(Me.ActiveMdiChild, OPD).autocompletespecialnotes()
                 CType(Me.ActiveMdiChild, OPD).getdosageremarks2()
                 CType(Me.ActiveMdiChild, OPD).filldosageremark2()
                 CType(Me.ActiveMdiChild, OPD).getnotes()
                 CType(Me.ActiveMdiChild, OPD).TextBox22.Text = Frmserarchpatient.SPNOTE(CType(Me.ActiveMdiChild, OPD).TextBox22.Text)
+                End If
                 frmmedicinemaster.getdosageremarks()
                 frmmedicinemaster.getnotes()
                 frmmedicinemaster.cmbdosage.Text = ""
