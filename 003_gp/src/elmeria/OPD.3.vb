@@ -154,6 +154,7 @@ Partial Public Class OPD
 
                 ' Prints one copy, uncollated. A page range of 0 to 0 prints all pages.
                 printForm.prescthermal.PrintToPrinter(1, False, 0, 0)
+                printForm.Dispose()
 
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
@@ -234,6 +235,7 @@ Partial Public Class OPD
                 printForm.CrystalReportViewer1_Load(e, e)
 
                 printForm.frptcasea4.PrintToPrinter(1, False, 0, 0)
+                printForm.Dispose()
 
         Catch ex As Exception
 
@@ -386,6 +388,7 @@ Partial Public Class OPD
             printForm.CrystalReportViewer1_Load(e, e)
 
             printForm.ReceiptA8Page.PrintToPrinter(1, False, 0, 0)
+            printForm.Dispose()
 
         Catch ex As Exception
         End Try
