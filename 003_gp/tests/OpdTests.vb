@@ -511,4 +511,20 @@ Public Class OpdTests
         Assert.That(opd.txtcomplaints.Text, [Is].EqualTo("Headache " & g))
     End Sub
 
+    <Test>
+    Public Sub ARefusedAllergyHoldsAndADrugWithoutComponentsRaisesNoAllergyQuestion()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Db.Exec("insert into medicinemast (name, drug, internalexternal, medicinetype, dosage, dosageremarks, notes, duration) values (@p0, '', 'External', 'TAB', '1-0-1', '', '', '5')", "Plain" & g)
+        Dim opd As gp.OPD = OpenOpd()
+        opd.txtallergy.Text = "Paracetamol,Paracetamol 500"
+        Ui.Answer(DialogResult.No, DialogResult.Yes)
+        AddMedicine(opd, "Para" & g)
+        Assert.That(opd.dgvprescription.Rows.Count, [Is].EqualTo(0), "the later Yes does not undo the No")
+        Ui.Messages.Clear()
+        AddMedicine(opd, "Plain" & g)
+        Assert.That(Ui.Messages, [Is].Empty)
+        Assert.That(opd.dgvprescription.Rows.Count, [Is].EqualTo(1))
+    End Sub
+
 End Class

@@ -318,7 +318,7 @@ Partial Public Class OPD
                         For y As Integer = 0 To test1.Length - 1
                             ' A match is either the whole drug text equal to the allergy entry, or
                             ' the entry containing one component. Both tests are case-sensitive.
-                            If test(x).ToString = objsqlhelper.getdata("SELECT drug from medicinemast where name='" + cmbmedicinename.Text.Replace("'", "''") + "'", "drug", 0, 0) Or test(x).ToString.Contains(test1(y).ToString) Then
+                            If test(x).ToString = objsqlhelper.getdata("SELECT drug from medicinemast where name='" + cmbmedicinename.Text.Replace("'", "''") + "'", "drug", 0, 0) Or (test1(y).ToString <> "" AndAlso test(x).ToString.Contains(test1(y).ToString)) Then
                                 ' An entry of "None" can match but never prompts.
                                 If test(x).ToString <> "None" Then
                                     Dim result As Boolean
