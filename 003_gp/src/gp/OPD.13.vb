@@ -57,17 +57,14 @@ Partial Public Class OPD
                                     ' An allergy entry matches when it equals the whole drug
                                     ' string, or when it contains any single component as a
                                     ' substring. The substring check is case-sensitive.
-                                    If medicineinfo(i).ToString() = GetScalarText("SELECT drug from medicinemast where name=@p0", cmbmedicinename.Text) Or medicineinfo(i).ToString().Contains(allergeninfo(j).ToString()) Then
+                                    If medicineinfo(i).ToString() = GetScalarText("SELECT drug from medicinemast where name=@p0", cmbmedicinename.Text) Or (allergeninfo(j).ToString() <> "" AndAlso medicineinfo(i).ToString().Contains(allergeninfo(j).ToString())) Then
 
-                                        If MsgBox("PATIENT HAD ALLERGY AGAINST " & medicineinfo(i).ToString() & " DO YOU WANT TO ADD MEDICINE", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                                            found = 0
-                                        Else
+                                        If MsgBox("PATIENT HAD ALLERGY AGAINST " & medicineinfo(i).ToString() & " DO YOU WANT TO ADD MEDICINE", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
                                             found = 1
                                         End If
                                         ' GoTo jumps to the label just before Next i, so it leaves
                                         ' only the inner loop. Later allergy entries are still
-                                        ' checked, and each prompt overwrites found, so the last
-                                        ' answer given decides whether ADDMED runs.
+                                        ' checked, and any No answer keeps ADDMED from running.
                                         GoTo found
 
                                     End If
