@@ -488,15 +488,13 @@ Partial Public Class OPD
         Try
             Dim ptname As String = txtpatientname.Text.Trim()
             Dim strarr(), words As String
-            ' Splits on single spaces only. Two spaces in a row give an empty word, so "Ram
-            ' Kumar" counts as 3 words with an empty middle one.
-            strarr = ptname.Split(" "c)
+            ' Splits on spaces; two spaces in a row give no empty word.
+            strarr = ptname.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
             Dim count As Integer = 0
             For Each words In strarr
                 count = count + 1
             Next
-            ' Only 1 to 3 words are passed on. With 4 or more words none of str1, str2 or str3 is
-            ' set here, and each keeps its earlier value.
+            ' Only the first 3 words are passed on.
             If count = 1 Then
                 FormSearchPatient.str1 = strarr(0).ToString
             End If
@@ -505,13 +503,12 @@ Partial Public Class OPD
                 FormSearchPatient.str1 = strarr(0).ToString
                 FormSearchPatient.str2 = strarr(1).ToString
             End If
-            If count = 3 Then
+            If count >= 3 Then
                 FormSearchPatient.str1 = strarr(0).ToString
                 FormSearchPatient.str2 = strarr(1).ToString
                 FormSearchPatient.str3 = strarr(2).ToString
             End If
-            ' An empty box trims to "" and splits into one empty word, so str1 is already ""; this
-            ' also clears str2 and str3.
+            ' An empty box gives no words; this clears str1, str2 and str3.
             If txtpatientname.Text = "" Then
                 FormSearchPatient.str1 = ""
                 FormSearchPatient.str2 = ""
