@@ -14,9 +14,8 @@ Partial Public Class PatientReg
                 Dim name As String
                 Dim count As Integer
                 str = txtpatientname.Text.Trim
-                ' Only one to three words are copied into str1 to str3; with more words none are
-                ' set and they keep whatever the last search left.
-                names = str.Split(New Char() {" "c})
+                ' Up to three words, split on spaces, are copied into str1 to str3.
+                names = str.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
                 count = 0
                 For Each name In names
                     count += 1
@@ -28,7 +27,7 @@ Partial Public Class PatientReg
                     FormSearchPatient.str1 = names(0).ToString
                     FormSearchPatient.str2 = names(1).ToString
                 End If
-                If (count = 3) Then
+                If (count >= 3) Then
                     FormSearchPatient.str1 = names(0).ToString
                     FormSearchPatient.str2 = names(1).ToString
                     FormSearchPatient.str3 = names(2).ToString
