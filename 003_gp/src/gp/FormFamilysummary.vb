@@ -114,6 +114,7 @@ Public Class FormFamilysummary
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If (dgvopdsummary.Columns.Count = 0) Or (dgvopdsummary.Rows.Count = 0) Then
                 Exit Sub
@@ -132,7 +133,7 @@ Public Class FormFamilysummary
                 Next
                 ds.Tables(0).Rows.Add(r)
             Next
-            Dim xlApp As Microsoft.Office.Interop.Excel.ApplicationClass = New Microsoft.Office.Interop.Excel.ApplicationClass()
+            xlApp = New Microsoft.Office.Interop.Excel.ApplicationClass()
             Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook = xlApp.Workbooks.Add
             Dim xlWorksheet As Microsoft.Office.Interop.Excel.Worksheet = xlWorkbook.ActiveSheet()
             Dim dt As DataTable = ds.Tables(0)
@@ -158,7 +159,7 @@ Public Class FormFamilysummary
             Next row
             xlWorksheet.Columns.AutoFit()
             ''check file is exist then delete
-            Dim pathName As String = "familywisesummarydata.xls"
+            Dim pathName As String = System.IO.Path.Combine(xlApp.DefaultFilePath, "familywisesummarydata.xls")
             Dim bFileOpen As Boolean = False
             Try
                 Dim fileTemp As System.IO.FileStream = System.IO.File.OpenWrite(pathName)
@@ -175,7 +176,17 @@ Public Class FormFamilysummary
             xlApp.Workbooks.Open(pathName)
             xlApp.Visible = True
         Catch ex As Exception
-
+            If xlApp IsNot Nothing Then
+                Try
+                    If Not xlApp.Visible Then
+                        xlApp.DisplayAlerts = False
+                        xlApp.Quit()
+                        System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                    End If
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
