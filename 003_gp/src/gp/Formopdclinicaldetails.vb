@@ -68,7 +68,7 @@ Public Class FormOPDCLINICALDETAILS
         End Try
     End Sub
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles ButtonExport.Click
-        ' Any failure during export, including Excel being unavailable, ends without a message.
+        ' Any failure during export, including Excel being unavailable, is shown in a message box.
         Dim excelObj As Excel.ApplicationClass = Nothing
         Try
             ' Rows.Count counts only data rows here, because the grid has no blank new row.
@@ -142,6 +142,7 @@ Public Class FormOPDCLINICALDETAILS
             excelObj.Workbooks.Open(fullname)
             excelObj.Visible = True
         Catch exp As Exception
+            MessageBox.Show(exp.Message)
             Try
                 If excelObj IsNot Nothing AndAlso Not excelObj.Visible Then
                     excelObj.DisplayAlerts = False
