@@ -126,6 +126,7 @@ Public Class FormPatientAccountDetails
 
     'export
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim xa As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -145,7 +146,7 @@ Public Class FormPatientAccountDetails
                 Next
                 ds.Tables(0).Rows.Add(r)
             Next
-            Dim xa As New Microsoft.Office.Interop.Excel.ApplicationClass
+            xa = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim newbook As Microsoft.Office.Interop.Excel.Workbook
             newbook = xa.Workbooks.Add()
             Dim newsheet As Microsoft.Office.Interop.Excel.Worksheet
@@ -171,7 +172,7 @@ Public Class FormPatientAccountDetails
             newsheet.Columns.AutoFit()
             ' Column G is the seventh grid column, VisitDate.
             newsheet.Range("G:G").NumberFormat = "DD-MM-YYYY"
-            Dim szFile As String = "patientaccountdetails.xls" '#### Path
+            Dim szFile As String = System.IO.Path.Combine(xa.DefaultFilePath, "patientaccountdetails.xls") '#### Path
             Dim blnFileOpen As Boolean = False
             Try
                 Dim fileTemp As System.IO.FileStream = System.IO.File.OpenWrite(szFile)
@@ -180,7 +181,7 @@ Public Class FormPatientAccountDetails
                 blnFileOpen = False
             End Try
             ' Deleting an existing file first lets SaveAs write without an overwrite prompt. The
-            ' relative name resolves against the current directory.
+            ' name is in Excel's default folder, where SaveAs writes.
             If System.IO.File.Exists(szFile) Then
                 System.IO.File.Delete(szFile)
             End If
@@ -188,7 +189,15 @@ Public Class FormPatientAccountDetails
             xa.Workbooks.Open(szFile)
             xa.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            If xa IsNot Nothing AndAlso Not xa.Visible Then
+                Try
+                    xa.DisplayAlerts = False
+                    xa.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xa)
+                Catch
+                End Try
+            End If
         End Try
     End Sub
 
