@@ -101,6 +101,7 @@ Public Class FormMedicineBillPatientwise
     ''' a new workbook.
     ''' </summary>
     Private Sub ButtonExport1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport1.Click
+        Dim oXL As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             ' After Show the grid always holds at least the totals row, so the export includes it.
             If DataGridView1.Columns.Count = 0 Or DataGridView1.Rows.Count = 0 Then Exit Sub
@@ -119,7 +120,6 @@ Public Class FormMedicineBillPatientwise
                 ds2.Tables(0).Rows.Add(row2)
             Next
             Dim book As Microsoft.Office.Interop.Excel.Workbook
-            Dim oXL As Microsoft.Office.Interop.Excel.ApplicationClass
             Dim sheet As Microsoft.Office.Interop.Excel.Worksheet
 
             oXL = New Microsoft.Office.Interop.Excel.ApplicationClass()
@@ -157,7 +157,7 @@ Public Class FormMedicineBillPatientwise
 
             Dim fileSaved As Boolean
             Dim fileName As String
-            fileName = "PatinentMedicineBill.xls"
+            fileName = System.IO.Path.Combine(oXL.DefaultFilePath, "PatinentMedicineBill.xls")
             fileSaved = False
 
             'Delete the file that already exit Excel sheet
@@ -181,6 +181,14 @@ Public Class FormMedicineBillPatientwise
             oXL.Visible = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            If oXL IsNot Nothing AndAlso Not oXL.Visible Then
+                Try
+                    oXL.DisplayAlerts = False
+                    oXL.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(oXL)
+                Catch
+                End Try
+            End If
         End Try
     End Sub
 End Class
