@@ -115,6 +115,7 @@ Public Class FormMonthwiseReceipt
     ''' and shows Excel. Any failure is shown in a message box.
     ''' </summary>
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
+        Dim app As Excel.Application = Nothing
         Try
             If dgvaccount.Columns.Count = 0 Or dgvaccount.Rows.Count = 0 Then Exit Sub
 
@@ -134,7 +135,7 @@ Public Class FormMonthwiseReceipt
                 Next
                 dt.Tables(0).Rows.Add(dr)
             Next
-            Dim app As New Excel.Application
+            app = New Excel.Application
             Dim Book As Excel.Workbook
             Dim Sheet As Excel.Worksheet
             Book = app.Workbooks.Add
@@ -159,7 +160,7 @@ Public Class FormMonthwiseReceipt
                 Next
             End With
             Sheet.Columns.AutoFit()
-            Dim strName As String = "MonthwiseReceipt.xls"
+            Dim strName As String = Path.Combine(app.DefaultFilePath, "MonthwiseReceipt.xls")
             Dim NewFile As Boolean = False
             Try
                 ' OpenWrite creates the file when it is missing, so the Exists check below is true
@@ -181,6 +182,14 @@ Public Class FormMonthwiseReceipt
             app.Visible = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            If app IsNot Nothing AndAlso Not app.Visible Then
+                Try
+                    app.DisplayAlerts = False
+                    app.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
+                Catch
+                End Try
+            End If
         End Try
 
     End Sub
