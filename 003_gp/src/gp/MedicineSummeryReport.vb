@@ -197,13 +197,13 @@ Public Class MedicineSummeryReport
                 pm.topMargin = CInt(CDbl(objshelper.getdata("Select topm from reportheader where id=1", "topm", 0, 0)) * 1440)
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             Else
-                pm.topMargin = wrpt.PrintOptions.PageMargins.bottomMargin
+                pm.topMargin = wrpt.PrintOptions.PageMargins.topMargin
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             End If
         Catch ex As Exception
