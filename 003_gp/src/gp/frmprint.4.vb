@@ -48,22 +48,21 @@ Partial Public Class frmprint
     Function setheader(ByVal wrpt As ReportDocument)
         Try
             ' When the user's A4 header state is "disable", only the top margin comes from that
-            ' user's A4 row. Otherwise the top margin takes the report's own bottom margin. The
-            ' other sides always come from the report's current margins.
+            ' user's A4 row. The other sides, and the top otherwise, keep the report's current margins.
             If objsqlhelper.getdata("Select state from reportheader where page='A4' and username='" & MDIMain.lbluname.Text & "'", "state", 0, 0) = "disable" Then
                 ' Margins are stored in inches and PageMargins takes twips (1440 per inch), so a
                 ' stored topm of 0.75 becomes 1080.
                 pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text & "'", "topm", 0, 0) * 1440 'setting up the top margin 
-                pm.bottomMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
 
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             Else
-                pm.topMargin = wrpt.PrintOptions.PageMargins.bottomMargin
+                pm.topMargin = wrpt.PrintOptions.PageMargins.topMargin
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             End If
         Catch ex As Exception
@@ -108,16 +107,16 @@ Partial Public Class frmprint
             ' Once ButtonHead has set state to 'enable', this always takes the Else branch.
             If objsqlhelper.getdata("Select state from reportheader where page='A5' and username='" & MDIMain.lbluname.Text & "'", "state", 0, 0) = "disable" Then
                 pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text & "'", "topm", 0, 0) * 1440 'setting up the top margin 
-                pm.bottomMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
 
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             Else
-                pm.topMargin = wrpt.PrintOptions.PageMargins.bottomMargin
+                pm.topMargin = wrpt.PrintOptions.PageMargins.topMargin
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             End If
         Catch ex As Exception
