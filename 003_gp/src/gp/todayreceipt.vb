@@ -173,13 +173,13 @@ Public Class todayreceipt
                 pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A5' and username='" + uname + "'", "topm", 0, 0) * 1440
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             Else
-                pm.topMargin = wrpt.PrintOptions.PageMargins.bottomMargin
+                pm.topMargin = wrpt.PrintOptions.PageMargins.topMargin
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-                pm.leftMargin = wrpt.PrintOptions.PageMargins.rightMargin
+                pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
                 wrpt.PrintOptions.ApplyPageMargins(pm)
             End If
         Catch ex As Exception
