@@ -367,9 +367,10 @@ Public Class Dosageremark_Master
 
         Try
             ' Each of the three picture buttons opens Form1 modally with its own whichfrm code and
-            ' a single radio button shown. This form never makes the hidden radio buttons visible
-            ' again.
+            ' a single radio button shown; each shows its own again, as an earlier call may have
+            ' hidden it.
             Form1.whichfrm = "dosg"
+            Form1.RadioButton1.Visible = True
             Form1.RadioButton1.Checked = True
             Form1.RadioButton2.Visible = False
             Form1.RadioButton3.Visible = False
@@ -385,6 +386,7 @@ Public Class Dosageremark_Master
 
         Try
             Form1.whichfrm = "dosh"
+            Form1.RadioButton2.Visible = True
             Form1.RadioButton2.Checked = True
             Form1.RadioButton1.Visible = False
             Form1.RadioButton3.Visible = False
@@ -477,6 +479,7 @@ Public Class Dosageremark_Master
 
         Try
             Form1.whichfrm = "dosmh"
+            Form1.RadioButton3.Visible = True
             Form1.RadioButton3.Checked = True
             Form1.RadioButton2.Visible = False
             Form1.RadioButton1.Visible = False
