@@ -165,6 +165,7 @@ Public Class FormInterventMaster
 
             sql = "delete from interventmaster where detail=@detail"
             sel = New SqlCommand
+            If ListBox2.SelectedItem Is Nothing Then Exit Sub
             If OBJSHELPER.con.State = ConnectionState.Closed Then
                 OBJSHELPER.con.Open()
             End If
