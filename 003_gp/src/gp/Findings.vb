@@ -167,6 +167,7 @@ Public Class Findings
             ' Rows match on detail, group and subgroup, so only the selected entry is deleted.
             Dim delstr As String = "delete from findings where detail=@detail and groupname=@groupname and subgroup=@subgroup"
             Dim command As New SqlCommand
+            If ListBox2.SelectedItem Is Nothing Then Exit Sub
             ' The shared connection is opened only when closed and is left open afterwards.
             If OBJSHELPER.con.State = ConnectionState.Closed Then
                 OBJSHELPER.con.Open()
