@@ -130,6 +130,7 @@ Public Class showall
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim app As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If (dgvpatientdata.Columns.Count = 0 Or dgvpatientdata.Rows.Count = 0) Then
                 Exit Sub
@@ -155,7 +156,7 @@ Public Class showall
             Next
 
             ' Each export starts a new Excel instance.
-            Dim app As New Microsoft.Office.Interop.Excel.ApplicationClass
+            app = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim wb As Microsoft.Office.Interop.Excel.Workbook = app.Workbooks.Add
             Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.ActiveSheet
             Dim matrix As DataTable
@@ -187,8 +188,8 @@ Public Class showall
             ws.Range("E:E").NumberFormat = "DD-MM-YYYY"
             ws.Range("AS:AS").NumberFormat = "DD-MM-YYYY"
             Dim strFile As String
-            ' This is a relative path, so the file goes to the process's current directory.
-            strFile = "OPDDATA.xls"
+            ' The name is joined to Excel's default folder, where SaveAs puts a bare name.
+            strFile = System.IO.Path.Combine(app.DefaultFilePath, "OPDDATA.xls")
             Dim MyFileIsOpen As Boolean = False
             Dim myStream As IO.FileStream
             Try
@@ -197,8 +198,7 @@ Public Class showall
             Catch ex As Exception
                 MyFileIsOpen = False
             End Try
-            ' If the file is locked, Delete throws and the outer empty handler ends the export
-            ' without any message.
+            ' If the file is locked, Delete throws and the outer handler shows the message.
             If (System.IO.File.Exists(strFile)) Then
                 System.IO.File.Delete(strFile)
             End If
@@ -209,7 +209,15 @@ Public Class showall
             app.Visible = True
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If app IsNot Nothing AndAlso Not app.Visible Then
+                    app.DisplayAlerts = False
+                    app.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(app)
+                End If
+            Catch
+            End Try
         End Try
 
 
