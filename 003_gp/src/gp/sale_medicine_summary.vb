@@ -224,6 +224,7 @@ Public Class sale_medicine_summary
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
         Dim isFileClose As Boolean
+        Dim appl As ApplicationClass = Nothing
         Try
             If dgvmedicine.Columns.Count = 0 Or dgvmedicine.Rows.Count = 0 Then Exit Sub
             'Converting DataGridView Data to DataTable
@@ -245,7 +246,7 @@ Public Class sale_medicine_summary
                 Next
                 ds.Tables(0).Rows.Add(dgvrow)
             Next
-            Dim appl As New ApplicationClass
+            appl = New ApplicationClass
             Dim wb As Workbook = appl.Workbooks.Add
             Dim Sheet1 As Worksheet = wb.ActiveSheet
             'Writing the data to MS Excel
@@ -279,7 +280,8 @@ Public Class sale_medicine_summary
             ' Ref # 11 Handling error while existing file is open and being overwritten
             '*************************************************************************
             Dim filename As String
-            filename = "sale_medicine.xls"
+            ' Joined to Excel's default folder, where SaveAs puts a bare name.
+            filename = System.IO.Path.Combine(appl.DefaultFilePath, "sale_medicine.xls")
             Dim myFile As System.IO.FileStream
             isFileClose = False
             Try
@@ -296,7 +298,15 @@ Public Class sale_medicine_summary
             appl.Workbooks.Open(filename)
             appl.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If appl IsNot Nothing AndAlso Not appl.Visible Then
+                    appl.DisplayAlerts = False
+                    appl.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(appl)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 
