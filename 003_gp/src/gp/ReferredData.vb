@@ -84,6 +84,7 @@ End Sub
    
 
     Private Sub btnexport_Click(sender As System.Object, e As System.EventArgs) Handles btnexport.Click
+        Dim m_objExcel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             ' An empty grid has nothing to export.
             If dgvref.Columns.Count = 0 Or dgvref.Rows.Count = 0 Then Exit Sub
@@ -104,7 +105,7 @@ End Sub
             Next
 
 
-            Dim m_objExcel As New Microsoft.Office.Interop.Excel.ApplicationClass()
+            m_objExcel = New Microsoft.Office.Interop.Excel.ApplicationClass()
             Dim m_objBooks As Microsoft.Office.Interop.Excel.Workbook = m_objExcel.Workbooks.Add()
             Dim m_objSheet As Microsoft.Office.Interop.Excel.Worksheet = DirectCast(m_objBooks.ActiveSheet(), Microsoft.Office.Interop.Excel.Worksheet)
             Dim colHeadrs As Integer = 0, rowIndex As Integer = 0
@@ -134,8 +135,9 @@ End Sub
             m_objSheet.Columns.AutoFit()
 
 
-            ' Relative name, so each export replaces the same file.
-            Dim filee As String = "ReferredData.xls"
+            ' Joined to Excel's default folder, where SaveAs puts it, so each export replaces the
+            ' same file.
+            Dim filee As String = System.IO.Path.Combine(m_objExcel.DefaultFilePath, "ReferredData.xls")
             Dim blnFileOpen As Boolean = False
 
             Try
@@ -149,7 +151,7 @@ End Sub
             End Try
 
             ' Removes an earlier export so SaveAs writes a new file. If the delete fails, the
-            ' outer Catch ends the export without a message.
+            ' outer Catch shows the message.
             If System.IO.File.Exists(filee) Then
                 System.IO.File.Delete(filee)
             End If
@@ -160,7 +162,15 @@ End Sub
             m_objExcel.Visible = True
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Try
+                If m_objExcel IsNot Nothing AndAlso Not m_objExcel.Visible Then
+                    m_objExcel.DisplayAlerts = False
+                    m_objExcel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_objExcel)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub ReferredData_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
