@@ -122,6 +122,7 @@ Public Class FormMonthwiseCollection
 
     End Sub
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
+        Dim excelApplication As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvaccount.Columns.Count = 0 Or dgvaccount.Rows.Count = 0 Then
                 Exit Sub
@@ -146,7 +147,7 @@ Public Class FormMonthwiseCollection
                 ds.Tables(0).Rows.Add(dr)
             Next
             'Export To Excel
-            Dim excelApplication As Microsoft.Office.Interop.Excel.ApplicationClass = New Microsoft.Office.Interop.Excel.ApplicationClass()
+            excelApplication = New Microsoft.Office.Interop.Excel.ApplicationClass()
             Dim excelWorkBook As Microsoft.Office.Interop.Excel.Workbook = Nothing
             Dim excelWorkSheet As Microsoft.Office.Interop.Excel.Worksheet = Nothing
 
@@ -176,8 +177,8 @@ Public Class FormMonthwiseCollection
 
             'Save As
             excelWorkSheet.Columns.AutoFit()
-            ' A relative path resolves against the current working directory.
-            Dim path As String = "MonthwiseCollection.xls"
+            ' Joined to Excel's default folder, where SaveAs puts a bare name.
+            Dim path As String = System.IO.Path.Combine(excelApplication.DefaultFilePath, "MonthwiseCollection.xls")
 
             Dim kill As Boolean = False
             Try
@@ -199,7 +200,15 @@ Public Class FormMonthwiseCollection
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If excelApplication IsNot Nothing AndAlso Not excelApplication.Visible Then
+                    excelApplication.DisplayAlerts = False
+                    excelApplication.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelApplication)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 
