@@ -108,6 +108,7 @@ Public Class current_stock
     End Sub
 
     Private Sub btnexport_Click(sender As Object, e As EventArgs) Handles btnexport.Click
+        Dim xlsApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvmedicine.Columns.Count = 0 Or dgvmedicine.Rows.Count = 0 Then Exit Sub
             Dim ds As New DataSet
@@ -125,7 +126,6 @@ Public Class current_stock
                 Next
                 ds.Tables(0).Rows.Add(r)
             Next
-            Dim xlsApp As Microsoft.Office.Interop.Excel.ApplicationClass
             xlsApp = New Microsoft.Office.Interop.Excel.ApplicationClass()
             Dim xlsBk As Microsoft.Office.Interop.Excel.Workbook = xlsApp.Workbooks.Add(System.Reflection.Missing.Value)
             Dim xlsSht As Microsoft.Office.Interop.Excel.Worksheet = CType(xlsBk.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
@@ -151,7 +151,8 @@ Public Class current_stock
                 Next
             Next
             xlsSht.Columns().AutoFit()
-            Dim path As String = "currentstock_medicine.xls"
+            ' Joined to Excel's default folder, where SaveAs puts a bare name.
+            Dim path As String = System.IO.Path.Combine(xlsApp.DefaultFilePath, "currentstock_medicine.xls")
             ' erase the old file, if EXISTS
             Dim FileOpen As Boolean = False
             Try
@@ -164,10 +165,19 @@ Public Class current_stock
             If System.IO.File.Exists(path) Then System.IO.File.Delete(path)
             xlsBk.SaveAs(path)
             ' The saved file is reopened and Excel is shown; any failure during export is
-            ' swallowed with no message.
+            ' shown, and an Excel not yet shown is quit.
             xlsApp.Workbooks.Open(path)
             xlsApp.visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If xlsApp IsNot Nothing AndAlso Not xlsApp.Visible Then
+                    xlsApp.DisplayAlerts = False
+                    xlsApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsApp)
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
