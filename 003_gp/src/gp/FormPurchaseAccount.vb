@@ -165,6 +165,7 @@ Public Class FormPurchaseAccount
     End Sub
 
     Private Sub ButtonExport1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport1.Click
+        Dim ExcelApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             If DataGridViewInvoice.Columns.Count = 0 Or DataGridViewInvoice.Rows.Count = 0 Then
                 Exit Sub
@@ -201,7 +202,7 @@ Public Class FormPurchaseAccount
                 ds.Tables(0).Rows.Add(r)
             Next
 
-            Dim ExcelApp As New Microsoft.Office.Interop.Excel.Application
+            ExcelApp = New Microsoft.Office.Interop.Excel.Application
 
             '''''''''''''''''''''''''''''''
             'getting workbook from tables
@@ -240,7 +241,7 @@ Public Class FormPurchaseAccount
             ExcelWkSht.Range("C:C").NumberFormat = "DD-MM-YYYY"
           
             ''export to the excel file
-            Dim filename As String = "CompanyPurchaseInvoiceDetails.xls"
+            Dim filename As String = System.IO.Path.Combine(ExcelApp.DefaultFilePath, "CompanyPurchaseInvoiceDetails.xls")
 
 
             Dim rFile As Boolean = False
@@ -253,22 +254,31 @@ Public Class FormPurchaseAccount
             End Try
             'Delete if the file Exists 
             If System.IO.File.Exists(filename) Then
-                ' This removes an earlier export with the same relative name, resolved against the
-                ' process's current directory.
+                ' This removes an earlier export in Excel's default folder, where SaveAs puts it.
                 System.IO.File.Delete(filename)
             End If
             ExcelWkBk.SaveAs(filename)
             'open the xls file
 
             ExcelApp.Workbooks.Open(filename)
-            ' Excel is left running and visible for the user, and nothing here calls Quit. Any
-            ' failure in this handler, including a missing Excel, ends silently with no message.
+            ' Excel is left running and visible for the user. A failure shows its message and
+            ' quits an Excel not yet shown.
             ExcelApp.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If ExcelApp IsNot Nothing AndAlso Not ExcelApp.Visible Then
+                    ExcelApp.DisplayAlerts = False
+                    ExcelApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelApp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 
     Private Sub ButtonExport2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport2.Click
+        Dim ExcelApp As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             If DataGridViewPayment.Columns.Count = 0 Or DataGridViewPayment.Rows.Count = 0 Then
                 Exit Sub
@@ -301,7 +311,7 @@ Public Class FormPurchaseAccount
                 ds.Tables(0).Rows.Add(r)
             Next
 
-            Dim ExcelApp As New Microsoft.Office.Interop.Excel.Application
+            ExcelApp = New Microsoft.Office.Interop.Excel.Application
 
             '''''''''''''''''''''''''''''''
             'getting workbook from tables
@@ -341,7 +351,7 @@ Public Class FormPurchaseAccount
             ExcelWkSht.Range("F:F").NumberFormat = "DD-MM-YYYY"
 
             ''export to the excel file
-            Dim filename As String = "CompanyPurchasePaymentDetails.xls"
+            Dim filename As String = System.IO.Path.Combine(ExcelApp.DefaultFilePath, "CompanyPurchasePaymentDetails.xls")
 
 
             Dim rFile As Boolean = False
@@ -362,6 +372,15 @@ Public Class FormPurchaseAccount
             ExcelApp.Workbooks.Open(filename)
             ExcelApp.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If ExcelApp IsNot Nothing AndAlso Not ExcelApp.Visible Then
+                    ExcelApp.DisplayAlerts = False
+                    ExcelApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelApp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 End Class
