@@ -111,6 +111,7 @@ Public Class FormYearwisecollection
         End Try
     End Sub
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
+        Dim m_xlApp As Excel.ApplicationClass = Nothing
         Try
             If dgvaccount.Columns.Count = 0 Or dgvaccount.Rows.Count = 0 Then Exit Sub
             Dim ds As DataSet = New DataSet()
@@ -128,7 +129,7 @@ Public Class FormYearwisecollection
                 Next
                 ds.Tables(0).Rows.Add(mrow)
             Next
-            Dim m_xlApp As New Excel.ApplicationClass
+            m_xlApp = New Excel.ApplicationClass
             Dim m_xlWrkBk As Excel.Workbook = m_xlApp.Workbooks.Add
             Dim m_xlWrkSht As Excel.Worksheet = m_xlWrkBk.ActiveSheet
 
@@ -152,8 +153,8 @@ Public Class FormYearwisecollection
             Next
 
             m_xlWrkSht.Columns.AutoFit()
-            ' A relative path resolves against the process's current directory.
-            Dim filePath As String = "YearwiseCollection.xls"
+            ' Joined to Excel's default folder, where SaveAs puts a bare name.
+            Dim filePath As String = System.IO.Path.Combine(m_xlApp.DefaultFilePath, "YearwiseCollection.xls")
             Dim isFileExists As Boolean = False
             Try
                 Dim fs As FileStream = System.IO.File.OpenWrite(filePath)
@@ -171,6 +172,15 @@ Public Class FormYearwisecollection
             ' for the user to close.
             m_xlApp.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If m_xlApp IsNot Nothing AndAlso Not m_xlApp.Visible Then
+                    m_xlApp.DisplayAlerts = False
+                    m_xlApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_xlApp)
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
