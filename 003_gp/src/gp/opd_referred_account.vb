@@ -7,7 +7,8 @@ Public Class opd_referred_account
     Dim objclscommonfun
     Dim objsqlhelper As New vellenix.Data.SqlHelper
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
-        ' Any failure during the export ends it silently, with no message to the user.
+        ' Any failure during the export shows its message and quits an Excel not yet shown.
+        Dim xlapp As Excel.Application = Nothing
         Try
             If dgvreferred.Columns.Count = 0 Or dgvreferred.Rows.Count = 0 Then Exit Sub
             Dim dsExcel As New DataSet
@@ -28,7 +29,7 @@ Public Class opd_referred_account
                 Next
                 dsExcel.Tables(0).Rows.Add(dr)
             Next
-            Dim xlapp As Excel.Application = New Excel.ApplicationClass
+            xlapp = New Excel.ApplicationClass
             Dim xlwb As Excel.Workbook = xlapp.Workbooks.Add
             Dim xlwsc As Excel.Worksheet = xlwb.ActiveSheet
             Dim dt As DataTable = dsExcel.Tables(0)
@@ -52,7 +53,8 @@ Public Class opd_referred_account
             ' Column B holds VisitDate only while the query lists RefBy first and VisitDate
             ' second.
             xlwsc.Range("B:B").NumberFormat = ("DD-MM-YYYY")
-            Dim strFileName As String = "opd_referred_account" + ".xls"
+            ' Joined to Excel's default folder, where SaveAs puts a bare name.
+            Dim strFileName As String = System.IO.Path.Combine(xlapp.DefaultFilePath, "opd_referred_account" + ".xls")
             Dim blFileOpen As Boolean = False
             Try
                 Dim fileTemp As System.IO.FileStream = System.IO.File.OpenWrite(strFileName)
@@ -69,6 +71,15 @@ Public Class opd_referred_account
             xlapp.Workbooks.Open(strFileName)
             xlapp.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If xlapp IsNot Nothing AndAlso Not xlapp.Visible Then
+                    xlapp.DisplayAlerts = False
+                    xlapp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlapp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub opd_referred_account_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
