@@ -71,6 +71,7 @@ Public Class todaycollection
     End Sub
 
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
+        Dim Excel As Microsoft.Office.Interop.Excel.Application = Nothing
         Try
             ' Leaving here also skips the outstanding-payment export below.
             If dgvreceipt.Columns.Count = 0 Or dgvreceipt.Rows.Count = 0 Then
@@ -94,7 +95,7 @@ Public Class todaycollection
                 mDataSet.Tables(0).Rows.Add(mRow)
             Next
             ' Add a new Workbook.
-            Dim Excel As New Microsoft.Office.Interop.Excel.Application
+            Excel = New Microsoft.Office.Interop.Excel.Application
             Dim wb As Microsoft.Office.Interop.Excel.Workbook = Excel.Workbooks.Add
             Dim ws As Microsoft.Office.Interop.Excel.Worksheet = DirectCast(wb.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
             Dim dt As DataTable = mDataSet.Tables(0)
@@ -123,8 +124,9 @@ Public Class todaycollection
             ' column in both.
             range = ws.Range("B:B")
             range.NumberFormat = "DD-MM-YYYY"
-            ' Every receipt export writes to this same name, replacing the previous file.
-            Dim Filename As String = "TodayCollection_OPD.xls"
+            ' Every receipt export writes to this same name in Excel's default folder, replacing
+            ' the previous file.
+            Dim Filename As String = System.IO.Path.Combine(Excel.DefaultFilePath, "TodayCollection_OPD.xls")
 
             Dim blnFileOpen As Boolean = False
             Try
@@ -146,6 +148,14 @@ Public Class todaycollection
 
         Catch exp As Exception
             MessageBox.Show(exp.Message)
+            Try
+                If Excel IsNot Nothing AndAlso Not Excel.Visible Then
+                    Excel.DisplayAlerts = False
+                    Excel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(Excel)
+                End If
+            Catch
+            End Try
         End Try
 
         Try
@@ -168,7 +178,7 @@ Public Class todaycollection
             Next
 
             ' Add a new Workbook.
-            Dim Excel As New Microsoft.Office.Interop.Excel.Application
+            Excel = New Microsoft.Office.Interop.Excel.Application
             Dim wb As Microsoft.Office.Interop.Excel.Workbook = Excel.Workbooks.Add
             Dim ws As Microsoft.Office.Interop.Excel.Worksheet = DirectCast(wb.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet)
             Dim dt As DataTable = mDataSet1.Tables(0)
@@ -192,7 +202,7 @@ Public Class todaycollection
             ws.Columns.AutoFit()
             range = ws.Range("B:B")
             range.NumberFormat = "DD-MM-YYYY"
-            Dim Filename As String = "TodayCollection_OutstandingPayment.xls"
+            Dim Filename As String = System.IO.Path.Combine(Excel.DefaultFilePath, "TodayCollection_OutstandingPayment.xls")
             Dim blnFileOpen As Boolean = False
             Try
                 Dim fileTemp As System.IO.FileStream = System.IO.File.OpenWrite(Filename)
@@ -209,6 +219,14 @@ Public Class todaycollection
             Excel.Visible = True
         Catch exp As Exception
             MessageBox.Show(exp.Message)
+            Try
+                If Excel IsNot Nothing AndAlso Not Excel.Visible Then
+                    Excel.DisplayAlerts = False
+                    Excel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(Excel)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 
