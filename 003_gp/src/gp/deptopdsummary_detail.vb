@@ -19,8 +19,9 @@ Public Class deptopdsummary_detail
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim xcelapp As Excel.ApplicationClass = Nothing
         Try
-            ' An empty grid exports nothing. Any error during export is silently ignored.
+            ' An empty grid exports nothing. An error during export is shown and a hidden Excel is quit.
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
             End If
@@ -44,7 +45,7 @@ Public Class deptopdsummary_detail
                 ds.Tables(0).Rows.Add(datarow)
             Next
 
-            Dim xcelapp As New Excel.ApplicationClass
+            xcelapp = New Excel.ApplicationClass
             Dim xcelbook As Excel.Workbook
             xcelbook = xcelapp.Workbooks.Add
             Dim xcelsheet As Excel.Worksheet
@@ -73,8 +74,8 @@ Public Class deptopdsummary_detail
             Dim fs As FileStream
             Dim tpath As String
             Dim rightpath As Boolean = False
-            ' This relative path resolves against the process's current directory.
-            tpath = "departmentwisedetail.xls"
+            ' Joined to Excel's default folder, where SaveAs puts the file.
+            tpath = Path.Combine(xcelapp.DefaultFilePath, "departmentwisedetail.xls")
             Try
                 fs = File.OpenWrite(tpath)
                 fs.Close()
@@ -89,7 +90,15 @@ Public Class deptopdsummary_detail
             xcelapp.Workbooks.Open(tpath)
             xcelapp.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If xcelapp IsNot Nothing AndAlso Not xcelapp.Visible Then
+                    xcelapp.DisplayAlerts = False
+                    xcelapp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xcelapp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub releaseObject(ByVal obj As Object)
