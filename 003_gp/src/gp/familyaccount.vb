@@ -314,6 +314,7 @@ Public Class familyaccount
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim excel_app As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If (DataGridView2.Columns.Count = 0) Or (DataGridView2.Rows.Count = 0) Then
                 Exit Sub
@@ -337,7 +338,7 @@ Public Class familyaccount
                 ds_actvity.Tables(0).Rows.Add(dr)
             Next
 
-            Dim excel_app As New Microsoft.Office.Interop.Excel.ApplicationClass
+            excel_app = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim excel_book As Microsoft.Office.Interop.Excel.Workbook = excel_app.Workbooks.Add
             Dim excel_sheet As Microsoft.Office.Interop.Excel.Worksheet = excel_book.ActiveSheet
             Dim dt As DataTable = ds_actvity.Tables(0)
@@ -368,7 +369,7 @@ Public Class familyaccount
 
             excel_sheet.Range("A:A").NumberFormat = "DD-MM-YYYY"
 
-            Dim filename As String = "Family_Account.xls"
+            Dim filename As String = Path.Combine(excel_app.DefaultFilePath, "Family_Account.xls")
 
             Dim opened As Boolean = False
             Try
@@ -379,7 +380,7 @@ Public Class familyaccount
             End Try
 
             ' An existing file is deleted first so that SaveAs writes a new file over the same
-            ' relative name.
+            ' name in Excel's default folder.
             If File.Exists(filename) Then
                 File.Delete(filename)
             End If
@@ -389,7 +390,15 @@ Public Class familyaccount
             excel_app.Visible = True
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If excel_app IsNot Nothing AndAlso Not excel_app.Visible Then
+                    excel_app.DisplayAlerts = False
+                    excel_app.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excel_app)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 End Class
