@@ -119,7 +119,7 @@ Public Class habit_summary_rpt
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
-
+        Dim xlap As Excel.Application = Nothing
         Try
             If dgvhabitgrid.Columns.Count = 0 Or dgvhabitgrid.Rows.Count = 0 Then
                 Return
@@ -139,7 +139,7 @@ Public Class habit_summary_rpt
                 Next
                 ds.Tables(0).Rows.Add(r)
             Next
-            Dim xlap As New Excel.Application
+            xlap = New Excel.Application
             Dim xlwk As Excel.Workbook = xlap.Workbooks.Add
             Dim xlst As Excel.Worksheet = xlwk.ActiveSheet
             Dim tbl As DataTable = ds.Tables(0)
@@ -165,7 +165,7 @@ Public Class habit_summary_rpt
             xlst.Columns.AutoFit()
             ' Column C holds the third grid column, Registration Date.
             xlst.Range("C:C").NumberFormat = "DD-MM-YYYY"
-            Dim sSavePath As String = "habit_summary.xls"
+            Dim sSavePath As String = System.IO.Path.Combine(xlap.DefaultFilePath, "habit_summary.xls")
             Dim bExportSuccess As Boolean = False
             Try
                 Dim Fs As System.IO.FileStream = System.IO.File.OpenWrite(sSavePath)
@@ -174,7 +174,7 @@ Public Class habit_summary_rpt
                 bExportSuccess = False
             End Try
             ' An existing file is removed first so SaveAs does not stop to ask about overwriting.
-            ' The relative path resolves against the current directory.
+            ' The path is in Excel's default folder, where SaveAs puts the file.
             If System.IO.File.Exists(sSavePath) Then
                 System.IO.File.Delete(sSavePath)
             End If
@@ -182,6 +182,15 @@ Public Class habit_summary_rpt
             xlap.Workbooks.Open(sSavePath)
             xlap.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If xlap IsNot Nothing AndAlso Not xlap.Visible Then
+                    xlap.DisplayAlerts = False
+                    xlap.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlap)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 
