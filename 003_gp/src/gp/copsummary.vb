@@ -280,6 +280,7 @@ Public Class copsummary
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim oApp As Excel.ApplicationClass = Nothing
         Try
             ' Nothing to export without columns or rows.
             If ((dgvrefercop.Columns.Count = 0) Or (dgvrefercop.Rows.Count = 0)) Then
@@ -308,7 +309,6 @@ Public Class copsummary
             Dim strdmis As String
             Dim oBook As Excel.Workbook
             Dim oSheet As Excel.Worksheet
-            Dim oApp As Excel.ApplicationClass
             ' Opens a new Excel instance for each export.
             oApp = New Excel.ApplicationClass
 
@@ -348,8 +348,8 @@ Public Class copsummary
             oSheet.Range("C:C").NumberFormat = "DD-MM-YYYY"
 
 
-            ' A bare file name is resolved against the process's current directory.
-            strdmis = "ReferredCOPData.xls"
+            ' The name is joined to Excel's default folder, where SaveAs puts the file.
+            strdmis = Path.Combine(oApp.DefaultFilePath, "ReferredCOPData.xls")
 
             Dim bCanWrite As Boolean = False
             Try
@@ -372,7 +372,15 @@ Public Class copsummary
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Try
+                If oApp IsNot Nothing AndAlso Not oApp.Visible Then
+                    oApp.DisplayAlerts = False
+                    oApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(oApp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 
