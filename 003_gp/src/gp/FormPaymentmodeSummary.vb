@@ -51,6 +51,7 @@ Public Class FormPaymentmodeSummary
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim excelapp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             Dim Ds As DataSet
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
@@ -71,7 +72,7 @@ Public Class FormPaymentmodeSummary
                 Next
                 Ds.Tables(0).Rows.Add(row)
             Next
-            Dim excelapp As New Microsoft.Office.Interop.Excel.ApplicationClass
+            excelapp = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim workbook As Microsoft.Office.Interop.Excel.Workbook
             Dim sheet As Microsoft.Office.Interop.Excel.Worksheet
             workbook = excelapp.Workbooks.Add
@@ -94,7 +95,7 @@ Public Class FormPaymentmodeSummary
                 Next
             Next
             sheet.Columns.AutoFit()
-            Dim path As String = "paymentmode_receiptsummary.xls"
+            Dim path As String = System.IO.Path.Combine(excelapp.DefaultFilePath, "paymentmode_receiptsummary.xls")
             Dim book1 As Boolean = False
             Try
                 Dim testFile As System.IO.FileStream = System.IO.File.OpenWrite(path)
@@ -113,7 +114,15 @@ Public Class FormPaymentmodeSummary
             excelapp.Workbooks.Open(path, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing, Type.Missing)
             excelapp.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If excelapp IsNot Nothing AndAlso Not excelapp.Visible Then
+                    excelapp.DisplayAlerts = False
+                    excelapp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excelapp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub releaseObject(ByVal obj As Object)
