@@ -234,6 +234,7 @@ Public Class NewFollowVisitForm
         End Try
     End Sub
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim oExcel As Excel.ApplicationClass = Nothing
         Try
             ' There is nothing to export until Show has filled the grid.
             If Me.DataGridView1.Columns.Count = 0 Or DataGridView1.Rows.Count = 0 Then Exit Sub
@@ -253,7 +254,7 @@ Public Class NewFollowVisitForm
                 Next
                 ds.Tables(0).Rows.Add(newRow)
             Next
-            Dim oExcel As New Excel.ApplicationClass
+            oExcel = New Excel.ApplicationClass
             Dim oBook As Excel.Workbook
             Dim oSheet As Excel.Worksheet
             oBook = oExcel.Workbooks.Add
@@ -290,7 +291,7 @@ Public Class NewFollowVisitForm
             oSheet.Range("C:C").NumberFormat = "DD-MM-YYYY"
             oSheet.Range("E:E").NumberFormat = "DD-MM-YYYY"
             ' A fixed name means each export replaces the last one.
-            Dim Filename As String = "OPDDATATYPE.xls"
+            Dim Filename As String = System.IO.Path.Combine(oExcel.DefaultFilePath, "OPDDATATYPE.xls")
             'Save the workbook in a file.
             Dim IsFileInUse As Boolean = False
             Try
@@ -309,7 +310,15 @@ Public Class NewFollowVisitForm
             ' Excel is shown only after the workbook is filled and saved.
             oExcel.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If oExcel IsNot Nothing AndAlso Not oExcel.Visible Then
+                    oExcel.DisplayAlerts = False
+                    oExcel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(oExcel)
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
