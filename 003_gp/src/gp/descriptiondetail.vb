@@ -16,6 +16,7 @@ Public Class descriptiondetail
         e.Graphics.DrawImage(bm, 0, 0)
     End Sub
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim ExcelApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If (dgvopdsummary.Columns.Count = 0) Or (dgvopdsummary.Rows.Count = 0) Then
                 Exit Sub
@@ -38,7 +39,7 @@ Public Class descriptiondetail
                 Next K
                 _DATAsET.Tables(0).Rows.Add(DRo)
             Next J
-            Dim ExcelApp As New Microsoft.Office.Interop.Excel.ApplicationClass
+            ExcelApp = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim wb As Microsoft.Office.Interop.Excel.Workbook = ExcelApp.Workbooks.Add
             Dim ws As Microsoft.Office.Interop.Excel.Worksheet = wb.ActiveSheet
             Dim dtclm As DataTable = _DATAsET.Tables(0)
@@ -61,8 +62,8 @@ Public Class descriptiondetail
             ws.Columns.AutoFit()
             ' Column A is the VisitDate column because it is first in the grid.
             ws.Range("A:A").NumberFormat = "DD-MM-YYYY"
-            ' A relative path resolves against the current working directory.
-            Dim Export_To_Path As String = "description_detail.xls"
+            ' The path is in Excel's default folder, where SaveAs puts the file.
+            Dim Export_To_Path As String = Path.Combine(ExcelApp.DefaultFilePath, "description_detail.xls")
             Dim IsAccessible As Boolean = False
             Try
                 Dim fs As FileStream = System.IO.File.OpenWrite(Export_To_Path)
@@ -78,6 +79,15 @@ Public Class descriptiondetail
             ExcelApp.Workbooks.Open(Export_To_Path)
             ExcelApp.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If ExcelApp IsNot Nothing AndAlso Not ExcelApp.Visible Then
+                    ExcelApp.DisplayAlerts = False
+                    ExcelApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(ExcelApp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub releaseObject(ByVal obj As Object)
