@@ -65,6 +65,7 @@ Public Class purchasereport_medicine
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim objApp As Excel.ApplicationClass = Nothing
         Try
             If dgvmedicine.Columns.Count = 0 Or dgvmedicine.Rows.Count = 0 Then
                 Exit Sub
@@ -75,7 +76,7 @@ Public Class purchasereport_medicine
             Dim i As Integer
 
             ' The DataTable columns take the header texts as names. Two headers with the same text
-            ' would make Add throw and end the export silently.
+            ' would make Add throw and end the export with a message.
             For i = 0 To dgvmedicine.ColumnCount - 1
                 ds.Tables(0).Columns.Add(dgvmedicine.Columns(i).HeaderText)
 
@@ -94,7 +95,7 @@ Public Class purchasereport_medicine
                 ds.Tables(0).Rows.Add(dtrow)
             Next
 
-            Dim objApp As New Excel.ApplicationClass()
+            objApp = New Excel.ApplicationClass()
             Dim objBook As Excel.Workbook
             objBook = objApp.Workbooks.Add(System.Reflection.Missing.Value)
             Dim objSheet As Excel.Worksheet
@@ -127,7 +128,7 @@ Public Class purchasereport_medicine
             objSheet.Columns.AutoFit()
 
 
-            Dim strFilePath As String = "purchasereport_medicine.xls"
+            Dim strFilePath As String = System.IO.Path.Combine(objApp.DefaultFilePath, "purchasereport_medicine.xls")
 
 
             Dim blnFileOpen As Boolean = False
@@ -139,21 +140,29 @@ Public Class purchasereport_medicine
             End Try
 
             ' Any earlier export at this path is removed first. If that file is held open, Delete
-            ' throws and the export stops with no message.
+            ' throws and the export stops with a message.
             If System.IO.File.Exists(strFilePath) Then System.IO.File.Delete(strFilePath)
 
             objBook.SaveAs(strFilePath, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, Excel.XlSaveAsAccessMode.xlNoChange, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 
             objApp.Workbooks.Open(strFilePath, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value, System.Reflection.Missing.Value)
 
-            ' Excel is left running and visible for the user. It is never quit or released here.
+            ' Excel is left running and visible for the user. Only a failed export quits it.
             objApp.Visible = True
 
 
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If objApp IsNot Nothing AndAlso Not objApp.Visible Then
+                    objApp.DisplayAlerts = False
+                    objApp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objApp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 
