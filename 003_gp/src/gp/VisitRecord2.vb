@@ -114,6 +114,7 @@ Public Class VisitRecord2
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim App As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
 
             Dim isFileOpen As Boolean
@@ -139,7 +140,7 @@ Public Class VisitRecord2
                     dsExport.Tables(0).Rows.Add(myRow)
                 Next
 
-                Dim App As New Microsoft.Office.Interop.Excel.ApplicationClass()
+                App = New Microsoft.Office.Interop.Excel.ApplicationClass()
 
                 Dim workbook As Microsoft.Office.Interop.Excel.Workbook
                 Dim worksheet As Microsoft.Office.Interop.Excel.Worksheet
@@ -196,7 +197,15 @@ Public Class VisitRecord2
                 App.Visible = True
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If App IsNot Nothing AndAlso Not App.Visible Then
+                    App.DisplayAlerts = False
+                    App.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(App)
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
