@@ -139,6 +139,7 @@ Public Class FormPurchaseBillDetails
     End Sub
 
     Private Sub ButtonExport1_Click(sender As Object, e As EventArgs) Handles ButtonExport1.Click
+        Dim Excel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If DataGridViewInvoice.Columns.Count = 0 Or DataGridViewInvoice.Rows.Count = 0 Then
                 Exit Sub
@@ -162,7 +163,7 @@ Public Class FormPurchaseBillDetails
                 dts.Tables(0).Rows.Add(r)
             Next
 
-            Dim Excel As New Microsoft.Office.Interop.Excel.ApplicationClass
+            Excel = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim WB As Microsoft.Office.Interop.Excel.Workbook = Excel.Workbooks.Add
             Dim WS As Microsoft.Office.Interop.Excel.Worksheet = WB.ActiveSheet
             With dts.Tables(0)
@@ -187,8 +188,8 @@ Public Class FormPurchaseBillDetails
             ' Column C is the third grid column, InvoiceDate. Reordering the grid columns moves
             ' the date format onto other data.
             WS.Range("C:C").NumberFormat = "DD-MM-YYYY"
-            ' A bare file name resolves against the process's current directory.
-            Dim FileName As String = "PurchaseInvoiceDetails.xls"
+            ' Built on Excel's default folder, so the File calls and SaveAs resolve it to the same place.
+            Dim FileName As String = System.IO.Path.Combine(Excel.DefaultFilePath, "PurchaseInvoiceDetails.xls")
             Dim isfileisopen As Boolean = False
             Try
                 Dim f As System.IO.FileStream = System.IO.File.OpenWrite(FileName)
@@ -209,7 +210,15 @@ Public Class FormPurchaseBillDetails
 
             Excel.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If Excel IsNot Nothing AndAlso Not Excel.Visible Then
+                    Excel.DisplayAlerts = False
+                    Excel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(Excel)
+                End If
+            Catch
+            End Try
         End Try
 
     End Sub
