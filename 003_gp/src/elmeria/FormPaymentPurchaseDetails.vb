@@ -138,6 +138,7 @@ Public Class FormPaymentPurchaseDetails
     End Sub
 
     Private Sub ButtonExport1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport1.Click
+        Dim Excel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If DataGridViewPayment.Columns.Count = 0 Or DataGridViewPayment.Rows.Count = 0 Then Exit Sub
             Dim dt As New DataSet
@@ -156,9 +157,7 @@ Public Class FormPaymentPurchaseDetails
                 dt.Tables(0).Rows.Add(dr)
             Next
 
-            ' Any failure during export is swallowed by the empty Catch, so the user gets no
-            ' message.
-            Dim Excel As New Microsoft.Office.Interop.Excel.ApplicationClass
+            Excel = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim WBook As Microsoft.Office.Interop.Excel.Workbook
             Dim WSheet As Microsoft.Office.Interop.Excel.Worksheet
 
@@ -189,7 +188,7 @@ Public Class FormPaymentPurchaseDetails
             ' designer columns means updating these letters.
             WSheet.Range("C:C").NumberFormat = "DD-MM-YYYY"
             WSheet.Range("F:F").NumberFormat = "DD-MM-YYYY"
-            Dim strFile As String = "PurchasePaymentDetails.xls"
+            Dim strFile As String = System.IO.Path.Combine(Excel.DefaultFilePath, "PurchasePaymentDetails.xls")
             Dim blnFileOpen As Boolean = False
             Try
                 Dim fileTemp As System.IO.FileStream = System.IO.File.OpenWrite(strFile)
@@ -198,14 +197,22 @@ Public Class FormPaymentPurchaseDetails
                 blnFileOpen = False
             End Try
             ' The old file is removed first so SaveAs does not stop to ask about overwriting. The
-            ' relative name resolves against the current working directory.
+            ' name is built on Excel's default folder, where SaveAs puts it.
             If System.IO.File.Exists(strFile) Then System.IO.File.Delete(strFile)
 
             WBook.SaveAs(strFile)
             Excel.Workbooks.Open(strFile)
             Excel.Visible() = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If Excel IsNot Nothing AndAlso Not Excel.Visible Then
+                    Excel.DisplayAlerts = False
+                    Excel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(Excel)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 End Class
