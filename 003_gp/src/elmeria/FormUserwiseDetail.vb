@@ -25,6 +25,7 @@ Public Class FormUserwiseDetail
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim excel As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -43,7 +44,7 @@ Public Class FormUserwiseDetail
                 Next
                 ds.Tables(0).Rows.Add(dr1)
             Next
-            Dim excel As New Microsoft.Office.Interop.Excel.ApplicationClass
+            excel = New Microsoft.Office.Interop.Excel.ApplicationClass
             Dim wBook As Microsoft.Office.Interop.Excel.Workbook
             Dim wSheet As Microsoft.Office.Interop.Excel.Worksheet
 
@@ -75,7 +76,8 @@ Public Class FormUserwiseDetail
             ' moves this format onto other data.
             wSheet.Range("D:D").NumberFormat = "DD-MM-YYYY"
 
-            Dim FName As String = "userwise_receiptdetail.xls"
+            ' Built on Excel's default folder, so the File calls and SaveAs resolve it to the same place.
+            Dim FName As String = Path.Combine(excel.DefaultFilePath, "userwise_receiptdetail.xls")
             Dim FileExists As Boolean = False
             Try
                 ' OpenWrite creates the file if it is missing and fails if another process has it
@@ -93,6 +95,15 @@ Public Class FormUserwiseDetail
             excel.Workbooks.Open(FName)
             excel.Visible = True
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Try
+                If excel IsNot Nothing AndAlso Not excel.Visible Then
+                    excel.DisplayAlerts = False
+                    excel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(excel)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
     Private Sub releaseObject(ByVal obj As Object)
