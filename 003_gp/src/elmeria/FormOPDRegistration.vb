@@ -149,6 +149,7 @@ Public Class FormOPDRegistration
     End Sub
 
     Private Sub ButtonExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExport.Click
+        Dim exapp As Excel.ApplicationClass = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -172,7 +173,7 @@ Public Class FormOPDRegistration
             Next
             Dim Xrow As Integer = 0
             Dim xcol As Integer = 0
-            Dim exapp As New Excel.ApplicationClass
+            exapp = New Excel.ApplicationClass
             Dim exbook As Excel.Workbook
             Dim exsheet As Excel.Worksheet
             exbook = exapp.Workbooks.Add
@@ -203,7 +204,8 @@ Public Class FormOPDRegistration
             exsheet.Range("B:B").NumberFormat = "DD-MM-YYYY"
             exsheet.Range("D:D").NumberFormat = "DD-MM-YYYY"
             Dim filename As String
-            filename = "OPDVisitPatientRegistration.xls"
+            ' Built on Excel's default folder, so the File calls and SaveAs resolve it to the same place.
+            filename = Path.Combine(exapp.DefaultFilePath, "OPDVisitPatientRegistration.xls")
 
             'Check file is open or not
             Dim Isfile As Boolean = False
@@ -222,7 +224,15 @@ Public Class FormOPDRegistration
             ' Excel is left running and visible for the user.
             exapp.Visible = True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Try
+                If exapp IsNot Nothing AndAlso Not exapp.Visible Then
+                    exapp.DisplayAlerts = False
+                    exapp.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(exapp)
+                End If
+            Catch
+            End Try
         End Try
     End Sub
 End Class
