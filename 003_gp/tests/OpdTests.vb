@@ -527,4 +527,15 @@ Public Class OpdTests
         Assert.That(opd.dgvprescription.Rows.Count, [Is].EqualTo(1))
     End Sub
 
+    <Test>
+    Public Sub ReceiptRefreshWithAMistypedAmountKeepsTheGrossInStepWithTheTotal()
+        Dim opd As gp.OPD = OpenOpd()
+        AddCharge(opd, "Consultation", "200")
+        AddCharge(opd, "Dressing", "300")
+        opd.DataGridViewReceipt.Rows(0).Cells("amount").Value = "2OO"
+        opd.ButtonRefreshReceipt.PerformClick()
+        Assert.That(opd.txtreceipttotalamt.Text, [Is].EqualTo(opd.TextBoxTotalAmount.Text))
+        Assert.That(Ui.Messages, Has.Member("Please enter proper amount"))
+    End Sub
+
 End Class

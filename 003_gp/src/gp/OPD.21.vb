@@ -35,17 +35,17 @@ Partial Public Class OPD
 
     Private Sub ButtonRefreshReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRefreshReceipt.Click
         Try
-            ' The total box doubles as the running sum, so it must be reset to 0 before the loop
-            ' or earlier totals would be added in again.
-            txtreceipttotalamt.Text = 0
+            ' The gross is summed from every row into a local first, then shown.
+            Dim grossamt As Integer = 0
 
             For i = 0 To DataGridViewReceipt.Rows.Count - 1
                 ' CInt rounds each amount to a whole number using banker's rounding. For example,
                 ' 12.5 becomes 12 and 13.5 becomes 14. An empty cell counts as 0. A value that
-                ' cannot be converted ends the loop with a partial total, and the error is
-                ' swallowed.
-                txtreceipttotalamt.Text = CInt(DataGridViewReceipt.Rows(i).Cells("amount").Value) + CInt(txtreceipttotalamt.Text)
+                ' cannot be converted ends the loop, the Catch shows a message, and all the boxes
+                ' keep their old values.
+                grossamt = CInt(DataGridViewReceipt.Rows(i).Cells("amount").Value) + grossamt
             Next
+            txtreceipttotalamt.Text = grossamt
 
             ' The percentage is only worked out for a nonzero total, which avoids dividing by
             ' zero. For example, a discount of 50 on 400 gives 12.5. Val reads only the leading
@@ -61,6 +61,7 @@ Partial Public Class OPD
             ' TextBoxTotalAmount.
             txtpaid.Text = txtreceipttotalamt.Text
         Catch ex As Exception
+            MessageBox.Show("Please enter proper amount")
         End Try
     End Sub
     Private Sub TabPage10_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TabPage10.Paint
@@ -174,6 +175,7 @@ Partial Public Class OPD
             ' Prints one uncollated copy. In Crystal Reports, a start and end page of 0 prints
             ' every page.
             frmp.rptpressimplea4.PrintToPrinter(1, False, 0, 0)
+            frmp.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -199,6 +201,7 @@ Partial Public Class OPD
             ' The report field printed below must match the A5 key set above.
             frmp.CrystalReportViewer1_Load(e, e)
             frmp.rptpressimplea5.PrintToPrinter(1, False, 0, 0)
+            frmp.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -250,6 +253,7 @@ Partial Public Class OPD
             ' The thermal print uses the prescthermalsimple report object rather than one named
             ' after the key.
             frmp.prescthermalsimple.PrintToPrinter(1, False, 0, 0)
+            frmp.Dispose()
         Catch ex As Exception
         End Try
     End Sub
