@@ -263,15 +263,16 @@ Public Class opdreceipt
             End If
         End If
 
-        txtreceipttotalamt.Text = 0
+        Dim grossamt As Integer = 0
         Dim i As Integer
         ' Stops at Count - 2 because dgvreceipt allows user-added rows, so its last row is the
         ' empty new-row placeholder. Three charges give Count 4 and sum rows 0 to 2.
         For i = 0 To dgvreceipt.Rows.Count - 2
             ' CInt rounds each amount to a whole number, halves to even, so 12.5 adds 12 and 13.5
             ' adds 14.
-            txtreceipttotalamt.Text = CInt(dgvreceipt.Rows(i).Cells("amount").Value) + CInt(txtreceipttotalamt.Text)
+            grossamt = CInt(dgvreceipt.Rows(i).Cells("amount").Value) + grossamt
         Next
+        txtreceipttotalamt.Text = grossamt
         TextBoxTotalAmount.Text = CInt(txtreceipttotalamt.Text) - CInt(TextBoxDiscount.Text)
     End Function
 
@@ -944,11 +945,12 @@ Public Class opdreceipt
             ' The sum stops at Count - 2 to skip dgvreceipt's new-row placeholder. The total is
             ' then rounded to a whole number.
             dgvreceipt.Rows.RemoveAt(dgvreceipt.CurrentRow.Index)
-            txtreceipttotalamt.Text = 0
+            Dim grossamt As Integer = 0
             Dim i As Integer
             For i = 0 To dgvreceipt.Rows.Count - 2
-                txtreceipttotalamt.Text = CInt(dgvreceipt.Rows(i).Cells("amount").Value) + CInt(txtreceipttotalamt.Text)
+                grossamt = CInt(dgvreceipt.Rows(i).Cells("amount").Value) + grossamt
             Next
+            txtreceipttotalamt.Text = grossamt
             TextBoxTotalAmount.Text = Math.Round(Val(txtreceipttotalamt.Text) - Val(TextBoxDiscount.Text), 0)
 
             If paymenttype.Text = "Fullpayment" Then
@@ -1018,13 +1020,14 @@ Public Class opdreceipt
     Private Sub ButtonAddReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAddReceipt.Click
         Try
             DataGridViewReceipt.Rows.Add(ComboBoxReceiptDescription.Text, TextBoxReceiptAmount.Text)
-            txtreceipttotalamt.Text = 0
+            Dim grossamt As Integer = 0
             Dim i As Integer
             For i = 0 To DataGridViewReceipt.Rows.Count - 1
                 ' CInt throws on a non-numeric amount. The line is already in the grid by then,
-                ' and the totals keep their previous values.
-                txtreceipttotalamt.Text = CInt(DataGridViewReceipt.Rows(i).Cells("amount").Value) + CInt(txtreceipttotalamt.Text)
+                ' the Catch shows a message, and the gross and totals keep their previous values.
+                grossamt = CInt(DataGridViewReceipt.Rows(i).Cells("amount").Value) + grossamt
             Next
+            txtreceipttotalamt.Text = grossamt
             ' The total is set to the gross here without subtracting TextBoxDiscount. Enter in a
             ' discount box or Refresh applies the discount again.
             TextBoxTotalAmount.Text = txtreceipttotalamt.Text
@@ -1033,7 +1036,7 @@ Public Class opdreceipt
             ComboBoxReceiptDescription.Focus()
 
         Catch ex As Exception
-
+            MessageBox.Show("Please enter proper amount")
         End Try
 
     End Sub
@@ -1057,11 +1060,12 @@ Public Class opdreceipt
         Try
             If e.ColumnIndex = 2 Then
                 DataGridViewReceipt.Rows.RemoveAt(DataGridViewReceipt.CurrentRow.Index)
-                txtreceipttotalamt.Text = 0
+                Dim grossamt As Integer = 0
                 Dim i As Integer
                 For i = 0 To DataGridViewReceipt.Rows.Count - 1
-                    txtreceipttotalamt.Text = CInt(DataGridViewReceipt.Rows(i).Cells("amount").Value) + CInt(txtreceipttotalamt.Text)
+                    grossamt = CInt(DataGridViewReceipt.Rows(i).Cells("amount").Value) + grossamt
                 Next
+                txtreceipttotalamt.Text = grossamt
                 TextBoxTotalAmount.Text = txtreceipttotalamt.Text
                 txtpaid.Text = txtreceipttotalamt.Text
                 TextBoxReceiptAmount.Focus()
@@ -1125,11 +1129,12 @@ Public Class opdreceipt
     Private Sub ButtonRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRefresh.Click
         Try
 
-            txtreceipttotalamt.Text = 0
+            Dim grossamt As Integer = 0
             Dim i As Integer
             For i = 0 To DataGridViewReceipt.Rows.Count - 1
-                txtreceipttotalamt.Text = CInt(DataGridViewReceipt.Rows(i).Cells("amount").Value) + CInt(txtreceipttotalamt.Text)
+                grossamt = CInt(DataGridViewReceipt.Rows(i).Cells("amount").Value) + grossamt
             Next
+            txtreceipttotalamt.Text = grossamt
 
             ' Skips the percentage when the gross is 0, to avoid dividing by zero.
             If Not txtreceipttotalamt.Text = "" AndAlso Not txtreceipttotalamt.Text = 0 Then
@@ -1140,7 +1145,7 @@ Public Class opdreceipt
             txtpaid.Text = txtreceipttotalamt.Text
 
         Catch ex As Exception
-
+            MessageBox.Show("Please enter proper amount")
         End Try
     End Sub
 End Class
