@@ -374,6 +374,7 @@ Partial Public Class OPD
             tp3.CrystalReportViewer1_Load(e, e)
             ' One copy, not collated; start and end page 0 print every page.
             tp3.rptcase3.PrintToPrinter(1, False, 0, 0)
+            tp3.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -590,6 +591,7 @@ Partial Public Class OPD
             tp3.CrystalReportViewer1_Load(e, e)
             ' One copy, not collated; page range 0 to 0 prints all pages.
             tp3.prthermal.PrintToPrinter(1, False, 0, 0)
+            tp3.Dispose()
         Catch ex As Exception
         End Try
     End Sub
