@@ -230,7 +230,7 @@ Public Class Paidunpaid
             Dim tbccname As New DataGridTextBoxColumn
             Dim PNAME As String
             PNAME = TXTPNAME.Text.Trim
-            Dim name As String() = PNAME.Split(" "c)
+            Dim name As String() = PNAME.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
             Dim Size As Integer
             Dim x As String
             Dim pname1 As String
@@ -248,7 +248,7 @@ Public Class Paidunpaid
                 pname1 = name(0).ToString
                 pname2 = name(1).ToString
             End If
-            If Size = 3 Then
+            If Size >= 3 Then
                 pname1 = name(0).ToString
                 pname2 = name(1).ToString
                 pname3 = name(2).ToString
