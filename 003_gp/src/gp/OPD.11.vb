@@ -31,6 +31,7 @@ Partial Public Class OPD
             ptrenew.CrystalReportViewer1_Load(e, e)
             ' One copy, not collated. Start and end page 0 make Crystal Reports print every page.
             ptrenew.rptcase.PrintToPrinter(1, False, 0, 0)
+            ptrenew.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -58,6 +59,7 @@ Partial Public Class OPD
             ptrenew.reporttext.Text = "casea5"
             ptrenew.CrystalReportViewer1_Load(e, e)
             ptrenew.rptcasea5.PrintToPrinter(1, False, 0, 0)
+            ptrenew.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -83,6 +85,7 @@ Partial Public Class OPD
                 ptrenew.CrystalReportViewer1_Load(e, e)
                 ' The investigation sheet is printed without calling loadprintreportdata first.
                 ptrenew.invreporta4.PrintToPrinter(1, False, 0, 0)
+                ptrenew.Dispose()
             Catch ex As Exception
             End Try
         Catch ex As Exception
@@ -108,6 +111,7 @@ Partial Public Class OPD
             ptrenew.reporttext.Text = "investa5"
             ptrenew.CrystalReportViewer1_Load(e, e)
             ptrenew.invreporta5.PrintToPrinter(1, False, 0, 0)
+            ptrenew.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -135,6 +139,7 @@ Partial Public Class OPD
             ptrenew.reporttext.Text = "pres"
             ptrenew.CrystalReportViewer1_Load(e, e)
             ptrenew.rpt.PrintToPrinter(1, False, 0, 0)
+            ptrenew.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -162,6 +167,7 @@ Partial Public Class OPD
             ptrenew.reporttext.Text = "presa5"
             ptrenew.CrystalReportViewer1_Load(e, e)
             ptrenew.rpta5.PrintToPrinter(1, False, 0, 0)
+            ptrenew.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -179,6 +185,7 @@ Partial Public Class OPD
             ptrenew.language = "AFTER"
             ptrenew.CrystalReportViewer1_Load(e, e)
             ptrenew.recreport.PrintToPrinter(1, False, 0, 0)
+            ptrenew.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -194,6 +201,7 @@ Partial Public Class OPD
             ptrenew.language = "AFTER"
             ptrenew.CrystalReportViewer1_Load(e, e)
             ptrenew.recreporta5.PrintToPrinter(1, False, 0, 0)
+            ptrenew.Dispose()
         Catch ex As Exception
         End Try
     End Sub
