@@ -142,6 +142,7 @@ Partial Public Class OPD
             f.reporttext.Text = "presbill"
             f.CrystalReportViewer1_Load(e, e)
             f.rpt1.PrintToPrinter(1, False, 0, 0)
+            f.Dispose()
         Catch ex As Exception
 
         End Try
@@ -169,6 +170,7 @@ Partial Public Class OPD
             f.reporttext.Text = "presbilla5"
             f.CrystalReportViewer1_Load(e, e)
             f.rpta51.PrintToPrinter(1, False, 0, 0)
+            f.Dispose()
         Catch ex As Exception
 
         End Try
