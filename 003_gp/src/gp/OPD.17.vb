@@ -50,6 +50,7 @@ Partial Public Class OPD
 
             ' This prints one copy, not collated. Start and end page 0 print every page.
             f.rptcase1.PrintToPrinter(1, False, 0, 0)
+            f.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -76,6 +77,7 @@ Partial Public Class OPD
             ' The half-size case bill prints from rptcasea51, matching the casea5 report name set
             ' above.
             f.rptcasea51.PrintToPrinter(1, False, 0, 0)
+            f.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -209,6 +211,7 @@ Partial Public Class OPD
             f.CrystalReportViewer1_Load(e, e)
             ' The half-size print uses frptcasea5, matching the fcasea5 report name set above.
             f.frptcasea5.PrintToPrinter(1, False, 0, 0)
+            f.Dispose()
         Catch ex As Exception
         End Try
     End Sub
