@@ -40,6 +40,7 @@ Partial Public Class OPD
             frm4.CrystalReportViewer1_Load(e, e)
             ' One copy, uncollated. Start and end page 0 print every page.
             frm4.recthermalrpt.PrintToPrinter(1, False, 0, 0)
+            frm4.Dispose()
 
         Catch ex As Exception
 
@@ -98,6 +99,7 @@ Partial Public Class OPD
             frm4.CrystalReportViewer1_Load(e, e)
             ' Same print call as the receipt: one copy, all pages, with no preview.
             frm4.prescthermal.PrintToPrinter(1, False, 0, 0)
+            frm4.Dispose()
 
         Catch ex As Exception
 
