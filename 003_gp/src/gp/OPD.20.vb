@@ -39,6 +39,7 @@ Partial Public Class OPD
             ' One copy, not collated; a start and end page of 0 tells Crystal Reports to print
             ' every page.
             frmnew.inpatientreport.PrintToPrinter(1, False, 0, 0)
+            frmnew.Dispose()
 
         Catch ex As Exception
         End Try
