@@ -88,6 +88,8 @@ Public Class AccountPurchaseTests
         Assert.That(row.Rows.Count, [Is].EqualTo(1))
         Assert.That({CInt(row.Rows(0)(0)), CInt(row.Rows(0)(1))}, [Is].EqualTo({150, -150}))
         Assert.That(acc.txtunpaidamt.Text, [Is].EqualTo("50"), "the outstanding drops by the payment")
+        ' Another patient's later payment: her receipt still shows her own.
+        Db.Exec("insert into paidunpaid (paid, unpaid, pid, remarks) values (0, 0, @p0, 'other')", Pid("Bhavin"))
         acc.btnprint.PerformClick()
         Ui.Pump()
         Dim cash As gp.Cash_Print = Ui.Open(Of gp.Cash_Print)()
@@ -479,5 +481,45 @@ Public Class AccountPurchaseTests
         d.ButtonShow.PerformClick()
         Assert.That(d.ChartRegistration.Series.Select(Function(s) s.Name), [Is].EqualTo({"Paid", "OutStandingPaid"}))
         Assert.That(d.Label2.Text, Does.StartWith("Total Collection Yearwise"))
+    End Sub
+
+    ''' <summary>Dashboard: the week's receipt total keeps the paise of each day's sum.</summary>
+    <Test>
+    Public Sub DashboardWeekReceiptTotalKeepsFractionalAmounts()
+        Dim d As gp.FormDashboard = Open(Of gp.FormDashboard)(Function(m) m.DashBoardToolStripMenuItem)
+        d.ButtonReceipt.PerformClick()
+        d.ComboBoxPeriod.Text = "This Week"
+        d.ButtonShow.PerformClick()
+        Dim before As Double = Val(d.Label2.Text.Replace("Total Receipt ", ""))
+        For Each day As Date In {Date.Today, Date.Today.AddDays(-1)}
+            Db.Exec("insert into receiptdetails (receiptno, visitid, patientid, description, amount, totalamount, paid, unpaid, visitdate) values (-1, 0, 0, @p0, 100.25, 100.25, 100.25, 0, @p1)", "Dash " & g, day.ToString("dd-MM-yyyy"))
+        Next
+        d.ButtonShow.PerformClick()
+        Db.Exec("delete from receiptdetails where description=@p0", "Dash " & g)
+        Assert.That(Val(d.Label2.Text.Replace("Total Receipt ", "")) - before, [Is].EqualTo(200.5))
+    End Sub
+
+    ''' <summary>Unpaid report 1: a receipt without a paid amount keeps the receipts after it in the list.</summary>
+    <Test>
+    Public Sub UnpaidGridListsThePatientsAfterAReceiptWithoutPaidAmount()
+        For Each name As String In {"Hari", "Indu"}
+            Db.Exec("insert into patientmast (patientname, regdate, familyid, familyname, contactno, area, address, referenceid) values (@p0, '15-06-2010', '', '', '', '', '', '')", name & " " & g)
+            Db.Exec("insert into receiptdetails (receiptno, visitid, patientid, amount, totalamount, paid, unpaid, visitdate) values (0, 0, @p0, 90, 90, " & If(name = "Hari", "NULL", "50") & ", 40, '15-06-2010')", Pid(name))
+        Next
+        Dim pu As gp.Paidunpaid = Open(Of gp.Paidunpaid)(Function(m) m.PaidUnpaiToolStripMenuItem)
+        pu.Button7.PerformClick()
+        Ui.Pump()
+        Dim grid As gp.FormUnpaidGrid = Ui.Open(Of gp.FormUnpaidGrid)()
+        grid.Button1.PerformClick()
+        Assert.That(Lines(grid.DataGridView1), Has.Some.StartWith(Pid("Indu") & "|Indu " & g & "|||50|40").And.Some.Contains("|Total|"))
+    End Sub
+
+    ''' <summary>Paid Unpaid: a name typed with two spaces still finds the patient.</summary>
+    <Test>
+    Public Sub PaidUnpaidFindsANameTypedWithTwoSpaces()
+        Dim pu As gp.Paidunpaid = Open(Of gp.Paidunpaid)(Function(m) m.PaidUnpaiToolStripMenuItem)
+        pu.TXTPNAME.Text = "Asha  " & g
+        pu.Button5.PerformClick()
+        Assert.That(pu.grdpatientdetails.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("PatientName").Value)), [Is].EqualTo({"Asha " & g}))
     End Sub
 End Class

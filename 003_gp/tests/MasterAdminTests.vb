@@ -417,7 +417,7 @@ Public Class MasterAdminTests
         Db.Exec("update setting set language='English' where id=1")
         Dim main As gp.MDIMain = MainWindow("admin")
         main.HindiToolStripMenuItem.PerformClick()
-        Assert.That(Db.Scalar("select language from setting where id=1"), [Is].EqualTo("English"), "without an OPD open nothing changes")
+        Assert.That(Db.Scalar("select language from setting where id=1"), [Is].EqualTo("Hindi"), "saved without an OPD open too")
         main.OPDToolStripMenuItem.PerformClick()
         Ui.Pump()
         For Each lang As String In {"Hindi", "Gujarati", "Marathi", "English"}
@@ -501,5 +501,56 @@ Public Class MasterAdminTests
         Click(gallery, "btnremovemedia_Click")
         Assert.That(IO.File.Exists(folder & "/report.pdf"), [Is].False)
         Assert.That(Ui.Messages, [Is].EqualTo({"Image Save successfully"}))
+    End Sub
+
+    <Test>
+    Public Sub SavingAHeaderKeepsTheSavedMargins()
+        Dim user As String = "m" & Unique()
+        Db.Exec("insert into reportheader (header1, header2, header3, topm, bottomm, leftm, rightm, state, page, username) values ('', '', '', 0, 0, 0, 0, 'enable', 'A4', @p0)", user)
+        Dim st As New gp.Setting
+        st.Show()
+        Ui.Pump()
+        st.ComboBoxUserMargin.Text = user : st.cmbpage.Text = "A4" : st.topmargin.Value = 3
+        Click(st, "GlassButton5_Click")
+        st.ComboBoxUserHeader.Text = user : st.cmbpageheader.Text = "A4" : st.RadioButton1.Checked = True : st.TextBox1.Text = "Clinic"
+        Click(st, "GlassButton3_Click")
+        Assert.That(Db.Table("select header1, topm from reportheader where username=@p0", user).Rows(0).ItemArray, [Is].EqualTo({"Clinic", 3.0}))
+    End Sub
+
+    ''' <summary>Deleting a finding's detail in one subgroup keeps the same detail in the group's other subgroups.</summary>
+    <Test>
+    Public Sub FindingDeletedInOneSubgroupStaysInTheOther()
+        Dim g As String = "Eye " & Unique()
+        For Each subgroup As String In {"Lid", "Lens"}
+            Db.Exec("insert into findings (groupname, subgroup, detail) values (@p0, @p1, 'Red')", g, subgroup)
+        Next
+        Dim f As New gp.Findings
+        f.Show()
+        Ui.Pump()
+        f.TreeView1.SelectedNode = f.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = g)
+        f.ListBox1.SelectedItem = "Lid"
+        f.ListBox2.SelectedItem = "Red"
+        Click(f, "btndel_Click")
+        Assert.That(Db.Scalar("select subgroup from findings where groupname=@p0", g), [Is].EqualTo("Lens"))
+        f.Close()
+    End Sub
+
+    ''' <summary>A second Save of a new holiday updates it, also when deleted holidays put the table's identity ahead of max(id).</summary>
+    <Test>
+    Public Sub HolidaySavedTwiceStaysOneRow()
+        Dim doctor As String = "Dr " & Unique()
+        Db.Exec("insert into doctmast (name, department) values (@p0, 'General')", doctor)
+        Db.Exec("insert into holidaymaster (description, doctor) values ('Gone', @p0)", doctor)
+        Db.Exec("delete from holidaymaster where doctor=@p0", doctor)
+        Dim h As New gp.FormHolidayMaster
+        h.Show()
+        Ui.Pump()
+        Click(h, "Button1_Click")
+        h.cmbdoctor.Text = doctor : h.txtdesc.Text = "Leave " & doctor
+        Click(h, "btnsave_Click")
+        Click(h, "btnsave_Click")
+        Assert.That(Db.Scalar("select count(*) from holidaymaster where doctor=@p0", doctor), [Is].EqualTo(1))
+        h.Close()
+        Db.Exec("delete from doctmast where name=@p0", doctor)
     End Sub
 End Class

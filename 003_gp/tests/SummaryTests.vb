@@ -155,6 +155,8 @@ Public Class SummaryTests
         Assert.That(Lines(Ui.Open(Of gp.opddepartment_summary)().dgvopdsummary), Has.Some.EqualTo("DeptA " & g & "|500").And.Some.EqualTo("DeptB " & g & "|250"))
         Dim doctor As List(Of String) = Lines(Ui.Open(Of gp.doctoropddetails)().dgvopdsummary)
         InRangeOnly(doctor, {"Oskar"}, {"Ina", "Yara", "Dee"})
+        Ui.Open(Of gp.doctoropddetails)().btnexport.PerformClick()
+        Assert.That(IO.File.ReadAllText("doctorwise_opd_detail.xls"), Does.Contain("Oskar " & g))
         Assert.That(Lines(Ui.Open(Of gp.FormUserwiseSummary)().dgvopdsummary), Has.Some.StartWith("user " & g & "|500|DrA").And.Some.StartWith("user " & g & "|250|DrB"))
         Dim description As List(Of String) = Lines(Ui.Open(Of gp.descriptiondetail)().dgvopdsummary)
         Assert.That(description.Where(Function(r) r.Contains(g)).Select(Function(r) r.Split("|"c)(3)), [Is].EquivalentTo({"Consultation", "Dressing"}))
@@ -441,5 +443,14 @@ Public Class SummaryTests
         opd.cmbdoctor.Text = "All"
         Show(opd.dtpvisitdt, opd.DateTimePicker1, opd.ButtonRefresh)
         InRangeOnly(Lines(opd.dgvopdsummary), {"Ina", "Oskar"}, {"Yara", "Dee"})
+    End Sub
+
+    ' Final diagnosis: a visit without a diagnosis doesn't stop the rebuild, and a blank piece adds no diagnosis.
+    <Test>
+    Public Sub DiagnosisRebuildGoesPastVisitsWithoutADiagnosisAndSkipsBlankPieces()
+        Db.Exec("insert into visitdetails (visitdate, visit, patientid) values ('06-03-2017', 'Old', 0)")
+        Db.Exec("insert into visitdetails (visitdate, visit, patientid, visitfianldiagnosis) values ('06-03-2017', 'Old', 0, @p0)", "Gout " & g & ", ,")
+        Dim f As gp.Dignosissummary = Open(Of gp.Dignosissummary)(Function(m) m.FinalDiagnosisToolStripMenuItem)
+        Assert.That(f.ComboBox1.Items.Cast(Of Object)().Select(Function(o) Convert.ToString(o)), Has.Member("Gout " & g).And.No.Member(""))
     End Sub
 End Class

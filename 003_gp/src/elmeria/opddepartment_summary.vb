@@ -20,9 +20,11 @@ Public Class opddepartment_summary
         bmp = New Bitmap(Me.dgvopdsummary.Width, Me.dgvopdsummary.Height)
         Me.dgvopdsummary.DrawToBitmap(bmp, New Rectangle(0, 0, Me.dgvopdsummary.Width, Me.dgvopdsummary.Height))
         e.Graphics.DrawImage(bmp, 0, 0)
+        bmp.Dispose()
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
+        Dim Excl As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
         Try
             If dgvopdsummary.Columns.Count = 0 Or dgvopdsummary.Rows.Count = 0 Then
                 Exit Sub
@@ -47,7 +49,6 @@ Public Class opddepartment_summary
                 ds.Tables(0).Rows.Add(dr)
             Next
             ' --------------------------------Now Export
-            Dim Excl As Microsoft.Office.Interop.Excel.ApplicationClass
             Excl = New Excel.ApplicationClass()
             Dim Workbook As Excel.Workbook
             Dim WorkSheet As Excel.Worksheet
@@ -74,8 +75,8 @@ Public Class opddepartment_summary
                 Next
             Next
             WorkSheet.Columns.AutoFit()
-            ' A relative name, resolved against the process's current directory.
-            Dim fileName As String = "opddepartmentwisesummary.xls"
+            ' The name is made absolute against Excel's own folder, where SaveAs puts a bare name.
+            Dim fileName As String = Path.Combine(Excl.DefaultFilePath, "opddepartmentwisesummary.xls")
             Dim fileOK As Boolean = False
             Try
                 Dim fs As FileStream = File.OpenWrite(fileName)
@@ -94,6 +95,15 @@ Public Class opddepartment_summary
             Excl.Workbooks.Open(fileName)
             Excl.Visible = True
         Catch ex As Exception
+            If Excl IsNot Nothing Then
+                Try
+                    Excl.DisplayAlerts = False
+                    Excl.Quit()
+                Catch
+                End Try
+                releaseObject(Excl)
+            End If
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
