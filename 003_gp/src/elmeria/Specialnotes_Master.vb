@@ -86,16 +86,9 @@ Public Class Specialnotes_Master
         End Try
     End Sub
 
+    ''' <summary>Once the key has moved the current row, its values are copied as a click does.</summary>
     Private Sub grdspnote_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles grdspnote.KeyUp
-        Try
-            id1.Text = grdspnote.CurrentRow.Cells("id").Value
-            txtenglish.Text = grdspnote.CurrentRow.Cells("english").Value
-            txtgujarati.Text = grdspnote.CurrentRow.Cells("gujarati").Value
-            txthindi.Text = grdspnote.CurrentRow.Cells("hindi").Value
-            txtmarathi.Text = grdspnote.CurrentRow.Cells("marathi").Value
-        Catch ex As Exception
-
-        End Try
+        grdspnote_CellClick(sender, Nothing)
     End Sub
     Public Function fillgrid()
         Try
