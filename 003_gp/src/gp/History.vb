@@ -109,7 +109,7 @@ Public Class History
             Dim j As Integer
             For j = 0 To ListBox2.Items.Count - 1
                 If TextBox1.Text = "" Then
-                    TextBox1.Text = s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items(j) + ","
+                    TextBox1.Text = s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items(j)
                 Else
                     TextBox1.Text = TextBox1.Text + "," + s + "  " + ListBox1.SelectedItem + "  " + ListBox2.Items(j)
                 End If
@@ -166,9 +166,9 @@ Public Class History
         Dim sqlcommand As SqlCommand
         Try
 
-            ' Rows are matched on detail and group only, so the same detail under other subgroups
-            ' of this group is deleted too.
-            Dim query As String = "delete from HISTORY where detail=@detail and groupname=@groupname"
+            ' Rows are matched on detail, subgroup and group, so the same detail under other
+            ' subgroups of this group is kept.
+            Dim query As String = "delete from HISTORY where detail=@detail and subgroup=@subgroup and groupname=@groupname"
             sqlcommand = New SqlCommand
             ' The connection is opened before confirmation and left open for later use.
             If OBJSHELPER.con.State = ConnectionState.Closed Then
@@ -177,6 +177,7 @@ Public Class History
             If (MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes) Then
                 sqlcommand = New SqlCommand(query, OBJSHELPER.con)
                 sqlcommand.Parameters.AddWithValue("@detail", Convert.ToString(ListBox2.SelectedItem))
+                sqlcommand.Parameters.AddWithValue("@subgroup", Convert.ToString(ListBox1.SelectedItem))
                 sqlcommand.Parameters.AddWithValue("@groupname", If(s, ""))
                 sqlcommand.ExecuteNonQuery()
                 ListBox2.Items.Remove(ListBox2.SelectedItem)
@@ -191,7 +192,7 @@ Public Class History
 
                 End Try
                 Try
-                    If ListBox1.Items.Count <= 0 Then
+                    If ListBox1.Items.Count <= 0 AndAlso TreeView1.SelectedNode IsNot Nothing AndAlso TreeView1.SelectedNode.Parent Is TreeView1.Nodes.Item(0) Then
                         TreeView1.Nodes.Item(0).Nodes.RemoveAt(mn)
                     End If
                 Catch ex As Exception
@@ -256,6 +257,7 @@ Public Class History
             ' paint. Any failure leaves the plain SkyBlue background.
             br = New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.Beige, Color.FromArgb(OBJSHELPER.getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(br, r)
+            br.Dispose()
         Catch ex As Exception
 
         End Try
