@@ -57,6 +57,9 @@ namespace CrystalDecisions.CrystalReports.Engine
             }
         }
 
+        /// <summary>Closes the report: it lets go of the rows it was given.</summary>
+        public void Close() { data = new DataSet(); }
+
         /// <summary>Prints the report's rows as text on the default printer; page 0 to 0 means every page.</summary>
         public void PrintToPrinter(int nCopies, bool collated, int startPageN, int endPageN)
         {

@@ -23,6 +23,8 @@ Partial Public Class historysummary
                                        Handles Me.FormClosed
         Try
             Me.CrystalReportViewer1.Dispose()
+            rptcase1.Close()
+            rptcase1.Dispose()
 
             Me.Dispose()
 
@@ -109,8 +111,7 @@ Partial Public Class historysummary
             CrystalReportViewer1.RefreshReport()
 
         Catch ex As Exception
-
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
