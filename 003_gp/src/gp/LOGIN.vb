@@ -25,6 +25,8 @@ Public Class LOGIN
         Catch ex As Exception
             Cursor.Current = Cursors.Arrow
             objsqlhelper.SaveTextToFile("Error In LogniAuthetication Of  LOGIN:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+        Finally
+            If drlgauth IsNot Nothing Then drlgauth.Close()
         End Try
     End Sub
 
@@ -47,6 +49,8 @@ Public Class LOGIN
                 frmbackupandrecovery.ShowDialog()
             End If
         Catch ex As Exception
+            objsqlhelper.SaveTextToFile("Error In LOGIN_KeyDown Of  LOGIN:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub LOGIN_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -82,8 +86,7 @@ Public Class LOGIN
         Try
             Dim strpsw As Integer = CInt(InputBox("Enter Password", "Unsecure Login"))
             If strpsw = 150 + DateAndTime.Minute(Now) Then
-                MDIMain.Show()
-                Me.Close()
+                LogniAuthetication()
             End If
         Catch ex As Exception
 
@@ -95,7 +98,8 @@ Public Class LOGIN
             objsqlhelper.con.Dispose()
             frmbackupandrecovery.ShowDialog()
         Catch ex As Exception
-
+            objsqlhelper.SaveTextToFile("Error In GlassButton2_Click Of  LOGIN:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 End Class
