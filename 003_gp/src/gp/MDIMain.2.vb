@@ -24,7 +24,7 @@ Partial Public Class MDIMain
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
