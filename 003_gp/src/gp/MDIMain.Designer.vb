@@ -437,7 +437,7 @@ Partial Class MDIMain
         '
         Me.SpecialNotesToolStripMenuItem.BackColor = System.Drawing.Color.LightSkyBlue
         Me.SpecialNotesToolStripMenuItem.Name = "SpecialNotesToolStripMenuItem"
-        Me.SpecialNotesToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.S), System.Windows.Forms.Keys)
+        Me.SpecialNotesToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
         Me.SpecialNotesToolStripMenuItem.Size = New System.Drawing.Size(244, 22)
         Me.SpecialNotesToolStripMenuItem.Text = "Special Notes"
         '
