@@ -51,11 +51,11 @@ Partial Public Class MDIMain
                 End If
             Next
             ' Any exception from opening the child, or from a Nothing frmchild, is caught and
-            ' discarded. The caller gets no signal either way.
+            ' shown to the user. The caller gets no signal either way.
             objclscommonfun = New clscommonfun
             objclscommonfun.openmdichild(frmchild, Me)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Finally
             ' Finally also runs on the early Exit Sub. So objclscommonfun is always cleared when
             ' this returns, whether the form opened, was skipped or failed.
@@ -87,6 +87,7 @@ Partial Public Class MDIMain
             End If
 
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
