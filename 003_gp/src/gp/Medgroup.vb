@@ -34,7 +34,7 @@ Public Class Medgroup
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         ' Separate Try blocks let the drug list still load if the type query fails.
         Try
@@ -50,7 +50,7 @@ Public Class Medgroup
                 listdrugcat.Items.Add(ds1.Tables(0).Rows(i).Item(0).ToString.ToUpper)
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -68,7 +68,7 @@ Public Class Medgroup
                 listdrugcat.Items.Add(ds.Tables(0).Rows(i).Item(0).ToString.ToUpper)
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -79,16 +79,16 @@ Public Class Medgroup
             ' With no type selected, Nothing compares equal to "", and only the drug filter
             ' applies.
             If Not listmedtype.SelectedItem = "" Then
-                ' Both filters match substrings, so drug "ABC" also matches rows whose drug is
-                ' "ABCD".
-                da = New SqlDataAdapter(("select Name from medcinecategory where drug like '%' + @drug + '%' and Medicinetype like '%' + @medtype + '%'"), sqlhe.con)
+                ' Both filters match the whole value, so drug "ABC" does not match rows whose drug
+                ' is "ABCD".
+                da = New SqlDataAdapter(("select Name from medcinecategory where drug = @drug and Medicinetype = @medtype"), sqlhe.con)
                 da.SelectCommand.Parameters.AddWithValue("@drug", Convert.ToString(listdrugcat.SelectedItem))
                 da.SelectCommand.Parameters.AddWithValue("@medtype", Convert.ToString(listmedtype.SelectedItem))
                 ds.Clear()
                 da.Fill(ds)
                 grd1.DataSource = ds.Tables(0)
             Else
-                da = New SqlDataAdapter(("select Name from medcinecategory where drug like '%' + @drug + '%'"), sqlhe.con)
+                da = New SqlDataAdapter(("select Name from medcinecategory where drug = @drug"), sqlhe.con)
                 da.SelectCommand.Parameters.AddWithValue("@drug", Convert.ToString(listdrugcat.SelectedItem))
                 ds.Clear()
                 da.Fill(ds)
@@ -103,6 +103,7 @@ Public Class Medgroup
 
     Private Sub grd1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grd1.CellClick
         Try
+            If e.RowIndex < 0 Then Exit Sub
             ' This expects the active MDI child to be an OPD form. Otherwise the cast throws, the
             ' catch swallows it, and the picker stays open.
             CType(MDIMain.ActiveMdiChild, OPD).cmbmedicinename.Text = grd1.CurrentRow.Cells(0).Value
@@ -114,6 +115,7 @@ Public Class Medgroup
 
     Private Sub grd1_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grd1.CellContentClick
         Try
+            If e.RowIndex < 0 Then Exit Sub
             CType(MDIMain.ActiveMdiChild, OPD).cmbmedicinename.Text = grd1.CurrentRow.Cells(0).Value
             Me.Close()
         Catch ex As Exception
