@@ -100,6 +100,7 @@ Public Class Medgroup1
   End Sub
 
   Private Sub grd1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grd1.CellClick
+    If e.RowIndex < 0 Then Exit Sub
     Try
       ' If the active MDI child is not an OPD window, the cast throws. The error is swallowed and
       ' this window stays open.
@@ -109,6 +110,7 @@ Public Class Medgroup1
     End Try
   End Sub
   Private Sub grd1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grd1.CellContentClick
+    If e.RowIndex < 0 Then Exit Sub
     Try
       CType(MDIMain.ActiveMdiChild(), OPD).cmbmedicinename.Text = grd1.CurrentRow.Cells(0).Value
       Close()
