@@ -24,6 +24,7 @@ Public Class MediceineSummery
             ' the exception is swallowed and the form is left unpainted.
             mybrush = New Drawing2D.LinearGradientBrush(myrectangle, Color.Beige, Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(mybrush, myrectangle)
+            mybrush.Dispose()
         Catch ex As Exception
 
         End Try
