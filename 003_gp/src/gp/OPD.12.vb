@@ -77,12 +77,13 @@ Partial Public Class OPD
 
                 End Try
 
-                ' Failures in the save block are swallowed, so printing below is still attempted
-                ' after a failed save.
+                ' Failures in the save block are shown, and printing below is skipped after a
+                ' failed save.
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             Try
                 LoadDischargeTemplate()
@@ -95,7 +96,7 @@ Partial Public Class OPD
                 dstemp6.Clear()
                 dadtemp6.Fill(dstemp6)
                 ' If no doctor has this exact name, Rows(0) throws and the surrounding catch skips
-                ' printing without any message.
+                ' printing and shows the error.
                 doctid = dstemp6.Tables(0).Rows(0).Item("id")
                 frmprint.Label1.Text = txtpatientid.Text
                 frmprint.lbldoctorid.Text = doctid
@@ -107,11 +108,11 @@ Partial Public Class OPD
                 frmprint.rpt.PrintToPrinter(1, False, 0, 0)
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
             ' Only failures in the setting update and list refresh reach this message box. Save
-            ' and print failures are caught silently inside.
+            ' and print failures are caught and shown inside.
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -300,7 +301,7 @@ Partial Public Class OPD
             ' example, a width of 120 with a widest item measuring 180 becomes 180; if every item
             ' measures under 120, it stays 120.
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
 
             ' Items are measured in the same Gujarati font used when that language is active, so
@@ -320,6 +321,8 @@ Partial Public Class OPD
                 End If
 
             Next
+            If font IsNot senderComboBox.Font Then font.Dispose()
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -343,8 +346,7 @@ Partial Public Class OPD
 
     ''' <summary>
     ''' This replaces the stored template named in cmbprescriptionTemp with the current grid rows.
-    ''' Any exception, including one thrown partway through the inserts, is swallowed with no
-    ''' message.
+    ''' Any exception, including one thrown partway through the inserts, is shown in a message.
     ''' </summary>
     Sub updateprescriptiontemp()
         Try
@@ -413,7 +415,7 @@ Partial Public Class OPD
             Next
             Exit Sub
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -426,9 +428,9 @@ Partial Public Class OPD
             Dim dad As New SqlDataAdapter
             Dim ds As New DataSet
 
-            ' This is the same per-row delete as in the update. With zero grid rows nothing is
-            ' removed, yet the success message below is still shown.
-            For index = 0 To dgvprescription.RowCount - 1
+            ' This is the same per-row delete as in the update. It runs at least once, so the
+            ' template is removed even with zero grid rows.
+            For index = 0 To Math.Max(dgvprescription.RowCount - 1, 0)
                 sql = "delete from PrescriptionTemplates where Templates = @Templates"
                 Dim cmddelete As New SqlCommand(sql, objsqlhelper.con)
                 cmddelete.Parameters.AddWithValue("@Templates", cmbprescriptionTemp.Text)
