@@ -425,6 +425,25 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub TheQuantityTypedInComesFromTheRemarkOfTheChosenDoseInAnyLanguageColumn()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        ' The same remark, copied into the Hindi column, first for a once-only dose.
+        Db.Exec("insert into dosageremark (dose, english, hindi, value, type, isone) values ('1-0-0', @p0, @p0, 1, 'TAB', 'true')", "After food " & g)
+        Db.Exec("insert into dosageremark (dose, english, hindi, value, type, isone) values ('1-1-1', @p0, @p0, 3, 'TAB', 'false')", "After food " & g)
+        Db.Exec("insert into dosageremark (dose, marathi, value, type, isone) values ('1-0-1', @p0, 2, 'TAB', 'false')", "Jevanantar " & g)
+        Dim opd As gp.OPD = OpenOpd()
+        opd.cmbmedicinename.Text = "Para" & g
+        opd.Cmbpresctype.Text = "TAB"
+        opd.txtcurrentday.Text = "5"
+        For Each c As Tuple(Of String, String, String) In {Tuple.Create("1-1-1", "After food " & g, "15"), Tuple.Create("1-0-1", "Jevanantar " & g, "10")}
+            opd.cmbcurrentdose.Text = c.Item1
+            opd.cmbcurrentdosageremark.Text = c.Item2
+            Ui.CallPrivate(opd, "txtcurrentday_KeyUp", opd.txtcurrentday, New KeyEventArgs(Keys.D5))
+            Assert.That(opd.txttotalmenual.Text, [Is].EqualTo(c.Item3), c.Item2)
+        Next
+    End Sub
+
+    <Test>
     Public Sub DeletingAVisitRemovesItWithItsPrescriptionAndReceipt()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)

@@ -153,6 +153,7 @@ Partial Public Class OPD
                 width = w
             End If
         Next
+        g.Dispose()
         cbx.DropDownWidth = width
 
     End Sub
@@ -381,13 +382,13 @@ Partial Public Class OPD
                 ' literals in both lookups.
                 tempstr = cmbcurrentdosageremark.Text.Replace("'", "''")
                 ' If isone equals "true", the quantity is fixed at 1 whatever the day count.
-                If objsqlhelper.getdata("Select isone from dosageremark where DOSE='" & cmbcurrentdose.Text.Replace("'", "''") & "' and type='" & Cmbpresctype.Text.Replace("'", "''") & "' and english='" & tempstr & "' or hindi='" & tempstr & "' or gujarati='" & tempstr & "'", "isone", 0, 0) = "true" Then
+                If objsqlhelper.getdata("Select isone from dosageremark where DOSE='" & cmbcurrentdose.Text.Replace("'", "''") & "' and type='" & Cmbpresctype.Text.Replace("'", "''") & "' and (english='" & tempstr & "' or hindi='" & tempstr & "' or gujarati='" & tempstr & "' or marathi='" & tempstr & "')", "isone", 0, 0) = "true" Then
                     txttotalmenual.Text = 1
                 Else
                     ' Otherwise the quantity is the remark's value times the days, for example
                     ' value 3 over 5 days gives 15. If the days text does not convert to Integer,
                     ' the throw is swallowed and the previous total stays.
-                    txttotalmenual.Text = objsqlhelper.getdata("Select value from dosageremark where DOSE='" & cmbcurrentdose.Text.Replace("'", "''") & "' and type='" & Cmbpresctype.Text.Replace("'", "''") & "' and english='" & tempstr & "' or hindi='" & tempstr & "' or gujarati='" & tempstr & "'", "VALUE", 0, 0) * CType(txtcurrentday.Text, Integer)
+                    txttotalmenual.Text = objsqlhelper.getdata("Select value from dosageremark where DOSE='" & cmbcurrentdose.Text.Replace("'", "''") & "' and type='" & Cmbpresctype.Text.Replace("'", "''") & "' and (english='" & tempstr & "' or hindi='" & tempstr & "' or gujarati='" & tempstr & "' or marathi='" & tempstr & "')", "VALUE", 0, 0) * CType(txtcurrentday.Text, Integer)
                 End If
             End If
         Catch ex As Exception
