@@ -277,7 +277,7 @@ Partial Public Class OPD
 
             Dim senderComboBox As ComboBox = CType(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim f As Font = senderComboBox.Font
             For Each s As String In CType(sender, ComboBox).Items
                 Dim newWidth As Integer = CInt(g.MeasureString(s, f).Width)
@@ -285,6 +285,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -356,6 +357,7 @@ Partial Public Class OPD
     ''' grid row is inserted. An empty grid therefore leaves the visit with no investigations.
     ''' </summary>
     Sub saveinvest()
+        Dim tran As SqlTransaction = Nothing
         Try
             Dim adp As SqlDataAdapter
             Dim objds As DataSet
@@ -369,9 +371,11 @@ Partial Public Class OPD
             adp.SelectCommand.Parameters.AddWithValue("@visitid", txtvisitno.Text)
             objds.Clear()
             adp.Fill(objds)
+            tran = objsqlhelper.con.BeginTransaction()
             If objds.Tables(0).Rows.Count > 0 = True Then
                 sqlcmd = "delete from investigationdata where visitid=@visitid"
                 cmd = New SqlCommand(sqlcmd, objsqlhelper.con)
+                cmd.Transaction = tran
                 cmd.Parameters.AddWithValue("@visitid", txtvisitno.Text)
                 cmd.ExecuteNonQuery()
 
@@ -382,6 +386,7 @@ Partial Public Class OPD
                 sqlcmd = "insert into investigationdata (pid,pname,visitid,investigator,investigation,remark)values(@pid,@pname,@visitid,@investigator,@investigation,@remark)"
                 Dim cm1 As New SqlCommand
                 cm1 = New SqlCommand(sqlcmd, objsqlhelper.con)
+                cm1.Transaction = tran
                 cm1.Parameters.AddWithValue("@pid", txtpatientid.Text)
                 cm1.Parameters.AddWithValue("@pname", txtpatientname.Text)
                 cm1.Parameters.AddWithValue("@visitid", txtvisitno.Text)
@@ -391,8 +396,15 @@ Partial Public Class OPD
                 cm1.Parameters.AddWithValue("@remark", dgvinvest.Rows(i).Cells("rema").Value & "")
                 cm1.ExecuteNonQuery()
             Next
+            tran.Commit()
         Catch ex As Exception
-
+            If tran IsNot Nothing Then
+                Try
+                    tran.Rollback()
+                Catch
+                End Try
+            End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
