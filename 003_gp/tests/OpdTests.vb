@@ -364,6 +364,21 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub AnOperationTemplateNameTypedWithALeadingSpaceUpdatesTheStoredTemplate()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim opd As gp.OPD = OpenOpd()
+        opd.TabControl1.SelectTab("TabPage9")
+        Ui.Pump(50)
+        opd.ComboBoxoperationtemplate.Text = "OT" & g
+        opd.TextBoxOperationDetails.Text = "First"
+        opd.ButtonSaveOperationTemp.PerformClick()
+        opd.ComboBoxoperationtemplate.Text = " OT" & g
+        opd.TextBoxOperationDetails.Text = "Second"
+        opd.ButtonSaveOperationTemp.PerformClick()
+        Assert.That(Db.Table("select templatedetails from OperationTemplate where templatename=@p0", "OT" & g).Rows.Cast(Of DataRow).Select(Function(r) r(0)), [Is].EqualTo({"Second"}))
+    End Sub
+
+    <Test>
     Public Sub SaveIsRefusedWithoutANameOrWhenTheFollowUpFallsOnTheDoctorsHoliday()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim doctor As String = Masters(g)

@@ -40,10 +40,11 @@ Partial Public Class OPD
             frm4.CrystalReportViewer1_Load(e, e)
             ' One copy, uncollated. Start and end page 0 print every page.
             frm4.recthermalrpt.PrintToPrinter(1, False, 0, 0)
+            frm4.recthermalrpt.Close()
             frm4.Dispose()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -86,7 +87,7 @@ Partial Public Class OPD
             da.SelectCommand.Parameters.AddWithValue("@name", cmbdoctor.Text)
             ds.Clear()
             da.Fill(ds)
-            ' With no matching doctor, Rows(0) throws and nothing is printed or reported.
+            ' With no matching doctor, Rows(0) throws, nothing is printed and the error is shown.
             doctorid = ds.Tables(0).Rows(0).Item("id")
 
             Dim frm4 As New frmprint()
@@ -99,10 +100,11 @@ Partial Public Class OPD
             frm4.CrystalReportViewer1_Load(e, e)
             ' Same print call as the receipt: one copy, all pages, with no preview.
             frm4.prescthermal.PrintToPrinter(1, False, 0, 0)
+            frm4.prescthermal.Close()
             frm4.Dispose()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -222,11 +224,9 @@ Partial Public Class OPD
                 Dim da As New SqlDataAdapter
                 Dim ds As New DataSet
                 sqlcmd = New SqlCommand
-                ' The existence check uses the untrimmed name, while the insert stores it trimmed.
-                ' A name with surrounding spaces reaches the insert branch and is saved without
-                ' them.
+                ' The existence check, the update and the insert all use the trimmed name.
                 da = New SqlDataAdapter("select templatename from OperationTemplate where templatename=@templatename", objsqlhelper.con)
-                da.SelectCommand.Parameters.AddWithValue("@templatename", ComboBoxoperationtemplate.Text)
+                da.SelectCommand.Parameters.AddWithValue("@templatename", ComboBoxoperationtemplate.Text.Trim)
                 ds.Clear()
                 da.Fill(ds)
                 If ds.Tables(0).Rows.Count > 0 Then
@@ -235,10 +235,9 @@ Partial Public Class OPD
 
                         msql = "update OperationTemplate set templatedetails=@templatedetails where templatename=@templatename"
                         sqlcmd = New SqlClient.SqlCommand(msql, objsqlhelper.con)
-                        ' The update trims the details and the insert does not. Likewise the
-                        ' insert trims the name and the update matches on it untrimmed.
+                        ' The update trims the details and the insert does not.
                         sqlcmd.Parameters.AddWithValue("@templatedetails", TextBoxOperationDetails.Text.Trim)
-                        sqlcmd.Parameters.AddWithValue("@templatename", ComboBoxoperationtemplate.Text)
+                        sqlcmd.Parameters.AddWithValue("@templatename", ComboBoxoperationtemplate.Text.Trim)
                         sqlcmd.ExecuteNonQuery()
 
                     Else
@@ -288,9 +287,11 @@ Partial Public Class OPD
                 ds.Clear()
                 da.Fill(ds)
 
-                ' This prompt appears whether or not the lookup found a row. Deleting a missing
-                ' name affects no rows and raises no error.
-                If MsgBox("Operation TemplateName is available. Do you want to delete?", MsgBoxStyle.YesNo, "Operation Template Master") = MsgBoxResult.Yes Then
+                ' This prompt appears only when the lookup found a row.
+                If ds.Tables(0).Rows.Count = 0 Then
+                    stati = 0
+                    MessageBox.Show("Operation TemplateName is not available")
+                ElseIf MsgBox("Operation TemplateName is available. Do you want to delete?", MsgBoxStyle.YesNo, "Operation Template Master") = MsgBoxResult.Yes Then
 
                     msql = "delete from OperationTemplate where templatename=@templatename"
                     sqlcmd = New SqlClient.SqlCommand(msql, objsqlhelper.con)
@@ -577,10 +578,9 @@ Partial Public Class OPD
             End If
             daVisit.Dispose()
             dsVisit.Dispose()
-            ' This branch does not return inpatientsavedata's result, so the function returns
-            ' False here even when the insert succeeds.
+            ' This branch returns inpatientsavedata's result.
             If j = 0 Then
-                inpatientsavedata()
+                Return inpatientsavedata()
             Else
                 ' The update branch opens the connection if needed, and it stays open after this
                 ' method.
@@ -651,6 +651,7 @@ Partial Public Class OPD
             ' background.
             Dim b2 As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(gb, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(b2, gb)
+            b2.Dispose()
         Catch ex As Exception
 
         End Try
