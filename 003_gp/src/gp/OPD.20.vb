@@ -103,7 +103,7 @@ Partial Public Class OPD
             ' Starts from the current drop-down width, so the list only ever widens and never
             ' shrinks back.
             Dim width As Integer = senderCombobox.DropDownWidth
-            Dim g As Graphics = senderCombobox.CreateGraphics()
+            Using g As Graphics = senderCombobox.CreateGraphics()
             Dim font As Font = senderCombobox.Font
 
             ' Each item must be a String; any other item type throws here, the Catch drops it, and
@@ -116,6 +116,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderCombobox.DropDownWidth = width
         Catch ex As Exception
         End Try
@@ -134,7 +135,7 @@ Partial Public Class OPD
         Try
             Dim senderCombobox As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
             Dim width As Integer = senderCombobox.DropDownWidth
-            Dim g As Graphics = senderCombobox.CreateGraphics()
+            Using g As Graphics = senderCombobox.CreateGraphics()
             Dim font As Font = senderCombobox.Font
 
             For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
@@ -143,6 +144,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderCombobox.DropDownWidth = width
         Catch ex As Exception
         End Try
@@ -209,6 +211,7 @@ Partial Public Class OPD
 
             Exit Sub
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -236,7 +239,7 @@ Partial Public Class OPD
         Try
             Dim senderCombobox As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
             Dim width As Integer = senderCombobox.DropDownWidth
-            Dim g As Graphics = senderCombobox.CreateGraphics()
+            Using g As Graphics = senderCombobox.CreateGraphics()
             Dim font As Font = senderCombobox.Font
 
             For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
@@ -245,6 +248,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderCombobox.DropDownWidth = width
         Catch ex As Exception
         End Try
@@ -253,7 +257,7 @@ Partial Public Class OPD
         Try
             Dim senderCombobox As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
             Dim width As Integer = senderCombobox.DropDownWidth
-            Dim g As Graphics = senderCombobox.CreateGraphics()
+            Using g As Graphics = senderCombobox.CreateGraphics()
             Dim font As Font = senderCombobox.Font
 
             For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
@@ -262,6 +266,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderCombobox.DropDownWidth = width
         Catch ex As Exception
         End Try
@@ -270,7 +275,7 @@ Partial Public Class OPD
         Try
             Dim senderCombobox As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
             Dim width As Integer = senderCombobox.DropDownWidth
-            Dim g As Graphics = senderCombobox.CreateGraphics()
+            Using g As Graphics = senderCombobox.CreateGraphics()
             Dim font As Font = senderCombobox.Font
 
             For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
@@ -279,6 +284,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderCombobox.DropDownWidth = width
         Catch ex As Exception
         End Try
@@ -287,7 +293,7 @@ Partial Public Class OPD
         Try
             Dim senderCombobox As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
             Dim width As Integer = senderCombobox.DropDownWidth
-            Dim g As Graphics = senderCombobox.CreateGraphics()
+            Using g As Graphics = senderCombobox.CreateGraphics()
             Dim font As Font = senderCombobox.Font
 
             For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
@@ -296,6 +302,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderCombobox.DropDownWidth = width
         Catch ex As Exception
         End Try
@@ -304,7 +311,7 @@ Partial Public Class OPD
         Try
             Dim senderCombobox As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
             Dim width As Integer = senderCombobox.DropDownWidth
-            Dim g As Graphics = senderCombobox.CreateGraphics()
+            Using g As Graphics = senderCombobox.CreateGraphics()
             Dim font As Font = senderCombobox.Font
 
             For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
@@ -313,6 +320,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderCombobox.DropDownWidth = width
         Catch ex As Exception
         End Try
