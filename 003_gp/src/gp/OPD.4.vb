@@ -21,7 +21,7 @@ Partial Public Class OPD
                     sql = sql & "@templates,@ie,@type,@drug,@medicine,@dosage,@duration,@total,@dosageremarks,@notes,@price,@purchaseamount,@difference,@specialnotes,@mid)"
                     ' Every row opens and disposes its own connection with no transaction, so an
                     ' error part way through keeps the rows already inserted. The catch below then
-                    ' ends the save silently.
+                    ' ends the save and shows the error.
                     Using insertcon As New SqlConnection(vellenix.Data.SqlHelper.strCon)
                         Using cmd As New SqlCommand(sql, insertcon)
                             cmd.Parameters.AddWithValue("@templates", cmbprescriptionTemp.Text)
@@ -62,7 +62,7 @@ Partial Public Class OPD
                 MsgBox("Template already exist", MsgBoxStyle.Information, "opd")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -168,7 +168,7 @@ Partial Public Class OPD
             table.Columns.Add("X", System.Type.GetType("System.String"))
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         ' This is kept in its own Try so the grid data still loads when the setup above fails.
         Try
@@ -243,7 +243,7 @@ Partial Public Class OPD
     End Sub
     ''' <summary>
     ''' All lists are filled in order inside one Try. An error in any query, or a null joined with +
-    ''' below, leaves that list and every later one unfilled with no message.
+    ''' below, leaves that list and every later one unfilled and shows the error message.
     ''' </summary>
     Public Sub Fillallcmb()
         Try
@@ -375,7 +375,7 @@ Partial Public Class OPD
             da5.Dispose()
             ds5.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub txtheight_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtheight.DoubleClick
@@ -416,7 +416,7 @@ Partial Public Class OPD
                 ' NaN fails this test and shows 0. Infinity passes it and is caught below.
                 If (bmiValRounded >= 0) Then
                     txtbmi.Text = bmiValRounded
-                    BMI_Message(BMI)
+                    BMI_Message(bmiValRounded)
                 Else
                     txtbmi.Text = 0
                 End If
