@@ -21,7 +21,7 @@ Partial Public Class OPD
             objclscommonfun = New clscommonfun
             objclscommonfun.openmdichild(frmchild, Me)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         Finally
             ' The helper exists only for this call and is released here whether openmdichild
             ' succeeded or threw.
@@ -44,6 +44,7 @@ Partial Public Class OPD
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
@@ -184,10 +185,9 @@ Partial Public Class OPD
                 For i = 0 To dgvprescription.Rows.Count - 1
 
 
-                    ' Value.ToString throws when a cell holds Nothing. The Catch then ends the
-                    ' loop for this language, so earlier rows stay converted and later rows keep
-                    ' their old text.
-                    dgvprescription.Rows(i).Cells("Dosageremarks").Value = conv_dosageremark(dgvprescription.Rows(i).Cells("dosageremarks").Value.ToString)
+                    ' Value.ToString throws when a cell holds Nothing, so such cells are skipped
+                    ' and the loop carries on with the later rows.
+                    If dgvprescription.Rows(i).Cells("dosageremarks").Value IsNot Nothing Then dgvprescription.Rows(i).Cells("Dosageremarks").Value = conv_dosageremark(dgvprescription.Rows(i).Cells("dosageremarks").Value.ToString)
 
 
                 Next
@@ -203,7 +203,7 @@ Partial Public Class OPD
                 For i = 0 To dgvprescription.Rows.Count - 1
 
 
-                    dgvprescription.Rows(i).Cells("Dosageremarks").Value = conv_dosageremark(dgvprescription.Rows(i).Cells("dosageremarks").Value.ToString)
+                    If dgvprescription.Rows(i).Cells("dosageremarks").Value IsNot Nothing Then dgvprescription.Rows(i).Cells("Dosageremarks").Value = conv_dosageremark(dgvprescription.Rows(i).Cells("dosageremarks").Value.ToString)
 
 
                 Next
@@ -219,7 +219,7 @@ Partial Public Class OPD
                 For i = 0 To dgvprescription.Rows.Count - 1
 
 
-                    dgvprescription.Rows(i).Cells("Dosageremarks").Value = conv_dosageremark(dgvprescription.Rows(i).Cells("dosageremarks").Value.ToString)
+                    If dgvprescription.Rows(i).Cells("dosageremarks").Value IsNot Nothing Then dgvprescription.Rows(i).Cells("Dosageremarks").Value = conv_dosageremark(dgvprescription.Rows(i).Cells("dosageremarks").Value.ToString)
 
 
                 Next
@@ -235,7 +235,7 @@ Partial Public Class OPD
                 For i = 0 To dgvprescription.Rows.Count - 1
 
 
-                    dgvprescription.Rows(i).Cells("Dosageremarks").Value = conv_dosageremark(dgvprescription.Rows(i).Cells("dosageremarks").Value.ToString)
+                    If dgvprescription.Rows(i).Cells("dosageremarks").Value IsNot Nothing Then dgvprescription.Rows(i).Cells("Dosageremarks").Value = conv_dosageremark(dgvprescription.Rows(i).Cells("dosageremarks").Value.ToString)
 
 
                 Next
@@ -258,7 +258,7 @@ Partial Public Class OPD
 
                 For i = 0 To dgvprescription.Rows.Count - 1
 
-                    dgvprescription.Rows(i).Cells("Notes").Value = conv_notes(dgvprescription.Rows(i).Cells("Notes").Value.ToString)
+                    If dgvprescription.Rows(i).Cells("Notes").Value IsNot Nothing Then dgvprescription.Rows(i).Cells("Notes").Value = conv_notes(dgvprescription.Rows(i).Cells("Notes").Value.ToString)
 
                 Next
             End If
@@ -272,7 +272,7 @@ Partial Public Class OPD
                 dgvprescription.Columns("Notes").DefaultCellStyle.Font = New Font("Hindi Saral-4", 10, FontStyle.Bold)
                 For i = 0 To dgvprescription.Rows.Count - 1
 
-                    dgvprescription.Rows(i).Cells("Notes").Value = conv_notes(dgvprescription.Rows(i).Cells("Notes").Value.ToString)
+                    If dgvprescription.Rows(i).Cells("Notes").Value IsNot Nothing Then dgvprescription.Rows(i).Cells("Notes").Value = conv_notes(dgvprescription.Rows(i).Cells("Notes").Value.ToString)
 
                 Next
             End If
@@ -286,7 +286,7 @@ Partial Public Class OPD
                 dgvprescription.Columns("Notes").DefaultCellStyle.Font = New Font("Times New Roman", 11, FontStyle.Bold)
                 For i = 0 To dgvprescription.Rows.Count - 1
 
-                    dgvprescription.Rows(i).Cells("Notes").Value = conv_notes(dgvprescription.Rows(i).Cells("Notes").Value.ToString)
+                    If dgvprescription.Rows(i).Cells("Notes").Value IsNot Nothing Then dgvprescription.Rows(i).Cells("Notes").Value = conv_notes(dgvprescription.Rows(i).Cells("Notes").Value.ToString)
 
                 Next
             End If
@@ -299,7 +299,7 @@ Partial Public Class OPD
             If objsqlhelper.getdata("select language from setting  where id=1", "language", 0, 0) = "Marathi" Then
                 dgvprescription.Columns("Notes").DefaultCellStyle.Font = New Font("Marathi-Saras", 10, FontStyle.Bold)
                 For i = 0 To dgvprescription.Rows.Count - 1
-                    dgvprescription.Rows(i).Cells("Notes").Value = conv_notes(dgvprescription.Rows(i).Cells("Notes").Value.ToString)
+                    If dgvprescription.Rows(i).Cells("Notes").Value IsNot Nothing Then dgvprescription.Rows(i).Cells("Notes").Value = conv_notes(dgvprescription.Rows(i).Cells("Notes").Value.ToString)
 
                 Next
             End If
