@@ -91,9 +91,11 @@ Partial Public Class OPD
     Private Sub MedicineMastBindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicineMastBindingSource.CurrentChanged
         Dim adp As New SqlDataAdapter
         adp = New SqlDataAdapter("select id,name from view_medicine", objsqlhelper.con)
-        ' Fill needs DataSource to be a DataSet or DataTable. Rows are added to what is already
-        ' there; the table is not cleared first.
-        adp.Fill(MedicineMastBindingSource.DataSource)
+        ' Fill needs DataSource to be a DataSet or DataTable. Rows are loaded only while the
+        ' list is still empty; the table is not cleared first.
+        If MedicineMastBindingSource.Count = 0 Then
+            adp.Fill(MedicineMastBindingSource.DataSource)
+        End If
     End Sub
 
     Private Sub CHKBOXFOLLOUPDATE_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CHKBOXFOLLOUPDATE.CheckedChanged
@@ -288,6 +290,7 @@ Partial Public Class OPD
             ' background.
             brush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rect)
+            brush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -302,6 +305,7 @@ Partial Public Class OPD
             Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
             brush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rect)
+            brush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -314,6 +318,7 @@ Partial Public Class OPD
             Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
             brush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rect)
+            brush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -326,6 +331,7 @@ Partial Public Class OPD
             Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
             brush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rect)
+            brush.Dispose()
         Catch ex As Exception
 
         End Try
