@@ -18,7 +18,7 @@ Partial Public Class OPD
                 Dim dosageremark As String
                 dosageremark = CType(dgvprescription.CurrentRow.Cells("DOSAGEREMARKS").Value, String)
 
-                If objsqlhelper.getdata("Select isone from dosageremark where DOSE='" & Replace(dgvprescription.CurrentRow.Cells("dosage").Value.ToString, "'", "''") & "' and type='" & Replace(dgvprescription.CurrentRow.Cells("type").Value.ToString, "'", "''") & "' and english='" & Replace(dosageremark, "'", "''") & "' or hindi='" & Replace(dosageremark, "'", "''") & "' or gujarati='" & Replace(dosageremark, "'", "''") & "'", "isone", 0, 0) = "true" Then
+                If objsqlhelper.getdata("Select isone from dosageremark where DOSE='" & Replace(dgvprescription.CurrentRow.Cells("dosage").Value.ToString, "'", "''") & "' and type='" & Replace(dgvprescription.CurrentRow.Cells("type").Value.ToString, "'", "''") & "' and (english='" & Replace(dosageremark, "'", "''") & "' or hindi='" & Replace(dosageremark, "'", "''") & "' or gujarati='" & Replace(dosageremark, "'", "''") & "' or marathi='" & Replace(dosageremark, "'", "''") & "')", "isone", 0, 0) = "true" Then
 
                     ' A nonzero lbltotalcustom overrides the computed quantity. It is reset to 0
                     ' after use, so it applies to one row only.
@@ -37,7 +37,7 @@ Partial Public Class OPD
                     ' converting to numbers.
                     If CDbl(lbltotalcustom.Text) = 0 Then
 
-                        dgvprescription.CurrentRow.Cells("total").Value = objsqlhelper.getdata("Select VALUE from dosageremark where DOSE='" & Replace(dgvprescription.CurrentRow.Cells("dosage").Value.ToString.Trim, "'", "''") & "' and type='" & Replace(dgvprescription.CurrentRow.Cells("type").Value.ToString.Trim, "'", "''") & "' and english='" & Replace(dosageremark, "'", "''") & "' or hindi='" & Replace(dosageremark, "'", "''") & "' or gujarati='" & Replace(dosageremark, "'", "''") & "'", "VALUE", 0, 0) * dgvprescription.CurrentRow.Cells("duration").Value.ToString.Trim
+                        dgvprescription.CurrentRow.Cells("total").Value = objsqlhelper.getdata("Select VALUE from dosageremark where DOSE='" & Replace(dgvprescription.CurrentRow.Cells("dosage").Value.ToString.Trim, "'", "''") & "' and type='" & Replace(dgvprescription.CurrentRow.Cells("type").Value.ToString.Trim, "'", "''") & "' and (english='" & Replace(dosageremark, "'", "''") & "' or hindi='" & Replace(dosageremark, "'", "''") & "' or gujarati='" & Replace(dosageremark, "'", "''") & "' or marathi='" & Replace(dosageremark, "'", "''") & "')", "VALUE", 0, 0) * dgvprescription.CurrentRow.Cells("duration").Value.ToString.Trim
 
 
                     ElseIf CDbl(lbltotalcustom.Text) <> 0 Then
@@ -105,13 +105,12 @@ Partial Public Class OPD
     End Function
 
     ''' <summary>
-    ''' The grid row is removed before the database delete runs. If the delete fails, the error is
-    ''' swallowed and the row is already gone from the grid. The totals are not recomputed here.
+    ''' The database delete runs first, and the grid row is removed only when it succeeds. If the
+    ''' delete fails, the error is shown and the row stays in the grid. The totals are not recomputed here.
     ''' </summary>
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
         Try
             Dim receiptid As Object = dgvreceipt.CurrentRow.Cells("id").Value
-            dgvreceipt.Rows.RemoveAt(dgvreceipt.CurrentRow.Index)
 
             Dim cmd As SqlClient.SqlCommand = New SqlClient.SqlCommand
             Dim strsql As String
@@ -119,10 +118,11 @@ Partial Public Class OPD
 
             ' ExecuteNonQuery requires objsqlhelper.con to be open already.
             cmd = New SqlClient.SqlCommand(strsql, objsqlhelper.con)
-            cmd.Parameters.AddWithValue("@id", receiptid)
+            cmd.Parameters.AddWithValue("@id", If(receiptid, DBNull.Value))
             cmd.ExecuteNonQuery()
+            dgvreceipt.Rows.RemoveAt(dgvreceipt.CurrentRow.Index)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
