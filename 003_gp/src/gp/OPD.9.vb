@@ -70,7 +70,7 @@ Partial Public Class OPD
             obj.Show()
             ContextMenuStrip1.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
@@ -251,7 +251,9 @@ Partial Public Class OPD
                 ' it already had.
                 photoStream = System.IO.File.OpenRead(path & txtpatientid.Text & ".jpg")
                 Using photoStream
-                    photo = Image.FromStream(photoStream)
+                    Using img As Image = Image.FromStream(photoStream)
+                        photo = New Bitmap(img)
+                    End Using
                 End Using
                 patientphoto.Image = photo
 
@@ -555,9 +557,8 @@ Partial Public Class OPD
                     Dim cmd As New SqlCommand
                     cmd.CommandType = CommandType.Text
                     cmd.CommandText = "delete from PrescriptionTemplates where templates=@template"
-                    ' SelectedItem is used, not Text. A name typed without picking an item gives
-                    ' Nothing, the call throws, and nothing is deleted.
-                    cmd.Parameters.AddWithValue("@template", cmbprescriptionTemp.SelectedItem.ToString)
+                    ' Text is used, so a name typed without picking an item is deleted as well.
+                    cmd.Parameters.AddWithValue("@template", cmbprescriptionTemp.Text)
                     cmd.Connection = objsqlhelper.con
                     cmd.ExecuteNonQuery()
                 End If
