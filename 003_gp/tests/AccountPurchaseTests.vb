@@ -514,11 +514,14 @@ Public Class AccountPurchaseTests
         Assert.That(Lines(grid.DataGridView1), Has.Some.StartWith(Pid("Indu") & "|Indu " & g & "|||50|40").And.Some.Contains("|Total|"))
     End Sub
 
-    ''' <summary>Paid Unpaid: a name typed with two spaces still finds the patient.</summary>
+    ''' <summary>Paid Unpaid: a name typed with two spaces, or with the family name too, still finds the patient.</summary>
     <Test>
     Public Sub PaidUnpaidFindsANameTypedWithTwoSpaces()
         Dim pu As gp.Paidunpaid = Open(Of gp.Paidunpaid)(Function(m) m.PaidUnpaiToolStripMenuItem)
-        pu.TXTPNAME.Text = "Asha  " & g
+        pu.TXTPNAME.Text = "Asha " & g : pu.txtfamilyname.Text = "Iyer " & g
+        pu.Button5.PerformClick()
+        Assert.That(pu.grdpatientdetails.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("PatientName").Value)), [Is].EqualTo({"Asha " & g}), "with her family name")
+        pu.TXTPNAME.Text = "Asha  " & g : pu.txtfamilyname.Text = ""
         pu.Button5.PerformClick()
         Assert.That(pu.grdpatientdetails.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("PatientName").Value)), [Is].EqualTo({"Asha " & g}))
     End Sub

@@ -64,6 +64,7 @@ Public Class Paidunpaid
             b = New _
                 LinearGradientBrush(r, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(b, r)
+            b.Dispose()
         Catch ex As Exception
 
         End Try
@@ -298,6 +299,11 @@ Public Class Paidunpaid
                     sql = sql & "PatientName like '%" & SqlText(pname2) & "%' and "
                     sql = sql & "PatientName like '%" & SqlText(pname3) & "%'  ORDER BY ID DESC"
                 End If
+            End If
+            ' No branch above (both names, no box, or a name of spaces): the general search.
+            If sql = "" Then
+                procfindpatientdetails()
+                Exit Sub
             End If
             ds = objsqlhelper.funselectstatement(sql, "table1")
             grdpatientdetails.DataSource = ds.Tables(0)
