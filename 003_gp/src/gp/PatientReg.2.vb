@@ -70,11 +70,7 @@ Partial Public Class PatientReg
             End If
             Return IntCount
         Catch exexp As Exception
-            If maxid = "" Then
-                Return True
-            Else
-                Return False
-            End If
+            Throw
         End Try
     End Function
     ' Clearing Text Box
@@ -201,7 +197,9 @@ Partial Public Class PatientReg
                 ' pimagepath.bin must end with a backslash. The photo file is named after the
                 ' patient ID with a .jpg extension.
                 Using ms As IO.Stream = IO.File.OpenRead(path & txtpatientid.Text & ".jpg")
-                    img = Image.FromStream(ms)
+                    Using loaded As Image = Image.FromStream(ms)
+                        img = New Bitmap(loaded)
+                    End Using
                 End Using
                 patientphoto.Image = img
 
@@ -251,8 +249,8 @@ Partial Public Class PatientReg
                 Dim myDS As New DataSet
                 Dim myAdapter As New SqlDataAdapter
                 myAdapter = New SqlDataAdapter("select ID from Patientmast where ID=@ID", objsqlhelper.con)
-                ' CInt throws on an empty or non-numeric patient ID. The outer Catch swallows
-                ' that, so nothing is saved and no message is shown.
+                ' CInt throws on an empty or non-numeric patient ID. The outer Catch reports
+                ' that, and nothing is saved.
                 myAdapter.SelectCommand.Parameters.Add("@ID", SqlDbType.Int).Value = CInt(txtpatientid.Text)
                 myDS.Clear()
                 myAdapter.Fill(myDS)
@@ -271,8 +269,8 @@ Partial Public Class PatientReg
                         MsgBox("You have excessed the limit of demo version, Please register the software to continue further.")
                     End If
                 Catch ex As Exception
-                    ' Only failures raised inside this inner block reach the user. Errors from the
-                    ' permission check, connection or lookup are silently dropped by the outer
+                    ' Failures raised inside this inner block are shown here. Errors from the
+                    ' permission check, connection or lookup are shown by the outer
                     ' Catch.
                     MessageBox.Show(ex.Message)
                 End Try
@@ -280,6 +278,7 @@ Partial Public Class PatientReg
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
