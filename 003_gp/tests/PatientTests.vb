@@ -130,6 +130,11 @@ Public Class PatientTests
             Assert.That(Ui.Messages.Last(), Does.Contain("already exist").Or.Contain("Saved successfully"))
         Next
         Assert.That(Db.Scalar("select count(*) from patientmast where patientname=@p0", "SAME " & g), [Is].EqualTo(2), "No keeps the second one out, Yes stores it")
+        f.btnnew.PerformClick()
+        f.txtpatientname.Text = " SAME " & g & " "
+        Ui.Answer(DialogResult.No)
+        f.btnsave.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from patientmast where patientname=@p0", "SAME " & g), [Is].EqualTo(2), "the name typed with spaces around it is asked about too")
     End Sub
 
     <Test>

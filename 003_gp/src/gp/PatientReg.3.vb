@@ -24,7 +24,7 @@ Partial Public Class PatientReg
             Dim cmd As SqlCommand
 
             adapter = New SqlDataAdapter("select PatientName from Patientmast where PatientName=@PatientName", objsqlhelper.con)
-            adapter.SelectCommand.Parameters.AddWithValue("@PatientName", txtpatientname.Text)
+            adapter.SelectCommand.Parameters.AddWithValue("@PatientName", txtpatientname.Text.Trim)
             myds.Clear()
             adapter.Fill(myds)
             ' A matching name only asks for confirmation. On Yes the row is inserted, but the OPD
