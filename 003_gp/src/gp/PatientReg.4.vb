@@ -83,6 +83,7 @@ Partial Public Class PatientReg
             fillallery(False, True)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -140,7 +141,7 @@ Partial Public Class PatientReg
         End Try
     End Function
     ''' <summary>
-    ''' Returns False for a blank name and also on any exception, because the swallowed error leaves
+    ''' Returns False for a blank name and also on any exception, because the caught error leaves
     ''' the default False. Only a completed ExecuteNonQuery returns True.
     ''' </summary>
     Function updatepatientmast() As Boolean
@@ -249,6 +250,7 @@ Partial Public Class PatientReg
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Function
@@ -417,15 +419,16 @@ Partial Public Class PatientReg
         Try
             Dim senderComboBox As ComboBox = CType(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
-            Dim font As Font = senderComboBox.Font
+            Using g As Graphics = senderComboBox.CreateGraphics()
+                Dim font As Font = senderComboBox.Font
 
-            ' Widens the drop-down to the longest family name. It never shrinks, and a non-string
-            ' item throws and leaves the width unchanged.
-            For Each s As String In CType(sender, ComboBox).Items
-                Dim newWidth As Integer = CInt(g.MeasureString(s, font).Width)
-                If width < newWidth Then width = newWidth
-            Next
+                ' Widens the drop-down to the longest family name. It never shrinks, and a
+                ' non-string item throws and leaves the width unchanged.
+                For Each s As String In CType(sender, ComboBox).Items
+                    Dim newWidth As Integer = CInt(g.MeasureString(s, font).Width)
+                    If width < newWidth Then width = newWidth
+                Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
         End Try
