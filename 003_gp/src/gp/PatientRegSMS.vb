@@ -138,9 +138,11 @@ Public Class PatientRegSMS
                 retVal = 0
                 If sqlds.Tables(0).Rows(0)("username").ToString() = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
                     If sqlds.Tables(0).Rows(0)("username").ToString() = "" Then
                         MessageBox.Show("SMS Account is not activated yet")
+                        stati = 0
                     Else
                         Dim strmsg As String = Uri.EscapeDataString(txtsms.Text)
                         If LabelMobile.Text.Trim <> "" Then
@@ -155,6 +157,7 @@ Public Class PatientRegSMS
                             wResp.Close()
                         Else
                             MessageBox.Show("Number is blank")
+                            stati = 0
                         End If
 
                     End If
@@ -243,6 +246,7 @@ Public Class PatientRegSMS
                 MessageBox.Show("SMS Template deleted successfully")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
