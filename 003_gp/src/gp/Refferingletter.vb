@@ -66,9 +66,9 @@ Public Class Refferingletter
             ' leaves the defaultdata row at Rows(0).
             ds.Clear()
             da.Fill(ds)
-            ' Rows(0) assumes the signed-in user has a defaultdata row; without one this throws,
-            ' the empty Catch ends Load here, and a saved letter named by edit is never loaded.
-            If ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
+            ' A signed-in user without a defaultdata row is treated as "All", so the full doctor
+            ' list is loaded and a saved letter named by edit still loads.
+            If ds.Tables(0).Rows.Count = 0 OrElse ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
                 Dim da1 As New SqlClient.SqlDataAdapter
                 Dim ds1 As New DataSet
                 da1 = New SqlClient.SqlDataAdapter("Select name from doctmast", objshelper.con)
@@ -88,7 +88,7 @@ Public Class Refferingletter
                 editdetial()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -102,6 +102,7 @@ Public Class Refferingletter
             ' repaint; if that read fails, the Catch leaves the background unpainted.
             myBrush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(myBrush, rect)
+            myBrush.Dispose()
 
         Catch ex As Exception
 
