@@ -167,7 +167,7 @@ Public Class Remarks
             If OBJSHELPER.con.State = ConnectionState.Closed Then
                 OBJSHELPER.con.Open()
             End If
-            If MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
+            If ListBox2.SelectedItem IsNot Nothing AndAlso MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
                 cmd = New SqlCommand(del, OBJSHELPER.con)
                 ' This deletes every row with this detail text, across all groups, because the
                 ' list shows only distinct values.
@@ -220,8 +220,8 @@ Public Class Remarks
             ' Doubled quotes keep a name inside the SQL literal. For example, a'b becomes 'a''b'.
             i.FILLLIST1(ListBox1, "select * from remarks where groupname='" & Replace(TreeView1.SelectedNode.Text, "'", "''") & "'", "subgroup", TreeView1.SelectedNode.Text)
             i.FILLLIST2(ListBox2, "select * from remarks where groupname='" & Replace(TreeView1.SelectedNode.Text, "'", "''") & "' and subgroup='" & Replace(CStr(ListBox1.SelectedItem), "'", "''") & "'", "Detail", TreeView1.SelectedNode.Text)
-            ListBox1.SetSelected(j, True)
-            ListBox2.SetSelected(k, True)
+            If j >= 0 AndAlso j < ListBox1.Items.Count Then ListBox1.SetSelected(j, True)
+            If k >= 0 AndAlso k < ListBox2.Items.Count Then ListBox2.SetSelected(k, True)
         Catch ex As Exception
         End Try
     End Function
@@ -231,8 +231,9 @@ Public Class Remarks
             Dim r As New System.Drawing.Rectangle(0, 0, Me.Width, Me.Height)
             ' The gradient end colour is read on every paint from setting row 2 as an ARGB
             ' integer. If that value is missing or not an integer, no gradient is drawn.
-            Dim a As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.Beige, Color.FromArgb(CType(OBJSHELPER.getdata("Select language from setting where id=2", "language", 0, 0), Integer)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(a, r)
+            Using a As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(r, Color.Beige, Color.FromArgb(CType(OBJSHELPER.getdata("Select language from setting where id=2", "language", 0, 0), Integer)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(a, r)
+            End Using
         Catch ex As Exception
 
         End Try
