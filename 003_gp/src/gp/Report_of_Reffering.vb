@@ -90,6 +90,7 @@ Public Class Report_of_Reffering
             ' the background unpainted.
             Dim gradientBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(MyRectangle, Color.Beige, Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(gradientBrush, MyRectangle)
+            gradientBrush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -102,6 +103,7 @@ Public Class Report_of_Reffering
             ' form background.
             Dim gradientBrush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(MyRectangle, Color.Beige, Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(gradientBrush, MyRectangle)
+            gradientBrush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -142,7 +144,7 @@ Public Class Report_of_Reffering
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -181,7 +183,7 @@ Public Class Report_of_Reffering
                 CrystalReportViewer1.RefreshReport()
             End If
         Catch ex As Exception
-            ' Only this handler reports errors. The detail and View paths fail silently.
+            ' The detail and View paths report errors the same way.
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -264,7 +266,7 @@ Public Class Report_of_Reffering
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
