@@ -316,6 +316,13 @@ Public Class AppointmentSmsTests
         Assert.That(Sent(contact).Single(), Does.Contain("""text"": ""Dear " & name & ", On this special day " & company & " wishes you a very Happy BirthDay and great success for the years ahead. - " & company & """"))
         Assert.That(Sent(contact).Single(), Does.Contain("""indiaDltContentTemplateId"": ""T-birthday"""))
         Assert.That(Sent(other), [Is].Empty)
+
+        ' A promotional text keeps its %, + and #.
+        sms.txtname.Text = name
+        RowOf(sms.DataGridView1, "pname", name).Selected = True
+        sms.txtsms.Text = "50% off + a free check #1"
+        sms.ButtonPromo.PerformClick()
+        Assert.That(Sent(contact).Last(), Does.Contain("""text"": ""50% off + a free check #1"""))
     End Sub
 
     <Test>

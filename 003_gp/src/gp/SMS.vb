@@ -405,8 +405,12 @@ Public Class SMS
             If Reader.Read Then
                 txtsms.Text = Reader("smstext")
             End If
+            Reader.Close()
             Cursor.Current = System.Windows.Forms.Cursors.Arrow
         Catch ex As Exception
+            Cursor.Current = System.Windows.Forms.Cursors.Arrow
+            txtsms.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -422,6 +426,7 @@ Public Class SMS
                 MessageBox.Show("SMS Template deleted successfully")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -457,6 +462,7 @@ Public Class SMS
             ds.Dispose()
             dap.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -512,6 +518,7 @@ Public Class SMS
                         Dim i, j As Integer
                         If DataGridView1.Rows.Count = 1 Then
                             Dim msg As String = txtsms.Text
+                            msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                             msg = msg.Replace("&", "%26")
                             msg = msg.Replace("$", "%24")
                             msg = msg.Replace("@", "%40")
