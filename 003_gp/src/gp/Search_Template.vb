@@ -24,6 +24,7 @@ Public Class Search_Template
                 ' integer.
                 myBrush = New System.Drawing.Drawing2D.LinearGradientBrush(myRect, System.Drawing.Color.Beige, System.Drawing.Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
                 e.Graphics.FillRectangle(myBrush, myRect)
+                myBrush.Dispose()
             Catch ex As Exception
 
             End Try
@@ -55,7 +56,7 @@ Public Class Search_Template
                 dgvtemplate.Columns(5).HeaderText = "Patient ID"
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Else
             Try
@@ -71,7 +72,7 @@ Public Class Search_Template
                 dgvtemplate.Columns(0).HeaderText = "Certificate Name"
                 dgvtemplate.Columns(1).Visible = False
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         End If
 
