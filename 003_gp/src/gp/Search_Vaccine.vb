@@ -5,6 +5,7 @@ Public Class Search_Vaccine
 
     Dim objshelper As New SqlHelper
     Private Sub Search_Vaccine_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        objshelper.con.Close()
         Call Dispose()
     End Sub
 
@@ -52,6 +53,7 @@ Public Class Search_Vaccine
             rect = New Rectangle(0, 0, Me.Width, Me.Height)
             br = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(objshelper.getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(br, rect)
+            br.Dispose()
         Catch ex As Exception
         End Try
 
