@@ -31,7 +31,7 @@ Public Class Serverbrowser
                 If IntPtr.Size = 4 Then
                     TextBox1.Text = "Server=SERVERPCNAME\SQLEXPRESS;Database=C:\PROGRAM FILES\GP+\GP.MDF;Trusted_Connection=True;"
                 Else
-                    TextBox1.Text = "Server=SERVERPCNAME\SQLEXPRESS;Database=C:\PROGRAM FILES(X86)\GP+\GP.MDF;Trusted_Connection=True;"
+                    TextBox1.Text = "Server=SERVERPCNAME\SQLEXPRESS;Database=C:\PROGRAM FILES (X86)\GP+\GP.MDF;Trusted_Connection=True;"
                 End If
             End If
             If e.KeyCode = Keys.F5 Then
@@ -50,6 +50,7 @@ Public Class Serverbrowser
             ' row 2; if reading or converting it throws, nothing is painted.
             Dim gb As Brush = New Drawing2D.LinearGradientBrush(rec, Color.Beige, Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(gb, rec)
+            gb.Dispose()
         Catch ex As Exception
 
         End Try
