@@ -214,7 +214,7 @@ Public Class Summaryprint
     ''' handler in row order and, for family totals, in the type of familyid.
     ''' </summary>
     Private Sub btnrefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnrefresh.Click
-        ' Unlike the load handler, this handler catches any error and discards it with no message.
+        ' Like the load handler, this handler shows any error in a message box.
         Try
             myds.Clear()
             If whichrpt = "fsum" Then
@@ -336,7 +336,7 @@ Public Class Summaryprint
                 todaycollection.ShowDialog()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
