@@ -181,7 +181,7 @@ Public Class Todayspatient
                 MessageBox.Show("SMS Account is not activated yet")
             Else
                 For i = 0 To DataGridViewX1.RowCount - 1
-                    str = "http://enterprise.smsgupshup.com/GatewayAPI/rest?method=SendMessage&send_to=" & DataGridViewX1.Rows(i).Cells("contactno").Value & "&msg=" & txtsms.Text & "&msg_type=TEXT&userid=" & ds.Tables(0).Rows(0)("username").ToString & "&auth_scheme=plain&password=" & ds.Tables(0).Rows(0)("password").ToString & "&v=1.1&format=text"
+                    str = "http://enterprise.smsgupshup.com/GatewayAPI/rest?method=SendMessage&send_to=" & DataGridViewX1.Rows(i).Cells("contactno").Value & "&msg=" & System.Uri.EscapeDataString(txtsms.Text) & "&msg_type=TEXT&userid=" & ds.Tables(0).Rows(0)("username").ToString & "&auth_scheme=plain&password=" & ds.Tables(0).Rows(0)("password").ToString & "&v=1.1&format=text"
                     serverData = str
                     Dim myHttpWebRequest As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(serverData)
                     myHttpWebRequest.GetResponse().Close()
@@ -207,7 +207,7 @@ Public Class Todayspatient
                 MessageBox.Show("SMS Account is not activated yet")
             Else
                 For i = 0 To DataGridViewX1.SelectedRows.Count - 1
-                    serverData = "http://enterprise.smsgupshup.com/GatewayAPI/rest?method=SendMessage&send_to=" & DataGridViewX1.SelectedRows(i).Cells("contactno").Value & "&msg=" & txtsms.Text & "&msg_type=TEXT&userid=" & ds.Tables(0).Rows(0)("username").ToString & "&auth_scheme=plain&password=" & ds.Tables(0).Rows(0)("password").ToString & "&v=1.1&format=text"
+                    serverData = "http://enterprise.smsgupshup.com/GatewayAPI/rest?method=SendMessage&send_to=" & DataGridViewX1.SelectedRows(i).Cells("contactno").Value & "&msg=" & System.Uri.EscapeDataString(txtsms.Text) & "&msg_type=TEXT&userid=" & ds.Tables(0).Rows(0)("username").ToString & "&auth_scheme=plain&password=" & ds.Tables(0).Rows(0)("password").ToString & "&v=1.1&format=text"
                     Dim myHttpWebRequest As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(serverData)
                     myHttpWebRequest.GetResponse().Close()
                     count = count + 1
@@ -247,7 +247,10 @@ Public Class Todayspatient
 
                 Appointmentform.txtage.Text = ds.Tables(0).Rows(0).Item("Age").ToString
             Else
-                Appointmentform.txtage.Text = DateDiff(DateInterval.Year, ds.Tables(0).Rows(0).Item("BirthDate"), Now.Date())
+                Dim bd As Date = CDate(ds.Tables(0).Rows(0).Item("BirthDate"))
+                Dim age As Integer = CInt(DateDiff(DateInterval.Year, bd, Now.Date()))
+                If bd.AddYears(age) > Now.Date() Then age -= 1
+                Appointmentform.txtage.Text = age.ToString()
             End If
             Appointmentform.txtaddress.Text = ds.Tables(0).Rows(0).Item("Address").ToString
             Appointmentform.txtarea.Text = ds.Tables(0).Rows(0).Item("Area").ToString
