@@ -139,7 +139,7 @@ Public Class Todayvisit
             End If
             
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -288,7 +288,7 @@ Public Class Todayvisit
                 cmd.Parameters.AddWithValue("@id", i + 1)
                 ' Conv_dosageremark returns Nothing when there is no match or the language is not
                 ' one of the three, so an empty string is stored.
-                cmd.Parameters.AddWithValue("@dosageremarks", If(conv_dosageremark(ds.Tables(0).Rows(i).Item("dosageremarks")), ""))
+                cmd.Parameters.AddWithValue("@dosageremarks", If(conv_dosageremark(ds.Tables(0).Rows(i).Item("dosageremarks").ToString), ""))
                 cmd.Parameters.AddWithValue("@mname", ds.Tables(0).Rows(i).Item("medicinename").ToString)
                 cmd.Parameters.AddWithValue("@dosage", ds.Tables(0).Rows(i).Item("dosage").ToString)
                 cmd.Parameters.AddWithValue("@days", ds.Tables(0).Rows(i).Item("duration").ToString)
