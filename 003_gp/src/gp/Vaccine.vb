@@ -8,6 +8,9 @@ Public Class Vaccine
     Public fage As class1
 
     Private Sub Vaccine_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If objshelper.con.State <> ConnectionState.Closed Then
+            objshelper.con.Close()
+        End If
         Me.Dispose()
     End Sub
     ''' <summary>
@@ -29,7 +32,7 @@ Public Class Vaccine
     End Sub
     Private Sub Vaccine_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' One connection on objshelper is opened here and shared by every query on this form. It
-        ' is not closed by this class.
+        ' is closed when the form closes.
         If objshelper.con.State = ConnectionState.Closed Then
             objshelper.con.Open()
         End If
@@ -63,6 +66,7 @@ Public Class Vaccine
             secondColor = Color.FromArgb(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))
             brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.Beige, secondColor, System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rect)
+            brush.Dispose()
         Catch ex As Exception
 
         End Try
@@ -114,7 +118,7 @@ Public Class Vaccine
                 com.ExecuteNonQuery()
             Next
         Catch ex As Exception
-
+            Throw
         End Try
     End Function
 
@@ -180,7 +184,7 @@ Public Class Vaccine
                 MsgBox("Please select patient", MsgBoxStyle.Critical, "Vaccine")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Vaccine")
         End Try
     End Sub
     Public Sub savevaccination()
@@ -202,7 +206,7 @@ Public Class Vaccine
                 com.ExecuteNonQuery()
             Next
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
     Public Function editvacine()
