@@ -294,7 +294,7 @@ Public Class AppointmentSmsTests
         Finally
             Db.Exec("update smslogin set username='user' where id=1")
         End Try
-        Assert.That(Ui.Messages, Has.Member("SMS Account is not activated yet"))
+        Assert.That(Ui.Messages, Has.Member("SMS Account is not activated yet").And.No.Member("SMS Sent"))
         Assert.That(Sent(contact), [Is].Empty)
     End Sub
 

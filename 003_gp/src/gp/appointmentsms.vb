@@ -51,6 +51,7 @@ Public Class appointmentsms
             defaultdr = dbDataSet.Tables(0).Rows(0)("defaultdr").ToString()
             If defaultdr = "All" Then
                 SDA = New SqlDataAdapter("Select name from doctmast order by name asc", objsqlhelper.con)
+                dbDataSet.Tables.Clear()
                 SDA.Fill(dbDataSet)
                 Me.cmbaptdoctor.Items.Clear()
                 For i = 0 To dbDataSet.Tables(0).Rows.Count - 1
@@ -191,7 +192,7 @@ Public Class appointmentsms
                 countrows()
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub ButtonFollowClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFollowClear.Click
@@ -323,6 +324,7 @@ Public Class appointmentsms
             If objDR.Read() = True Then
                 txtsms.Text = objDR.Item("smstext")
             End If
+            objDR.Close()
             Cursor.Current = Cursors.Arrow
         Catch ex As Exception
 
@@ -347,7 +349,7 @@ Public Class appointmentsms
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub btnsms_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsms.Click
@@ -382,12 +384,14 @@ Public Class appointmentsms
                     Dim l As Integer = 0
                     If dbdlogin.Tables(0).Rows(0)("username").ToString = "" Then
                         MessageBox.Show("SMS Account is not activated yet")
+                        stati = 0
                     Else
                         If dgvappointment.Rows.Count >= 1 Then
                             If dgvappointment.Rows.Count = 1 Then
                                 Dim dtt As String = dgvappointment.Rows(0).Cells("aptdate").Value + " " + dgvappointment.Rows(0).Cells("time").Value + dgvappointment.Rows(0).Cells("dur").Value
                                 Dim message As String = "Dear " & dgvappointment.Rows(0).Cells("patientname").Value & ", Your appointment on " & dtt & " has been confirmed with " & (dgvappointment.Rows(0).Cells("doctor").Value) & ". Thanks, " & company
                                 Dim phone As String = "91" + dgvappointment.Rows(0).Cells("contact").Value
+                                message = message.Replace("%", "%25").Replace("#", "%23").Replace("+", "%2B")
                                 message = message.Replace("&", "%26")
                                 message = message.Replace("$", "%24")
                                 message = message.Replace("@", "%40")
@@ -410,6 +414,7 @@ Public Class appointmentsms
                                     Dim phone As String = "91" + dgvappointment.Rows(m).Cells("contact").Value
                                     Dim dtt As String = dgvappointment.Rows(m).Cells("aptdate").Value + " " + dgvappointment.Rows(m).Cells("time").Value + dgvappointment.Rows(m).Cells("dur").Value
                                     Dim message As String = "Dear " & dgvappointment.Rows(m).Cells("patientname").Value & ", Your appointment on " & dtt & " has been confirmed with " & (dgvappointment.Rows(m).Cells("doctor").Value) & ". Thanks, " & company
+                                    message = message.Replace("%", "%25").Replace("#", "%23").Replace("+", "%2B")
                                     message = message.Replace("&", "%26")
                                     message = message.Replace("$", "%24")
                                     message = message.Replace("@", "%40")
@@ -457,6 +462,7 @@ Public Class appointmentsms
                     Dim l As Integer = 0
                     If dbdlogin.Tables(0).Rows(0)("username").ToString = "" Then
                         MessageBox.Show("SMS Account is not activated yet")
+                        stati = 0
                     Else
                         If dgvappointment.Rows.Count >= 1 Then
                             If dgvappointment.Rows.Count = 1 Then
@@ -464,6 +470,7 @@ Public Class appointmentsms
                                 Dim doctor As String = dgvappointment.Rows(0).Cells("doctor").Value
                                 Dim message As String = "Your followup consultation with " & doctor & " is approaching on " & aptdate & ". Please call " & appointment & " to schedule your appointment. Thanks, " & company
                                 Dim phone As String = "91" + dgvappointment.Rows(0).Cells("contact").Value
+                                message = message.Replace("%", "%25").Replace("#", "%23").Replace("+", "%2B")
                                 message = message.Replace("&", "%26")
                                 message = message.Replace("$", "%24")
                                 message = message.Replace("@", "%40")
@@ -487,6 +494,7 @@ Public Class appointmentsms
                                     Dim doctor As String = dgvappointment.Rows(m).Cells("doctor").Value
                                     Dim aptdate As String = dgvappointment.Rows(m).Cells("aptdate").Value
                                     Dim message As String = "Your followup consultation with " & doctor & " is approaching on " & aptdate & ". Please call " & appointment & " to schedule your appointment. Thanks, " & company
+                                    message = message.Replace("%", "%25").Replace("#", "%23").Replace("+", "%2B")
                                     message = message.Replace("&", "%26")
                                     message = message.Replace("$", "%24")
                                     message = message.Replace("@", "%40")
@@ -552,6 +560,7 @@ Public Class appointmentsms
             LabelMMU.ForeColor = Color.DarkRed
             stati = 1
             If MessageBox.Show("Do you want to send SMS?", "SMS", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.Yes Then
+                If dgvappointment.SelectedRows.Count = 0 Then stati = 0
                 If LabelWhich.Text = "appoint" Then
                     Dim dbld As New DataSet
                     Dim SDAD As New SqlDataAdapter
@@ -571,11 +580,13 @@ Public Class appointmentsms
                     Dim company As String = dbdlogin.Tables(0).Rows(0)("company")
                     If dbdlogin.Tables(0).Rows(0)("username").ToString = "" Then
                         MessageBox.Show("SMS Account is not activated yet")
+                        stati = 0
                     Else
                         For m As Integer = 0 To dgvappointment.SelectedRows.Count - 1
                             Dim dtt As String = dgvappointment.SelectedRows(m).Cells("aptdate").Value + " " + dgvappointment.SelectedRows(m).Cells("time").Value + dgvappointment.SelectedRows(m).Cells("dur").Value
                             Dim message As String = "Dear " & dgvappointment.SelectedRows(m).Cells("patientname").Value & ", Your appointment on " & dtt & " has been confirmed with " & (dgvappointment.SelectedRows(m).Cells("doctor").Value) & ". Thanks, " & company
                             Dim phone As String = "91" + dgvappointment.SelectedRows(m).Cells("contact").Value
+                            message = message.Replace("%", "%25").Replace("#", "%23").Replace("+", "%2B")
                             message = message.Replace("&", "%26")
                             message = message.Replace("$", "%24")
                             message = message.Replace("@", "%40")
@@ -615,12 +626,14 @@ Public Class appointmentsms
                     Dim appointment As String = dbdlogin.Tables(0).Rows(0)("appointment")
                     If dbdlogin.Tables(0).Rows(0)("username").ToString = "" Then
                         MessageBox.Show("SMS Account is not activated yet")
+                        stati = 0
                     Else
                         For m As Integer = 0 To dgvappointment.SelectedRows.Count - 1
                             Dim aptdate As String = dgvappointment.SelectedRows(m).Cells("aptdate").Value
                             Dim doctor As String = dgvappointment.SelectedRows(m).Cells("doctor").Value
                             Dim message As String = "Your followup consultation with " & doctor & " is approaching on " & aptdate & ". Please call " & appointment & " to schedule your appointment. Thanks, " & company
                             Dim phone As String = "91" + dgvappointment.SelectedRows(m).Cells("contact").Value
+                            message = message.Replace("%", "%25").Replace("#", "%23").Replace("+", "%2B")
                             message = message.Replace("&", "%26")
                             message = message.Replace("$", "%24")
                             message = message.Replace("@", "%40")
