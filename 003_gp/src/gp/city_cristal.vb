@@ -92,7 +92,8 @@ Public Class city_graph_rpt
                 myConnection.Open()
             End If
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+            Return
         End Try
         Try
             ' Cleared first so a repeated load does not add rows to earlier ones.
@@ -111,7 +112,7 @@ Public Class city_graph_rpt
             CrystalReportViewer1.ReportSource = rpt
             CrystalReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
