@@ -13,6 +13,7 @@ Public Class custcertisave
     Public cname As String
     Public date1 As String
     Private Sub custcertisave_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Me.objshelper.con.Close()
         Me.Dispose()
     End Sub
 
@@ -39,7 +40,7 @@ Public Class custcertisave
             If Me.TextBox1.Text <> "" And Me.TextBox2.Text <> "" Then
                 Dim cmd As New SqlCommand
                 Dim sqlString As String = "INSERT INTO [customcerti]([pname],[cdate],[cdetail],[cname],[pid])" & _
-              "VALUES(@pname,@cdate,@cdetail,@cname,@pid)"
+              "VALUES(@pname,@cdate,@cdetail,@cname,@pid); SELECT SCOPE_IDENTITY()"
                 cmd = New SqlCommand(sqlString, objshelper.con)
                 cmd.Parameters.AddWithValue("@pname", Me.TextBox1.Text)
                 ' A date1 left as Nothing is stored as an empty string, not NULL.
@@ -49,10 +50,8 @@ Public Class custcertisave
                 cmd.Parameters.AddWithValue("@cdetail", frmMain.rtbDoc.Rtf)
                 cmd.Parameters.AddWithValue("@cname", Me.TextBox2.Text)
                 cmd.Parameters.AddWithValue("@pid", Me.lblpi.Text)
-                cmd.ExecuteNonQuery()
-                ' frmMain.pid gets the highest id in customcerti, which is taken as the row just
-                ' inserted for printing.
-                frmMain.pid.Text = objshelper.ExecuteScalarValue(objshelper.con.ConnectionString, "select MAX(id) from customcerti")
+                ' frmMain.pid gets the id of the row just inserted, for printing.
+                frmMain.pid.Text = Convert.ToString(cmd.ExecuteScalar())
                 ' Only Yes prints. No and Cancel both leave the form open with the row already
                 ' saved.
                 If MsgBox("Certificate saved successfully. Do you want to print?", vbYesNoCancel) = vbYes Then
@@ -62,6 +61,7 @@ Public Class custcertisave
                 MsgBox("Please fill above detail")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
