@@ -9,7 +9,7 @@ Public Class customecertificate
         Try
             getpatient()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub customecertificate_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
@@ -20,9 +20,10 @@ Public Class customecertificate
             ' top byte. For example, -16776961 (&HFF0000FF) is opaque blue, while a value below
             ' &H01000000 gives a fully transparent end. Any failure leaves the background
             ' unpainted.
-            Dim custombrush As Brush = New System.Drawing.Drawing2D. _
+            Using custombrush As Brush = New System.Drawing.Drawing2D. _
             LinearGradientBrush(customrect, Color.Beige, System.Drawing.Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(custombrush, customrect)
+                e.Graphics.FillRectangle(custombrush, customrect)
+            End Using
         Catch ex As Exception
 
         End Try
@@ -97,8 +98,8 @@ Public Class customecertificate
     Public Function checkexist(ByVal str As String) As Boolean
         Try
 
-            ' Stays False when the query throws, after the message, so the caller treats a failed
-            ' lookup as "not found".
+            ' When the query throws, the error is passed on to the caller, which shows it, so a
+            ' failed lookup is not treated as "not found".
             checkexist = False
 
             Dim da As New SqlClient.SqlDataAdapter
@@ -115,7 +116,7 @@ Public Class customecertificate
                 checkexist = False
             End If
         Catch ex As Exception
-            MsgBox(ex.Message)
+            Throw
         End Try
 
     End Function
