@@ -13,9 +13,10 @@ Public Class deptopdsummary_detail
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Only the grid's visible area is captured, so rows scrolled out of view are not printed.
         ' The whole bitmap goes onto a single page at its top-left corner.
-        Dim printbmp As Bitmap = New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
-        dgvopdsummary.DrawToBitmap(printbmp, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
-        e.Graphics.DrawImage(printbmp, 0, 0)
+        Using printbmp As Bitmap = New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
+            dgvopdsummary.DrawToBitmap(printbmp, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
+            e.Graphics.DrawImage(printbmp, 0, 0)
+        End Using
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
