@@ -51,7 +51,7 @@ Public Class editholiday
             dgvholiday.DataSource = ds.Tables(0)
             ds.Dispose()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
