@@ -18,7 +18,7 @@ Public Class editmedicalcertificate
             txtpid.Text = ""
             getdetail()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Function getdetail()
@@ -62,7 +62,7 @@ Public Class editmedicalcertificate
                 Me.Focus()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
