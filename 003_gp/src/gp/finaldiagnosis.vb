@@ -112,8 +112,8 @@ Public Class finaldiagnosis
 
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
         Try
-            ' The active MDI child must be an OPD form. Otherwise the cast throws, the empty Catch
-            ' swallows it, and this dialog stays open with nothing copied.
+            ' The active MDI child must be an OPD form. Otherwise the cast throws, the error is
+            ' shown, and this dialog stays open with nothing copied.
             If (CType(MDIMain.ActiveMdiChild, OPD).txtfinaldiagnosis.Text <> "") Then
 
                 ' Existing final-diagnosis text is kept and the new picks are appended after a
@@ -124,7 +124,7 @@ Public Class finaldiagnosis
             End If
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -235,6 +235,7 @@ Public Class finaldiagnosis
 
             ' Now fill the Rectangle we defined with our Gradient
             e.Graphics.FillRectangle(bkBrush, rec)
+            bkBrush.Dispose()
         Catch ex As Exception
         End Try
 
