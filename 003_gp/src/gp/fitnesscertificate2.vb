@@ -89,6 +89,7 @@ Public Class fitnesscertificate2
             ' repaint. If the read fails, no background is drawn.
             myBrush = New System.Drawing.Drawing2D.LinearGradientBrush(myRect, Color.Beige, Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(myBrush, myRect)
+            myBrush.Dispose()
 
         Catch ex As Exception
         End Try
@@ -157,7 +158,7 @@ Public Class fitnesscertificate2
                 MessageBox.Show("Please Contact Your Administrator")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
