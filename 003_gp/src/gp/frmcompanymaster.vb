@@ -83,7 +83,8 @@ Public Class frmcompanymaster
                 Return CInt(str) + 1
             End If
         Catch ex As Exception
-            Return str = ""
+            objsqlhelper.SaveTextToFile("Error In Getid Of  frmcompanymaster:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), String.Empty)
+            Throw
         End Try
     End Function
 
@@ -297,7 +298,7 @@ Public Class frmcompanymaster
                 Exit Sub
             End If
             If MsgBox("Are your sure you want to delete record ?", MsgBoxStyle.YesNo, "Delete Record") = MsgBoxResult.Yes Then
-                ' A non-numeric id makes CInt throw, and the delete is then skipped silently.
+                ' A non-numeric id makes CInt throw, and the delete is then skipped with a message.
                 objsqlhelper.ExecuteNonQuery(vellenix.Data.SqlHelper.strCon, "delete from CompMast where id=" & CInt(txtcompnyid.Text) & "", Nothing, Nothing)
                 ' After a delete the panel returns to new-record state and the grid reloads
                 ' without the removed row.
@@ -306,7 +307,8 @@ Public Class frmcompanymaster
                 MsgBox("Delete Record successfully", MsgBoxStyle.Information, "Delete Recrods")
             End If
         Catch ex As Exception
-
+            objsqlhelper.SaveTextToFile("Error In Delelerecords Of  frmcompanymaster:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), String.Empty)
+            MsgBox("Record could not be deleted", MsgBoxStyle.Critical, "Delete Record")
         End Try
     End Sub
 
