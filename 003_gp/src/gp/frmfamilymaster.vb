@@ -101,6 +101,7 @@ Public Class frmfamilymaster
             ' preview.
             Me.AddDocmastRec()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -203,7 +204,7 @@ Public Class frmfamilymaster
             ' or a finished save clears it.
             If editflag = False Then
                 Me.txtfamilyid.Select()
-                strsql = "INSERT INTO [FamilyMast]([Name],[address],[city],[state],[contactno],[area],[pin],[country],[panno])" & "VALUES(@name,@address,@city,@state,@contactno,@area,@pin,@country,@panno)"
+                strsql = "INSERT INTO [FamilyMast]([Name],[address],[city],[state],[contactno],[area],[pin],[country],[panno])" & "VALUES(@name,@address,@city,@state,@contactno,@area,@pin,@country,@panno); SELECT CAST(SCOPE_IDENTITY() AS int)"
                 objsqlcmd = New SqlCommand(strsql, objsqlhelper.con)
                 objsqlcmd.Parameters.AddWithValue("@name", txtfamilyname.Text)
                 objsqlcmd.Parameters.AddWithValue("@address", TXTADDRESS.Text)
@@ -214,7 +215,7 @@ Public Class frmfamilymaster
                 objsqlcmd.Parameters.AddWithValue("@pin", txtpin.Text)
                 objsqlcmd.Parameters.AddWithValue("@country", txtcountry.Text)
                 objsqlcmd.Parameters.AddWithValue("@panno", TXTPAN.Text)
-                objsqlcmd.ExecuteNonQuery()
+                txtfamilyid.Text = objsqlcmd.ExecuteScalar().ToString
 
                 If whichfrm = "" Then
 
@@ -278,11 +279,16 @@ Public Class frmfamilymaster
                     Call AddDocmastRec()
                     Call bindgrid()
                 Else
-                    ' Any non-empty whichfrm takes this path and writes back to the OPD form.
-                    ' Linked patients get the new family name only when the user answers Yes here.
+                    ' Any non-empty whichfrm takes this path; "patientreg" writes back to the patient
+                    ' form and any other value to the OPD form.
+                    ' Linked patients get the new family name whatever the user answers here.
+                    Call updateFamily()
                     Dim isback As Boolean = MsgBox("Data Updated Sucessfully Do Want to Back to OPD", MsgBoxStyle.YesNo) = MsgBoxResult.Yes
-                    If isback = True Then
-                        Call updateFamily()
+                    If isback = True And whichfrm = "patientreg" Then
+                        PatientReg.cmbfamilyname.Text = txtfamilyname.Text
+                        PatientReg.txtfamilyid.Text = txtfamilyid.Text
+                        Me.Close()
+                    ElseIf isback = True Then
                         DirectCast(MDIMain.ActiveMdiChild, OPD).cmbfamilyname.Text = txtfamilyname.Text
                         ' Blanking the box first means the next assignment always changes the
                         ' text, so TextChanged on the OPD form fires even when the id is the same.
@@ -451,7 +457,11 @@ Public Class frmfamilymaster
         Dim objrec As Object
         objrec = objsqlhelper.ExecuteScalarValue(gp.vellenix.Data.SqlHelper.strCon, "Select max(id) from FamilyMast")
         ' Each tick puts the current max(id) in the id box, without the + 1 that AddDocmastRec
-        ' adds. Edit turns the timer off so a record being edited keeps its own id.
+        ' adds. Edit turns the timer off so a record being edited keeps its own id, and ticks leave
+        ' the box alone while a selected or edited record is shown.
+        If editflag = True OrElse txtfamilyname.Enabled = False Then
+            Exit Sub
+        End If
         Me.txtfamilyid.Text = objrec
     End Sub
     Public Function checkaddednew()
@@ -466,7 +476,7 @@ Public Class frmfamilymaster
             adp.Fill(ds)
             Me.txtarea.AutoCompleteCustomSource.Clear()
             For i As Integer = 0 To ds.Tables(0).Rows.Count - 1
-                Me.txtarea.AutoCompleteCustomSource.Add(ds.Tables(0).Rows(i).Item("area"))
+                Me.txtarea.AutoCompleteCustomSource.Add(ds.Tables(0).Rows(i).Item("area").ToString)
             Next i
 
             ' For citytownvillage
