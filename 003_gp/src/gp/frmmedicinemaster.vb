@@ -146,7 +146,7 @@ Public Class frmmedicinemaster
         Try
             lboxinsdrug.Items.Clear()
             For i = 0 To cmbdrug.Items.Count - 1
-                lboxinsdrug.Items.Add(cmbdrug.Items(i).Row.ItemArray(1))
+                lboxinsdrug.Items.Add(cmbdrug.Items(i))
             Next
         Catch ex As Exception
             ' Errors are appended to the file named by the errorfile app setting.
@@ -665,7 +665,9 @@ Public Class frmmedicinemaster
 
     Function checkdrug()
         Try
-            objsqlhelper.con.Open()
+            If objsqlhelper.con.State = ConnectionState.Closed Then
+                objsqlhelper.con.Open()
+            End If
             Dim da As New SqlClient.SqlDataAdapter
             Dim ds As New DataSet
             da = New SqlClient.SqlDataAdapter("SELECT  name from drugmast", objsqlhelper.con)
@@ -712,7 +714,9 @@ Public Class frmmedicinemaster
     ''' </summary>
     Private Sub txtcompnyname_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcompnyname.TextChanged
         Try
-            objsqlhelper.con.Open()
+            If objsqlhelper.con.State = ConnectionState.Closed Then
+                objsqlhelper.con.Open()
+            End If
             Dim da As SqlClient.SqlDataAdapter
             Dim ds As DataSet
             da = New SqlClient.SqlDataAdapter
@@ -736,9 +740,9 @@ Public Class frmmedicinemaster
 
     Private Sub ADDPBOX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADDPBOX.Click
         Try
-            frmcompanymaster.ShowDialog()
             frmcompanymaster.AddDocmastRec()
             frmcompanymaster.txtcompnyname.Text = txtcompnyname.Text
+            frmcompanymaster.ShowDialog()
 
         Catch ex As Exception
 
@@ -870,8 +874,8 @@ Public Class frmmedicinemaster
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         Try
-            frmdrugmaster.ShowDialog()
             frmdrugmaster.StartPosition = FormStartPosition.CenterParent
+            frmdrugmaster.ShowDialog()
         Catch ex As Exception
 
         End Try
@@ -1141,6 +1145,8 @@ Public Class frmmedicinemaster
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+        Finally
+            sqlh.con.Close()
         End Try
     End Sub
 
