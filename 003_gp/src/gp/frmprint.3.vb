@@ -62,10 +62,11 @@ Partial Public Class frmprint
         If flage = True Then
             intext = ""
         ElseIf intext = "" Then
-            ' This block is outside every Try in the method. If setting has no row with id 7,
+            ' This block has its own Try. If setting has no row with id 7,
             ' Rows(0) raises IndexOutOfRangeException. A DBNull language value fails the
-            ' late-bound "=" against a string. Either way the exception leaves the Load handler
-            ' before any report is chosen, and no message box is shown.
+            ' late-bound "=" against a string. Either way the message is shown, intext stays
+            ' empty and the report below still loads.
+            Try
             Dim cmd As New SqlDataAdapter
             Dim dtst As New DataSet
             cmd = New SqlDataAdapter("select language from setting where id=7", objsqlhelper.con)
@@ -88,6 +89,9 @@ Partial Public Class frmprint
             End If
             cmd.Dispose()
             dtst.Dispose()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
         End If
         Try
             ' MyCommand and myDA are shared by every branch. The three parameters are attached
