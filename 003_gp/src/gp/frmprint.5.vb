@@ -15,6 +15,10 @@ Partial Public Class frmprint
             ' An empty margin box writes nothing and only shows the prompt; any other text goes on
             ' to parsing below.
             If TextBoxTop.Text <> "" Then
+                ' Parsed with the invariant culture, so the margin needs a dot as the decimal
+                ' separator, e.g. "1.5" for one and a half inches. The SQL float parameter holds
+                ' it as a double.
+                Dim topm As Double = Double.Parse(TextBoxTop.Text, Globalization.CultureInfo.InvariantCulture)
                 Dim sqlCmd As New SqlCommand
                 Dim SqlStr As String
                 ' The connection is shared through objsqlhelper and opened only when closed; it is
@@ -35,22 +39,20 @@ Partial Public Class frmprint
                 sqlCmd = New SqlCommand(SqlStr, objsqlhelper.con)
                 sqlCmd.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
                 sqlCmd.ExecuteNonQuery()
-                SqlStr = "update reportheader set bottomm=0"
+                SqlStr = "update reportheader set bottomm=0 where username=@username"
                 sqlCmd = New SqlCommand(SqlStr, objsqlhelper.con)
+                sqlCmd.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
                 sqlCmd.ExecuteNonQuery()
                 SqlStr = "update reportheader set topm=@topm where page='A4' and username=@username"
                 sqlCmd = New SqlCommand(SqlStr, objsqlhelper.con)
-                ' Parsed with the invariant culture, so the margin needs a dot as the decimal
-                ' separator, e.g. "1.5" for one and a half inches. The SQL float parameter holds
-                ' it as a double.
-                sqlCmd.Parameters.Add("@topm", SqlDbType.Float).Value = Double.Parse(TextBoxTop.Text, Globalization.CultureInfo.InvariantCulture)
+                sqlCmd.Parameters.Add("@topm", SqlDbType.Float).Value = topm
                 sqlCmd.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
                 sqlCmd.ExecuteNonQuery()
                 ' The A5 row gets the same top margin as A4, so switching page size keeps the
                 ' letterhead gap.
                 SqlStr = "update reportheader set topm=@topm where page='A5' and username=@username"
                 sqlCmd = New SqlCommand(SqlStr, objsqlhelper.con)
-                sqlCmd.Parameters.Add("@topm", SqlDbType.Float).Value = Double.Parse(TextBoxTop.Text, Globalization.CultureInfo.InvariantCulture)
+                sqlCmd.Parameters.Add("@topm", SqlDbType.Float).Value = topm
                 sqlCmd.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
                 sqlCmd.ExecuteNonQuery()
                 ' Each block compares reporttext with one fixed key, and at most one can match. An
@@ -73,7 +75,7 @@ Partial Public Class frmprint
                     CrystalReportViewer1.ReportSource = rptblankcase
                 End If
                 If reporttext.Text = "blankcasea5" Then
-                    setheader(rptblankcaseA5)
+                    setheader1(rptblankcaseA5)
                     CrystalReportViewer1_Load(e, e)
                     CrystalReportViewer1.ReportSource = rptblankcaseA5
                 End If
@@ -213,6 +215,7 @@ Partial Public Class frmprint
                 MessageBox.Show("Please give top margin in inch")
             End If
         Catch exp As Exception
+            MessageBox.Show(exp.Message)
 
         End Try
     End Sub
