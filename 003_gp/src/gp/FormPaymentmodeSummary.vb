@@ -48,6 +48,7 @@ Public Class FormPaymentmodeSummary
         Dim bmp As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
         dgvopdsummary.DrawToBitmap(bmp, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
         e.Graphics.DrawImage(bmp, 0, 0)
+        bmp.Dispose()
     End Sub
 
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
