@@ -80,14 +80,14 @@ Partial Public Class OPD
 
                             ' A remark whose isone flag is "true" always gives a total of 1,
                             ' whatever the duration.
-                            If objsqlhelper.getdata("Select isone from dosageremark where DOSE='" & dosagetext & "' and type='" & typetext & "' and english='" & remarktext & "' or hindi='" & remarktext & "' or gujarati='" & remarktext & "'", "isone", 0, 0) = "true" Then
+                            If objsqlhelper.getdata("Select isone from dosageremark where DOSE='" & dosagetext & "' and type='" & typetext & "' and (english='" & remarktext & "' or hindi='" & remarktext & "' or gujarati='" & remarktext & "' or marathi='" & remarktext & "')", "isone", 0, 0) = "true" Then
                                 dgvprescription.Rows(precount).Cells("total").Value = 1
                             Else
                                 ' The total is the remark's value times the duration. For example,
                                 ' value 2 and duration 5 give 10, and value 0.5 and duration 10
                                 ' give 5. CDbl allows fractional values, but the duration must
                                 ' convert with CInt.
-                                dgvprescription.Rows(precount).Cells("total").Value = CDbl(objsqlhelper.getdata("Select value from dosageremark where DOSE='" & dosagetext & "' and type='" & typetext & "' and english='" & remarktext & "' or hindi='" & remarktext & "' or gujarati='" & remarktext & "'", "VALUE", 0, 0)) * CInt(myDS.Tables("medicinemast").Rows(0)("duration"))
+                                dgvprescription.Rows(precount).Cells("total").Value = CDbl(objsqlhelper.getdata("Select value from dosageremark where DOSE='" & dosagetext & "' and type='" & typetext & "' and (english='" & remarktext & "' or hindi='" & remarktext & "' or gujarati='" & remarktext & "' or marathi='" & remarktext & "')", "VALUE", 0, 0)) * CInt(myDS.Tables("medicinemast").Rows(0)("duration"))
 
                             End If
 
