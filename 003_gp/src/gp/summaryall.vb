@@ -385,10 +385,10 @@ Public Class summaryall
                         ' Label4 is reused as the quantity for pricing and loses the visit date.
                         ' It becomes 1 when isone matches "true", otherwise value × duration; for
                         ' example, value 2 and duration 5 give 10.
-                        If scalartext("Select isone from dosageremark where DOSE=@p0 and type=@p1 and english=@p2 or hindi=@p2 or gujarati=@p2 or marathi=@p2", dset1.Tables(0).Rows(i).Item("dosage").ToString, dset1.Tables(0).Rows(i).Item("type").ToString, nm) = "true" Then
+                        If scalartext("Select isone from dosageremark where DOSE=@p0 and type=@p1 and (english=@p2 or hindi=@p2 or gujarati=@p2 or marathi=@p2)", dset1.Tables(0).Rows(i).Item("dosage").ToString, dset1.Tables(0).Rows(i).Item("type").ToString, nm) = "true" Then
                             Label4.Text = 1
                         Else
-                            Label4.Text = Val(scalartext("Select value from dosageremark where DOSE=@p0 and type=@p1 and english=@p2 or hindi=@p2 or gujarati=@p2 or marathi=@p2", dset1.Tables(0).Rows(i).Item("dosage").ToString, dset1.Tables(0).Rows(i).Item("type").ToString, nm)) * Val(dset1.Tables(0).Rows(i).Item("duration"))
+                            Label4.Text = Val(scalartext("Select value from dosageremark where DOSE=@p0 and type=@p1 and (english=@p2 or hindi=@p2 or gujarati=@p2 or marathi=@p2)", dset1.Tables(0).Rows(i).Item("dosage").ToString, dset1.Tables(0).Rows(i).Item("type").ToString, nm)) * Val(dset1.Tables(0).Rows(i).Item("duration"))
                         End If
                     Catch ex As Exception
 
