@@ -326,7 +326,7 @@ Partial Public Class OPD
         ' Returns the requested column of the first matching row. No match throws, and the
         ' caller's inner Try then leaves the total quantity unchanged. Callers pass only "isone"
         ' or "VALUE".
-        Dim da As New SqlDataAdapter("Select " & column & " from dosageremark where DOSE=@dose and type=@type and english=@remark or hindi=@remark or gujarati=@remark or marathi=@remark", objsqlhelper.con)
+        Dim da As New SqlDataAdapter("Select " & column & " from dosageremark where DOSE=@dose and type=@type and (english=@remark or hindi=@remark or gujarati=@remark or marathi=@remark)", objsqlhelper.con)
         Dim ds As New DataSet
         da.SelectCommand.Parameters.AddWithValue("@dose", cmbcurrentdose.Text)
         da.SelectCommand.Parameters.AddWithValue("@type", Cmbpresctype.Text)
