@@ -90,7 +90,7 @@ found:
 
     Private Sub dtpfollowupdt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpfollowupdt.TextChanged
         ' Shows the weekday name of the follow-up date, for example "Monday".
-        lblfolday.Text = WeekdayName(Weekday(CDate(dtpfollowupdt.Text)))
+        lblfolday.Text = WeekdayName(Weekday(CDate(dtpfollowupdt.Text)), False, FirstDayOfWeek.Sunday)
     End Sub
 
     Private Sub txtpid2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtpid2.KeyDown
