@@ -231,7 +231,7 @@ found:
                     If CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows.Count > 0 Then
                         For j = 0 To CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows.Count - 1
                             strtext = CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosageremarks").Value.ToString()
-                            If GetScalarText("Select isone from dosageremark where DOSE=@p0 and type=@p1 and english=@p2 or hindi=@p2 or gujarati=@p2", CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosage").Value.ToString, CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("type").Value.ToString, strtext) = "true" Then
+                            If GetScalarText("Select isone from dosageremark where DOSE=@p0 and type=@p1 and (english=@p2 or hindi=@p2 or gujarati=@p2 or marathi=@p2)", CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosage").Value.ToString, CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("type").Value.ToString, strtext) = "true" Then
                                 ' Remarks flagged isone get a total of 1 whatever the duration,
                                 ' unless a manual total is pending.
                                 If CType(MDIMain.ActiveMdiChild(), OPD).lbltotalcustom.Text = 0 Then
