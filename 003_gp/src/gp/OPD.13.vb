@@ -247,7 +247,9 @@ found:
                                 If CType(MDIMain.ActiveMdiChild(), OPD).lbltotalcustom.Text = 0 Then
                                     ' The total is the remark's VALUE times the duration. For
                                     ' example, VALUE 3 and duration 5 give 15.
-                                    CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("total").Value = GetScalarText("Select VALUE from dosageremark where DOSE=@p0 and type=@p1", CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosage").Value.ToString.Trim, CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("type").Value.ToString.Trim) * CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("duration").Value.ToString.Trim
+                                    Dim remarkvalue As String = GetScalarText("Select VALUE from dosageremark where DOSE=@p0 and type=@p1", CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosage").Value.ToString.Trim, CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("type").Value.ToString.Trim)
+                                    ' A dose and type with no remark row leave this row's total as it is.
+                                    If remarkvalue <> "" Then CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("total").Value = remarkvalue * CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("duration").Value.ToString.Trim
                                 ElseIf CType(MDIMain.ActiveMdiChild(), OPD).lbltotalcustom.Text <> 0 Then
                                     CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("total").Value = (CType(MDIMain.ActiveMdiChild(), OPD)).lbltotalcustom.Text
                                     CType(MDIMain.ActiveMdiChild(), OPD).lbltotalcustom.Text = 0
