@@ -395,6 +395,7 @@ found:
                 width = newWidth
             End If
         Next
+        g.Dispose()
         senderComboBox.DropDownWidth = width
     End Sub
 
@@ -413,6 +414,7 @@ found:
                 width = newWidth
             End If
         Next
+        g.Dispose()
         senderComboBox.DropDownWidth = width
     End Sub
 
