@@ -96,7 +96,7 @@ Partial Public Class OPD
             obj.Show()
             ContextMenuStrip1.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
@@ -124,7 +124,7 @@ Partial Public Class OPD
             obj.Show()
             ContextMenuStrip1.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
