@@ -157,7 +157,7 @@ Partial Public Class OPD
             ContextMenuStrip1.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
     ''' <summary>
