@@ -13,8 +13,8 @@ Partial Public Class OPD
             Dim doctorid As Integer
             ds.Clear()
             da.Fill(ds)
-            ' If no doctor has the name shown in cmbdoctor, Rows(0) throws. The empty catch then
-            ' drops the whole print with no message. If several doctors share the name, the first
+            ' If no doctor has the name shown in cmbdoctor, Rows(0) throws. The catch then shows
+            ' the error and nothing is printed. If several doctors share the name, the first
             ' row returned is used.
             doctorid = ds.Tables(0).Rows(0)("id")
             Dim ptrenew As New frmprint
@@ -33,6 +33,7 @@ Partial Public Class OPD
             ptrenew.rptcase.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -61,6 +62,7 @@ Partial Public Class OPD
             ptrenew.rptcasea5.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -87,6 +89,7 @@ Partial Public Class OPD
                 ptrenew.invreporta4.PrintToPrinter(1, False, 0, 0)
                 ptrenew.Dispose()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
         End Try
@@ -113,6 +116,7 @@ Partial Public Class OPD
             ptrenew.invreporta5.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -141,6 +145,7 @@ Partial Public Class OPD
             ptrenew.rpt.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -169,6 +174,7 @@ Partial Public Class OPD
             ptrenew.rpta5.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
