@@ -293,19 +293,16 @@ Partial Public Class OPD
                 ds1.Clear()
                 da.Fill(ds1)
                 Try
-                    ' No matching row makes Rows(0) throw, and the catch below treats that as a
-                    ' new patient. An exception from updatepatient1 or updatepatient also lands in
-                    ' that catch, so SavePatient runs after a failed update too.
-                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    ' No matching row means a new patient. An exception from updatepatient1 or
+                    ' updatepatient is passed on, so a failed update never saves a second patient.
+                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
                 Catch ex As Exception
-                    ' Reached when the patient id has no row in Patientmast, or when an update
-                    ' call above throws.
-                    SavePatient()
+                    Throw
                 End Try
                 ' This runs only if the save path above did not throw out of the surrounding Try.
                 chknewadded()
@@ -383,14 +380,14 @@ Partial Public Class OPD
                 ds1.Clear()
                 da.Fill(ds1)
                 Try
-                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
                 Catch ex As Exception
-                    SavePatient()
+                    Throw
                 End Try
                 chknewadded()
                 viewunpaid()
@@ -461,14 +458,14 @@ Partial Public Class OPD
                 ds1.Clear()
                 da.Fill(ds1)
                 Try
-                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
                 Catch ex As Exception
-                    SavePatient()
+                    Throw
                 End Try
                 chknewadded()
                 viewunpaid()
