@@ -287,8 +287,7 @@ Partial Public Class OPD
                 da = New SqlDataAdapter
                 da = New SqlDataAdapter("select ID from Patientmast where ID=@id", objsqlhelper.con)
                 ' The parameter is typed Int, so a non-numeric or empty patient id fails here. The
-                ' outer catch swallows that, and the save is skipped, but the print block below
-                ' still runs.
+                ' outer catch shows that, and the save and the print below are skipped.
                 da.SelectCommand.Parameters.Add("@id", SqlDbType.Int).Value = txtpatientid.Text
                 ds1.Clear()
                 da.Fill(ds1)
@@ -308,6 +307,8 @@ Partial Public Class OPD
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             'print
             Try
@@ -330,11 +331,12 @@ Partial Public Class OPD
                 frmprint.CrystalReportViewer1_Load(e, e)
                 frmprint.rpta5.PrintToPrinter(1, False, 0, 0)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         Catch ex As Exception
-            ' Shows errors only from the language update and the list reloads, because the inner
-            ' blocks swallow their own errors.
+            ' Shows errors from the language update and the list reloads; the inner blocks show
+            ' their own errors.
             MessageBox.Show(ex.Message)
         End Try
 
@@ -392,6 +394,8 @@ Partial Public Class OPD
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             'print
             Try
@@ -411,6 +415,7 @@ Partial Public Class OPD
                 frmprint.CrystalReportViewer1_Load(e, e)
                 frmprint.rpt.PrintToPrinter(1, False, 0, 0)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         Catch ex As Exception
@@ -470,6 +475,8 @@ Partial Public Class OPD
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             'print
             Try
@@ -489,6 +496,7 @@ Partial Public Class OPD
                 frmprint.CrystalReportViewer1_Load(e, e)
                 frmprint.rpta5.PrintToPrinter(1, False, 0, 0)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message)
