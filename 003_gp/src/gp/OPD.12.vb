@@ -61,9 +61,10 @@ Partial Public Class OPD
                 dspatientstatusadd.Clear()
                 dadpatientstatusadd.Fill(dspatientstatusadd)
                 Try
-                    ' If no patient row matches, Rows(0) throws and the catch below saves the
-                    ' patient as new. An empty result and a mismatched id both end in SavePatient.
-                    If dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
+                    ' An empty result and a mismatched id both end in SavePatient. An exception
+                    ' from the update calls is passed on, so a failed update never saves a second
+                    ' patient.
+                    If dspatientstatusadd.Tables(0).Rows.Count > 0 AndAlso dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
 
@@ -73,7 +74,7 @@ Partial Public Class OPD
                     End If
 
                 Catch ex As Exception
-                    SavePatient()
+                    Throw
 
                 End Try
 
@@ -158,7 +159,7 @@ Partial Public Class OPD
                 dspatientstatusadd.Clear()
                 dadpatientstatusadd.Fill(dspatientstatusadd)
                 Try
-                    If dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
+                    If dspatientstatusadd.Tables(0).Rows.Count > 0 AndAlso dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
 
@@ -168,7 +169,7 @@ Partial Public Class OPD
                     End If
 
                 Catch ex As Exception
-                    SavePatient()
+                    Throw
 
                 End Try
 
@@ -246,7 +247,7 @@ Partial Public Class OPD
                 dspatientstatusadd.Clear()
                 dadpatientstatusadd.Fill(dspatientstatusadd)
                 Try
-                    If dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
+                    If dspatientstatusadd.Tables(0).Rows.Count > 0 AndAlso dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
 
@@ -256,7 +257,7 @@ Partial Public Class OPD
                     End If
 
                 Catch ex As Exception
-                    SavePatient()
+                    Throw
 
                 End Try
 
