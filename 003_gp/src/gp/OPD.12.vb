@@ -176,7 +176,8 @@ Partial Public Class OPD
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             Try
                 loadprintreportdata()
@@ -199,7 +200,7 @@ Partial Public Class OPD
                 frmprint.rpta5.PrintToPrinter(1, False, 0, 0)
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -264,7 +265,8 @@ Partial Public Class OPD
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             Try
                 loadprintreportdata()
@@ -285,7 +287,7 @@ Partial Public Class OPD
                 frmprint.rpt.PrintToPrinter(1, False, 0, 0)
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message)
