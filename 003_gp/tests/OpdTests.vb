@@ -361,6 +361,14 @@ Public Class OpdTests
         opd.cmbprescriptionTemp.Text = "PT" & g
         opd.ButtonLoadPreTemp.PerformClick()
         Assert.That(opd.dgvprescription.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("MedicineName").Value)), [Is].EqualTo({"Para" & g, "Cet" & g}))
+
+        opd.dgvprescription.Rows.Clear()
+        opd.deleteprescriptiontemplate.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from prescriptiontemplates where templates=@p0", "PT" & g), [Is].EqualTo(0), "deleted with an empty prescription")
+        Db.Exec("insert into prescriptiontemplates (templates, medicine) values (@p0, 'Para')", "New" & g)
+        opd.cmbprescriptionTemp.Text = "New" & g
+        opd.DeleteToolStripMenuItem2.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from prescriptiontemplates where templates=@p0", "New" & g), [Is].EqualTo(0), "a name not in the list is deleted too")
     End Sub
 
     <Test>
@@ -422,6 +430,7 @@ Public Class OpdTests
     Public Sub PickingADosageSetsTheRowsQuantityFromTheRemarksDailyValue()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)
+        Db.Exec("insert into dosageremark (dose, english, hindi, value, type, isone) values ('0-0-1', 'Night', @p0, 1, 'SYP', 'true')", "Thrice " & g)
         Db.Exec("insert into dosageremark (dose, english, value, type, isone) values ('1-1-1', @p0, 3, 'TAB', 'false')", "Thrice " & g)
         Dim opd As gp.OPD = OpenOpd()
         AddMedicine(opd, "Para" & g)
@@ -437,6 +446,8 @@ Public Class OpdTests
         Assert.That(row.Cells("Dosage").Value, [Is].EqualTo("1-1-1"))
         Assert.That(row.Cells("DosageRemarks").Value, [Is].EqualTo("Thrice " & g))
         Assert.That(CInt(row.Cells("Total").Value), [Is].EqualTo(15), "3 a day for the medicine's 5 days")
+        Ui.CallPrivate(opd, "txtdays_KeyDown", opd.txtdays, New KeyEventArgs(Keys.Enter))
+        Assert.That(CInt(row.Cells("Total").Value), [Is].EqualTo(15), "Enter in the days box recomputes it alike")
     End Sub
 
     <Test>
