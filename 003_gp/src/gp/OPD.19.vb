@@ -403,10 +403,10 @@ Partial Public Class OPD
                 Dim da As New SqlDataAdapter
                 Dim ds As New DataSet
                 sqlcmd = New SqlCommand
-                ' Same rules as the operation template: the check is untrimmed, the insert name is
-                ' trimmed, and the update trims the details.
+                ' Same rules as the operation template: the check, the update and the insert use the
+                ' trimmed name, and the update trims the details.
                 da = New SqlDataAdapter("select templatename from DischargeTemplate where templatename=@templatename", objsqlhelper.con)
-                da.SelectCommand.Parameters.AddWithValue("@templatename", ComboBoxdischargetemplate.Text)
+                da.SelectCommand.Parameters.AddWithValue("@templatename", ComboBoxdischargetemplate.Text.Trim)
                 ds.Clear()
                 da.Fill(ds)
                 If ds.Tables(0).Rows.Count > 0 Then
@@ -416,7 +416,7 @@ Partial Public Class OPD
                         msql = "update DischargeTemplate set templatedetails=@templatedetails where templatename=@templatename"
                         sqlcmd = New SqlClient.SqlCommand(msql, objsqlhelper.con)
                         sqlcmd.Parameters.AddWithValue("@templatedetails", TextBoxDischargeDetails.Text.Trim)
-                        sqlcmd.Parameters.AddWithValue("@templatename", ComboBoxdischargetemplate.Text)
+                        sqlcmd.Parameters.AddWithValue("@templatename", ComboBoxdischargetemplate.Text.Trim)
                         sqlcmd.ExecuteNonQuery()
 
                     Else
@@ -466,9 +466,11 @@ Partial Public Class OPD
                 ds.Clear()
                 da.Fill(ds)
 
-                ' Asked even when no template row matched. A delete of a missing name changes
-                ' nothing.
-                If MsgBox("Discharge TemplateName is available. Do you want to delete?", MsgBoxStyle.YesNo, "Discharge Template Master") = MsgBoxResult.Yes Then
+                ' Asked only when the lookup found a row.
+                If ds.Tables(0).Rows.Count = 0 Then
+                    stati = 0
+                    MessageBox.Show("Discharge TemplateName is not available")
+                ElseIf MsgBox("Discharge TemplateName is available. Do you want to delete?", MsgBoxStyle.YesNo, "Discharge Template Master") = MsgBoxResult.Yes Then
 
                     msql = "delete from DischargeTemplate where templatename=@templatename"
                     sqlcmd = New SqlClient.SqlCommand(msql, objsqlhelper.con)
