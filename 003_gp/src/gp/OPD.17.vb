@@ -32,8 +32,8 @@ Partial Public Class OPD
             rptadopter = New SqlDataAdapter("select id from doctmast where name='" & cmbdoctor.Text.Replace("'", "''") & "'", objsqlhelper.con)
             rptset.Clear()
             rptadopter.Fill(rptset)
-            ' If no doctor has exactly this name, Rows(0) throws and the empty Catch ends the
-            ' handler, so nothing is printed.
+            ' If no doctor has exactly this name, Rows(0) throws and the Catch shows the error,
+            ' so nothing is printed.
             drid = rptset.Tables(0).Rows(0).Item("id")
 
             Dim f As New frmprint 'Show reports
@@ -52,6 +52,7 @@ Partial Public Class OPD
             f.rptcase1.PrintToPrinter(1, False, 0, 0)
             f.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub PrintToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem12.Click
@@ -287,8 +288,8 @@ Partial Public Class OPD
                 Dim rptadopter As SqlDataAdapter
                 Dim rptset As New DataSet
                 rptadopter = New SqlDataAdapter
-                ' CLng throws on an empty or non-numeric patient ID. The outer Catch then skips
-                ' the save, but the print block below still runs because it has its own Try.
+                ' CLng throws on an empty or non-numeric patient ID. The outer Catch then shows
+                ' the error and the handler stops before the print block.
                 rptadopter = New SqlDataAdapter("select ID from Patientmast where ID=" & CLng(txtpatientid.Text), objsqlhelper.con)
                 rptset.Clear()
                 rptadopter.Fill(rptset)
@@ -302,16 +303,15 @@ Partial Public Class OPD
                     Else
                         SavePatient()
                     End If
-                Catch ex As Exception
+                Catch ex As Exception When rptset.Tables(0).Rows.Count = 0
                     SavePatient()
                 End Try
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
-            ' This is kept in a separate Try so the prescription prints even when saving the
-            ' patient failed.
             Try
                 Call loadprintreportdata()
                 Dim rptadopter As New SqlDataAdapter
@@ -331,11 +331,11 @@ Partial Public Class OPD
                 frmprint.CrystalReportViewer1_Load(e, e)
                 frmprint.rpt.PrintToPrinter(1, False, 0, 0)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
-            ' This only shows errors raised outside the inner Try blocks. Those blocks end
-            ' quietly.
+            ' This only shows errors raised outside the inner Try blocks. Those blocks show
+            ' their own.
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -377,13 +377,14 @@ Partial Public Class OPD
                     Else
                         SavePatient()
                     End If
-                Catch ex As Exception
+                Catch ex As Exception When rptset.Tables(0).Rows.Count = 0
                     SavePatient()
                 End Try
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             Try
                 Call loadprintreportdata()
@@ -402,7 +403,7 @@ Partial Public Class OPD
                 frmprint.CrystalReportViewer1_Load(e, e)
                 frmprint.rpta5.PrintToPrinter(1, False, 0, 0)
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message)
