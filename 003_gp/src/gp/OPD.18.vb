@@ -28,7 +28,7 @@ Partial Public Class OPD
         Try
             Dim senderComboBox As ComboBox = CType(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
 
             Dim newWidth As Integer
@@ -41,6 +41,7 @@ Partial Public Class OPD
 
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -53,7 +54,7 @@ Partial Public Class OPD
         Try
             Dim senderComboBox As ComboBox = CType(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
 
             Dim newWidth As Integer
@@ -63,6 +64,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -75,7 +77,7 @@ Partial Public Class OPD
         Try
             Dim senderComboBox As ComboBox = CType(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
 
             Dim newWidth As Integer
@@ -85,6 +87,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -97,7 +100,7 @@ Partial Public Class OPD
         Try
             Dim senderComboBox As ComboBox = CType(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
 
             Dim newWidth As Integer
@@ -107,6 +110,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -119,7 +123,7 @@ Partial Public Class OPD
         Try
             Dim senderComboBox As ComboBox = CType(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
 
             Dim newWidth As Integer
@@ -129,6 +133,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -141,7 +146,7 @@ Partial Public Class OPD
         Try
             Dim senderComboBox As ComboBox = CType(sender, ComboBox)
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
+            Using g As Graphics = senderComboBox.CreateGraphics()
             Dim font As Font = senderComboBox.Font
 
             Dim newWidth As Integer
@@ -151,6 +156,7 @@ Partial Public Class OPD
                     width = newWidth
                 End If
             Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -346,6 +352,7 @@ Partial Public Class OPD
                 tp3.Show()
                 ContextMenuStrip1.Close()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
         End Try
@@ -374,8 +381,10 @@ Partial Public Class OPD
             tp3.CrystalReportViewer1_Load(e, e)
             ' One copy, not collated; start and end page 0 print every page.
             tp3.rptcase3.PrintToPrinter(1, False, 0, 0)
+            tp3.rptcase3.Close()
             tp3.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -591,8 +600,10 @@ Partial Public Class OPD
             tp3.CrystalReportViewer1_Load(e, e)
             ' One copy, not collated; page range 0 to 0 prints all pages.
             tp3.prthermal.PrintToPrinter(1, False, 0, 0)
+            tp3.prthermal.Close()
             tp3.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 End Class
