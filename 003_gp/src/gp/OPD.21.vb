@@ -71,8 +71,9 @@ Partial Public Class OPD
             Dim rect As New Rectangle(0, 0, Width, Height)
             ' The end colour is read as an ARGB integer from setting id 2 on every repaint. If the
             ' read or the conversion fails, the background is left unpainted.
-            Dim brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(brush, rect)
+            Using brush As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(brush, rect)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -101,8 +102,8 @@ Partial Public Class OPD
             Dim doctorid As Integer
             Dim ds As New DataSet
             ' The doctor id is resolved from the name shown in the combo box, and the first row
-            ' wins when names repeat. If the name has no match, Rows(0) throws and no report
-            ' opens.
+            ' wins when names repeat. If the name has no match, Rows(0) throws, no report opens
+            ' and the error is shown.
             da = New SqlDataAdapter("select id from doctmast where name=@name", objsqlhelper.con)
             da.SelectCommand.Parameters.AddWithValue("@name", cmbdoctor.Text)
             ds.Clear()
@@ -124,6 +125,7 @@ Partial Public Class OPD
             ' The context menu is closed only after the report form is shown.
             ContextMenuStrip1.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub A5ViewToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles A5ViewToolStripMenuItem5.Click
@@ -177,6 +179,7 @@ Partial Public Class OPD
             frmp.rptpressimplea4.PrintToPrinter(1, False, 0, 0)
             frmp.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub PrintToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem23.Click
