@@ -112,8 +112,9 @@ Partial Public Class OPD
             ' The end colour is the ARGB integer stored in the language column of setting row 2.
             ' The rectangle uses the form's size, so it covers the whole tab. Any failure leaves
             ' the default background.
-            Dim w As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(b, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(w, b)
+            Using w As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(b, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(w, b)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -121,8 +122,9 @@ Partial Public Class OPD
     Private Sub TabPage4_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TabPage4.Paint
         Try
             Dim b As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
-            Dim w As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(b, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(w, b)
+            Using w As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(b, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(w, b)
+            End Using
         Catch ex As Exception
 
         End Try
@@ -351,7 +353,7 @@ Partial Public Class OPD
         Try
             Dim d As ComboBox = CType(sender, ComboBox)
             Dim intNewWidth As Integer = d.DropDownWidth
-            Dim objGraphics As System.Drawing.Graphics = d.CreateGraphics
+            Using objGraphics As System.Drawing.Graphics = d.CreateGraphics
             Dim objFont As System.Drawing.Font = d.Font
             Dim intItemWidth As Integer
             Dim strText As String
@@ -363,6 +365,7 @@ Partial Public Class OPD
                     intNewWidth = intItemWidth
                 End If
             Next
+            End Using
             d.DropDownWidth = intNewWidth
         Catch ex As Exception
 
