@@ -50,7 +50,7 @@ Partial Public Class PatientReg
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
   
@@ -70,7 +70,7 @@ Partial Public Class PatientReg
                 MessageBox.Show("Please Contact Your Administrator")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
