@@ -126,17 +126,18 @@ Partial Public Class PatientReg
             ' Starting from the current DropDownWidth means the list only widens, never shrinks; a
             ' width of 120 with items measuring 95 and 180 becomes 180.
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
-            Dim font As Font = senderComboBox.Font
+            Using g As Graphics = senderComboBox.CreateGraphics()
+                Dim font As Font = senderComboBox.Font
 
-            Dim itemWidth As Integer
-            ' A non-string item throws here, is caught, and leaves the width unchanged.
-            For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
-                itemWidth = CInt(g.MeasureString(s, font).Width)
-                If width < itemWidth Then
-                    width = itemWidth
-                End If
-            Next
+                Dim itemWidth As Integer
+                ' A non-string item throws here, is caught, and leaves the width unchanged.
+                For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
+                    itemWidth = CInt(g.MeasureString(s, font).Width)
+                    If width < itemWidth Then
+                        width = itemWidth
+                    End If
+                Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
@@ -148,16 +149,17 @@ Partial Public Class PatientReg
             Dim senderComboBox As System.Windows.Forms.ComboBox = CType(sender, System.Windows.Forms.ComboBox)
             ' Same widening rule as the referred-by list.
             Dim width As Integer = senderComboBox.DropDownWidth
-            Dim g As Graphics = senderComboBox.CreateGraphics()
-            Dim font As Font = senderComboBox.Font
+            Using g As Graphics = senderComboBox.CreateGraphics()
+                Dim font As Font = senderComboBox.Font
 
-            Dim itemWidth As Integer
-            For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
-                itemWidth = CInt(g.MeasureString(s, font).Width)
-                If width < itemWidth Then
-                    width = itemWidth
-                End If
-            Next
+                Dim itemWidth As Integer
+                For Each s As String In CType(sender, System.Windows.Forms.ComboBox).Items
+                    itemWidth = CInt(g.MeasureString(s, font).Width)
+                    If width < itemWidth Then
+                        width = itemWidth
+                    End If
+                Next
+            End Using
             senderComboBox.DropDownWidth = width
         Catch ex As Exception
 
