@@ -158,6 +158,7 @@ Public Class SMS
                             For i = 0 To DataGridView1.SelectedRows.Count - 1
                                 Dim msg As String = "Dear " & DataGridView1.SelectedRows(i).Cells("pname").Value & ", On this special day " & comname & " wishes you a very Happy BirthDay and great success for the years ahead. - " & comname
                                 Dim temp As String = "91" + DataGridView1.SelectedRows(i).Cells("contact").Value
+                                msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                                 msg = msg.Replace("&", "%26")
                                 msg = msg.Replace("$", "%24")
                                 msg = msg.Replace("@", "%40")
@@ -182,6 +183,7 @@ Public Class SMS
                                 Dim eng, temp1 As String
                                 eng = "Dear " & DataGridView1.Rows(j).Cells("pname").Value & ", On this special day " & comname & " wishes you a very Happy BirthDay and great success for the years ahead. - " & comname
                                 temp1 = "91" + DataGridView1.Rows(j).Cells("contact").Value
+                                eng = eng.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                                 eng = eng.Replace("&", "%26")
                                 eng = eng.Replace("$", "%24")
                                 eng = eng.Replace("@", "%40")
@@ -272,6 +274,7 @@ Public Class SMS
                     For i = 0 To DataGridView1.SelectedRows.Count - 1
                         Dim msg As String = "Dear " & DataGridView1.SelectedRows(i).Cells("pname").Value & ", On this special day " & comname & " wishes you a very Happy BirthDay and great success for the years ahead. - " & comname
                         Dim temp As String = "91" + DataGridView1.SelectedRows(i).Cells("contact").Value
+                        msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                         msg = msg.Replace("&", "%26")
                         msg = msg.Replace("$", "%24")
                         msg = msg.Replace("@", "%40")
@@ -544,6 +547,7 @@ Public Class SMS
                             Next
                         Else
                             Dim eng As String = txtsms.Text
+                            eng = eng.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                             eng = eng.Replace("&", "%26")
                             eng = eng.Replace("$", "%24")
                             eng = eng.Replace("@", "%40")
@@ -636,6 +640,7 @@ Public Class SMS
                 Else
 
                     Dim msg As String = txtsms.Text
+                    msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                     msg = msg.Replace("&", "%26")
                     msg = msg.Replace("$", "%24")
                     msg = msg.Replace("@", "%40")
