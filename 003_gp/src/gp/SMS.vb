@@ -150,6 +150,7 @@ Public Class SMS
                 Dim count As Integer = 0
                 If dst1.Tables(0).Rows(0)("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
                     If DataGridView1.Rows.Count >= 1 Then
                         Dim i, j As Integer
@@ -206,6 +207,7 @@ Public Class SMS
                         End If
                     Else
                         MessageBox.Show("Records are not available to send sms")
+                        stati = 0
                     End If
                 End If
             Else
@@ -242,6 +244,7 @@ Public Class SMS
             LabelMMU.ForeColor = Color.DarkRed
             stati = 1
             If MessageBox.Show("Do you want to send SMS?", "SMS", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+                If DataGridView1.SelectedRows.Count = 0 Then stati = 0
                 Dim dst As New DataSet
                 Dim ad As New SqlClient.SqlDataAdapter
                 dst.Clear()
@@ -268,6 +271,7 @@ Public Class SMS
 
                 If dst1.Tables(0).Rows(0)("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
 
                     Dim i As Integer
@@ -516,6 +520,7 @@ Public Class SMS
                 Dim count As Integer = 0
                 If dst1.Tables(0).Rows(0)("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
                     If DataGridView1.Rows.Count >= 1 Then
                         Dim i, j As Integer
@@ -574,6 +579,7 @@ Public Class SMS
                         End If
                     Else
                         MessageBox.Show("Records are not available to send sms")
+                        stati = 0
                     End If
                 End If
             Else
@@ -610,6 +616,7 @@ Public Class SMS
             LabelMMU.ForeColor = Color.DarkRed
             stati = 1
             If MessageBox.Show("Do you want to send SMS?", "SMS", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+                If DataGridView1.SelectedRows.Count = 0 Then stati = 0
                 Dim dst As New DataSet
                 Dim ad As New SqlClient.SqlDataAdapter
                 dst.Clear()
@@ -637,6 +644,7 @@ Public Class SMS
 
                 If dst1.Tables(0).Rows(0)("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
 
                     Dim msg As String = txtsms.Text
