@@ -82,7 +82,7 @@ Public Class appointmentsms
             dbDataSet.Dispose()
             SDA.Dispose()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub bindgridview()
@@ -327,7 +327,9 @@ Public Class appointmentsms
             objDR.Close()
             Cursor.Current = Cursors.Arrow
         Catch ex As Exception
-
+            Cursor.Current = Cursors.Arrow
+            txtsms.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub ButtonDeleteTemplate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteTemplate.Click
