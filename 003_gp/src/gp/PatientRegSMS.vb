@@ -229,6 +229,7 @@ Public Class PatientRegSMS
             dt_template.Dispose()
             sqlda_template.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
