@@ -386,6 +386,7 @@ Public Class frmoldpatient
             brush = New Drawing2D.LinearGradientBrush(rectform, Color.Beige, _
                      Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rectform)
+            brush.Dispose()
         Catch ex As Exception
 
         End Try
