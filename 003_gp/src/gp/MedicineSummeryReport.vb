@@ -216,6 +216,8 @@ Public Class MedicineSummeryReport
     ''' a dialog.
     ''' </summary>
     Private Sub MedicineSummeryReport_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Me.msummary.Close()
+        Me.msummary.Dispose()
         Me.Dispose()
     End Sub
 End Class
