@@ -14,6 +14,7 @@ Public Class descriptiondetail
         Dim bm As New Bitmap(dgvopdsummary.Width, dgvopdsummary.Height)
         dgvopdsummary.DrawToBitmap(bm, New Rectangle(0, 0, dgvopdsummary.Width, dgvopdsummary.Height))
         e.Graphics.DrawImage(bm, 0, 0)
+        bm.Dispose()
     End Sub
     Private Sub btnexport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnexport.Click
         Dim ExcelApp As Microsoft.Office.Interop.Excel.ApplicationClass = Nothing
