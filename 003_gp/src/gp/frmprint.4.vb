@@ -49,10 +49,10 @@ Partial Public Class frmprint
         Try
             ' When the user's A4 header state is "disable", only the top margin comes from that
             ' user's A4 row. The other sides, and the top otherwise, keep the report's current margins.
-            If objsqlhelper.getdata("Select state from reportheader where page='A4' and username='" & MDIMain.lbluname.Text & "'", "state", 0, 0) = "disable" Then
+            If objsqlhelper.getdata("Select state from reportheader where page='A4' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "state", 0, 0) = "disable" Then
                 ' Margins are stored in inches and PageMargins takes twips (1440 per inch), so a
                 ' stored topm of 0.75 becomes 1080.
-                pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text & "'", "topm", 0, 0) * 1440 'setting up the top margin 
+                pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "topm", 0, 0) * 1440 'setting up the top margin 
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
                 pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
@@ -75,10 +75,10 @@ Partial Public Class frmprint
     Function setheader2(ByVal wrpt As ReportDocument)
         Try
 
-            pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text & "'", "topm", 0, 0) * 1440
-            pm.bottomMargin = objsqlhelper.getdata("Select bottomm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text & "'", "bottomm", 0, 0) * 1440
+            pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "topm", 0, 0) * 1440
+            pm.bottomMargin = objsqlhelper.getdata("Select bottomm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "bottomm", 0, 0) * 1440
             pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-            pm.leftMargin = objsqlhelper.getdata("Select leftm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text & "'", "leftm", 0, 0) * 1440
+            pm.leftMargin = objsqlhelper.getdata("Select leftm from reportheader where page='A4' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "leftm", 0, 0) * 1440
 
             wrpt.PrintOptions.ApplyPageMargins(pm)
         Catch ex As Exception
@@ -90,10 +90,10 @@ Partial Public Class frmprint
     Function setheader3(ByVal wrpt As ReportDocument)
         Try
 
-            pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text & "'", "topm", 0, 0) * 1440
-            pm.bottomMargin = objsqlhelper.getdata("Select bottomm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text & "'", "bottomm", 0, 0) * 1440
+            pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "topm", 0, 0) * 1440
+            pm.bottomMargin = objsqlhelper.getdata("Select bottomm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "bottomm", 0, 0) * 1440
             pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
-            pm.leftMargin = objsqlhelper.getdata("Select leftm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text & "'", "leftm", 0, 0) * 1440
+            pm.leftMargin = objsqlhelper.getdata("Select leftm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "leftm", 0, 0) * 1440
 
             wrpt.PrintOptions.ApplyPageMargins(pm)
         Catch ex As Exception
@@ -105,8 +105,8 @@ Partial Public Class frmprint
     Function setheader1(ByVal wrpt As ReportDocument)
         Try
             ' Once ButtonHead has set state to 'enable', this always takes the Else branch.
-            If objsqlhelper.getdata("Select state from reportheader where page='A5' and username='" & MDIMain.lbluname.Text & "'", "state", 0, 0) = "disable" Then
-                pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text & "'", "topm", 0, 0) * 1440 'setting up the top margin 
+            If objsqlhelper.getdata("Select state from reportheader where page='A5' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "state", 0, 0) = "disable" Then
+                pm.topMargin = objsqlhelper.getdata("Select topm from reportheader where page='A5' and username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", "topm", 0, 0) * 1440 'setting up the top margin 
                 pm.bottomMargin = wrpt.PrintOptions.PageMargins.bottomMargin
                 pm.rightMargin = wrpt.PrintOptions.PageMargins.rightMargin
                 pm.leftMargin = wrpt.PrintOptions.PageMargins.leftMargin
