@@ -308,7 +308,7 @@ Partial Public Class frmprint
                 CrystalReportViewer1.ReportSource = rptblankcase
             End If
             If reporttext.Text = "blankcasea5" Then
-                setheader(rptblankcaseA5)
+                setheader1(rptblankcaseA5)
                 Call CrystalReportViewer1_Load(e, e)
                 CrystalReportViewer1.ReportSource = rptblankcaseA5
             End If
@@ -330,7 +330,7 @@ Partial Public Class frmprint
                 CrystalReportViewer1.ReportSource = frptcasea5
             End If
             If reporttext.Text = "fcasea4" Then
-                setheader1(frptcasea4)
+                setheader(frptcasea4)
                 Call CrystalReportViewer1_Load(e, e)
                 CrystalReportViewer1.ReportSource = frptcasea4
             End If
