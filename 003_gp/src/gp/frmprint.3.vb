@@ -545,7 +545,7 @@ Partial Public Class frmprint
                 CrystalReportViewer1.ReportSource = rptblankcase
                 CrystalReportViewer1.RefreshReport()
             End If
-            ' The A5 blank case paper loads the A4 header rows and calls setheader.
+            ' The A5 blank case paper loads the A5 header rows and calls setheader1.
             If reporttext.Text = "blankcasea5" Then
                 MenuStrip1.Visible = True
                 myDS.Clear()
@@ -563,7 +563,7 @@ Partial Public Class frmprint
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "visitdetails")
 
-                MyCommand.CommandText = "SELECT * FROM reportheader where page='A4' and username=@uname"
+                MyCommand.CommandText = "SELECT * FROM reportheader where page='A5' and username=@uname"
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "reportheader")
@@ -579,7 +579,7 @@ Partial Public Class frmprint
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "footer")
                 rptblankcaseA5.SetDataSource(myDS)
-                setheader(rptblankcaseA5)
+                setheader1(rptblankcaseA5)
                 CrystalReportViewer1.ReportSource = rptblankcaseA5
                 CrystalReportViewer1.RefreshReport()
             End If
@@ -760,8 +760,8 @@ Partial Public Class frmprint
                 setheader1(frptcasea5)
                 CrystalReportViewer1.RefreshReport()
             End If
-            ' This loads the same rows as the A5 case branches, including the A5 header, and calls
-            ' setheader1 on frptcasea4.
+            ' This loads the same rows as the A5 case branches, but with the A4 header, and calls
+            ' setheader on frptcasea4.
             If reporttext.Text = "fcasea4" Then
                 MenuStrip1.Visible = True
                 myDS.Clear()
@@ -793,7 +793,7 @@ Partial Public Class frmprint
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "setting")
-                MyCommand.CommandText = "SELECT * FROM reportheader where page='A5' and username=@uname"
+                MyCommand.CommandText = "SELECT * FROM reportheader where page='A4' and username=@uname"
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "reportheader")
@@ -814,7 +814,7 @@ Partial Public Class frmprint
                 frptcasea4.Subreports("submedi").SetDataSource(myDS)
                 frptcasea4.SetDataSource(myDS)
                 CrystalReportViewer1.ReportSource = frptcasea4
-                setheader1(frptcasea4)
+                setheader(frptcasea4)
                 CrystalReportViewer1.RefreshReport()
             End If
 
