@@ -2137,8 +2137,7 @@ Partial Public Class frmprint
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "viewinvest")
-                ' This A4 investigation report loads the A5 header rows but calls setheader.
-                MyCommand.CommandText = "SELECT * FROM reportheader where page='A5' and username=@uname"
+                MyCommand.CommandText = "SELECT * FROM reportheader where page='A4' and username=@uname"
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "reportheader")
