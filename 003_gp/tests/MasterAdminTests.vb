@@ -517,6 +517,28 @@ Public Class MasterAdminTests
         Assert.That(Db.Table("select header1, topm from reportheader where username=@p0", user).Rows(0).ItemArray, [Is].EqualTo({"Clinic", 3.0}))
     End Sub
 
+    ''' <summary>The print preview's no-header button changes the signed-in user's rows alone; the A5 blank case paper takes the A5 row's margin.</summary>
+    <Test>
+    Public Sub NoHeaderKeepsOtherUsersMarginsAndTheA5BlankPaperTakesTheA5Margin()
+        Dim user As String = "m" & Unique(), other As String = "m" & Unique()
+        For Each u As String In {user, other}
+            For Each page As String In {"A4", "A5"}
+                Db.Exec("insert into reportheader (header1, header2, header3, topm, bottomm, leftm, rightm, state, page, username) values ('', '', '', 0, 0.5, 0, 0, 'enable', @p1, @p0)", u, page)
+            Next
+        Next
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = user
+        Dim print As New gp.frmprint
+        print.Label1.Text = "0" : print.visitid.Text = "0" : print.lbldoctorid.Text = "0" : print.reporttext.Text = "blankcasea5"
+        print.Show()
+        Ui.Pump()
+        print.TextBoxTop.Text = "2"
+        Click(print, "ButtonNoHeader_Click")
+        Assert.That(Db.Scalar("select count(*) from reportheader where username=@p0 and bottomm=0.5", other), [Is].EqualTo(2))
+        Db.Exec("update reportheader set topm=1 where username=@p0 and page='A4'", user)
+        print.CrystalReportViewer1_Load(Nothing, EventArgs.Empty)
+        Assert.That(print.rptblankcaseA5.PrintOptions.PageMargins.topMargin, [Is].EqualTo(2 * 1440))
+    End Sub
+
     ''' <summary>Deleting a finding's detail in one subgroup keeps the same detail in the group's other subgroups.</summary>
     <Test>
     Public Sub FindingDeletedInOneSubgroupStaysInTheOther()
