@@ -272,6 +272,34 @@ Public Class SummaryTests
         Assert.That(Ui.Messages, [Is].Empty)
     End Sub
 
+    ' COP of all referrals: each referral's own type and rate apply, fractions kept.
+    <Test>
+    Public Sub ReferralCopOfAllReferralsAppliesEachReferralsOwnType()
+        Dim refs(,) As String = {{"RefV", "Value", "75"}, {"RefP", "Percentage", "12.5"}}
+        For i As Integer = 0 To 1
+            Db.Exec("insert into referralcop (referral, type_cop, value_cop) values (@p0, @p1, @p2)", refs(i, 0) & " " & g, refs(i, 1), refs(i, 2))
+            Db.Exec("insert into patientmast (patientname, regdate, refby) values (@p0, '15-06-2011', @p1)", "Pat" & refs(i, 0) & " " & g, refs(i, 0) & " " & g)
+            Db.Exec("insert into receiptdetails (receiptno, patientid, visitdate, totalamount) values (@p0, @p1, '15-06-2011', 300)",
+                    firstReceipt + 10 + i, Db.Scalar("select max(id) from patientmast where patientname=@p0", "Pat" & refs(i, 0) & " " & g))
+        Next
+        Dim hub As gp.Summary = Account()
+        hub.cmbtype.Text = "Summary"
+        hub.cmbsubtype.Text = "ReferredCOP"
+        hub.btnshow.PerformClick()
+        Ui.Pump()
+        Dim cop As gp.copsummary = Ui.Open(Of gp.copsummary)()
+        cop.ComboBoxCOP.Text = "All"
+        cop.ComboBoxDept.Text = "All"
+        cop.dtpfrom.Value = New Date(2011, 6, 1)
+        cop.dtpto.Value = New Date(2011, 6, 30)
+        cop.Button1.PerformClick()
+        Ui.Pump(100)
+        Dim rows As List(Of String) = Lines(cop.dgvrefercop)
+        Assert.That(rows, Has.Some.EqualTo("RefV " & g & "|PatRefV " & g & "|15-06-2011|75"))
+        Assert.That(rows, Has.Some.EqualTo("RefP " & g & "|PatRefP " & g & "|15-06-2011|37.5"))
+        Assert.That(cop.LabelCOP.Text, [Is].EqualTo("112.5"))
+    End Sub
+
     ' OPD Data types 1 to 4: four views of the range's visits.
     <Test>
     Public Sub OpdDataTypesListTheVisitsOfTheRange()

@@ -93,9 +93,9 @@ Public Class copsummary
                         dgvrefercop.Rows(count).Cells("ColumnPatient").Value = Ds4.Tables(0).Rows(count).Item("patientname").ToString
                         dgvrefercop.Rows(count).Cells("ColumnReg").Value = Ds4.Tables(0).Rows(count).Item("visitdate").ToString
                         ' Percentage commission is bill × 1% × rate, e.g. TotalAmount 1500,
-                        ' value_cop 10 → 1500 × 0.01 × 10 = 150. CInt throws on non-numeric text
-                        ' and rounds fractional text to a whole number.
-                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = (CInt(Ds4.Tables(0).Rows(count).Item("TotalAmount").ToString) * 0.01) * CInt(Ds4.Tables(0).Rows(count).Item("value_cop").ToString)
+                        ' value_cop 10 → 1500 × 0.01 × 10 = 150. CDbl throws on non-numeric text
+                        ' and keeps any fractional part.
+                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = (CDbl(Ds4.Tables(0).Rows(count).Item("TotalAmount").ToString) * 0.01) * CDbl(Ds4.Tables(0).Rows(count).Item("value_cop").ToString)
                     Next
                     ' countcop runs before the "Total" row is written below, so the label sums
                     ' data rows only.
@@ -144,7 +144,7 @@ Public Class copsummary
                         dgvrefercop.Rows(count).Cells("ColumnReferral").Value = Ds4.Tables(0).Rows(count).Item("referral").ToString
                         dgvrefercop.Rows(count).Cells("ColumnPatient").Value = Ds4.Tables(0).Rows(count).Item("patientname").ToString
                         dgvrefercop.Rows(count).Cells("ColumnReg").Value = Ds4.Tables(0).Rows(count).Item("regdate").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = (CInt(Ds4.Tables(0).Rows(count).Item("TotalAmount").ToString) * 0.01) * CInt(Ds4.Tables(0).Rows(count).Item("value_cop").ToString)
+                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = (CDbl(Ds4.Tables(0).Rows(count).Item("TotalAmount").ToString) * 0.01) * CDbl(Ds4.Tables(0).Rows(count).Item("value_cop").ToString)
                     Next
                     countcop()
                 ElseIf Ds4.Tables(0).Rows(0).Item("type_cop").ToString = "Value" Then
@@ -168,8 +168,8 @@ Public Class copsummary
                 Dim sda3 As New SqlClient.SqlDataAdapter
                 Dim Ds3 As New Data.DataSet
 
-                ' No referral filter; this branch reads type_cop from the first row returned by
-                ' referralcop.
+                ' No referral filter; the first row returned by referralcop picks the branch, and
+                ' CopFor applies each row's own type_cop.
                 sda3 = New SqlDataAdapter("Select type_cop from referralcop", objshelper.con)
                 Ds3.Clear()
                 sda3.Fill(Ds3)
@@ -186,7 +186,7 @@ Public Class copsummary
                         dgvrefercop.Rows(count).Cells("ColumnReferral").Value = Ds3.Tables(0).Rows(count).Item("referral").ToString
                         dgvrefercop.Rows(count).Cells("ColumnPatient").Value = Ds3.Tables(0).Rows(count).Item("patientname").ToString
                         dgvrefercop.Rows(count).Cells("ColumnReg").Value = Ds3.Tables(0).Rows(count).Item("visitdate").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = (CInt(Ds3.Tables(0).Rows(count).Item("TotalAmount").ToString) * 0.01) * CInt(Ds3.Tables(0).Rows(count).Item("value_cop").ToString)
+                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = CopFor(Ds3.Tables(0).Rows(count))
                     Next
                     countcop()
                 ElseIf Ds3.Tables(0).Rows(0).Item("type_cop").ToString = "Value" Then
@@ -202,7 +202,7 @@ Public Class copsummary
                         dgvrefercop.Rows(count).Cells("ColumnReferral").Value = Ds3.Tables(0).Rows(count).Item("referral").ToString
                         dgvrefercop.Rows(count).Cells("ColumnPatient").Value = Ds3.Tables(0).Rows(count).Item("patientname").ToString
                         dgvrefercop.Rows(count).Cells("ColumnReg").Value = Ds3.Tables(0).Rows(count).Item("visitdate").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = Ds3.Tables(0).Rows(count).Item("value_cop").ToString
+                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = CopFor(Ds3.Tables(0).Rows(count))
                     Next
                     countcop()
                 End If
@@ -226,7 +226,7 @@ Public Class copsummary
                         dgvrefercop.Rows(count).Cells("ColumnReferral").Value = Ds4.Tables(0).Rows(count).Item("referral").ToString
                         dgvrefercop.Rows(count).Cells("ColumnPatient").Value = Ds4.Tables(0).Rows(count).Item("patientname").ToString
                         dgvrefercop.Rows(count).Cells("ColumnReg").Value = Ds4.Tables(0).Rows(count).Item("regdate").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = (CInt(Ds4.Tables(0).Rows(count).Item("TotalAmount").ToString) * 0.01) * CInt(Ds4.Tables(0).Rows(count).Item("value_cop").ToString)
+                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = CopFor(Ds4.Tables(0).Rows(count))
                     Next
                     countcop()
                 ElseIf Ds4.Tables(0).Rows(0).Item("type_cop").ToString = "Value" Then
@@ -242,7 +242,7 @@ Public Class copsummary
                         dgvrefercop.Rows(count).Cells("ColumnReferral").Value = Ds4.Tables(0).Rows(count).Item("referral").ToString
                         dgvrefercop.Rows(count).Cells("ColumnPatient").Value = Ds4.Tables(0).Rows(count).Item("patientname").ToString
                         dgvrefercop.Rows(count).Cells("ColumnReg").Value = Ds4.Tables(0).Rows(count).Item("regdate").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = Ds4.Tables(0).Rows(count).Item("value_cop").ToString
+                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = CopFor(Ds4.Tables(0).Rows(count))
                     Next
                     countcop()
                 End If
@@ -264,20 +264,33 @@ Public Class copsummary
     End Sub
 
     ''' <summary>
-    ''' Sums the COP column into LabelCOP. The Integer accumulator rounds each fractional percentage
-    ''' amount, so the label can differ from the grid total. An empty cell adds 0.
+    ''' Sums the COP column into LabelCOP. An empty cell adds 0.
     ''' </summary>
     Sub countcop()
         Try
-            Dim TotlCop As Integer = 0
+            Dim TotlCop As Double = 0
             For rowcount = 0 To dgvrefercop.RowCount - 1
                 TotlCop += dgvrefercop.Rows(rowcount).Cells("ColumnCOP").Value
             Next
             LabelCOP.Text = TotlCop
         Catch ex As Exception
-
+            LabelCOP.Text = ""
+            MsgBox(ex.Message)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Commission for one report row by that row's own type_cop: bill × 1% × rate for
+    ''' "Percentage", value_cop as stored for "Value".
+    ''' </summary>
+    Private Function CopFor(ByVal row As DataRow) As Object
+        If row.Item("type_cop").ToString = "Percentage" Then
+            Return (CDbl(row.Item("TotalAmount").ToString) * 0.01) * CDbl(row.Item("value_cop").ToString)
+        ElseIf row.Item("type_cop").ToString = "Value" Then
+            Return row.Item("value_cop").ToString
+        End If
+        Return Nothing
+    End Function
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim oApp As Excel.ApplicationClass = Nothing
