@@ -163,6 +163,12 @@ Public Class AccountPurchaseTests
         Assert.That(Ui.Messages.Last(), Does.Contain("All values can not be zero"))
         fa.Button1.PerformClick()
         Assert.That(fa.txtpayingamt.Text, [Is].EqualTo("200"))
+        Dim last As DataGridViewCell = fa.DataGridView1.Rows(1).Cells("paidamount")
+        Dim paid As Object = last.Value
+        last.Value = "x"
+        fa.Button2.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from paidunpaid where fid=@p0", fid), [Is].EqualTo(0), "a failed payment posts nothing")
+        last.Value = paid
         fa.txtremarks.Text = "fam " & g
         fa.Button2.PerformClick()
         Ui.Pump()

@@ -121,7 +121,7 @@ Public Class familyaccount
             loadfamilyaccount()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -203,11 +203,12 @@ Public Class familyaccount
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Dim tran As SqlClient.SqlTransaction = Nothing
         Try
             Dim ierror As Integer = 0
             Dim iZero As Integer = 0
@@ -245,14 +246,16 @@ Public Class familyaccount
                     If objshelper.con.State = ConnectionState.Closed Then
                         objshelper.con.Open()
                     End If
+                    tran = objshelper.con.BeginTransaction()
 
                     ' A row is written for every patient, including rows whose paid amount is 0.
-                    ' Each insert commits on its own, so an error partway through leaves the
-                    ' earlier rows in place.
+                    ' All inserts share one transaction, so an error partway through rolls back
+                    ' the earlier rows.
                     For i As Integer = 0 To (DataGridView1.Rows.Count - 1)
                         Dim cmd As New SqlClient.SqlCommand
                         Dim strsql As String = "insert into paidunpaid (paid,unpaid,pdate,pid,remarks,fid) values(@paid,@unpaid,@pdate,@pid,@remarks,@fid)"
                         cmd = New SqlClient.SqlCommand(strsql, objshelper.con)
+                        cmd.Transaction = tran
                         cmd.Parameters.AddWithValue("@paid", DataGridView1.Rows(i).Cells("paidamount").Value)
                         ' The payment is stored twice over: paid as entered and unpaid as its
                         ' negative, so paying 300 writes paid 300 and unpaid -300. The per-patient
@@ -269,11 +272,14 @@ Public Class familyaccount
                     Dim _cmd As New SqlClient.SqlCommand
                     Dim _strsql As String = "insert into familyaccount([fid],[paymentdate],[outstandingamount],[receivedamount]) values (@fid,@paymentdate,@outstandingamount,@receivedamount)"
                     _cmd = New SqlClient.SqlCommand(_strsql, objshelper.con)
+                    _cmd.Transaction = tran
                     _cmd.Parameters.AddWithValue("@fid", TXTFID.Text)
                     _cmd.Parameters.AddWithValue("@paymentdate", pdate.Value.ToString("dd-MM-yyyy"))
                     _cmd.Parameters.AddWithValue("@outstandingamount", txtunpaidamt.Text)
                     _cmd.Parameters.AddWithValue("@receivedamount", txtpayingamt.Text)
                     _cmd.ExecuteNonQuery()
+                    tran.Commit()
+                    tran = Nothing
 
                     loadfamilyaccount()
                     ' Save stays disabled after a successful payment, so the same grid amounts
@@ -284,6 +290,9 @@ Public Class familyaccount
                 End If
             End If
         Catch ex As Exception
+            If tran IsNot Nothing AndAlso tran.Connection IsNot Nothing Then
+                tran.Rollback()
+            End If
             MessageBox.Show(ex.Message)
         End Try
 
