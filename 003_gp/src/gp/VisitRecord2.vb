@@ -32,7 +32,7 @@ Public Class VisitRecord2
             date2.Value = DateTime.Now
             Call loaddoctor()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Sub loaddoctor()
@@ -47,8 +47,7 @@ Public Class VisitRecord2
             ds2.Clear()
             da.Fill(ds2)
 
-            ' If the user has no defaultdata row, Rows(0) throws and the catch leaves the doctor
-            ' list empty.
+            ' If the user has no defaultdata row, Rows(0) throws and the catch shows the message.
             If ds2.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
                 Dim da1 As New SqlDataAdapter
                 Dim ds1 As New DataSet
@@ -67,7 +66,7 @@ Public Class VisitRecord2
                 Me.cmbdoctor.Items.Add("All")
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub btnshow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnshow.Click
@@ -109,7 +108,9 @@ Public Class VisitRecord2
 
 
         Catch ex As Exception
-
+            DataGridView1.DataSource = Nothing
+            Me.Label4.Text = String.Empty
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
