@@ -49,8 +49,8 @@ Public Class customecertificate
         Try
             Dim cmd As New SqlCommand
 
-            Dim query As String = "INSERT INTO [customcerti]([pname],[cdate],[cdetail],[cname])" + "VALUES(@pname,@cdate,@cdetail,@cname)"
-            ' ExecuteNonQuery needs objshelper.con to be open already, unlike Fill, which opens
+            Dim query As String = "INSERT INTO [customcerti]([pname],[cdate],[cdetail],[cname])" + "VALUES(@pname,@cdate,@cdetail,@cname); select scope_identity()"
+            ' ExecuteScalar needs objshelper.con to be open already, unlike Fill, which opens
             ' and closes a closed connection by itself.
             cmd = New SqlCommand(query, objshelper.con)
             cmd.Parameters.AddWithValue("@pname", cmbpname.Text)
@@ -59,10 +59,8 @@ Public Class customecertificate
             cmd.Parameters.AddWithValue("@cdate", dtpc.Text.ToString())
             cmd.Parameters.AddWithValue("@cdetail", txtcformat.Text)
             cmd.Parameters.AddWithValue("@cname", txtcertname.Text)
-            cmd.ExecuteNonQuery()
-            ' crtid shows the highest id in customcerti just after the insert, fetched through a
-            ' separate call on the same connection string.
-            crtid.Text = objshelper.ExecuteScalarValue(objshelper.con.ConnectionString, "select MAX(id) from customcerti")
+            ' crtid shows the id of the row just inserted.
+            crtid.Text = Convert.ToString(cmd.ExecuteScalar())
             MsgBox("Saved Successfully")
         Catch ex As Exception
             MsgBox(ex.Message)
