@@ -54,10 +54,10 @@ Public Class fitnesscertificate2
             myDataAdapter.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             myData.Clear()
             myDataAdapter.Fill(myData)
-            ' If the user has no defaultdata row, this throws and the rest of Load is skipped,
-            ' including filldataall. A value of "All" lists every doctor; any other value is used
+            ' A user without a defaultdata row is treated as "All", so a saved certificate named
+            ' by edit still loads. A value of "All" lists every doctor; any other value is used
             ' as the only doctor name.
-            If myData.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
+            If myData.Tables(0).Rows.Count = 0 OrElse myData.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
 
                 Dim myDataAdapter5 As New SqlClient.SqlDataAdapter
                 Dim myData5 As New DataSet
