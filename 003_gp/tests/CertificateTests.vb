@@ -182,6 +182,18 @@ Public Class CertificateTests
     End Sub
 
     <Test>
+    Public Sub ReferringLetterOpensASavedLetterForAUserWithoutADefaultDoctor()
+        Dim name As String = Unique("RefEdit")
+        Dim pid As String = NewPatient(name)
+        Db.Exec("insert into certificate(pname,type,fromdate,dieasesname,gender,drname,referto,pid) values(@p0,'Referring','02-12-2026','Asthma','Male','DrCert','Dr X',@p1)", name, pid)
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = Unique("clerk")
+        Dim f As gp.Refferingletter = Global.My.MyProject.Forms.Refferingletter
+        f.edit = Db.Scalar("select max(id) from certificate where pid=@p0", pid).ToString()
+        f.Show() : Ui.Pump()
+        Assert.That({f.TextBox1.Text, f.txtfinaldignosis.Text}, [Is].EqualTo({name, "Asthma"}))
+    End Sub
+
+    <Test>
     Public Sub DeathCertificateIsSavedPrintedEditedAndDeleted()
         Dim name As String = Unique("Death")
         Dim pid As String = NewPatient(name)
