@@ -110,7 +110,7 @@ Public Class Deathcertificate
             Dim doctorreg As String = Convert.ToString(regcmd.ExecuteScalar())
             Dim str As String
             If lblcid.Text = "" Then
-                str = "INSERT INTO deathcertificate (pid,pname,relation,psname,resident,datefrom,dateto,deathdate,deathtime,sex,age,manner,causeofdeath,doctor,pregnancy,delivery,doctorreg) VALUES (@pid,@pname,@relation,@psname,@resident,@datefrom,@dateto,@deathdate,@deathtime,@sex,@age,@manner,@causeofdeath,@doctor,@pregnancy,@delivery,@doctorreg)"
+                str = "INSERT INTO deathcertificate (pid,pname,relation,psname,resident,datefrom,dateto,deathdate,deathtime,sex,age,manner,causeofdeath,doctor,pregnancy,delivery,doctorreg) VALUES (@pid,@pname,@relation,@psname,@resident,@datefrom,@dateto,@deathdate,@deathtime,@sex,@age,@manner,@causeofdeath,@doctor,@pregnancy,@delivery,@doctorreg); select scope_identity()"
             Else
                 str = "UPDATE deathcertificate SET pid=@pid,pname=@pname,relation=@relation,psname=@psname,resident=@resident,datefrom=@datefrom,dateto=@dateto,deathdate=@deathdate,deathtime=@deathtime,sex=@sex,age=@age,manner=@manner,causeofdeath=@causeofdeath,doctor=@doctor,pregnancy=@pregnancy,delivery=@delivery,doctorreg=@doctorreg WHERE id=@id"
             End If
@@ -135,10 +135,10 @@ Public Class Deathcertificate
             If lblcid.Text <> "" Then
                 cmd.Parameters.AddWithValue("@id", lblcid.Text)
             End If
-            cmd.ExecuteNonQuery()
-            ' A new certificate takes the highest id, so Print and a second Save refer to it.
+            Dim newid As Object = cmd.ExecuteScalar()
+            ' A new certificate keeps its own row's id, so Print and a second Save refer to it.
             If lblcid.Text = "" Then
-                lblcid.Text = objshelper.ExecuteScalarValue(vellenix.Data.SqlHelper.strCon, "select max(id) from deathcertificate")
+                lblcid.Text = Convert.ToString(newid)
                 MessageBox.Show("Saved successfully")
             Else
                 MessageBox.Show("Updated successfully")
