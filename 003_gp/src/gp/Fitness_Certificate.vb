@@ -50,9 +50,9 @@ Public Class Fitness_Certificate
             objadp.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             objds.Clear()
             objadp.Fill(objds)
-            ' Rows(0) assumes the logged-in user has a defaultdata row; without one the catch
-            ' shows the error and the edit details are never loaded.
-            If objds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
+            ' A logged-in user without a defaultdata row is treated as "All", so a saved
+            ' certificate named by edit still loads.
+            If objds.Tables(0).Rows.Count = 0 OrElse objds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
                 Dim objadpD As New SqlDataAdapter
                 Dim objdsD As New DataSet
                 objadpD = New SqlDataAdapter("Select name from doctmast", objshelper.con)
