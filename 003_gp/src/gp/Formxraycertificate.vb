@@ -38,10 +38,10 @@ Public Class Formxraycertificate
             sqladptddr.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             dsddrname.Clear()
             sqladptddr.Fill(dsddrname)
-            ' Rows(0) assumes the user has a defaultdata row. Without one the exception is shown,
-            ' the doctor list stays empty, and the edit record is never loaded. "All" lists every
-            ' doctor; any other value offers only that one doctor.
-            If dsddrname.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
+            ' A user without a defaultdata row is treated as "All", so a saved certificate named
+            ' by edit still loads. "All" lists every doctor; any other value offers only that one
+            ' doctor.
+            If dsddrname.Tables(0).Rows.Count = 0 OrElse dsddrname.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
                 Dim ssqlcmdDR As New SqlDataAdapter
                 Dim sdsddr = New DataSet
                 ssqlcmdDR = New SqlDataAdapter("Select name from doctmast", objshelper.con)
