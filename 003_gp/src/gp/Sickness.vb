@@ -42,7 +42,7 @@ Public Class Sickness
             objadp.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             Dim objds As New DataSet
             objadp.Fill(objds)
-            If objds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
+            If objds.Tables(0).Rows.Count = 0 OrElse objds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
                 Dim objdsD As New DataSet
                 Dim objadpD As New SqlDataAdapter("Select name from doctmast", objshelper.con)
                 objadpD.Fill(objdsD)
