@@ -158,6 +158,18 @@ Public Class CertificateTests
     End Sub
 
     <Test>
+    Public Sub SicknessCertificateOpensASavedCertificateForAUserWithoutADefaultDoctor()
+        Dim name As String = Unique("SickEdit")
+        Dim pid As String = NewPatient(name)
+        Db.Exec("insert into certificate(pname,type,fromdate,todate,certificatedate,dieasesname,gender,drname,pid) values(@p0,'Sickness','02-12-2026','03-12-2026','02-12-2026','Flu','Male','DrCert',@p1)", name, pid)
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = Unique("clerk")
+        Dim f As gp.Sickness = Global.My.MyProject.Forms.Sickness
+        f.edit = Db.Scalar("select max(id) from certificate where pid=@p0", pid).ToString()
+        f.Show() : Ui.Pump()
+        Assert.That({f.txtpatientname.Text, f.TextBox1.Text}, [Is].EqualTo({name, "Flu"}))
+    End Sub
+
+    <Test>
     Public Sub ReferringLetterNamesTheChosenReferenceDoctor()
         Dim name As String = Unique("Ref")
         Dim pid As String = NewPatient(name)
