@@ -438,7 +438,8 @@ Public Class purchasemedicine
                 Return CInt(str) + 1
             End If
         Catch ex As Exception
-            Return str = ""
+            objsqlhelper.SaveTextToFile("Error In Getid Of Purchaemedicine:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+            Throw
         End Try
     End Function
 
