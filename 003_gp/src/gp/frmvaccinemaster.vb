@@ -94,7 +94,8 @@ Public Class frmvaccinemaster
                 Return CInt(strid) + 1
             End If
         Catch ex As Exception
-            Return CInt(strid = "")
+            objsqlhelper.SaveTextToFile("Error In Getid Of  frmVaccineMaster:" & ex.Message, Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+            Throw
         End Try
     End Function
     Public Sub bindgrid(Optional ByVal strname As String = "")
