@@ -90,7 +90,8 @@ Public Class frmrefmaster
 
 
         Catch ex As Exception
-            Getid = (getvalue = "")
+            objsqlhelper.SaveTextToFile("Error In Getid Of  frmrefmaster:" & ex.Message, AppSettings("errorfile"), "")
+            Throw
         End Try
     End Function
     Sub bindgrid(Optional ByVal strname As String = "")
