@@ -59,7 +59,8 @@ Public Class FormMRMaster
             If str = "" Then Return 1
             Return CInt(str) + 1
         Catch ex As Exception
-            Return CBool(str = "")
+            objsqlhelper.SaveTextToFile("Error In Getid Of FormMRMaster:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+            Throw
         End Try
     End Function
 
