@@ -216,7 +216,8 @@ Public Class FormPurchasePayment
                 Return CInt(i) + 1
             End If
         Catch ex As Exception
-            Return i = ""
+            objsqlhelper.SaveTextToFile("Error In Getid Of FormPurchasePayment:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+            Throw
         End Try
     End Function
 
