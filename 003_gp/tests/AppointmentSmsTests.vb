@@ -442,5 +442,14 @@ Public Class AppointmentSmsTests
         sms.btnsms.PerformClick()
         Assert.That(Sent(contact).First(), Does.Contain("""text"": ""Dear " & name & ", Your vaccination is approaching on " & Day(Today) & ". Please call 9000000001 to schedule your appointment. Thanks, " & company & """"))
         Assert.That(Sent(contact).First(), Does.Contain("""indiaDltContentTemplateId"": ""T-vaccine"""))
+
+        ' With the account not activated nothing is sent, and no SMS is reported sent.
+        Db.Exec("update smslogin set username='' where id=1")
+        Try
+            sms.btnsms.PerformClick()
+        Finally
+            Db.Exec("update smslogin set username='user' where id=1")
+        End Try
+        Assert.That(Ui.Messages.Last(), [Is].EqualTo("SMS Account is not activated yet"))
     End Sub
 End Class

@@ -116,6 +116,7 @@ Public Class smsvaccine
                 usedsms = 0
                 If dts.Tables(0).Rows(0).Item("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
 
                     If DataGridView1.Rows.Count >= 1 Then
@@ -161,6 +162,7 @@ Public Class smsvaccine
                         End If
                     Else
                         MessageBox.Show("Records are not available to send sms")
+                        stati = 0
                     End If
                 End If
 
@@ -197,6 +199,7 @@ Public Class smsvaccine
             stati = 1
 
             If MessageBox.Show("Do you want to send SMS?", "SMS", MessageBoxButtons.YesNo) = DialogResult.Yes Then
+                If DataGridView1.SelectedRows.Count = 0 Then stati = 0
                 Dim dsd As New DataSet
                 Dim dad As New SqlDataAdapter
                 Dim tid As String
@@ -221,6 +224,7 @@ Public Class smsvaccine
                 usedsms = 0
                 If dts.Tables(0).Rows(0).Item("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
                     Dim k As Integer
                     For k = 0 To DataGridView1.SelectedRows.Count - 1
