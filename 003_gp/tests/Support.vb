@@ -164,7 +164,8 @@ Public Module Ui
     Private Sub ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ticker.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible Then Continue For
-            If f.GetType().FullName = "System.Windows.Forms.MessageBox+MessageBoxForm" Then
+            ' A box answered on an earlier tick may still be on screen: it keeps that answer.
+            If f.GetType().FullName = "System.Windows.Forms.MessageBox+MessageBoxForm" AndAlso f.DialogResult = DialogResult.None Then
                 Messages.Add(CStr(Field(f, "msgbox_text")))
                 Dim buttons As MessageBoxButtons = CType(Field(f, "msgbox_buttons"), MessageBoxButtons)
                 Dim r As DialogResult = If(answers.Count > 0, answers.Dequeue(),
