@@ -94,7 +94,8 @@ Public Class frmmedicinemaster
                 Return CInt(id) + 1
             End If
         Catch ex As Exception
-            Return (id = "")
+            objsqlhelper.SaveTextToFile("Error In Getid Of  frmmedicinemaster:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+            Throw
         End Try
     End Function
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
