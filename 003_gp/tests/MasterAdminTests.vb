@@ -122,6 +122,27 @@ Public Class MasterAdminTests
     End Sub
 
     <Test>
+    Public Sub FamilyMasterEditsTheSelectedFamilyAfterTheAddTimerTicks()
+        Dim u As String = Unique()
+        Db.Exec("insert into familymast (name) values (@p0)", "Old " & u)
+        Db.Exec("insert into familymast (name) values (@p0)", "Newest " & u)
+        Dim f As New gp.frmfamilymaster
+        f.Show()
+        Ui.Pump()
+        Click(f, "pboxadd_Click")
+        f.txtsearch.Text = "Old " & u
+        Ui.Pump(100)
+        f.dgvviewall.CurrentCell = f.dgvviewall.Rows(0).Cells(1)
+        Ui.CallPrivate(f, "dgvviewall_RowEnter", f.dgvviewall, New DataGridViewCellEventArgs(1, 0))
+        Click(f, "Timer1_Tick")
+        Click(f, "lbledit_Click")
+        f.txtfamilyname.Text = "Edited " & u
+        Click(f, "pboxsave_Click")
+        f.Close()
+        Assert.That(Db.Scalar("select count(*) from familymast where name in (@p0, @p1)", "Newest " & u, "Edited " & u), [Is].EqualTo(2))
+    End Sub
+
+    <Test>
     Public Sub MasterSavesAreRefusedWithoutTheirRequiredFields()
         Dim name As String = "M" & Unique()
         Dim v As New gp.frmvaccinemaster
@@ -180,18 +201,20 @@ Public Class MasterAdminTests
         Assert.That(Ui.Messages, Has.Some.Contains("Name is already exist"))
     End Sub
 
-    ''' <summary>Opening the medicine master fills its type, dosage and company lists and hides the inner columns.</summary>
+    ''' <summary>Opening the medicine master fills its type, dosage, company and drug lists and hides the inner columns.</summary>
     <Test>
     Public Sub MedicineMasterLoadsItsListsAndHidesItsInnerColumns()
         Dim u As String = Unique()
         Db.Exec("insert into dosageremark (english, type, dose, value) values (@p0, @p1, @p2, 1)", "Rem " & u, "T" & u, "1-" & u)
         Db.Exec("insert into compmast (name) values (@p0)", "Co " & u)
+        Db.Exec("insert into drugmast (name) values (@p0)", "Drug " & u)
         Dim m As New gp.frmmedicinemaster
         m.Show()
         Ui.Pump()
         Assert.That(m.cmbmedicinetype.Items, Has.Member("T" & u))
         Assert.That(m.cmbdosage.AutoCompleteCustomSource, Has.Member("1-" & u))
         Assert.That(m.txtcompnyname.AutoCompleteCustomSource, Has.Member("Co " & u))
+        Assert.That(m.lboxinsdrug.Items, Has.Member("Drug " & u))
         Assert.That({"DosageRemarks", "Instractiondrug", "OpeningQT", "ActionTime"}.Where(Function(c) m.dgvviewall.Columns(c).Visible), [Is].Empty)
     End Sub
 

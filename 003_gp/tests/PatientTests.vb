@@ -85,6 +85,9 @@ Public Class PatientTests
         f.dtpbirthdt.Value = Today.AddYears(-46).AddMonths(-7).AddDays(-11)
         Assert.That(f.txtage.Text & "/" & f.txtmonth.Text & "/" & f.txtdays.Text, [Is].EqualTo("46/7/11"))
         ' A new family from the family button comes back into the registration.
+        ' A deleted last family leaves a gap, so the id the table assigns is not max(id) + 1.
+        Db.Exec("insert into familymast (name) values (@p0)", "GAP" & g)
+        Db.Exec("delete from familymast where name=@p0", "GAP" & g)
         f.cmbfamilyname.Text = "FAM" & g
         Ui.CallPrivate(f, "ADDPBOX_Click", Nothing, EventArgs.Empty)
         Ui.CallPrivate(Ui.Open(Of gp.frmfamilymaster)(), "pboxsave_Click", Nothing, EventArgs.Empty)
