@@ -39,7 +39,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 End Class
