@@ -101,6 +101,7 @@ Partial Public Class MDIMain
             End If
 
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -113,6 +114,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -125,6 +127,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -137,6 +140,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -149,6 +153,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub DosageMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DosageMasterToolStripMenuItem.Click
@@ -161,6 +166,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
