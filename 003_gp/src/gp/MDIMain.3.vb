@@ -34,6 +34,7 @@ Partial Public Class MDIMain
             Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
             Dim brush As Brush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rect)
+            brush.Dispose()
         Catch ex As Exception
         End Try
     End Sub
