@@ -74,6 +74,7 @@ Public Class help
             ' every repaint.
             Dim brush2 As System.Drawing.Drawing2D.LinearGradientBrush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(objshelper.getdata("Select language from setting where id=2", "language", 0, 0)), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush2, rect)
+            brush2.Dispose()
         Catch ex As Exception
 
         End Try
