@@ -34,6 +34,7 @@ Public Class Medgroup1
         listmedtype.Items.Add(ds.Tables(0).Rows(i).Item(0))
       Next
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
     End Try
     Try
       Dim sqlda As New SqlDataAdapter
@@ -49,6 +50,7 @@ Public Class Medgroup1
         listdrugcat.Items.Add(ds.Tables(0).Rows(i).Item(0).ToString.ToUpper)
       Next
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
     End Try
   End Sub
 
@@ -67,6 +69,7 @@ Public Class Medgroup1
         listdrugcat.Items.Add(ds.Tables(0).Rows(i).Item(0).ToString.ToUpper)
       Next
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
     End Try
   End Sub
 
