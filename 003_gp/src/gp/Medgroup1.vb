@@ -79,16 +79,15 @@ Public Class Medgroup1
       Dim ds As New DataSet
       ' With no medicine type chosen, only the category filter applies.
       If Not (listmedtype.SelectedItem = "") Then
-        ' The LIKE pattern has wildcards on both sides, so a category matches any description
-        ' containing it. For example, "ANTI" also matches "ANTIBIOTIC".
-        sqlda = New SqlDataAdapter("select Name from medcinecategory where description like '%' + @description + '%' and Medicinetype like '%' + @MedicineType + '%'", sqlhe.con)
+        ' Both filters match the whole value, so "ANTI" does not match "ANTIBIOTIC".
+        sqlda = New SqlDataAdapter("select Name from medcinecategory where description = @description and Medicinetype = @MedicineType", sqlhe.con)
         sqlda.SelectCommand.Parameters.AddWithValue("@description", Convert.ToString(listdrugcat.SelectedItem))
         sqlda.SelectCommand.Parameters.AddWithValue("@MedicineType", Convert.ToString(listmedtype.SelectedItem))
         ds.Clear()
         sqlda.Fill(ds)
         grd1.DataSource = ds.Tables(0)
       Else
-        sqlda = New SqlDataAdapter("select Name from medcinecategory where description like '%' + @description + '%'", sqlhe.con)
+        sqlda = New SqlDataAdapter("select Name from medcinecategory where description = @description", sqlhe.con)
         sqlda.SelectCommand.Parameters.AddWithValue("@description", Convert.ToString(listdrugcat.SelectedItem))
         ds.Clear()
         sqlda.Fill(ds)
