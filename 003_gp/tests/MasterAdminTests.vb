@@ -283,18 +283,21 @@ Public Class MasterAdminTests
         Dim g As String = Unique()
         Db.Exec("insert into drugmast (name, description) values (@p0, @p1)", "Drug" & g, "Group" & g)
         Db.Exec("insert into medicinemast (name, drug, medicinetype) values (@p0, @p1, 'TAB')", "Med" & g, "Drug" & g)
+        ' A drug and a group whose names contain the chosen ones: their medicine stays out of the lists.
+        Db.Exec("insert into drugmast (name, description) values (@p0, @p1)", "Drug" & g & "X", "Group" & g & "X")
+        Db.Exec("insert into medicinemast (name, drug, medicinetype) values (@p0, @p1, 'TAB')", "Other" & g, "Drug" & g & "X")
         Dim m As New gp.Medgroup
         m.Show()
         Ui.Pump()
         m.listdrugcat.SelectedItem = ("Drug" & g).ToUpper()
         Ui.Pump()
-        Assert.That(m.grd1.Rows(0).Cells(0).Value, [Is].EqualTo("Med" & g))
+        Assert.That(m.grd1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value), [Is].EqualTo({"Med" & g}))
         Dim m1 As New gp.Medgroup1
         m1.Show()
         Ui.Pump()
         m1.listdrugcat.SelectedItem = m1.listdrugcat.Items.Cast(Of Object).First(Function(i) i.ToString().ToUpper() = ("Group" & g).ToUpper())
         Ui.Pump()
-        Assert.That(m1.grd1.Rows(0).Cells(0).Value, [Is].EqualTo("Med" & g))
+        Assert.That(m1.grd1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value), [Is].EqualTo({"Med" & g}))
     End Sub
 
     ' ---- Job 15: administrator ----
@@ -578,6 +581,24 @@ Public Class MasterAdminTests
         Click(f, "btndel_Click")
         Assert.That(Db.Scalar("select subgroup from findings where groupname=@p0", g), [Is].EqualTo("Lens"))
         f.Close()
+    End Sub
+
+    ''' <summary>Deleting a history detail in one subgroup keeps the same detail in the group's other subgroups.</summary>
+    <Test>
+    Public Sub HistoryDeletedInOneSubgroupStaysInTheOther()
+        Dim g As String = "Family " & Unique()
+        For Each subgroup As String In {"Mother", "Father"}
+            Db.Exec("insert into history (groupname, subgroup, detail) values (@p0, @p1, 'Diabetes')", g, subgroup)
+        Next
+        Dim h As New gp.History
+        h.Show()
+        Ui.Pump()
+        h.TreeView1.SelectedNode = h.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = g)
+        h.ListBox1.SelectedItem = "Mother"
+        h.ListBox2.SelectedItem = "Diabetes"
+        Click(h, "btndel_Click")
+        Assert.That(Db.Scalar("select subgroup from history where groupname=@p0", g), [Is].EqualTo("Father"))
+        h.Close()
     End Sub
 
     ''' <summary>A second Save of a new holiday updates it, also when deleted holidays put the table's identity ahead of max(id).</summary>
