@@ -174,7 +174,7 @@ Public Class History
             If OBJSHELPER.con.State = ConnectionState.Closed Then
                 OBJSHELPER.con.Open()
             End If
-            If (MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes) Then
+            If ListBox2.SelectedItem IsNot Nothing AndAlso (MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes) Then
                 sqlcommand = New SqlCommand(query, OBJSHELPER.con)
                 sqlcommand.Parameters.AddWithValue("@detail", Convert.ToString(ListBox2.SelectedItem))
                 sqlcommand.Parameters.AddWithValue("@subgroup", Convert.ToString(ListBox1.SelectedItem))
