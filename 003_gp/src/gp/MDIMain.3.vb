@@ -61,6 +61,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -73,6 +74,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -91,6 +93,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -103,6 +106,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -115,6 +119,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -128,6 +133,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -140,6 +146,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -166,6 +173,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -181,6 +189,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -192,6 +201,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -203,6 +213,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -214,6 +225,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -225,6 +237,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -236,6 +249,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -247,6 +261,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -259,6 +274,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -273,6 +289,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -285,6 +302,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -297,6 +315,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -309,6 +328,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -322,6 +342,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -333,6 +354,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -353,6 +375,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -511,6 +534,7 @@ Partial Public Class MDIMain
         Try
             Setting.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -589,6 +613,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -601,6 +626,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -608,6 +634,7 @@ Partial Public Class MDIMain
         Try
             Frmshortcut.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -615,6 +642,7 @@ Partial Public Class MDIMain
         Try
             help.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -622,6 +650,7 @@ Partial Public Class MDIMain
         Try
             MsgBox(Me.Text & " " & My.Application.Info.Version.ToString, MsgBoxStyle.Information, "About")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
