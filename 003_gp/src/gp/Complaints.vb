@@ -91,17 +91,18 @@ Public Class Complaints
     Private Sub btndel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndel.Click
         Try
             Dim str As String
-            str = "delete from complaints where detail=@detail and groupname=@groupname"
+            ' Rows match on detail, group and subgroup, so only the selected entry is deleted.
+            str = "delete from complaints where detail=@detail and groupname=@groupname and subgroup=@subgroup"
+            If ListBox2.SelectedItem Is Nothing Then Exit Sub
             Dim Cmd As New SqlCommand() 'sql command of database
             If objshelper.con.State = ConnectionState.Closed Then 'if database is not open then it open databse
                 objshelper.con.Open()
             End If
             If MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
                 Cmd = New SqlCommand(str, objshelper.con)
-                ' Concatenating with "" turns a missing selection into an empty string instead of
-                ' Nothing.
                 Cmd.Parameters.AddWithValue("@detail", CStr(ListBox2.SelectedItem & ""))
                 Cmd.Parameters.AddWithValue("@groupname", s & "")
+                Cmd.Parameters.AddWithValue("@subgroup", CStr(ListBox1.SelectedItem & ""))
                 Cmd.ExecuteNonQuery()
                 ' The cascade runs only after the row is deleted. Emptying ListBox2 drops the
                 ' selected ListBox1 entry, and emptying ListBox1 drops the tree node. Failures in
@@ -115,10 +116,9 @@ Public Class Complaints
 
                 End Try
                 Try
-                    If ListBox1.Items.Count <= 0 Then
-                        ' MN is a node's index among its siblings, so this assumes the selected
-                        ' node is a child of the first root node. If it sits elsewhere, a
-                        ' different node or none is removed.
+                    ' MN is a node's index among its siblings, so it is removed only when the
+                    ' selected node is a child of the first root node.
+                    If ListBox1.Items.Count <= 0 AndAlso TreeView1.SelectedNode IsNot Nothing AndAlso TreeView1.SelectedNode.Parent Is TreeView1.Nodes(0) Then
                         TreeView1.Nodes(0).Nodes.RemoveAt(MN)
                     End If
                 Catch ex As Exception
