@@ -190,9 +190,9 @@ Public Class Findings
 
                 End Try
                 Try
-                    If ListBox1.Items.Count <= 0 Then
-                        ' Removes the group at index mn under the first root node, the same layout
-                        ' refresh1 relies on.
+                    ' Removes the group at index mn under the first root node, the same layout
+                    ' refresh1 relies on, only when the selected node is one of those groups.
+                    If ListBox1.Items.Count <= 0 AndAlso TreeView1.SelectedNode IsNot Nothing AndAlso TreeView1.SelectedNode.Parent Is TreeView1.Nodes.Item(0) Then
                         TreeView1.Nodes.Item(0).Nodes.RemoveAt(mn)
                     End If
                 Catch ex As Exception
