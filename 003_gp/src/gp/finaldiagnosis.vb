@@ -155,6 +155,7 @@ Public Class finaldiagnosis
             ' Rows are matched by detail text, so every row sharing that text is deleted. The list
             ' shows distinct texts, so one entry can stand for several rows.
             Dim s As String = "delete from finaldiagnosis where detail=@detail"
+            If ListBox2.SelectedItem Is Nothing Then Exit Sub
             Dim cmd As New SqlCommand
             If OBJSHELPER.con.State = ConnectionState.Closed Then OBJSHELPER.con.Open()
             If MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
