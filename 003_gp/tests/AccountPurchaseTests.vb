@@ -163,6 +163,12 @@ Public Class AccountPurchaseTests
         Assert.That(Ui.Messages.Last(), Does.Contain("All values can not be zero"))
         fa.Button1.PerformClick()
         Assert.That(fa.txtpayingamt.Text, [Is].EqualTo("200"))
+        Dim last As DataGridViewCell = fa.DataGridView1.Rows(1).Cells("paidamount")
+        Dim paid As Object = last.Value
+        last.Value = "x"
+        fa.Button2.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from paidunpaid where fid=@p0", fid), [Is].EqualTo(0), "a failed payment posts nothing")
+        last.Value = paid
         fa.txtremarks.Text = "fam " & g
         fa.Button2.PerformClick()
         Ui.Pump()
@@ -514,11 +520,14 @@ Public Class AccountPurchaseTests
         Assert.That(Lines(grid.DataGridView1), Has.Some.StartWith(Pid("Indu") & "|Indu " & g & "|||50|40").And.Some.Contains("|Total|"))
     End Sub
 
-    ''' <summary>Paid Unpaid: a name typed with two spaces still finds the patient.</summary>
+    ''' <summary>Paid Unpaid: a name typed with two spaces, or with the family name too, still finds the patient.</summary>
     <Test>
     Public Sub PaidUnpaidFindsANameTypedWithTwoSpaces()
         Dim pu As gp.Paidunpaid = Open(Of gp.Paidunpaid)(Function(m) m.PaidUnpaiToolStripMenuItem)
-        pu.TXTPNAME.Text = "Asha  " & g
+        pu.TXTPNAME.Text = "Asha " & g : pu.txtfamilyname.Text = "Iyer " & g
+        pu.Button5.PerformClick()
+        Assert.That(pu.grdpatientdetails.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("PatientName").Value)), [Is].EqualTo({"Asha " & g}), "with her family name")
+        pu.TXTPNAME.Text = "Asha  " & g : pu.txtfamilyname.Text = ""
         pu.Button5.PerformClick()
         Assert.That(pu.grdpatientdetails.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("PatientName").Value)), [Is].EqualTo({"Asha " & g}))
     End Sub

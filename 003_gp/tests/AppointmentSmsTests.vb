@@ -294,7 +294,7 @@ Public Class AppointmentSmsTests
         Finally
             Db.Exec("update smslogin set username='user' where id=1")
         End Try
-        Assert.That(Ui.Messages, Has.Member("SMS Account is not activated yet"))
+        Assert.That(Ui.Messages, Has.Member("SMS Account is not activated yet").And.No.Member("SMS Sent"))
         Assert.That(Sent(contact), [Is].Empty)
     End Sub
 
@@ -316,6 +316,13 @@ Public Class AppointmentSmsTests
         Assert.That(Sent(contact).Single(), Does.Contain("""text"": ""Dear " & name & ", On this special day " & company & " wishes you a very Happy BirthDay and great success for the years ahead. - " & company & """"))
         Assert.That(Sent(contact).Single(), Does.Contain("""indiaDltContentTemplateId"": ""T-birthday"""))
         Assert.That(Sent(other), [Is].Empty)
+
+        ' A promotional text keeps its %, + and #.
+        sms.txtname.Text = name
+        RowOf(sms.DataGridView1, "pname", name).Selected = True
+        sms.txtsms.Text = "50% off + a free check #1"
+        sms.ButtonPromo.PerformClick()
+        Assert.That(Sent(contact).Last(), Does.Contain("""text"": ""50% off + a free check #1"""))
     End Sub
 
     <Test>
@@ -435,5 +442,14 @@ Public Class AppointmentSmsTests
         sms.btnsms.PerformClick()
         Assert.That(Sent(contact).First(), Does.Contain("""text"": ""Dear " & name & ", Your vaccination is approaching on " & Day(Today) & ". Please call 9000000001 to schedule your appointment. Thanks, " & company & """"))
         Assert.That(Sent(contact).First(), Does.Contain("""indiaDltContentTemplateId"": ""T-vaccine"""))
+
+        ' With the account not activated nothing is sent, and no SMS is reported sent.
+        Db.Exec("update smslogin set username='' where id=1")
+        Try
+            sms.btnsms.PerformClick()
+        Finally
+            Db.Exec("update smslogin set username='user' where id=1")
+        End Try
+        Assert.That(Ui.Messages.Last(), [Is].EqualTo("SMS Account is not activated yet"))
     End Sub
 End Class

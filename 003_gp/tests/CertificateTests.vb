@@ -158,6 +158,18 @@ Public Class CertificateTests
     End Sub
 
     <Test>
+    Public Sub SicknessCertificateOpensASavedCertificateForAUserWithoutADefaultDoctor()
+        Dim name As String = Unique("SickEdit")
+        Dim pid As String = NewPatient(name)
+        Db.Exec("insert into certificate(pname,type,fromdate,todate,certificatedate,dieasesname,gender,drname,pid) values(@p0,'Sickness','02-12-2026','03-12-2026','02-12-2026','Flu','Male','DrCert',@p1)", name, pid)
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = Unique("clerk")
+        Dim f As gp.Sickness = Global.My.MyProject.Forms.Sickness
+        f.edit = Db.Scalar("select max(id) from certificate where pid=@p0", pid).ToString()
+        f.Show() : Ui.Pump()
+        Assert.That({f.txtpatientname.Text, f.TextBox1.Text}, [Is].EqualTo({name, "Flu"}))
+    End Sub
+
+    <Test>
     Public Sub ReferringLetterNamesTheChosenReferenceDoctor()
         Dim name As String = Unique("Ref")
         Dim pid As String = NewPatient(name)
@@ -179,6 +191,18 @@ Public Class CertificateTests
         f.Button1.PerformClick() : Ui.Pump(1000)
         Assert.That(Db.Scalar("select referto from certificate where pid=@p0 and type='Referring'", pid), [Is].EqualTo(refdoctor))
         Assert.That(printed, Does.Contain(refdoctor))
+    End Sub
+
+    <Test>
+    Public Sub ReferringLetterOpensASavedLetterForAUserWithoutADefaultDoctor()
+        Dim name As String = Unique("RefEdit")
+        Dim pid As String = NewPatient(name)
+        Db.Exec("insert into certificate(pname,type,fromdate,dieasesname,gender,drname,referto,pid) values(@p0,'Referring','02-12-2026','Asthma','Male','DrCert','Dr X',@p1)", name, pid)
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = Unique("clerk")
+        Dim f As gp.Refferingletter = Global.My.MyProject.Forms.Refferingletter
+        f.edit = Db.Scalar("select max(id) from certificate where pid=@p0", pid).ToString()
+        f.Show() : Ui.Pump()
+        Assert.That({f.TextBox1.Text, f.txtfinaldignosis.Text}, [Is].EqualTo({name, "Asthma"}))
     End Sub
 
     <Test>

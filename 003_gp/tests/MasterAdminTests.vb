@@ -122,6 +122,27 @@ Public Class MasterAdminTests
     End Sub
 
     <Test>
+    Public Sub FamilyMasterEditsTheSelectedFamilyAfterTheAddTimerTicks()
+        Dim u As String = Unique()
+        Db.Exec("insert into familymast (name) values (@p0)", "Old " & u)
+        Db.Exec("insert into familymast (name) values (@p0)", "Newest " & u)
+        Dim f As New gp.frmfamilymaster
+        f.Show()
+        Ui.Pump()
+        Click(f, "pboxadd_Click")
+        f.txtsearch.Text = "Old " & u
+        Ui.Pump(100)
+        f.dgvviewall.CurrentCell = f.dgvviewall.Rows(0).Cells(1)
+        Ui.CallPrivate(f, "dgvviewall_RowEnter", f.dgvviewall, New DataGridViewCellEventArgs(1, 0))
+        Click(f, "Timer1_Tick")
+        Click(f, "lbledit_Click")
+        f.txtfamilyname.Text = "Edited " & u
+        Click(f, "pboxsave_Click")
+        f.Close()
+        Assert.That(Db.Scalar("select count(*) from familymast where name in (@p0, @p1)", "Newest " & u, "Edited " & u), [Is].EqualTo(2))
+    End Sub
+
+    <Test>
     Public Sub MasterSavesAreRefusedWithoutTheirRequiredFields()
         Dim name As String = "M" & Unique()
         Dim v As New gp.frmvaccinemaster
@@ -180,18 +201,20 @@ Public Class MasterAdminTests
         Assert.That(Ui.Messages, Has.Some.Contains("Name is already exist"))
     End Sub
 
-    ''' <summary>Opening the medicine master fills its type, dosage and company lists and hides the inner columns.</summary>
+    ''' <summary>Opening the medicine master fills its type, dosage, company and drug lists and hides the inner columns.</summary>
     <Test>
     Public Sub MedicineMasterLoadsItsListsAndHidesItsInnerColumns()
         Dim u As String = Unique()
         Db.Exec("insert into dosageremark (english, type, dose, value) values (@p0, @p1, @p2, 1)", "Rem " & u, "T" & u, "1-" & u)
         Db.Exec("insert into compmast (name) values (@p0)", "Co " & u)
+        Db.Exec("insert into drugmast (name) values (@p0)", "Drug " & u)
         Dim m As New gp.frmmedicinemaster
         m.Show()
         Ui.Pump()
         Assert.That(m.cmbmedicinetype.Items, Has.Member("T" & u))
         Assert.That(m.cmbdosage.AutoCompleteCustomSource, Has.Member("1-" & u))
         Assert.That(m.txtcompnyname.AutoCompleteCustomSource, Has.Member("Co " & u))
+        Assert.That(m.lboxinsdrug.Items, Has.Member("Drug " & u))
         Assert.That({"DosageRemarks", "Instractiondrug", "OpeningQT", "ActionTime"}.Where(Function(c) m.dgvviewall.Columns(c).Visible), [Is].Empty)
     End Sub
 
@@ -260,18 +283,21 @@ Public Class MasterAdminTests
         Dim g As String = Unique()
         Db.Exec("insert into drugmast (name, description) values (@p0, @p1)", "Drug" & g, "Group" & g)
         Db.Exec("insert into medicinemast (name, drug, medicinetype) values (@p0, @p1, 'TAB')", "Med" & g, "Drug" & g)
+        ' A drug and a group whose names contain the chosen ones: their medicine stays out of the lists.
+        Db.Exec("insert into drugmast (name, description) values (@p0, @p1)", "Drug" & g & "X", "Group" & g & "X")
+        Db.Exec("insert into medicinemast (name, drug, medicinetype) values (@p0, @p1, 'TAB')", "Other" & g, "Drug" & g & "X")
         Dim m As New gp.Medgroup
         m.Show()
         Ui.Pump()
         m.listdrugcat.SelectedItem = ("Drug" & g).ToUpper()
         Ui.Pump()
-        Assert.That(m.grd1.Rows(0).Cells(0).Value, [Is].EqualTo("Med" & g))
+        Assert.That(m.grd1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value), [Is].EqualTo({"Med" & g}))
         Dim m1 As New gp.Medgroup1
         m1.Show()
         Ui.Pump()
         m1.listdrugcat.SelectedItem = m1.listdrugcat.Items.Cast(Of Object).First(Function(i) i.ToString().ToUpper() = ("Group" & g).ToUpper())
         Ui.Pump()
-        Assert.That(m1.grd1.Rows(0).Cells(0).Value, [Is].EqualTo("Med" & g))
+        Assert.That(m1.grd1.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(0).Value), [Is].EqualTo({"Med" & g}))
     End Sub
 
     ' ---- Job 15: administrator ----
@@ -517,6 +543,28 @@ Public Class MasterAdminTests
         Assert.That(Db.Table("select header1, topm from reportheader where username=@p0", user).Rows(0).ItemArray, [Is].EqualTo({"Clinic", 3.0}))
     End Sub
 
+    ''' <summary>The print preview's no-header button changes the signed-in user's rows alone; the A5 blank case paper takes the A5 row's margin.</summary>
+    <Test>
+    Public Sub NoHeaderKeepsOtherUsersMarginsAndTheA5BlankPaperTakesTheA5Margin()
+        Dim user As String = "m" & Unique(), other As String = "m" & Unique()
+        For Each u As String In {user, other}
+            For Each page As String In {"A4", "A5"}
+                Db.Exec("insert into reportheader (header1, header2, header3, topm, bottomm, leftm, rightm, state, page, username) values ('', '', '', 0, 0.5, 0, 0, 'enable', @p1, @p0)", u, page)
+            Next
+        Next
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = user
+        Dim print As New gp.frmprint
+        print.Label1.Text = "0" : print.visitid.Text = "0" : print.lbldoctorid.Text = "0" : print.reporttext.Text = "blankcasea5"
+        print.Show()
+        Ui.Pump()
+        print.TextBoxTop.Text = "2"
+        Click(print, "ButtonNoHeader_Click")
+        Assert.That(Db.Scalar("select count(*) from reportheader where username=@p0 and bottomm=0.5", other), [Is].EqualTo(2))
+        Db.Exec("update reportheader set topm=1 where username=@p0 and page='A4'", user)
+        print.CrystalReportViewer1_Load(Nothing, EventArgs.Empty)
+        Assert.That(print.rptblankcaseA5.PrintOptions.PageMargins.topMargin, [Is].EqualTo(2 * 1440))
+    End Sub
+
     ''' <summary>Deleting a finding's detail in one subgroup keeps the same detail in the group's other subgroups.</summary>
     <Test>
     Public Sub FindingDeletedInOneSubgroupStaysInTheOther()
@@ -533,6 +581,24 @@ Public Class MasterAdminTests
         Click(f, "btndel_Click")
         Assert.That(Db.Scalar("select subgroup from findings where groupname=@p0", g), [Is].EqualTo("Lens"))
         f.Close()
+    End Sub
+
+    ''' <summary>Deleting a history detail in one subgroup keeps the same detail in the group's other subgroups.</summary>
+    <Test>
+    Public Sub HistoryDeletedInOneSubgroupStaysInTheOther()
+        Dim g As String = "Family " & Unique()
+        For Each subgroup As String In {"Mother", "Father"}
+            Db.Exec("insert into history (groupname, subgroup, detail) values (@p0, @p1, 'Diabetes')", g, subgroup)
+        Next
+        Dim h As New gp.History
+        h.Show()
+        Ui.Pump()
+        h.TreeView1.SelectedNode = h.TreeView1.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(n) n.Text = g)
+        h.ListBox1.SelectedItem = "Mother"
+        h.ListBox2.SelectedItem = "Diabetes"
+        Click(h, "btndel_Click")
+        Assert.That(Db.Scalar("select subgroup from history where groupname=@p0", g), [Is].EqualTo("Father"))
+        h.Close()
     End Sub
 
     ''' <summary>A second Save of a new holiday updates it, also when deleted holidays put the table's identity ahead of max(id).</summary>

@@ -361,6 +361,29 @@ Public Class OpdTests
         opd.cmbprescriptionTemp.Text = "PT" & g
         opd.ButtonLoadPreTemp.PerformClick()
         Assert.That(opd.dgvprescription.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("MedicineName").Value)), [Is].EqualTo({"Para" & g, "Cet" & g}))
+
+        opd.dgvprescription.Rows.Clear()
+        opd.deleteprescriptiontemplate.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from prescriptiontemplates where templates=@p0", "PT" & g), [Is].EqualTo(0), "deleted with an empty prescription")
+        Db.Exec("insert into prescriptiontemplates (templates, medicine) values (@p0, 'Para')", "New" & g)
+        opd.cmbprescriptionTemp.Text = "New" & g
+        opd.DeleteToolStripMenuItem2.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from prescriptiontemplates where templates=@p0", "New" & g), [Is].EqualTo(0), "a name not in the list is deleted too")
+    End Sub
+
+    <Test>
+    Public Sub AnOperationTemplateNameTypedWithALeadingSpaceUpdatesTheStoredTemplate()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim opd As gp.OPD = OpenOpd()
+        opd.TabControl1.SelectTab("TabPage9")
+        Ui.Pump(50)
+        opd.ComboBoxoperationtemplate.Text = "OT" & g
+        opd.TextBoxOperationDetails.Text = "First"
+        opd.ButtonSaveOperationTemp.PerformClick()
+        opd.ComboBoxoperationtemplate.Text = " OT" & g
+        opd.TextBoxOperationDetails.Text = "Second"
+        opd.ButtonSaveOperationTemp.PerformClick()
+        Assert.That(Db.Table("select templatedetails from OperationTemplate where templatename=@p0", "OT" & g).Rows.Cast(Of DataRow).Select(Function(r) r(0)), [Is].EqualTo({"Second"}))
     End Sub
 
     <Test>
@@ -407,6 +430,7 @@ Public Class OpdTests
     Public Sub PickingADosageSetsTheRowsQuantityFromTheRemarksDailyValue()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)
+        Db.Exec("insert into dosageremark (dose, english, hindi, value, type, isone) values ('0-0-1', 'Night', @p0, 1, 'SYP', 'true')", "Thrice " & g)
         Db.Exec("insert into dosageremark (dose, english, value, type, isone) values ('1-1-1', @p0, 3, 'TAB', 'false')", "Thrice " & g)
         Dim opd As gp.OPD = OpenOpd()
         AddMedicine(opd, "Para" & g)
@@ -422,6 +446,27 @@ Public Class OpdTests
         Assert.That(row.Cells("Dosage").Value, [Is].EqualTo("1-1-1"))
         Assert.That(row.Cells("DosageRemarks").Value, [Is].EqualTo("Thrice " & g))
         Assert.That(CInt(row.Cells("Total").Value), [Is].EqualTo(15), "3 a day for the medicine's 5 days")
+        Ui.CallPrivate(opd, "txtdays_KeyDown", opd.txtdays, New KeyEventArgs(Keys.Enter))
+        Assert.That(CInt(row.Cells("Total").Value), [Is].EqualTo(15), "Enter in the days box recomputes it alike")
+    End Sub
+
+    <Test>
+    Public Sub TheQuantityTypedInComesFromTheRemarkOfTheChosenDoseInAnyLanguageColumn()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        ' The same remark, copied into the Hindi column, first for a once-only dose.
+        Db.Exec("insert into dosageremark (dose, english, hindi, value, type, isone) values ('1-0-0', @p0, @p0, 1, 'TAB', 'true')", "After food " & g)
+        Db.Exec("insert into dosageremark (dose, english, hindi, value, type, isone) values ('1-1-1', @p0, @p0, 3, 'TAB', 'false')", "After food " & g)
+        Db.Exec("insert into dosageremark (dose, marathi, value, type, isone) values ('1-0-1', @p0, 2, 'TAB', 'false')", "Jevanantar " & g)
+        Dim opd As gp.OPD = OpenOpd()
+        opd.cmbmedicinename.Text = "Para" & g
+        opd.Cmbpresctype.Text = "TAB"
+        opd.txtcurrentday.Text = "5"
+        For Each c As Tuple(Of String, String, String) In {Tuple.Create("1-1-1", "After food " & g, "15"), Tuple.Create("1-0-1", "Jevanantar " & g, "10")}
+            opd.cmbcurrentdose.Text = c.Item1
+            opd.cmbcurrentdosageremark.Text = c.Item2
+            Ui.CallPrivate(opd, "txtcurrentday_KeyUp", opd.txtcurrentday, New KeyEventArgs(Keys.D5))
+            Assert.That(opd.txttotalmenual.Text, [Is].EqualTo(c.Item3), c.Item2)
+        Next
     End Sub
 
     <Test>

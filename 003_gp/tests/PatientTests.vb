@@ -85,6 +85,9 @@ Public Class PatientTests
         f.dtpbirthdt.Value = Today.AddYears(-46).AddMonths(-7).AddDays(-11)
         Assert.That(f.txtage.Text & "/" & f.txtmonth.Text & "/" & f.txtdays.Text, [Is].EqualTo("46/7/11"))
         ' A new family from the family button comes back into the registration.
+        ' A deleted last family leaves a gap, so the id the table assigns is not max(id) + 1.
+        Db.Exec("insert into familymast (name) values (@p0)", "GAP" & g)
+        Db.Exec("delete from familymast where name=@p0", "GAP" & g)
         f.cmbfamilyname.Text = "FAM" & g
         Ui.CallPrivate(f, "ADDPBOX_Click", Nothing, EventArgs.Empty)
         Ui.CallPrivate(Ui.Open(Of gp.frmfamilymaster)(), "pboxsave_Click", Nothing, EventArgs.Empty)
@@ -130,6 +133,11 @@ Public Class PatientTests
             Assert.That(Ui.Messages.Last(), Does.Contain("already exist").Or.Contain("Saved successfully"))
         Next
         Assert.That(Db.Scalar("select count(*) from patientmast where patientname=@p0", "SAME " & g), [Is].EqualTo(2), "No keeps the second one out, Yes stores it")
+        f.btnnew.PerformClick()
+        f.txtpatientname.Text = " SAME " & g & " "
+        Ui.Answer(DialogResult.No)
+        f.btnsave.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from patientmast where patientname=@p0", "SAME " & g), [Is].EqualTo(2), "the name typed with spaces around it is asked about too")
     End Sub
 
     <Test>

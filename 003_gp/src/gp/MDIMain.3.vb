@@ -34,6 +34,7 @@ Partial Public Class MDIMain
             Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
             Dim brush As Brush = New Drawing2D.LinearGradientBrush(rect, Color.Beige, Color.FromArgb(CInt(objhelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(brush, rect)
+            brush.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -60,6 +61,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -72,6 +74,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -90,6 +93,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -102,6 +106,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -114,6 +119,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -127,6 +133,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -139,6 +146,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -165,6 +173,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -180,6 +189,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -191,6 +201,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -202,6 +213,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -213,6 +225,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -224,6 +237,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -235,6 +249,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -246,6 +261,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -258,6 +274,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -272,6 +289,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -284,6 +302,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -296,6 +315,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -308,6 +328,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -321,6 +342,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -332,6 +354,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -352,6 +375,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -510,6 +534,7 @@ Partial Public Class MDIMain
         Try
             Setting.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -588,6 +613,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -600,6 +626,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -607,6 +634,7 @@ Partial Public Class MDIMain
         Try
             Frmshortcut.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -614,6 +642,7 @@ Partial Public Class MDIMain
         Try
             help.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -621,6 +650,7 @@ Partial Public Class MDIMain
         Try
             MsgBox(Me.Text & " " & My.Application.Info.Version.ToString, MsgBoxStyle.Information, "About")
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

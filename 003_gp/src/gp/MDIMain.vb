@@ -51,11 +51,11 @@ Partial Public Class MDIMain
                 End If
             Next
             ' Any exception from opening the child, or from a Nothing frmchild, is caught and
-            ' discarded. The caller gets no signal either way.
+            ' shown to the user. The caller gets no signal either way.
             objclscommonfun = New clscommonfun
             objclscommonfun.openmdichild(frmchild, Me)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         Finally
             ' Finally also runs on the early Exit Sub. So objclscommonfun is always cleared when
             ' this returns, whether the form opened, was skipped or failed.
@@ -87,6 +87,7 @@ Partial Public Class MDIMain
             End If
 
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -100,6 +101,7 @@ Partial Public Class MDIMain
             End If
 
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -112,6 +114,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -124,6 +127,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -136,6 +140,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -148,6 +153,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub DosageMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DosageMasterToolStripMenuItem.Click
@@ -160,6 +166,7 @@ Partial Public Class MDIMain
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
             End If
         Catch excp As Exception
+            MsgBox(excp.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -34,6 +34,7 @@ Public Class Medgroup1
         listmedtype.Items.Add(ds.Tables(0).Rows(i).Item(0))
       Next
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
     End Try
     Try
       Dim sqlda As New SqlDataAdapter
@@ -49,6 +50,7 @@ Public Class Medgroup1
         listdrugcat.Items.Add(ds.Tables(0).Rows(i).Item(0).ToString.ToUpper)
       Next
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
     End Try
   End Sub
 
@@ -67,6 +69,7 @@ Public Class Medgroup1
         listdrugcat.Items.Add(ds.Tables(0).Rows(i).Item(0).ToString.ToUpper)
       Next
     Catch ex As Exception
+      MessageBox.Show(ex.Message)
     End Try
   End Sub
 
@@ -76,16 +79,15 @@ Public Class Medgroup1
       Dim ds As New DataSet
       ' With no medicine type chosen, only the category filter applies.
       If Not (listmedtype.SelectedItem = "") Then
-        ' The LIKE pattern has wildcards on both sides, so a category matches any description
-        ' containing it. For example, "ANTI" also matches "ANTIBIOTIC".
-        sqlda = New SqlDataAdapter("select Name from medcinecategory where description like '%' + @description + '%' and Medicinetype like '%' + @MedicineType + '%'", sqlhe.con)
+        ' Both filters match the whole value, so "ANTI" does not match "ANTIBIOTIC".
+        sqlda = New SqlDataAdapter("select Name from medcinecategory where description = @description and Medicinetype = @MedicineType", sqlhe.con)
         sqlda.SelectCommand.Parameters.AddWithValue("@description", Convert.ToString(listdrugcat.SelectedItem))
         sqlda.SelectCommand.Parameters.AddWithValue("@MedicineType", Convert.ToString(listmedtype.SelectedItem))
         ds.Clear()
         sqlda.Fill(ds)
         grd1.DataSource = ds.Tables(0)
       Else
-        sqlda = New SqlDataAdapter("select Name from medcinecategory where description like '%' + @description + '%'", sqlhe.con)
+        sqlda = New SqlDataAdapter("select Name from medcinecategory where description = @description", sqlhe.con)
         sqlda.SelectCommand.Parameters.AddWithValue("@description", Convert.ToString(listdrugcat.SelectedItem))
         ds.Clear()
         sqlda.Fill(ds)
@@ -100,6 +102,7 @@ Public Class Medgroup1
   End Sub
 
   Private Sub grd1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grd1.CellClick
+    If e.RowIndex < 0 Then Exit Sub
     Try
       ' If the active MDI child is not an OPD window, the cast throws. The error is swallowed and
       ' this window stays open.
@@ -109,6 +112,7 @@ Public Class Medgroup1
     End Try
   End Sub
   Private Sub grd1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles grd1.CellContentClick
+    If e.RowIndex < 0 Then Exit Sub
     Try
       CType(MDIMain.ActiveMdiChild(), OPD).cmbmedicinename.Text = grd1.CurrentRow.Cells(0).Value
       Close()

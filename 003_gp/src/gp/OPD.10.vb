@@ -112,8 +112,9 @@ Partial Public Class OPD
             ' The end colour is the ARGB integer stored in the language column of setting row 2.
             ' The rectangle uses the form's size, so it covers the whole tab. Any failure leaves
             ' the default background.
-            Dim w As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(b, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(w, b)
+            Using w As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(b, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(w, b)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -121,8 +122,9 @@ Partial Public Class OPD
     Private Sub TabPage4_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TabPage4.Paint
         Try
             Dim b As Rectangle = New Rectangle(0, 0, Me.Width, Me.Height)
-            Dim w As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(b, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
-            e.Graphics.FillRectangle(w, b)
+            Using w As Brush = New System.Drawing.Drawing2D.LinearGradientBrush(b, Color.Beige, Color.FromArgb(objsqlhelper.getdata("Select language from setting where id=2", "language", 0, 0)), System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal)
+                e.Graphics.FillRectangle(w, b)
+            End Using
         Catch ex As Exception
 
         End Try
@@ -326,7 +328,7 @@ Partial Public Class OPD
         ' Returns the requested column of the first matching row. No match throws, and the
         ' caller's inner Try then leaves the total quantity unchanged. Callers pass only "isone"
         ' or "VALUE".
-        Dim da As New SqlDataAdapter("Select " & column & " from dosageremark where DOSE=@dose and type=@type and english=@remark or hindi=@remark or gujarati=@remark or marathi=@remark", objsqlhelper.con)
+        Dim da As New SqlDataAdapter("Select " & column & " from dosageremark where DOSE=@dose and type=@type and (english=@remark or hindi=@remark or gujarati=@remark or marathi=@remark)", objsqlhelper.con)
         Dim ds As New DataSet
         da.SelectCommand.Parameters.AddWithValue("@dose", cmbcurrentdose.Text)
         da.SelectCommand.Parameters.AddWithValue("@type", Cmbpresctype.Text)
@@ -351,7 +353,7 @@ Partial Public Class OPD
         Try
             Dim d As ComboBox = CType(sender, ComboBox)
             Dim intNewWidth As Integer = d.DropDownWidth
-            Dim objGraphics As System.Drawing.Graphics = d.CreateGraphics
+            Using objGraphics As System.Drawing.Graphics = d.CreateGraphics
             Dim objFont As System.Drawing.Font = d.Font
             Dim intItemWidth As Integer
             Dim strText As String
@@ -363,6 +365,7 @@ Partial Public Class OPD
                     intNewWidth = intItemWidth
                 End If
             Next
+            End Using
             d.DropDownWidth = intNewWidth
         Catch ex As Exception
 

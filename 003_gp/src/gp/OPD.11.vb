@@ -13,8 +13,8 @@ Partial Public Class OPD
             Dim doctorid As Integer
             ds.Clear()
             da.Fill(ds)
-            ' If no doctor has the name shown in cmbdoctor, Rows(0) throws. The empty catch then
-            ' drops the whole print with no message. If several doctors share the name, the first
+            ' If no doctor has the name shown in cmbdoctor, Rows(0) throws. The catch then shows
+            ' the error and nothing is printed. If several doctors share the name, the first
             ' row returned is used.
             doctorid = ds.Tables(0).Rows(0)("id")
             Dim ptrenew As New frmprint
@@ -33,6 +33,7 @@ Partial Public Class OPD
             ptrenew.rptcase.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -61,6 +62,7 @@ Partial Public Class OPD
             ptrenew.rptcasea5.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -87,6 +89,7 @@ Partial Public Class OPD
                 ptrenew.invreporta4.PrintToPrinter(1, False, 0, 0)
                 ptrenew.Dispose()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
         End Try
@@ -113,6 +116,7 @@ Partial Public Class OPD
             ptrenew.invreporta5.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -141,6 +145,7 @@ Partial Public Class OPD
             ptrenew.rpt.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -169,6 +174,7 @@ Partial Public Class OPD
             ptrenew.rpta5.PrintToPrinter(1, False, 0, 0)
             ptrenew.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -281,30 +287,28 @@ Partial Public Class OPD
                 da = New SqlDataAdapter
                 da = New SqlDataAdapter("select ID from Patientmast where ID=@id", objsqlhelper.con)
                 ' The parameter is typed Int, so a non-numeric or empty patient id fails here. The
-                ' outer catch swallows that, and the save is skipped, but the print block below
-                ' still runs.
+                ' outer catch shows that, and the save and the print below are skipped.
                 da.SelectCommand.Parameters.Add("@id", SqlDbType.Int).Value = txtpatientid.Text
                 ds1.Clear()
                 da.Fill(ds1)
                 Try
-                    ' No matching row makes Rows(0) throw, and the catch below treats that as a
-                    ' new patient. An exception from updatepatient1 or updatepatient also lands in
-                    ' that catch, so SavePatient runs after a failed update too.
-                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    ' No matching row means a new patient. An exception from updatepatient1 or
+                    ' updatepatient is passed on, so a failed update never saves a second patient.
+                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
                 Catch ex As Exception
-                    ' Reached when the patient id has no row in Patientmast, or when an update
-                    ' call above throws.
-                    SavePatient()
+                    Throw
                 End Try
                 ' This runs only if the save path above did not throw out of the surrounding Try.
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             'print
             Try
@@ -327,11 +331,12 @@ Partial Public Class OPD
                 frmprint.CrystalReportViewer1_Load(e, e)
                 frmprint.rpta5.PrintToPrinter(1, False, 0, 0)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         Catch ex As Exception
-            ' Shows errors only from the language update and the list reloads, because the inner
-            ' blocks swallow their own errors.
+            ' Shows errors from the language update and the list reloads; the inner blocks show
+            ' their own errors.
             MessageBox.Show(ex.Message)
         End Try
 
@@ -377,18 +382,20 @@ Partial Public Class OPD
                 ds1.Clear()
                 da.Fill(ds1)
                 Try
-                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
                 Catch ex As Exception
-                    SavePatient()
+                    Throw
                 End Try
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             'print
             Try
@@ -408,6 +415,7 @@ Partial Public Class OPD
                 frmprint.CrystalReportViewer1_Load(e, e)
                 frmprint.rpt.PrintToPrinter(1, False, 0, 0)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
 
         Catch ex As Exception
@@ -455,18 +463,20 @@ Partial Public Class OPD
                 ds1.Clear()
                 da.Fill(ds1)
                 Try
-                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
                 Catch ex As Exception
-                    SavePatient()
+                    Throw
                 End Try
                 chknewadded()
                 viewunpaid()
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             'print
             Try
@@ -486,6 +496,7 @@ Partial Public Class OPD
                 frmprint.CrystalReportViewer1_Load(e, e)
                 frmprint.rpta5.PrintToPrinter(1, False, 0, 0)
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message)

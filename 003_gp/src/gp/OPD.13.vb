@@ -90,7 +90,7 @@ found:
 
     Private Sub dtpfollowupdt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpfollowupdt.TextChanged
         ' Shows the weekday name of the follow-up date, for example "Monday".
-        lblfolday.Text = WeekdayName(Weekday(CDate(dtpfollowupdt.Text)))
+        lblfolday.Text = WeekdayName(Weekday(CDate(dtpfollowupdt.Text)), False, FirstDayOfWeek.Sunday)
     End Sub
 
     Private Sub txtpid2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtpid2.KeyDown
@@ -231,7 +231,7 @@ found:
                     If CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows.Count > 0 Then
                         For j = 0 To CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows.Count - 1
                             strtext = CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosageremarks").Value.ToString()
-                            If GetScalarText("Select isone from dosageremark where DOSE=@p0 and type=@p1 and english=@p2 or hindi=@p2 or gujarati=@p2", CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosage").Value.ToString, CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("type").Value.ToString, strtext) = "true" Then
+                            If GetScalarText("Select isone from dosageremark where DOSE=@p0 and type=@p1 and (english=@p2 or hindi=@p2 or gujarati=@p2 or marathi=@p2)", CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosage").Value.ToString, CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("type").Value.ToString, strtext) = "true" Then
                                 ' Remarks flagged isone get a total of 1 whatever the duration,
                                 ' unless a manual total is pending.
                                 If CType(MDIMain.ActiveMdiChild(), OPD).lbltotalcustom.Text = 0 Then
@@ -247,7 +247,9 @@ found:
                                 If CType(MDIMain.ActiveMdiChild(), OPD).lbltotalcustom.Text = 0 Then
                                     ' The total is the remark's VALUE times the duration. For
                                     ' example, VALUE 3 and duration 5 give 15.
-                                    CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("total").Value = GetScalarText("Select VALUE from dosageremark where DOSE=@p0 and type=@p1", CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosage").Value.ToString.Trim, CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("type").Value.ToString.Trim) * CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("duration").Value.ToString.Trim
+                                    Dim remarkvalue As String = GetScalarText("Select VALUE from dosageremark where DOSE=@p0 and type=@p1", CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("dosage").Value.ToString.Trim, CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("type").Value.ToString.Trim)
+                                    ' A dose and type with no remark row leave this row's total as it is.
+                                    If remarkvalue <> "" Then CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("total").Value = remarkvalue * CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("duration").Value.ToString.Trim
                                 ElseIf CType(MDIMain.ActiveMdiChild(), OPD).lbltotalcustom.Text <> 0 Then
                                     CType(MDIMain.ActiveMdiChild(), OPD).dgvprescription.Rows(j).Cells("total").Value = (CType(MDIMain.ActiveMdiChild(), OPD)).lbltotalcustom.Text
                                     CType(MDIMain.ActiveMdiChild(), OPD).lbltotalcustom.Text = 0
@@ -393,6 +395,7 @@ found:
                 width = newWidth
             End If
         Next
+        g.Dispose()
         senderComboBox.DropDownWidth = width
     End Sub
 
@@ -411,6 +414,7 @@ found:
                 width = newWidth
             End If
         Next
+        g.Dispose()
         senderComboBox.DropDownWidth = width
     End Sub
 

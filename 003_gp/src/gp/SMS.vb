@@ -150,6 +150,7 @@ Public Class SMS
                 Dim count As Integer = 0
                 If dst1.Tables(0).Rows(0)("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
                     If DataGridView1.Rows.Count >= 1 Then
                         Dim i, j As Integer
@@ -158,6 +159,7 @@ Public Class SMS
                             For i = 0 To DataGridView1.SelectedRows.Count - 1
                                 Dim msg As String = "Dear " & DataGridView1.SelectedRows(i).Cells("pname").Value & ", On this special day " & comname & " wishes you a very Happy BirthDay and great success for the years ahead. - " & comname
                                 Dim temp As String = "91" + DataGridView1.SelectedRows(i).Cells("contact").Value
+                                msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                                 msg = msg.Replace("&", "%26")
                                 msg = msg.Replace("$", "%24")
                                 msg = msg.Replace("@", "%40")
@@ -182,6 +184,7 @@ Public Class SMS
                                 Dim eng, temp1 As String
                                 eng = "Dear " & DataGridView1.Rows(j).Cells("pname").Value & ", On this special day " & comname & " wishes you a very Happy BirthDay and great success for the years ahead. - " & comname
                                 temp1 = "91" + DataGridView1.Rows(j).Cells("contact").Value
+                                eng = eng.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                                 eng = eng.Replace("&", "%26")
                                 eng = eng.Replace("$", "%24")
                                 eng = eng.Replace("@", "%40")
@@ -204,6 +207,7 @@ Public Class SMS
                         End If
                     Else
                         MessageBox.Show("Records are not available to send sms")
+                        stati = 0
                     End If
                 End If
             Else
@@ -240,6 +244,7 @@ Public Class SMS
             LabelMMU.ForeColor = Color.DarkRed
             stati = 1
             If MessageBox.Show("Do you want to send SMS?", "SMS", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+                If DataGridView1.SelectedRows.Count = 0 Then stati = 0
                 Dim dst As New DataSet
                 Dim ad As New SqlClient.SqlDataAdapter
                 dst.Clear()
@@ -266,12 +271,14 @@ Public Class SMS
 
                 If dst1.Tables(0).Rows(0)("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
 
                     Dim i As Integer
                     For i = 0 To DataGridView1.SelectedRows.Count - 1
                         Dim msg As String = "Dear " & DataGridView1.SelectedRows(i).Cells("pname").Value & ", On this special day " & comname & " wishes you a very Happy BirthDay and great success for the years ahead. - " & comname
                         Dim temp As String = "91" + DataGridView1.SelectedRows(i).Cells("contact").Value
+                        msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                         msg = msg.Replace("&", "%26")
                         msg = msg.Replace("$", "%24")
                         msg = msg.Replace("@", "%40")
@@ -405,8 +412,12 @@ Public Class SMS
             If Reader.Read Then
                 txtsms.Text = Reader("smstext")
             End If
+            Reader.Close()
             Cursor.Current = System.Windows.Forms.Cursors.Arrow
         Catch ex As Exception
+            Cursor.Current = System.Windows.Forms.Cursors.Arrow
+            txtsms.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -422,6 +433,7 @@ Public Class SMS
                 MessageBox.Show("SMS Template deleted successfully")
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -457,6 +469,7 @@ Public Class SMS
             ds.Dispose()
             dap.Dispose()
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -507,11 +520,13 @@ Public Class SMS
                 Dim count As Integer = 0
                 If dst1.Tables(0).Rows(0)("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
                     If DataGridView1.Rows.Count >= 1 Then
                         Dim i, j As Integer
                         If DataGridView1.Rows.Count = 1 Then
                             Dim msg As String = txtsms.Text
+                            msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                             msg = msg.Replace("&", "%26")
                             msg = msg.Replace("$", "%24")
                             msg = msg.Replace("@", "%40")
@@ -537,6 +552,7 @@ Public Class SMS
                             Next
                         Else
                             Dim eng As String = txtsms.Text
+                            eng = eng.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                             eng = eng.Replace("&", "%26")
                             eng = eng.Replace("$", "%24")
                             eng = eng.Replace("@", "%40")
@@ -563,6 +579,7 @@ Public Class SMS
                         End If
                     Else
                         MessageBox.Show("Records are not available to send sms")
+                        stati = 0
                     End If
                 End If
             Else
@@ -599,6 +616,7 @@ Public Class SMS
             LabelMMU.ForeColor = Color.DarkRed
             stati = 1
             If MessageBox.Show("Do you want to send SMS?", "SMS", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+                If DataGridView1.SelectedRows.Count = 0 Then stati = 0
                 Dim dst As New DataSet
                 Dim ad As New SqlClient.SqlDataAdapter
                 dst.Clear()
@@ -626,9 +644,11 @@ Public Class SMS
 
                 If dst1.Tables(0).Rows(0)("username").ToString = "" Then
                     MessageBox.Show("SMS Account is not activated yet")
+                    stati = 0
                 Else
 
                     Dim msg As String = txtsms.Text
+                    msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                     msg = msg.Replace("&", "%26")
                     msg = msg.Replace("$", "%24")
                     msg = msg.Replace("@", "%40")

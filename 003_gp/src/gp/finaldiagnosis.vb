@@ -112,8 +112,8 @@ Public Class finaldiagnosis
 
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
         Try
-            ' The active MDI child must be an OPD form. Otherwise the cast throws, the empty Catch
-            ' swallows it, and this dialog stays open with nothing copied.
+            ' The active MDI child must be an OPD form. Otherwise the cast throws, the error is
+            ' shown, and this dialog stays open with nothing copied.
             If (CType(MDIMain.ActiveMdiChild, OPD).txtfinaldiagnosis.Text <> "") Then
 
                 ' Existing final-diagnosis text is kept and the new picks are appended after a
@@ -124,7 +124,7 @@ Public Class finaldiagnosis
             End If
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -155,6 +155,7 @@ Public Class finaldiagnosis
             ' Rows are matched by detail text, so every row sharing that text is deleted. The list
             ' shows distinct texts, so one entry can stand for several rows.
             Dim s As String = "delete from finaldiagnosis where detail=@detail"
+            If ListBox2.SelectedItem Is Nothing Then Exit Sub
             Dim cmd As New SqlCommand
             If OBJSHELPER.con.State = ConnectionState.Closed Then OBJSHELPER.con.Open()
             If MsgBox("Are you sure want to delete this information", MsgBoxStyle.YesNo, "Delete") = MsgBoxResult.Yes Then
@@ -235,6 +236,7 @@ Public Class finaldiagnosis
 
             ' Now fill the Rectangle we defined with our Gradient
             e.Graphics.FillRectangle(bkBrush, rec)
+            bkBrush.Dispose()
         Catch ex As Exception
         End Try
 

@@ -54,10 +54,10 @@ Public Class fitnesscertificate2
             myDataAdapter.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             myData.Clear()
             myDataAdapter.Fill(myData)
-            ' If the user has no defaultdata row, this throws and the rest of Load is skipped,
-            ' including filldataall. A value of "All" lists every doctor; any other value is used
+            ' A user without a defaultdata row is treated as "All", so a saved certificate named
+            ' by edit still loads. A value of "All" lists every doctor; any other value is used
             ' as the only doctor name.
-            If myData.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
+            If myData.Tables(0).Rows.Count = 0 OrElse myData.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
 
                 Dim myDataAdapter5 As New SqlClient.SqlDataAdapter
                 Dim myData5 As New DataSet
@@ -89,6 +89,7 @@ Public Class fitnesscertificate2
             ' repaint. If the read fails, no background is drawn.
             myBrush = New System.Drawing.Drawing2D.LinearGradientBrush(myRect, Color.Beige, Color.FromArgb(CInt(objshelper.getdata("Select language from setting where id=2", "language", 0, 0))), Drawing2D.LinearGradientMode.ForwardDiagonal)
             e.Graphics.FillRectangle(myBrush, myRect)
+            myBrush.Dispose()
 
         Catch ex As Exception
         End Try
@@ -157,7 +158,7 @@ Public Class fitnesscertificate2
                 MessageBox.Show("Please Contact Your Administrator")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

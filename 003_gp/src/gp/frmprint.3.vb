@@ -62,10 +62,11 @@ Partial Public Class frmprint
         If flage = True Then
             intext = ""
         ElseIf intext = "" Then
-            ' This block is outside every Try in the method. If setting has no row with id 7,
+            ' This block has its own Try. If setting has no row with id 7,
             ' Rows(0) raises IndexOutOfRangeException. A DBNull language value fails the
-            ' late-bound "=" against a string. Either way the exception leaves the Load handler
-            ' before any report is chosen, and no message box is shown.
+            ' late-bound "=" against a string. Either way the message is shown, intext stays
+            ' empty and the report below still loads.
+            Try
             Dim cmd As New SqlDataAdapter
             Dim dtst As New DataSet
             cmd = New SqlDataAdapter("select language from setting where id=7", objsqlhelper.con)
@@ -88,6 +89,9 @@ Partial Public Class frmprint
             End If
             cmd.Dispose()
             dtst.Dispose()
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
         End If
         Try
             ' MyCommand and myDA are shared by every branch. The three parameters are attached
@@ -541,7 +545,7 @@ Partial Public Class frmprint
                 CrystalReportViewer1.ReportSource = rptblankcase
                 CrystalReportViewer1.RefreshReport()
             End If
-            ' The A5 blank case paper loads the A4 header rows and calls setheader.
+            ' The A5 blank case paper loads the A5 header rows and calls setheader1.
             If reporttext.Text = "blankcasea5" Then
                 MenuStrip1.Visible = True
                 myDS.Clear()
@@ -559,7 +563,7 @@ Partial Public Class frmprint
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "visitdetails")
 
-                MyCommand.CommandText = "SELECT * FROM reportheader where page='A4' and username=@uname"
+                MyCommand.CommandText = "SELECT * FROM reportheader where page='A5' and username=@uname"
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "reportheader")
@@ -575,7 +579,7 @@ Partial Public Class frmprint
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "footer")
                 rptblankcaseA5.SetDataSource(myDS)
-                setheader(rptblankcaseA5)
+                setheader1(rptblankcaseA5)
                 CrystalReportViewer1.ReportSource = rptblankcaseA5
                 CrystalReportViewer1.RefreshReport()
             End If
@@ -756,8 +760,8 @@ Partial Public Class frmprint
                 setheader1(frptcasea5)
                 CrystalReportViewer1.RefreshReport()
             End If
-            ' This loads the same rows as the A5 case branches, including the A5 header, and calls
-            ' setheader1 on frptcasea4.
+            ' This loads the same rows as the A5 case branches, but with the A4 header, and calls
+            ' setheader on frptcasea4.
             If reporttext.Text = "fcasea4" Then
                 MenuStrip1.Visible = True
                 myDS.Clear()
@@ -789,7 +793,7 @@ Partial Public Class frmprint
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "setting")
-                MyCommand.CommandText = "SELECT * FROM reportheader where page='A5' and username=@uname"
+                MyCommand.CommandText = "SELECT * FROM reportheader where page='A4' and username=@uname"
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "reportheader")
@@ -810,7 +814,7 @@ Partial Public Class frmprint
                 frptcasea4.Subreports("submedi").SetDataSource(myDS)
                 frptcasea4.SetDataSource(myDS)
                 CrystalReportViewer1.ReportSource = frptcasea4
-                setheader1(frptcasea4)
+                setheader(frptcasea4)
                 CrystalReportViewer1.RefreshReport()
             End If
 
@@ -2133,8 +2137,7 @@ Partial Public Class frmprint
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "viewinvest")
-                ' This A4 investigation report loads the A5 header rows but calls setheader.
-                MyCommand.CommandText = "SELECT * FROM reportheader where page='A5' and username=@uname"
+                MyCommand.CommandText = "SELECT * FROM reportheader where page='A4' and username=@uname"
                 MyCommand.CommandType = CommandType.Text
                 myDA.SelectCommand = MyCommand
                 myDA.Fill(myDS, "reportheader")
