@@ -168,28 +168,13 @@ Public Class copsummary
                 Dim sda3 As New SqlClient.SqlDataAdapter
                 Dim Ds3 As New Data.DataSet
 
-                ' No referral filter; the first row returned by referralcop picks the branch, and
-                ' CopFor applies each row's own type_cop.
+                ' No referral filter; the report runs when the first row returned by referralcop has
+                ' a known type_cop, and CopFor applies each row's own type_cop.
                 sda3 = New SqlDataAdapter("Select type_cop from referralcop", objshelper.con)
                 Ds3.Clear()
                 sda3.Fill(Ds3)
-                If Ds3.Tables(0).Rows(0).Item("type_cop").ToString = "Percentage" Then
-                    Dim count As Integer
-                    sda3 = New SqlDataAdapter("Select * from viewreferredcop_opd where CONVERT(datetime, visitdate,105) between CONVERT(datetime, '" & dtpfrom.Value.ToString("dd-MM-yyyy") & "',105) and CONVERT(datetime, '" & dtpto.Value.ToString("dd-MM-yyyy") & "',105)", objshelper.con)
-                    Ds3.Clear()
-                    sda3.Fill(Ds3)
-
-
-                    dgvrefercop.Rows.Clear()
-                    For count = 0 To Ds3.Tables(0).Rows.Count - 1
-                        dgvrefercop.Rows.Add()
-                        dgvrefercop.Rows(count).Cells("ColumnReferral").Value = Ds3.Tables(0).Rows(count).Item("referral").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnPatient").Value = Ds3.Tables(0).Rows(count).Item("patientname").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnReg").Value = Ds3.Tables(0).Rows(count).Item("visitdate").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = CopFor(Ds3.Tables(0).Rows(count))
-                    Next
-                    countcop()
-                ElseIf Ds3.Tables(0).Rows(0).Item("type_cop").ToString = "Value" Then
+                Dim type As String = Ds3.Tables(0).Rows(0).Item("type_cop").ToString
+                If type = "Percentage" OrElse type = "Value" Then
                     Dim count As Integer
                     sda3 = New SqlDataAdapter("Select * from viewreferredcop_opd where CONVERT(datetime, visitdate,105) between CONVERT(datetime, '" & dtpfrom.Value.ToString("dd-MM-yyyy") & "',105) and CONVERT(datetime, '" & dtpto.Value.ToString("dd-MM-yyyy") & "',105)", objshelper.con)
                     Ds3.Clear()
@@ -213,23 +198,8 @@ Public Class copsummary
                 sda4 = New SqlDataAdapter("Select type_cop from referralcop ", objshelper.con)
                 Ds4.Clear()
                 sda4.Fill(Ds4)
-                If Ds4.Tables(0).Rows(0).Item("type_cop").ToString = "Percentage" Then
-                    Dim count As Integer
-                    sda4 = New SqlDataAdapter("Select * from viewreferredcop_opd2 where CONVERT(datetime, regdate,105) between CONVERT(datetime, '" & dtpfrom.Value.ToString("dd-MM-yyyy") & "',105) and CONVERT(datetime, '" & dtpto.Value.ToString("dd-MM-yyyy") & "',105)", objshelper.con)
-                    Ds4.Clear()
-                    sda4.Fill(Ds4)
-
-
-                    dgvrefercop.Rows.Clear()
-                    For count = 0 To Ds4.Tables(0).Rows.Count - 1
-                        dgvrefercop.Rows.Add()
-                        dgvrefercop.Rows(count).Cells("ColumnReferral").Value = Ds4.Tables(0).Rows(count).Item("referral").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnPatient").Value = Ds4.Tables(0).Rows(count).Item("patientname").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnReg").Value = Ds4.Tables(0).Rows(count).Item("regdate").ToString
-                        dgvrefercop.Rows(count).Cells("ColumnCOP").Value = CopFor(Ds4.Tables(0).Rows(count))
-                    Next
-                    countcop()
-                ElseIf Ds4.Tables(0).Rows(0).Item("type_cop").ToString = "Value" Then
+                Dim type As String = Ds4.Tables(0).Rows(0).Item("type_cop").ToString
+                If type = "Percentage" OrElse type = "Value" Then
                     Dim count As Integer
                     sda4 = New SqlDataAdapter("Select * from viewreferredcop_opd2 where CONVERT(datetime, regdate,105) between CONVERT(datetime, '" & dtpfrom.Value.ToString("dd-MM-yyyy") & "',105) and CONVERT(datetime, '" & dtpto.Value.ToString("dd-MM-yyyy") & "',105)", objshelper.con)
                     Ds4.Clear()
