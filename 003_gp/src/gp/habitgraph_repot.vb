@@ -48,6 +48,8 @@ Public Class habitgraph_repot
 
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
 
         End Try
 
@@ -70,6 +72,7 @@ Public Class habitgraph_repot
             CrystalReportViewer1.RefreshReport()
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
 
