@@ -31,6 +31,7 @@ Public Class headerfooter
                     ' Image.FromFile throws if the file is not a readable image, so a bad file
                     ' reaches the Catch before any database call.
                     Dim photo As Image = Image.FromFile(fileup.FileName)
+                    photo.Dispose()
 
                     Dim command As SqlCommand
                     command = New SqlCommand()
@@ -94,6 +95,7 @@ Public Class headerfooter
 
                 If fileup.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     Dim photo As Image = Image.FromFile(fileup.FileName)
+                    photo.Dispose()
 
                     Dim command As SqlCommand
                     command = New SqlCommand()
@@ -163,6 +165,7 @@ Public Class headerfooter
         srcimg.Save(strm, srcimg.RawFormat)
         data = strm.ToArray()
         strm.Close()
+        srcimg.Dispose()
         Return data
     End Function
     Private Sub createReports()
@@ -188,6 +191,7 @@ Public Class headerfooter
                     command.CommandText = "update headerimg set enable=0 where username=@username"
                     command.ExecuteNonQuery()
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             Else
                 MessageBox.Show("Please select username first")
@@ -227,6 +231,7 @@ Public Class headerfooter
             da.Dispose()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -277,6 +282,7 @@ Public Class headerfooter
                     command.CommandText = "update headerimg set enable=1 where username=@username"
                     command.ExecuteNonQuery()
                 Catch ex As Exception
+                    MsgBox(ex.Message)
                 End Try
             Else
                 MessageBox.Show("Please select username first")
