@@ -63,9 +63,10 @@ Public Class multilist
                 Next
                 newRootNode.ExpandAll()
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Function
     'Fills ListBox
@@ -97,6 +98,7 @@ Public Class multilist
                 iexist = False
             Next
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Function
 
@@ -126,6 +128,7 @@ Public Class multilist
             Next
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Function
 
