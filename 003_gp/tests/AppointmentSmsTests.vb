@@ -193,6 +193,21 @@ Public Class AppointmentSmsTests
     End Sub
 
     <Test>
+    Public Sub OpdAppointmentListShowsTheDaysAppointmentsToAUserWithoutADefaultDoctor()
+        Dim name As String = "Clerk " & Unique()
+        NewAppointment(name, "0", Today, NewDoctor(), Mobile())
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = "clerk " & Unique()
+        Try
+            Dim f As New gp.opdappointmentlist
+            f.Show()
+            Ui.Pump()
+            Assert.That(f.dgvapt.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("name").Value), Has.Member(name))
+        Finally
+            Global.My.MyProject.Forms.MDIMain.lbluname.Text = "admin"
+        End Try
+    End Sub
+
+    <Test>
     Public Sub AppointmentSaveRefusesAnUnregisteredPatientAMissingTimeAHolidayAndATakenTime()
         Dim name As String = "Rule " & Unique()
         Dim doctor As String = NewDoctor()

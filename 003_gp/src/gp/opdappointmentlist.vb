@@ -29,10 +29,9 @@ Public Class opdappointmentlist
             da.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             ds.Clear()
             da.Fill(ds)
-            ' With no defaultdata row for the user, Rows(0) throws, the message is shown, and
-            ' lbldoctor keeps its designer text "dr", which fillappointment then uses as the
-            ' doctor filter.
-            If (ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All") Then
+            ' With no defaultdata row for the user, lbldoctor is set to "All", so
+            ' fillappointment applies no doctor filter.
+            If ds.Tables(0).Rows.Count = 0 OrElse (ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All") Then
                 lbldoctor.Text = "All"
 
             Else
