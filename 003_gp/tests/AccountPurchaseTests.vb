@@ -253,6 +253,18 @@ Public Class AccountPurchaseTests
         Assert.That(rc.TextBoxReceiptNo.Text, [Is].Empty, "the screen showing it is emptied")
     End Sub
 
+    ''' <summary>A receipt whose doctor is not in the doctor master is not saved, and not told saved.</summary>
+    <Test>
+    Public Sub ReceiptOfAnUnknownDoctorIsNotReportedSaved()
+        Dim rc As gp.opdreceipt = Open(Of gp.opdreceipt)(Function(m) m.OPDReceiptToolStripMenuItem6)
+        rc.txtpatientid.Text = Pid("Gita") : rc.TextBoxReceiptNo.Text = CStr(firstReceipt + 900)
+        rc.ComboBoxReceiptDescription.Text = "Consultation" : rc.TextBoxReceiptAmount.Text = "300"
+        rc.ButtonAddReceipt.PerformClick()
+        rc.cmbdoctor.Text = "Dr " & g & " Unknown"
+        rc.btnsave.PerformClick()
+        Assert.That(Ui.Messages, Has.None.Contains("Saved Successfully"))
+    End Sub
+
     ''' <summary>Account hub: patient wise summary and details, family wise summary over a date range.</summary>
     <Test>
     Public Sub AccountPatientAndFamilySummariesTotalTheReceiptsOfTheRange()

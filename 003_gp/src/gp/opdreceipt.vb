@@ -295,7 +295,7 @@ Public Class opdreceipt
             Dim col1 As New DataGridViewTextBoxColumn
             Dim coltotal As New DataGridViewTextBoxColumn
             Dim colcheck As New DataGridViewTextBoxColumn
-            If dgvreceipt.Columns.Count <> 3 Then
+            If dgvreceipt.Columns.Count <> 4 Then
                 If dgvreceipt.Rows.Count >= Selected Then
                     Dim Sqlstatement As String
                     Sqlstatement = "SELECT id,description,amount from chargesmast order by description asc"
@@ -417,6 +417,7 @@ Public Class opdreceipt
         Try
 
             If paymenttype.Text = "Fullpayment" Then
+                txtpaid.ReadOnly = True
                 txtpaid.Text = TextBoxTotalAmount.Text
                 txtunpaid.Text = 0
             Else
@@ -597,11 +598,13 @@ Public Class opdreceipt
                     MsgBox("Please select patient and doctor")
                 Else
                     If ds.Tables(0).Rows.Count > 0 Then
-                        updatereceiptdetails()
-                        MsgBox("Data Updated Successfully")
+                        If updatereceiptdetails() Then
+                            MsgBox("Data Updated Successfully")
+                        End If
                     Else
-                        savereceiptdetails()
-                        MsgBox("Data Saved Successfully")
+                        If savereceiptdetails() Then
+                            MsgBox("Data Saved Successfully")
+                        End If
                     End If
                 End If
             Else
