@@ -51,7 +51,7 @@ Public Class selectdiwalipatient
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
