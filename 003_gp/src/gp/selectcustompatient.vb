@@ -65,7 +65,7 @@ Public Class selectcustompatient
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
