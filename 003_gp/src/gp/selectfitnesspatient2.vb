@@ -48,6 +48,7 @@ Public Class selectfitnesspatient2
 
             End If
 
+            grdpatientdetails.DataSource = Nothing
             ds = objsqlhelper.funselectstatement(sql, "table1")
             grdpatientdetails.DataSource = ds.Tables(0)
             grdpatientdetails.Columns(1).Width = 120
