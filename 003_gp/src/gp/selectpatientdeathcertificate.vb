@@ -10,6 +10,9 @@ Public Class selectpatientdeathcertificate
     Private Sub selectpatientdeathcertificate_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
+    Private Sub selectpatientdeathcertificate_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        sqlhe.con.Close()
+    End Sub
     Private Sub selectpatientdeathcertificate_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Try
             If e.KeyCode = Keys.Escape Then
