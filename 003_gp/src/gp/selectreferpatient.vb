@@ -63,7 +63,7 @@ Public Class selectreferpatient
             grdpatientdetails.Columns("Address").Visible = True
 
         Catch ex As Exception
-
+            grdpatientdetails.DataSource = Nothing
         End Try
     End Sub
 
