@@ -346,6 +346,25 @@ Public Class MasterAdminTests
     End Sub
 
     <Test>
+    Public Sub UserManagementResavesAUserTypedWithASpaceAndKeepsThePasswordOnAnEmptyUpdate()
+        Dim user As String = "u" & Unique()
+        Dim u As New gp.userpermssion
+        u.Show()
+        Ui.Pump()
+        Click(u, "btnadduser_Click")
+        u.txtusername.Text = user : u.txtuserpasword.Text = "pw1"
+        Click(u, "ButtonSelectAll_Click")
+        Click(u, "btnsaveuser_Click")
+        u.txtusername.Text = " " & user : u.txtuserpasword.Text = "pw1"
+        Click(u, "btnsaveuser_Click")
+        Dim forms As Integer = CInt(Db.Scalar("select count(*) from formmaster"))
+        Assert.That(Db.Scalar("select count(*) from UserPermissionMast where username=@p0", user), [Is].EqualTo(forms), "saved again, not twice")
+        u.txtusername.Text = user : u.txtuserpasword.Text = ""
+        Click(u, "ButtonUpdatePassword_Click")
+        Assert.That(Db.Scalar("select count(*) from UserPermissionMast where username=@p0 and password='pw1'", user), [Is].EqualTo(forms))
+    End Sub
+
+    <Test>
     Public Sub SettingsSaveHeaderMarginsDefaultDoctorSmsLoginAndVisitDuration()
         Dim header As String = "Clinic " & Unique()
         Dim st As New gp.Setting

@@ -39,7 +39,7 @@ Public Class userpermssion
                 Me.gridusermanage.Rows(i).Cells("formname").Value = ds.Tables(0).Rows(i).Item("formname")
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -83,6 +83,7 @@ Public Class userpermssion
     End Sub
 
     Function saveuser()
+        Dim tran As SqlClient.SqlTransaction = Nothing
         Try
             Dim status As String
             Dim save As String
@@ -103,13 +104,15 @@ Public Class userpermssion
                 Dim da As New SqlClient.SqlDataAdapter
                 Dim ds As New DataSet
                 da = New SqlClient.SqlDataAdapter("select username from UserPermissionMast where username=@username", sqlh.con)
-                da.SelectCommand.Parameters.AddWithValue("@username", txtusername.Text)
+                da.SelectCommand.Parameters.AddWithValue("@username", txtusername.Text.Trim())
                 ds.Clear()
                 ds = New DataSet
                 da.Fill(ds)
                 If ds.Tables(0).Rows.Count > 0 Then
                     Dim query As String = "delete from UserPermissionMast where username=@username"
+                    tran = sqlh.con.BeginTransaction()
                     Dim cmd2 = New SqlClient.SqlCommand(query, sqlh.con)
+                    cmd2.Transaction = tran
                     cmd2.Parameters.AddWithValue("@username", txtusername.Text.Trim())
                     cmd2.ExecuteNonQuery()
                     For j As Integer = 0 To Me.gridusermanage.Rows.Count - 1
@@ -138,12 +141,15 @@ Public Class userpermssion
                         cmd1.Parameters.AddWithValue("@username", txtusername.Text.Trim())
                         cmd1.Parameters.AddWithValue("@password", txtuserpasword.Text.Trim)
                         cmd1.Parameters.AddWithValue("@formname", Convert.ToString(gridusermanage.Rows(j).Cells("formname").Value))
+                        cmd1.Transaction = tran
                         cmd1.Parameters.AddWithValue("@status", status)
                         cmd1.Parameters.AddWithValue("@save", save)
                         cmd1.Parameters.AddWithValue("@edit", edit)
                         cmd1.Parameters.AddWithValue("@delete", delete)
                         cmd1.ExecuteNonQuery()
                     Next
+                    tran.Commit()
+                    tran = Nothing
                 Else
                     For k As Integer = 0 To Me.gridusermanage.Rows.Count - 1
                         If Me.gridusermanage.Rows(k).Cells("status").Value = True Then
@@ -185,6 +191,10 @@ Public Class userpermssion
                 Return True
             End If
         Catch ex As Exception
+            If tran IsNot Nothing Then
+                tran.Rollback()
+            End If
+            MessageBox.Show(ex.Message)
             Return False
         End Try
     End Function
@@ -211,7 +221,7 @@ Public Class userpermssion
             End If
             Return CInt(result) + 1
         Catch ex As Exception
-            Return result = ""
+            Throw
         End Try
     End Function
 
@@ -277,7 +287,9 @@ Public Class userpermssion
 
     Private Sub ButtonUpdatePassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUpdatePassword.Click
         Try
-            If txtusername.Text <> "" Then
+            If txtusername.Text <> "" And txtuserpasword.Text.Trim() = "" Then
+                MessageBox.Show("Please enter password")
+            ElseIf txtusername.Text <> "" Then
                 Dim da As New SqlClient.SqlDataAdapter
                 Dim ds As New DataSet
                 da = New SqlClient.SqlDataAdapter("select username from UserPermissionMast where username=@username", sqlh.con)
