@@ -139,6 +139,8 @@ Public Class frmrefmaster
         End Try
     End Sub
     Private Sub pboxsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pboxsave.Click
+        Dim adp As New SqlDataAdapter
+        Dim ds As New DataSet
         Try
 
             ' Save does nothing while the name box is disabled. Choosing a grid row locks the
@@ -149,8 +151,6 @@ Public Class frmrefmaster
                 txtrefname.Select()
                 Exit Sub
             End If
-            Dim adp As New SqlDataAdapter
-            Dim ds As New DataSet
 
             ' The duplicate-name lookup runs on every save, but only new entries act on it. Edits
             ' skip it, so an edit can rename an entry to a name already in use.
@@ -169,10 +169,12 @@ Public Class frmrefmaster
 
                 savedata(True)
             End If
+        Catch ex As Exception
+            objsqlhelper.SaveTextToFile("Error In pboxsave_Click Of  frmrefmaster:" & ex.Message, AppSettings("errorfile"), "")
+            MsgBox("Unable to save record: " & ex.Message, MsgBoxStyle.Critical, "Save Data")
+        Finally
             adp.Dispose()
             ds.Dispose()
-        Catch ex As Exception
-
         End Try
     End Sub
     Sub savedata(ByVal isedit As Boolean)
@@ -210,9 +212,11 @@ Public Class frmrefmaster
                 bindgrid()
                 If editflag = True Then editflag = False
             End If
-            Me.Cursor = Cursors.Arrow
         Catch ex As Exception
+            objsqlhelper.SaveTextToFile("Error In saverecord Of  frmrefmaster:" & ex.Message, AppSettings("errorfile"), "")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Save Data")
         Finally
+            Me.Cursor = Cursors.Arrow
             objclscommonfun = Nothing
         End Try
     End Sub
