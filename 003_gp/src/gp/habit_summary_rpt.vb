@@ -102,7 +102,7 @@ Public Class habit_summary_rpt
             lbltotal.Text = dgvhabitgrid.Rows.Count - 1
             ' Only the row with id 1 is overwritten, so each Show replaces the totals from the
             ' previous range. If that row is missing, nothing is saved, and any error here is
-            ' dropped silently.
+            ' passed on to the caller.
             sql = "UPDATE habit4_graph SET smoke = @smoke, alcohol = @alcohol, drugabuse = @drugabuse, totalpatient = @totalpatient, fromdate = @fromdate, todate = @todate where id = 1"
             cmd = New SqlCommand(sql, objsqlhelper.con)
             cmd.Parameters.AddWithValue("@smoke", lblsmoke.Text)
@@ -113,7 +113,7 @@ Public Class habit_summary_rpt
             cmd.Parameters.AddWithValue("@todate", date2.Text)
             cmd.ExecuteNonQuery()
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
