@@ -36,6 +36,7 @@ Public Class help
     ''' A form shown with ShowDialog is not disposed when it closes, so it is disposed here.
     ''' </summary>
     Private Sub help_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        con.Dispose()
         Me.Dispose()
     End Sub
 
@@ -49,10 +50,10 @@ Public Class help
                 Try
                     con.Open()
                 Catch ex As Exception
-
+                    MsgBox("Sorry help server can not be reached, please try again later", MsgBoxStyle.Information, "Help")
+                    Me.Close()
+                    Return
                 End Try
-                ' This runs whether or not the open succeeded, so the user name is shown either
-                ' way.
                 Call checkuser()
             Else
                 ' An Information box has only an OK button, so the form always closes after the
@@ -99,11 +100,14 @@ Public Class help
         Try
             Dim usercode As String = My.Computer.Registry.LocalMachine.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\gpplus\USERID")
             Dim regKey As Microsoft.Win32.RegistryKey
-            regKey = Registry.LocalMachine.OpenSubKey("Software", True)
             regKey = Registry.LocalMachine.OpenSubKey("Software\\gpplus")
-            ' If the gpplus key is absent, regKey is Nothing, this line throws, and the name box
-            ' stays empty.
-            Dim Value As String = regKey.GetValue("USERID", "").ToString
+            ' If the gpplus key is absent, regKey is Nothing and the value stays empty, so Demo
+            ' User is shown.
+            Dim Value As String = ""
+            If regKey IsNot Nothing Then
+                Value = regKey.GetValue("USERID", "").ToString
+                regKey.Close()
+            End If
             ' Decrypt returns Nothing on failure, and VB treats Nothing as equal to "", so bad or
             ' empty values show Demo User.
             If Decrypt(Value) = "" Then
@@ -152,7 +156,7 @@ Public Class help
             ' This is reached only if the insert did not throw.
             MsgBox("Request send successfully. We will reply shortly")
         Catch ex As Exception
-
+            MsgBox("Request could not be sent, please try again later", MsgBoxStyle.Exclamation, "Help")
         End Try
     End Sub
 
