@@ -466,5 +466,10 @@ Public Class AppointmentSmsTests
             Db.Exec("update smslogin set username='user' where id=1")
         End Try
         Assert.That(Ui.Messages.Last(), [Is].EqualTo("SMS Account is not activated yet"))
+
+        ' The one listed row not selected: nothing is sent, and no SMS is reported sent.
+        sms.DataGridView1.ClearSelection()
+        sms.btnsms.PerformClick()
+        Assert.That(sms.LabelMMU.Text, [Is].EqualTo("Cancelled...SMS"))
     End Sub
 End Class

@@ -121,6 +121,7 @@ Public Class smsvaccine
 
                     If DataGridView1.Rows.Count >= 1 Then
                         If DataGridView1.Rows.Count = 1 Then
+                            If DataGridView1.SelectedRows.Count = 0 Then stati = 0
                             Dim k As Integer
 
                             For k = 0 To DataGridView1.SelectedRows.Count - 1
@@ -344,9 +345,12 @@ Public Class smsvaccine
             If dr.Read Then
                 txtsms.Text = dr.Item("smstext")
             End If
+            dr.Close()
             Cursor.Current = Cursors.Arrow
         Catch ex As Exception
-            Exit Sub
+            Cursor.Current = Cursors.Arrow
+            txtsms.Text = ""
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -364,7 +368,7 @@ Public Class smsvaccine
                 MessageBox.Show("SMS Template deleted successfully")
             End If
         Catch ex As Exception
-            Exit Sub
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -402,7 +406,7 @@ Public Class smsvaccine
             pdts.Dispose()
             pcmd.Dispose()
         Catch ex As Exception
-            Exit Sub
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
