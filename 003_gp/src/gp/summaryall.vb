@@ -23,6 +23,7 @@ Public Class summaryall
             myDS.Clear()
             ListBox2.Items.Clear()
             CrystalReportViewer1.Dispose()
+            rptcase.Dispose()
             Me.Dispose()
         Catch ex As Exception
 
@@ -381,7 +382,7 @@ Public Class summaryall
                     CType(MDIMain.ActiveMdiChild, OPD).TextBox22.Text = Frmserarchpatient.SPNOTE(dset1.Tables(0).Rows(0).Item("specialnotes"))
                     CType(MDIMain.ActiveMdiChild, OPD).autocompletespecialnotes()
                     Try
-                        Dim nm As String = dset1.Tables(0).Rows(i).Item("dosageremarks")
+                        Dim nm As String = dset1.Tables(0).Rows(i).Item("dosageremarks") & ""
                         ' Label4 is reused as the quantity for pricing and loses the visit date.
                         ' It becomes 1 when isone matches "true", otherwise value × duration; for
                         ' example, value 2 and duration 5 give 10.
