@@ -152,7 +152,7 @@ Public Class todayreceipt
             setheader(rpt)
             CrystalReportViewer1.RefreshReport()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Function
 
