@@ -156,6 +156,7 @@ Public Class SMS
                         Dim i, j As Integer
                         If DataGridView1.Rows.Count = 1 Then
 
+                            If DataGridView1.SelectedRows.Count = 0 Then stati = 0
                             For i = 0 To DataGridView1.SelectedRows.Count - 1
                                 Dim msg As String = "Dear " & DataGridView1.SelectedRows(i).Cells("pname").Value & ", On this special day " & comname & " wishes you a very Happy BirthDay and great success for the years ahead. - " & comname
                                 Dim temp As String = "91" + DataGridView1.SelectedRows(i).Cells("contact").Value
@@ -525,6 +526,7 @@ Public Class SMS
                     If DataGridView1.Rows.Count >= 1 Then
                         Dim i, j As Integer
                         If DataGridView1.Rows.Count = 1 Then
+                            If DataGridView1.SelectedRows.Count = 0 Then stati = 0
                             Dim msg As String = txtsms.Text
                             msg = msg.Replace("%", "%25").Replace("+", "%2B").Replace("#", "%23").Replace("=", "%3D")
                             msg = msg.Replace("&", "%26")
