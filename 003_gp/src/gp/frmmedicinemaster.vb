@@ -293,7 +293,8 @@ Public Class frmmedicinemaster
                 savedata(True)
             End If
         Catch ex As Exception
-
+            objsqlhelper.SaveTextToFile("Error In callfun Of  frmmedicinemaster:" & ex.Message, System.Configuration.ConfigurationManager.AppSettings("errorfile"), "")
+            MsgBox("Unable to save record: " & ex.Message, MsgBoxStyle.Critical, "Save Data")
         End Try
     End Sub
     Sub savedata(ByVal isedit As Boolean)
