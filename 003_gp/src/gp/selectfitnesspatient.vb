@@ -80,6 +80,7 @@ Public Class selectfitnesspatient
             grdpatientdetails.Columns("Address").Visible = True
 
         Catch ex As Exception
+            grdpatientdetails.DataSource = Nothing
         End Try
     End Sub
 

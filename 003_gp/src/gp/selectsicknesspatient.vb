@@ -70,7 +70,7 @@ Public Class selectsicknesspatient
             grdpatientdetails.Columns("Area").Visible = True
             grdpatientdetails.Columns("Address").Visible = True
         Catch ex As Exception
-
+            grdpatientdetails.DataSource = Nothing
         End Try
     End Sub
 

@@ -67,7 +67,7 @@ Public Class selectvaccinepatient
             grdpatientdetails.Columns("area").Visible = True
             grdpatientdetails.Columns("address").Visible = True
         Catch ex As Exception
-
+            grdpatientdetails.DataSource = Nothing
         End Try
     End Sub
 
