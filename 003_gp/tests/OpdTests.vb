@@ -583,4 +583,19 @@ Public Class OpdTests
         Assert.That(Ui.Messages, Has.Member("Please enter proper amount"))
     End Sub
 
+    ''' <summary>A user made in User Management has no defaultdata row; OPD offers such a user every doctor.</summary>
+    <Test>
+    Public Sub OpdListsEveryDoctorToAUserWithoutADefaultDoctor()
+        Dim doctor As String = Masters(Guid.NewGuid().ToString("N").Substring(0, 8))
+        Dim opd As gp.OPD = OpenOpd()
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = "clerk"
+        Try
+            opd.cmbdoctor.Items.Clear()
+            opd.filldoctor()
+            Assert.That(opd.cmbdoctor.Items.Cast(Of Object).Select(Function(i) i.ToString()), Has.Member(doctor))
+        Finally
+            Global.My.MyProject.Forms.MDIMain.lbluname.Text = "admin"
+        End Try
+    End Sub
+
 End Class

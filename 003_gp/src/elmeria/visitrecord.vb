@@ -146,11 +146,11 @@ Public Class visitrecord
             sqldadefaultdata.SelectCommand.Parameters.AddWithValue("@username", My.Forms.MDIMain.lbluname.Text)
             ds2defaultdata.Clear()
             sqldadefaultdata.Fill(ds2defaultdata)
-            ' Only the first defaultdata row for the logged-in user is read. If that row is
-            ' missing, the lookup throws and the list stays empty. With "All", the list holds
+            ' Only the first defaultdata row for the logged-in user is read; a missing row counts
+            ' as "All". With "All", the list holds
             ' "All" followed by every doctor. Otherwise the list is emptied and the text is fixed
             ' to the user's default doctor, so Show filters on that doctor alone.
-            If ds2defaultdata.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
+            If ds2defaultdata.Tables(0).Rows.Count = 0 OrElse ds2defaultdata.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
                 Dim sqldadr As New SqlDataAdapter
                 Dim ds2dr As New DataSet
                 sqldadr = New SqlDataAdapter("Select name from doctmast", objsqlhelper.con)

@@ -224,8 +224,7 @@ Public Class Appointment_New
 
     ''' <summary>
     ''' Reads the defaultdata row for the logged-in user. "All" loads every doctor into the three
-    ''' doctor combos; any other value loads just that one name. With no defaultdata row, Rows(0)
-    ''' throws, the message shows and the combos stay as they were.
+    ''' doctor combos; any other value loads just that one name. No defaultdata row counts as "All".
     ''' </summary>
     Function filldoctor()
         Dim dta As SqlDataAdapter
@@ -239,7 +238,7 @@ Public Class Appointment_New
             ds.Clear()
             dta.Fill(ds)
 
-            If ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
+            If ds.Tables(0).Rows.Count = 0 OrElse ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
                 dta = New SqlDataAdapter("Select name from doctmast order by name asc", objsqlhelper.con)
                 ' ds.Clear removes the rows but keeps the defaultdata columns. The second Fill
                 ' adds "name" to that same first table, which the loop then reads.

@@ -35,7 +35,7 @@ Public Class Deathcertificate
             da.Fill(ds)
             cmbdoctor.Items.Clear()
             ' "All" offers every doctor; any other default doctor is the only one offered.
-            If ds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
+            If ds.Tables(0).Rows.Count = 0 OrElse ds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
                 Dim dsd As New DataSet
                 Dim dad As New SqlDataAdapter("Select name from doctmast", objshelper.con)
                 dad.Fill(dsd)

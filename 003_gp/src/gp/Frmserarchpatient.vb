@@ -145,8 +145,7 @@ Public Class Frmserarchpatient
     ''' <summary>
     ''' Fills the doctor box from the logged-in user's defaultdata row. The value "All" lists every
     ''' doctor. Any other value empties the list and puts that doctor's name in the box, which then
-    ''' narrows loadgrid to that doctor prefix. If the user has no defaultdata row, Rows(0) throws
-    ''' and the box is left unchanged.
+    ''' narrows loadgrid to that doctor prefix. A user with no defaultdata row is treated as "All".
     ''' </summary>
     Public Sub loaddoctor()
         Try
@@ -158,7 +157,7 @@ Public Class Frmserarchpatient
             da = New SqlDataAdapter("select * from defaultdata where username='" & MDIMain.lbluname.Text.Replace("'", "''") & "'", objshelper.con)
             ds.Clear()
             da.Fill(ds)
-            If ds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
+            If ds.Tables(0).Rows.Count = 0 OrElse ds.Tables(0).Rows(0)("defaultdr").ToString = "All" Then
                 Dim da1 As SqlDataAdapter = New SqlDataAdapter
                 Dim ds1 As DataSet = New DataSet
                 da1 = New SqlDataAdapter("Select name from doctmast", objshelper.con)

@@ -171,8 +171,7 @@ Public Class NewFollowVisitForm
     ''' <summary>
     ''' Reads the logged-in user's default doctor from MDIMain. A default of "All" loads every
     ''' doctor name followed by "All". Any other default is set as the text, and "All" is the only
-    ''' list item. If the user has no row, the error is caught silently and the combo stays empty,
-    ''' so Show asks for a doctor.
+    ''' list item. A user with no row is treated as "All".
     ''' </summary>
     Public Sub loaddoctor()
         Try
@@ -184,7 +183,7 @@ Public Class NewFollowVisitForm
             da.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             ds.Clear()
             da.Fill(ds)
-            If ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
+            If ds.Tables(0).Rows.Count = 0 OrElse ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
                 Dim db As New SqlDataAdapter
                 Dim dr As New DataSet
                 db = New SqlDataAdapter("Select name from doctmast", Me.objsqlhelper.con)

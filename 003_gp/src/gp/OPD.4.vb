@@ -189,8 +189,8 @@ Partial Public Class OPD
     End Sub
     ''' <summary>
     ''' A default of "All" lists every doctor. Any other default clears the list and shows only that
-    ''' name, so the user cannot pick another doctor. A user with no defaultdata row gets an error
-    ''' message.
+    ''' name, so the user cannot pick another doctor. A user with no defaultdata row gets every
+    ''' doctor, as with "All".
     ''' </summary>
     Public Sub filldoctor()
         Try
@@ -200,7 +200,7 @@ Partial Public Class OPD
             da.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             dss.Clear()
             da.Fill(dss)
-            If dss.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
+            If dss.Tables(0).Rows.Count = 0 OrElse dss.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
                 Dim da1 As New SqlClient.SqlDataAdapter
                 Dim dss1 As New DataSet
                 da1 = New SqlClient.SqlDataAdapter("Select name from doctmast", objsqlhelper.con)

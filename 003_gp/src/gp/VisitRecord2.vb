@@ -47,8 +47,8 @@ Public Class VisitRecord2
             ds2.Clear()
             da.Fill(ds2)
 
-            ' If the user has no defaultdata row, Rows(0) throws and the catch shows the message.
-            If ds2.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
+            ' A user with no defaultdata row is treated as "All".
+            If ds2.Tables(0).Rows.Count = 0 OrElse ds2.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
                 Dim da1 As New SqlDataAdapter
                 Dim ds1 As New DataSet
                 da1 = New SqlDataAdapter("Select name from doctmast", objsqlhelper.con)

@@ -48,7 +48,7 @@ Public Class appointmentsms
             SDA.SelectCommand.Parameters.AddWithValue("@username", MDIMain.lbluname.Text)
             dbDataSet.Clear()
             SDA.Fill(dbDataSet)
-            defaultdr = dbDataSet.Tables(0).Rows(0)("defaultdr").ToString()
+            defaultdr = If(dbDataSet.Tables(0).Rows.Count = 0, "All", dbDataSet.Tables(0).Rows(0)("defaultdr").ToString())
             If defaultdr = "All" Then
                 SDA = New SqlDataAdapter("Select name from doctmast order by name asc", objsqlhelper.con)
                 dbDataSet.Tables.Clear()

@@ -119,7 +119,7 @@ Public Class opdreceipt
     ''' <summary>
     ''' Loads doctors according to the defaultdata row for the logged-in user. "All" lists every
     ''' doctor. Any other value empties the list and puts that one name in the combo. A user without
-    ''' a row gets the error message.
+    ''' a row gets every doctor, as with "All".
     ''' </summary>
     Public Sub filldoctor()
         Try
@@ -131,7 +131,7 @@ Public Class opdreceipt
             da.Fill(ds)
             Dim i As Integer
 
-            If ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
+            If ds.Tables(0).Rows.Count = 0 OrElse ds.Tables(0).Rows(0).Item("defaultdr").ToString = "All" Then
 
                 Dim da1 As New SqlClient.SqlDataAdapter
                 Dim ds1 As New DataSet
