@@ -347,7 +347,7 @@ endfor:
 
             dgvreceipt.EditMode = DataGridViewEditMode.EditOnEnter
 
-            If dgvreceipt.Columns.Count <> 3 Then
+            If dgvreceipt.Columns.Count <> 4 Then
                 If dgvreceipt.Rows.Count >= startrow Then
                     'load data into combo
                     sql = "SELECT id,description,amount from chargesmast order by description asc"
