@@ -23,7 +23,8 @@ Public Class dosage1
             Catch ex As Exception
             End Try
 
-            ' Opened here and left open. Fill does not close a connection that was already open.
+            ' Opened here and closed when the form closes. Fill does not close a connection that
+            ' was already open.
             If sqlhe.con.State = ConnectionState.Closed Then
                 sqlhe.con.Open()
             End If
@@ -163,6 +164,7 @@ Public Class dosage1
     End Function
     Private Sub dosage1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The instance is disposed on close, so each pick needs a new dosage1.
+        sqlhe.con.Close()
         Me.Dispose()
     End Sub
 

@@ -10,6 +10,7 @@ Public Class userpermssion
     End Sub
 
     Private Sub userpermssion_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyClass.FormClosed
+        sqlh.con.Close()
         Dispose()
     End Sub
 
