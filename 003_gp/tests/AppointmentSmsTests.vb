@@ -193,6 +193,21 @@ Public Class AppointmentSmsTests
     End Sub
 
     <Test>
+    Public Sub OpdAppointmentListShowsTheDaysAppointmentsToAUserWithoutADefaultDoctor()
+        Dim name As String = "Clerk " & Unique()
+        NewAppointment(name, "0", Today, NewDoctor(), Mobile())
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = "clerk " & Unique()
+        Try
+            Dim f As New gp.opdappointmentlist
+            f.Show()
+            Ui.Pump()
+            Assert.That(f.dgvapt.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("name").Value), Has.Member(name))
+        Finally
+            Global.My.MyProject.Forms.MDIMain.lbluname.Text = "admin"
+        End Try
+    End Sub
+
+    <Test>
     Public Sub AppointmentSaveRefusesAnUnregisteredPatientAMissingTimeAHolidayAndATakenTime()
         Dim name As String = "Rule " & Unique()
         Dim doctor As String = NewDoctor()
@@ -451,5 +466,10 @@ Public Class AppointmentSmsTests
             Db.Exec("update smslogin set username='user' where id=1")
         End Try
         Assert.That(Ui.Messages.Last(), [Is].EqualTo("SMS Account is not activated yet"))
+
+        ' The one listed row not selected: nothing is sent, and no SMS is reported sent.
+        sms.DataGridView1.ClearSelection()
+        sms.btnsms.PerformClick()
+        Assert.That(sms.LabelMMU.Text, [Is].EqualTo("Cancelled...SMS"))
     End Sub
 End Class
