@@ -294,14 +294,14 @@ Partial Public Class OPD
                 Try
                     ' No matching row means a new patient. An exception from updatepatient1 or
                     ' updatepatient is passed on, so a failed update never saves a second patient.
-                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
-                Catch ex As Exception
-                    Throw
+                Catch ex As Exception When ds1.Tables(0).Rows.Count = 0
+                    SavePatient()
                 End Try
                 ' This runs only if the save path above did not throw out of the surrounding Try.
                 chknewadded()
@@ -382,14 +382,14 @@ Partial Public Class OPD
                 ds1.Clear()
                 da.Fill(ds1)
                 Try
-                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
-                Catch ex As Exception
-                    Throw
+                Catch ex As Exception When ds1.Tables(0).Rows.Count = 0
+                    SavePatient()
                 End Try
                 chknewadded()
                 viewunpaid()
@@ -463,14 +463,14 @@ Partial Public Class OPD
                 ds1.Clear()
                 da.Fill(ds1)
                 Try
-                    If ds1.Tables(0).Rows.Count > 0 AndAlso ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
+                    If ds1.Tables(0).Rows(0)("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
                     Else
                         SavePatient()
                     End If
-                Catch ex As Exception
-                    Throw
+                Catch ex As Exception When ds1.Tables(0).Rows.Count = 0
+                    SavePatient()
                 End Try
                 chknewadded()
                 viewunpaid()

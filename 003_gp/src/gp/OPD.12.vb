@@ -64,7 +64,7 @@ Partial Public Class OPD
                     ' An empty result and a mismatched id both end in SavePatient. An exception
                     ' from the update calls is passed on, so a failed update never saves a second
                     ' patient.
-                    If dspatientstatusadd.Tables(0).Rows.Count > 0 AndAlso dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
+                    If dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
 
@@ -73,8 +73,8 @@ Partial Public Class OPD
 
                     End If
 
-                Catch ex As Exception
-                    Throw
+                Catch ex As Exception When dspatientstatusadd.Tables(0).Rows.Count = 0
+                    SavePatient()
 
                 End Try
 
@@ -159,7 +159,7 @@ Partial Public Class OPD
                 dspatientstatusadd.Clear()
                 dadpatientstatusadd.Fill(dspatientstatusadd)
                 Try
-                    If dspatientstatusadd.Tables(0).Rows.Count > 0 AndAlso dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
+                    If dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
 
@@ -168,8 +168,8 @@ Partial Public Class OPD
 
                     End If
 
-                Catch ex As Exception
-                    Throw
+                Catch ex As Exception When dspatientstatusadd.Tables(0).Rows.Count = 0
+                    SavePatient()
 
                 End Try
 
@@ -248,7 +248,7 @@ Partial Public Class OPD
                 dspatientstatusadd.Clear()
                 dadpatientstatusadd.Fill(dspatientstatusadd)
                 Try
-                    If dspatientstatusadd.Tables(0).Rows.Count > 0 AndAlso dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
+                    If dspatientstatusadd.Tables(0).Rows(0).Item("id") = txtpatientid.Text Then
                         updatepatient1()
                         updatepatient()
 
@@ -257,8 +257,8 @@ Partial Public Class OPD
 
                     End If
 
-                Catch ex As Exception
-                    Throw
+                Catch ex As Exception When dspatientstatusadd.Tables(0).Rows.Count = 0
+                    SavePatient()
 
                 End Try
 
