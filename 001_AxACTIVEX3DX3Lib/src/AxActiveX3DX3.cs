@@ -56,12 +56,12 @@ namespace AxACTIVEX3DX3Lib
 			{
 				// Add and remove are synchronized on this instance so concurrent subscriptions
 				// don't lose a handler while the delegate list is rebuilt.
-				event3DXHandler = (_DActiveX3DX3Events_Event3DXEventHandler)System.Delegate.Combine((System.Delegate)event3DXHandler, (System.Delegate)value);
+				event3DXHandler = (_DActiveX3DX3Events_Event3DXEventHandler)System.Delegate.Combine(event3DXHandler, value);
 			}
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			remove
 			{
-				event3DXHandler = (_DActiveX3DX3Events_Event3DXEventHandler)System.Delegate.Remove((System.Delegate)event3DXHandler, (System.Delegate)value);
+				event3DXHandler = (_DActiveX3DX3Events_Event3DXEventHandler)System.Delegate.Remove(event3DXHandler, value);
 			}
 		}
 
@@ -70,13 +70,11 @@ namespace AxACTIVEX3DX3Lib
 		/// </summary>
 		public virtual string Do(string sz)
 		{
-			string result = default(string);
 			if (ocx == null)
 			{
 				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Do", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			result = ocx.Do(sz);
-			return result;
+			return ocx.Do(sz);
 		}
 
 		/// <summary>
@@ -84,13 +82,11 @@ namespace AxACTIVEX3DX3Lib
 		/// </summary>
 		public virtual bool Try3DHardware()
 		{
-			bool result = default(bool);
 			if (ocx == null)
 			{
 				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Try3DHardware", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			result = ocx.Try3DHardware();
-			return result;
+			return ocx.Try3DHardware();
 		}
 
 		public virtual void TryFullScreen()
@@ -104,13 +100,11 @@ namespace AxACTIVEX3DX3Lib
 
 		public virtual bool Force3DSoftware()
 		{
-			bool result = default(bool);
 			if (ocx == null)
 			{
 				throw new System.Windows.Forms.AxHost.InvalidActiveXStateException("Force3DSoftware", System.Windows.Forms.AxHost.ActiveXInvokeKind.MethodInvoke);
 			}
-			result = ocx.Force3DSoftware();
-			return result;
+			return ocx.Force3DSoftware();
 		}
 
 		public virtual void AbortLoad()
@@ -141,7 +135,7 @@ namespace AxACTIVEX3DX3Lib
 			try
 			{
 				eventMulticaster = new AxActiveX3DX3EventMulticaster(this);
-				cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie((object)ocx, (object)eventMulticaster, typeof(ACTIVEX3DX3Lib._DActiveX3DX3Events));
+				cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(ocx, eventMulticaster, typeof(ACTIVEX3DX3Lib._DActiveX3DX3Events));
 			}
 			catch (System.Exception)
 			{

@@ -16,9 +16,8 @@ namespace AxACTIVEX3DX3Lib
 
     public virtual void Event3DX(string eventString)
     {
-      AxACTIVEX3DX3Lib._DActiveX3DX3Events_Event3DXEvent e = new AxACTIVEX3DX3Lib._DActiveX3DX3Events_Event3DXEvent(eventString);
       // Sender is the host control, not this sink.
-      this.parent.RaiseOnEvent3DX(parent, e);
+      this.parent.RaiseOnEvent3DX(parent, new AxACTIVEX3DX3Lib._DActiveX3DX3Events_Event3DXEvent(eventString));
     }
   }
 }
