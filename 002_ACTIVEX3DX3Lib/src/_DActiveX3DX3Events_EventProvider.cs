@@ -13,28 +13,8 @@ namespace ACTIVEX3DX3Lib
 
 		private void Init()
 		{
-			global::System.Runtime.InteropServices.ComTypes.IConnectionPoint tmp = null;
-			global::System.Guid g;
-			global::System.Byte[] tmpByteArray = new global::System.Byte[16];
-			tmpByteArray[0] = ((global::System.Byte)(129));
-			tmpByteArray[1] = ((global::System.Byte)(251));
-			tmpByteArray[2] = ((global::System.Byte)(186));
-			tmpByteArray[3] = ((global::System.Byte)(211));
-			tmpByteArray[4] = ((global::System.Byte)(120));
-			tmpByteArray[5] = ((global::System.Byte)(23));
-			tmpByteArray[6] = ((global::System.Byte)(156));
-			tmpByteArray[7] = ((global::System.Byte)(67));
-			tmpByteArray[8] = ((global::System.Byte)(135));
-			tmpByteArray[9] = ((global::System.Byte)(53));
-			tmpByteArray[10] = ((global::System.Byte)(122));
-			tmpByteArray[11] = ((global::System.Byte)(9));
-			tmpByteArray[12] = ((global::System.Byte)(29));
-			tmpByteArray[13] = ((global::System.Byte)(90));
-			tmpByteArray[14] = ((global::System.Byte)(216));
-			tmpByteArray[15] = ((global::System.Byte)(254));
-			g = new global::System.Guid(tmpByteArray);
-			this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out tmp);
-			this.m_ConnectionPoint = ((global::System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tmp));
+			global::System.Guid g = typeof(_DActiveX3DX3Events).GUID;
+			this.m_ConnectionPointContainer.FindConnectionPoint(ref g, out this.m_ConnectionPoint);
 			this.m_aEventSinkHelpers = new global::System.Collections.ArrayList();
 		}
 
@@ -74,10 +54,8 @@ namespace ACTIVEX3DX3Lib
 				{
 					if ((this.m_aEventSinkHelpers != null))
 					{
-						int count;
-						count = this.m_aEventSinkHelpers.Count;
-						int index;
-						index = 0;
+						int count = this.m_aEventSinkHelpers.Count;
+						int index = 0;
 						if ((0 < count))
 						{
 							do
