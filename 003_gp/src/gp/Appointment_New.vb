@@ -16,7 +16,7 @@ Public Class Appointment_New
     Dim objshelper As New vellenix.Data.SqlHelper
     Dim sqlhe As New vellenix.Data.SqlHelper
     Dim objsqlhelper As New vellenix.Data.SqlHelper
-    Public fage As class1
+    Public fage As Age
     ''' <summary>
     ''' Set by checksmsaccount: 0 when the username in smslogin row id=1 is empty, 1 otherwise. It
     ''' keeps its previous value if that row cannot be read.
@@ -24,7 +24,7 @@ Public Class Appointment_New
     Public smsflag As Integer
     ''' <summary>
     ''' This field, named class1, holds a Class2. Calls such as class1.ChkUserPermission go through
-    ''' this instance. As class1 and New class1(...) refer to the type of the same spelling.
+    ''' this instance.
     ''' </summary>
     Dim class1 As New Class2
 
@@ -298,7 +298,7 @@ Public Class Appointment_New
         Try
             fromdt = dtpbirthdt.Value.ToShortDateString
             todt = Now.ToShortDateString
-            fage = New class1(fromdt, todt)
+            fage = New Age(fromdt, todt)
             txtage.Text = fage.Years
         Catch ex As Exception
 

@@ -55,7 +55,7 @@ Partial Public Class OPD
 
             ' A new result replaces fage on every birth-date change, and the years, months and
             ' days boxes show its values. Any error leaves the three boxes as they were.
-            fage = New class1(birthdt, pesentdate)
+            fage = New Age(birthdt, pesentdate)
             txtage.Text = fage.Years
             txtmonth.Text = fage.Months
             txtdays.Text = fage.Days

@@ -282,7 +282,7 @@ Partial Public Class OPD
 
     Public patientdetailid As Integer
 
-    Public fage As class1
+    Public fage As Age
     ''' <summary>
     ''' dgrownumber starts at 0, which is also the first valid row index of a DataGridView. The
     ''' default therefore cannot mean "no row", and the same is true of rowIndex.

@@ -321,7 +321,7 @@ Partial Public Class PatientReg
             ' whole days. The parse uses the current culture.
             Dim dt As DateTime = dtpbirthdt.Value.ToShortDateString
             Dim dtpresnt As DateTime = Now.ToShortDateString
-            fage = New class1(dt, dtpresnt)
+            fage = New Age(dt, dtpresnt)
 
             ' Years, months and days go to separate boxes. The leave checks below cap them at 120,
             ' 11 and 30.

@@ -169,7 +169,7 @@ Partial Public Class PatientReg
     ''' Unlike class1 below, this is not instantiated here, so it is Nothing until something assigns
     ''' it.
     ''' </summary>
-    Public fage As Class1
+    Public fage As Age
     Public class1 As New Class2
     Public empid As Integer
     Public p1 As Integer

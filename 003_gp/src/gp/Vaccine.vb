@@ -5,7 +5,7 @@ Public Class Vaccine
     Public whichids As String
     Private vcount As Integer = 0
     Public searchid As String
-    Public fage As class1
+    Public fage As Age
 
     Private Sub Vaccine_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If objshelper.con.State <> ConnectionState.Closed Then
@@ -134,7 +134,7 @@ Public Class Vaccine
             ' today, not to the chosen vaccine date.
             dt1 = bthpatient.Value.ToShortDateString
             dt2 = Now().ToShortDateString
-            fage = New class1(dt1, dt2)
+            fage = New Age(dt1, dt2)
             txtvyrs.Text = fage.Years
             txtvmonths.Text = fage.Months
             txtvdays.Text = fage.Days

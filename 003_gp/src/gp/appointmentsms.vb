@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Namespace gp
 Public Class appointmentsms
     Dim objsqlhelper As New vellenix.Data.SqlHelper
-    Public fage As class1
+    Public fage As Age
     Public smsflag As Integer
     Dim class1 As New Class2
     Dim sql As String

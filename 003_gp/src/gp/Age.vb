@@ -3,7 +3,7 @@ Namespace gp
 ''' The age from fromdate to todate in whole years, months and days, e.g. 31 Jan 2020 to 1 Mar 2024
 ''' is 4 years, 1 month and 1 day (the month from 31 Jan ends on 29 Feb).
 ''' </summary>
-Public Class Class1
+Public Class Age
 
     Public ReadOnly Property Years As Integer
     Public ReadOnly Property Months As Integer
