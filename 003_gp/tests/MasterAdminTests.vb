@@ -314,7 +314,7 @@ Public Class MasterAdminTests
         Click(u, "btnsaveuser_Click")
         Dim forms As Integer = CInt(Db.Scalar("select count(*) from formmaster"))
         Assert.That(Db.Scalar("select count(*) from UserPermissionMast where username=@p0 and status='True' and [Save]='True' and [Delete]='True'", user), [Is].EqualTo(forms))
-        Assert.That(New gp.Class2().ChkUserPermission(user, "Master", "true"), [Is].True, "the new user has the Master right")
+        Assert.That(New gp.PermissionCheck().ChkUserPermission(user, "Master", "true"), [Is].True, "the new user has the Master right")
 
         u.txtusername.Text = "" : u.txtuserpasword.Text = ""
         Dim edit As New gp.EditUserForm

@@ -4,7 +4,7 @@ Imports gp.vellenix.Data
 Namespace gp
 Public Class FormMedicinePurchaseDetails
     Dim objsqlhelper As New vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Try
             FormMedicineList.ShowDialog()

@@ -2,7 +2,7 @@ Namespace gp
 Public Class FormPaymentPurchaseDetails
 
     Dim objsqlhelper As New gp.vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
 
     Private Sub ButtonClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonClose.Click
         Try

@@ -41,7 +41,7 @@ Public Class FormPurchaseBillDetails
 
 
     End Sub
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
      
     Public Sub companydata()
         Try

@@ -8,7 +8,7 @@ Public Class FormPurchasePayment
     Dim objsqlhelper As New gp.vellenix.Data.SqlHelper
     Dim editflag As Boolean = False
     Public whichfrm As String
-    Private class1 As New Class2
+    Private permissions As New PermissionCheck
     Public stati As Integer
     Private Sub FormPurchasePayment_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
@@ -92,7 +92,7 @@ Public Class FormPurchasePayment
             ' Stays 1 unless the permission or input check below fails. The Finally block shows
             ' the success message only when it is still 1 and no exception was caught.
             stati = 1
-            Dim chkusercheck As Boolean = class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Purchase Medicine", "True", "True")
+            Dim chkusercheck As Boolean = permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Purchase Medicine", "True", "True")
             If chkusercheck Then
                 If objsqlhelper.con.State = ConnectionState.Closed Then
                     objsqlhelper.con.Open()

@@ -7,7 +7,7 @@ Partial Public Class MDIMain
     Private Sub MedicineMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicineMasterToolStripMenuItem.Click
         Try
             ' Master screens need the Master permission for the name shown in lbluname.
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") Then
                 frmmedicinemaster.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -42,7 +42,7 @@ Partial Public Class MDIMain
 
     Private Sub VaccineMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VaccineMasterToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") Then
                 frmvaccinemaster.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -55,7 +55,7 @@ Partial Public Class MDIMain
     Private Sub DataBackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataBackupToolStripMenuItem.Click
         Try
             ' Backup needs the Utility permission, as do the language changes.
-            If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 ' The shared connection is disposed before the backup dialog opens.
                 objhelper.con.Dispose()
                 frmbackupandrecovery.ShowDialog()
@@ -68,7 +68,7 @@ Partial Public Class MDIMain
 
     Private Sub OPDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OPDToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "OPD", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "OPD", "true") Then
                 objfrm = New OPD
                 Menucick(objfrm)
             Else
@@ -198,7 +198,7 @@ Partial Public Class MDIMain
     Private Sub HindiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HindiToolStripMenuItem.Click
         Try
             ' Changing the default prescription language needs the Utility permission.
-            If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 Dim Com As New SqlCommand
 
                 ' The open OPD form, if it is the active MDI child, takes the new language. The
@@ -244,7 +244,7 @@ Partial Public Class MDIMain
 
     Private Sub GujaratiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GujaratiToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 Dim Com As New SqlCommand
 
                 If TypeOf Me.ActiveMdiChild Is OPD Then CType(Me.ActiveMdiChild, OPD).whichlauguage = "Gujarati"
@@ -281,7 +281,7 @@ Partial Public Class MDIMain
 
     Private Sub EnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 Dim Com As New SqlCommand
 
                 If TypeOf Me.ActiveMdiChild Is OPD Then CType(Me.ActiveMdiChild, OPD).whichlauguage = "English"
@@ -349,7 +349,7 @@ Partial Public Class MDIMain
 
     Public Sub OPDToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles OPDToolStripMenuItem1.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "OPD", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "OPD", "true") Then
                 Me.WindowState = FormWindowState.Maximized
                 ' OPDToolStripMenuItem_Click checks the OPD permission again and never reads its
                 ' sender, so passing e there has no effect.

@@ -89,7 +89,7 @@ Partial Public Class MDIMain
     Public objfrm As Form
     Private objhelper As New vellenix.Data.SqlHelper
     Private m As New System.EventArgs
-    Private class1 As New Class2
+    Private permissions As New PermissionCheck
     ''' <summary>
     ''' dwtime is in milliseconds. dwflags selects the show, hide and slide or blend effect. The
     ''' call returns False when the animation fails.

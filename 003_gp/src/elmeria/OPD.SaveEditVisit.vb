@@ -18,7 +18,7 @@ Partial Public Class OPD
 
         Try
             Dim permission As Boolean
-            permission = class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "OPD", "True", "True")
+            permission = permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "OPD", "True", "True")
             If permission = True Then
                 ' The three timers are stopped before any lookup or save, and this method never
                 ' restarts them.
@@ -92,7 +92,7 @@ Partial Public Class OPD
     Private Sub pboxedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pboxedit.Click
         Try
             Dim permission As Boolean
-            permission = class1.ChkUserPermissionEdit(MDIMain.lbluname.Text, "OPD", "True", "True")
+            permission = permissions.ChkUserPermissionEdit(MDIMain.lbluname.Text, "OPD", "True", "True")
             If permission = True Then
                 Dim ds As New DataSet
                 Dim da As New SqlDataAdapter
@@ -130,7 +130,7 @@ Partial Public Class OPD
     Private Sub pboxdelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pboxdelete.Click
         Try
             Dim permission As Boolean
-            permission = class1.ChkUserPermissionDelete(MDIMain.lbluname.Text, "OPD", "True", "True")
+            permission = permissions.ChkUserPermissionDelete(MDIMain.lbluname.Text, "OPD", "True", "True")
             If permission = True Then
                 frmdelete.Show()
             Else

@@ -22,17 +22,13 @@ Public Class Appointment_New
     ''' keeps its previous value if that row cannot be read.
     ''' </summary>
     Public smsflag As Integer
-    ''' <summary>
-    ''' This field, named class1, holds a Class2. Calls such as class1.ChkUserPermission go through
-    ''' this instance.
-    ''' </summary>
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
 
     Private Sub ButtonNew_Click(sender As Object, e As EventArgs) Handles ButtonNew.Click
         Try
             ' Registration opens only when ChkUserPermission allows "PatientRegistration" for the
             ' logged-in user name shown on MDIMain.
-            If (class1.ChkUserPermission(MDIMain.lbluname.Text, "PatientRegistration", "true")) Then
+            If (permissions.ChkUserPermission(MDIMain.lbluname.Text, "PatientRegistration", "true")) Then
                 ' The connection is opened on demand and left open for later calls on this form.
                 If objsqlhelper.con.State = ConnectionState.Closed Then
                     objsqlhelper.con.Open()
@@ -351,7 +347,7 @@ Public Class Appointment_New
         Dim dta As SqlDataAdapter
         Dim ds As DataSet
         Try
-            If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Appointment", "True", "True") Then
+            If permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Appointment", "True", "True") Then
                 ' lblpatientid is filled only when an appointment or patient is loaded into the
                 ' form, so typing a name alone cannot be saved.
                 If lblpatientid.Text = "" Then
@@ -1093,7 +1089,7 @@ Public Class Appointment_New
     Private Sub ButtonSMS_Click(sender As Object, e As EventArgs) Handles ButtonSMS.Click
 
         Try
-            If class1.ChkUserPermission(MDIMain.lbluname.Text, "SMS", "true") Then
+            If permissions.ChkUserPermission(MDIMain.lbluname.Text, "SMS", "true") Then
                 Dim frmsms As New appointmentsms
                 frmsms.MdiParent = MDIMain
                 frmsms.Dock = DockStyle.Fill
@@ -1124,7 +1120,7 @@ Public Class Appointment_New
 
     Private Sub ButtonReceipt_Click(sender As Object, e As EventArgs) Handles ButtonReceipt.Click
         Try
-            If class1.ChkUserPermission(MDIMain.lbluname.Text, "OPDReceipt", "true") Then
+            If permissions.ChkUserPermission(MDIMain.lbluname.Text, "OPDReceipt", "true") Then
                 Dim opdreceipt As New opdreceipt
                 opdreceipt.MdiParent = MDIMain
                 opdreceipt.Dock = DockStyle.Fill
@@ -1165,7 +1161,7 @@ Public Class Appointment_New
 
     Private Sub ButtonTodayRx_Click(sender As Object, e As EventArgs) Handles ButtonTodayRx.Click
         Try
-            If class1.ChkUserPermission(MDIMain.lbluname.Text, "Todays Prescription", "true") Then
+            If permissions.ChkUserPermission(MDIMain.lbluname.Text, "Todays Prescription", "true") Then
                 Dim FormTodayPrescription As New FormTodayPrescription
                 FormTodayPrescription.MdiParent = MDIMain
                 FormTodayPrescription.Dock = DockStyle.Fill

@@ -8,7 +8,7 @@ Namespace gp
 ''' </summary>
 Public Class Deathcertificate
     Dim objshelper As New vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
 
     Private Sub Deathcertificate_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
@@ -94,7 +94,7 @@ Public Class Deathcertificate
 
     Private Sub btnsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsave.Click
         Try
-            If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") = False Then
+            If permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") = False Then
                 MessageBox.Show("Please Contact Your Administrator")
                 Exit Sub
             End If
@@ -150,7 +150,7 @@ Public Class Deathcertificate
 
     Private Sub btnedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnedit.Click
         Try
-            If class1.ChkUserPermissionEdit(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
+            If permissions.ChkUserPermissionEdit(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 Editdeathcertificate.ShowDialog()
             Else
                 MessageBox.Show("Please Contact Your Administrator")
@@ -161,7 +161,7 @@ Public Class Deathcertificate
 
     Private Sub btndelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
         Try
-            If class1.ChkUserPermissionDelete(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
+            If permissions.ChkUserPermissionDelete(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 Deletedeathcertificate.ShowDialog()
                 ' The certificate on screen may be the one just deleted.
                 If lblcid.Text <> "" AndAlso objshelper.checkexist("id", "deathcertificate", lblcid.Text) = False Then

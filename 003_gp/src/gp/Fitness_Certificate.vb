@@ -10,7 +10,7 @@ Public Class Fitness_Certificate
     ''' update, and must be set before the form loads.
     ''' </summary>
     Public edit As String
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     
     Private Sub Fitness_Certificate_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
@@ -99,7 +99,7 @@ Public Class Fitness_Certificate
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' Nothing is written or printed unless this permission check passes.
-            If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
+            If permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 Dim objcmd As New SqlCommand
                 Dim str As String
                 ' The adapters at load leave the connection closed; ExecuteNonQuery needs it open.

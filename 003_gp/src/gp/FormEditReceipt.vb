@@ -7,7 +7,7 @@ Namespace gp
 ''' </summary>
 Public Class FormEditReceipt
     Dim objsqlhelper As New vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
 
     Private Sub FormEditReceipt_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()

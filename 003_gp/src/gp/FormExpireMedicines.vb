@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Namespace gp
 Public Class FormExpireMedicines
     Dim objsqlhelper As New vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
 
     Private Sub FormExpireMedicines_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try

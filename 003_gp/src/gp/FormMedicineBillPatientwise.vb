@@ -4,7 +4,7 @@ Imports gp.vellenix.Data
 Namespace gp
 Public Class FormMedicineBillPatientwise
     Dim objsqlhelper As New SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Dim da As New SqlDataAdapter

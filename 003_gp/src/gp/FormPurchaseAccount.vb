@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Namespace gp
 Public Class FormPurchaseAccount
     Dim objsqlhelper As New gp.vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Private Sub ButtonSupplierSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSupplierSelect.Click
         Try
             ' FormSupplierSearch is used through its default instance, so the value set here is on

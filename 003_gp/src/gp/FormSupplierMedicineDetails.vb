@@ -5,7 +5,7 @@ Namespace gp
 ''' </summary>
 Public Class FormSupplierMedicineDetails
     Dim objsqlhelper As New vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Private Sub FormSupplierMedicineDetails_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             If objsqlhelper.con.State <> ConnectionState.Closed Then

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Namespace gp
 Public Class Formxraycertificate
     Dim objshelper As New vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Public edit As String
     Private Sub Formxraycertificate_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
@@ -89,7 +89,7 @@ Public Class Formxraycertificate
         Try
             ' The permission check comes first, so nothing is written for users without save
             ' rights.
-            If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
+            If permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 If TextBoxPID.Text <> "" Then
 
                     If objshelper.con.State = ConnectionState.Closed Then
@@ -176,7 +176,7 @@ Public Class Formxraycertificate
     End Function
     Private Sub btnedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnedit.Click
         Try
-            If class1.ChkUserPermissionEdit(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
+            If permissions.ChkUserPermissionEdit(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 Editxraycertificate.ShowDialog()
             Else
                 MessageBox.Show("Please Contact Your Administrator")

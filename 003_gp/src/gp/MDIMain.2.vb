@@ -12,7 +12,7 @@ Partial Public Class MDIMain
     ''' </summary>
     Private Sub ExpiryMedicineDetailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpiryMedicineDetailsToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Summary", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Summary", "true") Then
                 Dim frm As New FormExpireMedicines
                 ' Setting MdiParent before Show opens the form inside this window, and Dock fills
                 ' the client area.
@@ -30,7 +30,7 @@ Partial Public Class MDIMain
 
     Private Sub MedicinePatientBillToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicinePatientBillToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Summary", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Summary", "true") Then
                 Dim frm As New FormMedicineBillPatientwise
                 frm.MdiParent = Me
                 frm.Dock = DockStyle.Fill

@@ -51,7 +51,7 @@ Partial Public Class MDIMain
 
     Private Sub PatientRegistrationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientRegistrationToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "PatientRegistration", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "PatientRegistration", "true") Then
                 ' The default instance opens, as from OPD; s1 = 0 selects the patient for no
                 ' other screen after the save.
                 PatientReg.p1 = 0
@@ -67,7 +67,7 @@ Partial Public Class MDIMain
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Appointment", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Appointment", "true") Then
                 objfrm = New Appointment_New
                 Menucick(objfrm)
             Else
@@ -86,7 +86,7 @@ Partial Public Class MDIMain
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Todays Prescription", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Todays Prescription", "true") Then
                 objfrm = New Todayvisit
                 Menucick(objfrm)
             Else
@@ -99,7 +99,7 @@ Partial Public Class MDIMain
 
     Private Sub TodaysReceiptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TodaysReceiptToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "OPDReceipt", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "OPDReceipt", "true") Then
                 objfrm = New todayreceipt
                 Menucick(objfrm)
             Else
@@ -112,7 +112,7 @@ Partial Public Class MDIMain
 
     Private Sub PaidUnpaiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaidUnpaiToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Paid Unpaid", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Paid Unpaid", "true") Then
                 objfrm = New Paidunpaid
                 Menucick(objfrm)
             Else
@@ -125,7 +125,7 @@ Partial Public Class MDIMain
 
     Private Sub PurchaseMedicineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseMedicineToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Purchase Medicine", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Purchase Medicine", "true") Then
                 ' An MDI child: the supplier search and the medicine master write into it as the active child.
                 objfrm = New medicinepurchaseform
                 Menucick(objfrm)
@@ -139,7 +139,7 @@ Partial Public Class MDIMain
 
     Private Sub OPDReceiptToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OPDReceiptToolStripMenuItem6.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "OPDReceipt", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "OPDReceipt", "true") Then
                 objfrm = New opdreceipt
                 Menucick(objfrm)
             Else
@@ -164,7 +164,7 @@ Partial Public Class MDIMain
 
     Private Sub SearchCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchCertificateToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 Dim frm As New Searchcertificate
                 frm.MdiParent = Me
                 frm.Dock = DockStyle.Fill
@@ -183,7 +183,7 @@ Partial Public Class MDIMain
     ''' </summary>
     Private Sub FitnessToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FitnessToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 Fitness_Certificate.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -195,7 +195,7 @@ Partial Public Class MDIMain
 
     Private Sub MedicalFitnessToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicalFitnessToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 fitnesscertificate2.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -207,7 +207,7 @@ Partial Public Class MDIMain
 
     Private Sub SicknessToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SicknessToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 Sickness.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -219,7 +219,7 @@ Partial Public Class MDIMain
 
     Private Sub ReferringLetterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferringLetterToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 Refferingletter.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -231,7 +231,7 @@ Partial Public Class MDIMain
 
     Private Sub DeathToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeathToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 Deathcertificate.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -243,7 +243,7 @@ Partial Public Class MDIMain
 
     Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 Formxraycertificate.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -255,7 +255,7 @@ Partial Public Class MDIMain
 
     Private Sub DiwaliWishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DiwaliWishToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 Diwaliwishes.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -267,7 +267,7 @@ Partial Public Class MDIMain
 
     Private Sub CustomCertificateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomCertificateToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Certificates", "true") Then
                 ' The custom certificate editor that selectcustompatient, custcertisave and Search_Template fill.
                 frmMain.ShowDialog()
             Else
@@ -282,7 +282,7 @@ Partial Public Class MDIMain
 
     Private Sub GeneralToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeneralToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "SMS", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "SMS", "true") Then
                 objfrm = New SMS
                 Menucick(objfrm)
             Else
@@ -295,7 +295,7 @@ Partial Public Class MDIMain
 
     Private Sub VaccineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VaccineToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "SMS", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "SMS", "true") Then
                 objfrm = New smsvaccine
                 Menucick(objfrm)
             Else
@@ -308,7 +308,7 @@ Partial Public Class MDIMain
 
     Private Sub AppointmentSMSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AppointmentSMSToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "SMS", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "SMS", "true") Then
                 objfrm = New appointmentsms
                 Menucick(objfrm)
             Else
@@ -321,7 +321,7 @@ Partial Public Class MDIMain
 
     Private Sub ReferenceSMSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenceSMSToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "SMS", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "SMS", "true") Then
                 objfrm = New FormReferenceSMS
                 Menucick(objfrm)
             Else
@@ -336,7 +336,7 @@ Partial Public Class MDIMain
 
     Private Sub SpecialNotesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpecialNotesToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") Then
                 Specialnotes_Master.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -348,7 +348,7 @@ Partial Public Class MDIMain
 
     Private Sub HolidayMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HolidayMasterToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") Then
                 FormHolidayMaster.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -366,7 +366,7 @@ Partial Public Class MDIMain
     ''' </summary>
     Private Sub OpenSummary(ByVal frm As Form)
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Summary", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Summary", "true") Then
                 frm.MdiParent = Me
                 frm.Dock = DockStyle.Fill
                 frm.Show()
@@ -547,7 +547,7 @@ Partial Public Class MDIMain
 
     Private Sub MarathiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarathiToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 Dim Com As New SqlCommand
 
                 If TypeOf Me.ActiveMdiChild Is OPD Then CType(Me.ActiveMdiChild, OPD).whichlauguage = "Marathi"
@@ -604,7 +604,7 @@ Partial Public Class MDIMain
     Private Sub BackgroundToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackgroundToolStripMenuItem.Click
         Try
             ' Background is the gradient colour every screen paints with (setting id 2).
-            If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 If savecolour(2) Then
                     changeclr()
                     Me.Refresh()
@@ -620,7 +620,7 @@ Partial Public Class MDIMain
     Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem.Click
         Try
             ' Font is the text colour the OPD screen gives its controls (setting id 3).
-            If class1.ChkUserPermission(lbluname.Text, "Utility", "true") Then
+            If permissions.ChkUserPermission(lbluname.Text, "Utility", "true") Then
                 savecolour(3)
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)

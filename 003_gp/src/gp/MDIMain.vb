@@ -78,7 +78,7 @@ Partial Public Class MDIMain
             ' The permission is checked each time against the user name shown in lbluname, so the
             ' check always sees that label's current text. The master screens open modally with
             ' ShowDialog, so they are not MDI children and bypass the duplicate check in openform.
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
                 frmdoctormaster.ShowDialog()
             Else
                 ' Every master screen shows this same message when permission is refused, and
@@ -94,7 +94,7 @@ Partial Public Class MDIMain
     Private Sub ReferenceMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenceMasterToolStripMenuItem.Click
         Try
 
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
                 frmrefmaster.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -108,7 +108,7 @@ Partial Public Class MDIMain
     Private Sub CompnyMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompnyMasterToolStripMenuItem.Click
         Try
 
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
                 frmcompanymaster.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -121,7 +121,7 @@ Partial Public Class MDIMain
     Private Sub DrugMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DrugMasterToolStripMenuItem.Click
         Try
 
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
                 frmdrugmaster.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -134,7 +134,7 @@ Partial Public Class MDIMain
     Private Sub ChargesMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChargesMasterToolStripMenuItem.Click
         Try
 
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
                 frmchargesmaster.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -147,7 +147,7 @@ Partial Public Class MDIMain
     Private Sub FamilyMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FamilyMasterToolStripMenuItem.Click
         Try
 
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
                 frmfamilymaster.ShowDialog()
             Else
                 MsgBox("Please Contact Your Administrator.", MsgBoxStyle.Critical)
@@ -158,7 +158,7 @@ Partial Public Class MDIMain
     End Sub
     Private Sub DosageMasterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DosageMasterToolStripMenuItem.Click
         Try
-            If class1.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
+            If permissions.ChkUserPermission(lbluname.Text, "Master", "true") = True Then
                 ' which must be set before ShowDialog so the dialog has the value when it loads.
                 Dosageremark_Master.which = "O"
                 Dosageremark_Master.ShowDialog()

@@ -32,7 +32,7 @@ Partial Public Class OPD
         Try
             ' The rights check uses the name shown on the main window's user label. When it fails,
             ' nothing opens and only the message appears.
-            If class1.ChkUserPermission(MDIMain.lbluname.Text, "Master", "true") = True Then
+            If permissions.ChkUserPermission(MDIMain.lbluname.Text, "Master", "true") = True Then
 
 
                 ' ShowDialog blocks until the notes master closes, so the two Form1 lines below

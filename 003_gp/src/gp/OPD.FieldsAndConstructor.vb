@@ -17,7 +17,7 @@ Partial Public Class OPD
     Public precount As Integer = 0
 
     Public NewColumn As New DataGridViewComboBoxColumn
-    Private class1 As New Class2
+    Private permissions As New PermissionCheck
 
     Public pp As Integer = 0
 

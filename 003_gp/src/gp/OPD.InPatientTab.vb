@@ -160,7 +160,7 @@ Partial Public Class OPD
     Private Sub ButtonRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRegister.Click
         Try
             ' Permission is looked up by the user name shown on the main window.
-            If class1.ChkUserPermission(MDIMain.lbluname.Text, "PatientRegistration", "true") = True Then
+            If permissions.ChkUserPermission(MDIMain.lbluname.Text, "PatientRegistration", "true") = True Then
                 ' These are fields of the default PatientReg instance, set before it opens
                 ' modally.
                 PatientReg.p1 = 0

@@ -181,7 +181,7 @@ Partial Public Class OPD
     Private Sub btnunpaid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnunpaid.Click
         Try
             ' The unpaid screen opens only for users holding the "Paid Unpaid" permission.
-            If class1.ChkUserPermission(MDIMain.lbluname.Text, "Paid Unpaid", "true") = True Then
+            If permissions.ChkUserPermission(MDIMain.lbluname.Text, "Paid Unpaid", "true") = True Then
                 If txtpatientname.Text = "" Then
                     MsgBox("Please select patient first")
                 Else

@@ -522,7 +522,7 @@ Partial Public Class OPD
 
                 ' The receipt form opens only if the permission check passes for the user name
                 ' shown in MDIMain; otherwise the user only gets a message.
-                If class1.ChkUserPermission(MDIMain.lbluname.Text, "OPDReceipt", "true") Then
+                If permissions.ChkUserPermission(MDIMain.lbluname.Text, "OPDReceipt", "true") Then
                     Dim frm As New opdreceipt
                     frm.MdiParent = MDIMain
                     frm.Dock = DockStyle.Fill

@@ -305,7 +305,7 @@ Partial Public Class OPD
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         Try
             ' Opening family accounts needs the "Paid Unpaid" permission for the logged-in user.
-            If class1.ChkUserPermission(MDIMain.lbluname.Text, "Paid Unpaid", "true") Then
+            If permissions.ChkUserPermission(MDIMain.lbluname.Text, "Paid Unpaid", "true") Then
                 If cmbfamilyname.Text = "" Then
                     MsgBox("Please select family first")
                 Else

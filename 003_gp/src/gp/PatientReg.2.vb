@@ -238,7 +238,7 @@ Partial Public Class PatientReg
 
         Try
             ' The permission is looked up for the user name shown on the main MDI window.
-            If Me.class1.ChkUserPermissionSave(gp.MDIMain.lbluname.Text, _
+            If Me.permissions.ChkUserPermissionSave(gp.MDIMain.lbluname.Text, _
                                                "PatientRegistration", _
                                                "True", "True") Then
                 ' The shared connection is opened only when closed and is left open afterwards.

@@ -337,7 +337,7 @@ Partial Public Class PatientReg
         Try
             ' Edit opens the old-patient list modally with delete hidden. Delete, below, opens the
             ' same form modelessly.
-            If class1.ChkUserPermissionEdit(MDIMain.lbluname.Text, "PatientRegistration", "True", "True") = True Then
+            If permissions.ChkUserPermissionEdit(MDIMain.lbluname.Text, "PatientRegistration", "True", "True") = True Then
                 frmoldpatient.Label6.Text = 1
                 frmoldpatient.btndelete.Visible = False
                 frmoldpatient.ShowDialog()
@@ -362,7 +362,7 @@ Partial Public Class PatientReg
 
     Private Sub btndelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
         Try
-            If class1.ChkUserPermissionDelete(MDIMain.lbluname.Text, "PatientRegistration", "True", "True") = True Then
+            If permissions.ChkUserPermissionDelete(MDIMain.lbluname.Text, "PatientRegistration", "True", "True") = True Then
                 frmoldpatient.Show()
             Else
                 MessageBox.Show("Please Contact Your Administrator")

@@ -7,7 +7,7 @@ Partial Public Class PatientReg
         Try
             ' Without edit permission on PatientRegistration for the user named in the main
             ' window, no search is opened.
-            If class1.ChkUserPermissionEdit(gp.MDIMain.lbluname.Text, "PatientRegistration", "True", "True") = True Then
+            If permissions.ChkUserPermissionEdit(gp.MDIMain.lbluname.Text, "PatientRegistration", "True", "True") = True Then
 
                 Dim str As String
                 Dim names() As String
@@ -56,7 +56,7 @@ Partial Public Class PatientReg
   
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Try
-            If class1.ChkUserPermissionEdit(gp.MDIMain.lbluname.Text, "PatientRegistration", "True", "True") = True Then
+            If permissions.ChkUserPermissionEdit(gp.MDIMain.lbluname.Text, "PatientRegistration", "True", "True") = True Then
                 ' The test is on untrimmed text, but the trimmed number is what gets sent.
                 If txtcontactno.Text <> "" Then
                     FormSearchPatient.which = "2"

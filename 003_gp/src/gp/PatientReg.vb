@@ -166,11 +166,11 @@ Partial Public Class PatientReg
     ''' </summary>
     Public NewColumn As New DataGridViewComboBoxColumn
     ''' <summary>
-    ''' Unlike class1 below, this is not instantiated here, so it is Nothing until something assigns
+    ''' Unlike permissions below, this is not instantiated here, so it is Nothing until something assigns
     ''' it.
     ''' </summary>
     Public fage As Age
-    Public class1 As New Class2
+    Public permissions As New PermissionCheck
     Public empid As Integer
     Public p1 As Integer
     Public s1 As Integer

@@ -5,7 +5,7 @@ Public Class Refferingletter
     Inherits System.Windows.Forms.Form
     Dim objshelper As New gp.vellenix.Data.SqlHelper
     Public edit As String
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Private Sub cmbpatientname_SelectedIndexChanged(ByVal sender As System.Object, _
             ByVal e As System.EventArgs) _
             Handles cmbpatientname.SelectedIndexChanged
@@ -112,7 +112,7 @@ Public Class Refferingletter
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' One "Certificates" permission check covers both insert and update.
-            If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") = True Then
+            If permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") = True Then
                 Dim comm As New SqlClient.SqlCommand
                 Dim qry As String
                 ' The adapters at load leave the connection closed; ExecuteNonQuery needs it open.

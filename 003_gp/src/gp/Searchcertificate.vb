@@ -7,7 +7,7 @@ Namespace gp
 ''' </summary>
 Public Class Searchcertificate
     Dim objshelper As New vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Public whichreport As String
 
     Private Sub Searchcertificate_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -90,7 +90,7 @@ Public Class Searchcertificate
 
     Private Sub btnedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnedit.Click
         Try
-            If Not class1.ChkUserPermissionEdit(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
+            If Not permissions.ChkUserPermissionEdit(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 MessageBox.Show("Please Contact Your Administrator")
                 Exit Sub
             End If
@@ -129,7 +129,7 @@ Public Class Searchcertificate
 
     Private Sub btndelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
         Try
-            If Not class1.ChkUserPermissionDelete(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
+            If Not permissions.ChkUserPermissionDelete(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 MessageBox.Show("Please Contact Your Administrator")
                 Exit Sub
             End If

@@ -8,7 +8,7 @@ Namespace gp
 Public Class Sickness
     Dim objshelper As New vellenix.Data.SqlHelper
     Public edit As String
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
 
     Private Sub Sickness_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
@@ -71,7 +71,7 @@ Public Class Sickness
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
+            If permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") Then
                 If objshelper.con.State = ConnectionState.Closed Then
                     objshelper.con.Open()
                 End If

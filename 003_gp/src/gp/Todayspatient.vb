@@ -8,7 +8,7 @@ Public Class Todayspatient
     Dim objshelper As New vellenix.Data.SqlHelper
     Dim chkbox As New CheckBox
     Dim SerialPort1 As New System.IO.Ports.SerialPort
-    Private class1 As New Class2()
+    Private permissions As New PermissionCheck()
     Private Sub Todayspatient_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
 

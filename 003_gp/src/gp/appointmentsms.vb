@@ -4,7 +4,7 @@ Public Class appointmentsms
     Dim objsqlhelper As New vellenix.Data.SqlHelper
     Public fage As Age
     Public smsflag As Integer
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Dim sql As String
     Public stati As Integer
     Private Sub appointmentsms_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

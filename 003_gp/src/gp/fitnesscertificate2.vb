@@ -2,7 +2,7 @@ Namespace gp
 Public Class fitnesscertificate2
     Dim objshelper As New vellenix.Data.SqlHelper
     Public edit As String
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Private Sub fitnesscertificate2_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dispose()
     End Sub
@@ -98,7 +98,7 @@ Public Class fitnesscertificate2
 
         Try
             ' Without save permission nothing is written and no print preview opens.
-            If class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") = True Then
+            If permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Certificates", "True", "True") = True Then
                 Dim myCommand As New SqlClient.SqlCommand
                 Dim strsql As String
                 If edit = "" Then

@@ -9,7 +9,7 @@ Namespace gp
 ''' </summary>
 Public Class medicinepurchaseform
     Dim objsqlhelper As New vellenix.Data.SqlHelper
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
 
     Private Sub medicinepurchaseform_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
@@ -151,7 +151,7 @@ Public Class medicinepurchaseform
 
     Private Sub ButtonSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSave.Click
         Try
-            If Not class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "Purchase Medicine", "True", "True") Then
+            If Not permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "Purchase Medicine", "True", "True") Then
                 MessageBox.Show("Please Contact Your Administrator")
                 Exit Sub
             End If

@@ -11,7 +11,7 @@ Public Class opdreceipt
     ''' Every query on this form goes through objsqlhelper.con.
     ''' </summary>
     Dim objsqlhelper As New gp.vellenix.Data.SqlHelper
-    Public class1 As New Class2
+    Public permissions As New PermissionCheck
     ''' <summary>
     ''' One column instance for the form. A DataGridViewColumn can belong to only one grid, and
     ''' adding it twice throws.
@@ -584,7 +584,7 @@ Public Class opdreceipt
         Try
             ' Saving needs the OPDReceipt save permission for the logged-in user named in
             ' MDIMain.lbluname.
-            If Me.class1.ChkUserPermissionSave(MDIMain.lbluname.Text, "OPDReceipt", "True", "True") = True Then
+            If Me.permissions.ChkUserPermissionSave(MDIMain.lbluname.Text, "OPDReceipt", "True", "True") = True Then
                 Dim da As New SqlClient.SqlDataAdapter
                 Dim ds As New DataSet
                 ' A stored row with this receipt number decides between update and a fresh insert.
@@ -654,7 +654,7 @@ Public Class opdreceipt
     ''' </summary>
     Private Sub btnedit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnedit.Click
         Try
-            If Me.class1.ChkUserPermissionEdit(MDIMain.lbluname.Text, "OPDReceipt", "True", "True") = True Then
+            If Me.permissions.ChkUserPermissionEdit(MDIMain.lbluname.Text, "OPDReceipt", "True", "True") = True Then
                 Dim da As New SqlClient.SqlDataAdapter
                 Dim ds As New DataSet
                 da = New SqlClient.SqlDataAdapter("Select language from setting where id=6", objsqlhelper.con)
@@ -682,7 +682,7 @@ Public Class opdreceipt
     ''' </summary>
     Private Sub btndelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btndelete.Click
         Try
-            If Me.class1.ChkUserPermissionDelete(MDIMain.lbluname.Text, "OPDReceipt", "True", "True") = True Then
+            If Me.permissions.ChkUserPermissionDelete(MDIMain.lbluname.Text, "OPDReceipt", "True", "True") = True Then
                 Dim da As New SqlClient.SqlDataAdapter
                 Dim ds As New DataSet
                 da = New SqlClient.SqlDataAdapter("Select language from setting where id=6", objsqlhelper.con)
@@ -865,7 +865,7 @@ Public Class opdreceipt
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' Opening registration needs the PatientRegistration permission, not OPDReceipt.
-            If Me.class1.ChkUserPermission(MDIMain.lbluname.Text, "PatientRegistration", "true") Then
+            If Me.permissions.ChkUserPermission(MDIMain.lbluname.Text, "PatientRegistration", "true") Then
                 PatientReg.p1 = 0
                 PatientReg.ShowDialog()
             Else

@@ -3,7 +3,7 @@ Public Class userpermssion
     Dim sqlh As New vellenix.Data.SqlHelper
     Dim chkbox As New CheckBox
     Dim dt As New DataTable
-    Dim class1 As New Class2
+    Dim permissions As New PermissionCheck
     Public Sub clear()
         txtusername.Text = ""
         txtuserpasword.Text = ""

@@ -3,7 +3,7 @@ Imports gp.vellenix.Data
 Imports System.DBNull
 
 Namespace gp
-Public Class Class2
+Public Class PermissionCheck
     Dim objclscommonfun As Object
     Public objfrm As Form
     Dim objhelper As New gp.vellenix.Data.SqlHelper
