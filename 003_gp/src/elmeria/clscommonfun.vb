@@ -85,10 +85,10 @@ Public Class clscommonfun
 
                         Case "ComboBox"
                             If isedit = False Then
-                                strValue = strValue + "'" + Strings.Format((TryCast(objecttype, ComboBox).Text), "").Replace("'", "''") + "',"
+                                strValue = strValue + "'" + TryCast(objecttype, ComboBox).Text.Replace("'", "''") + "',"
                                 strgetcol += "[" & objecttype.Tag & "]" & ","
                             Else
-                                strValue += objecttype.Tag & "='" & Strings.Format((TryCast(objecttype, ComboBox).Text), "").Replace("'", "''") + "',"
+                                strValue += objecttype.Tag & "='" & TryCast(objecttype, ComboBox).Text.Replace("'", "''") + "',"
                             End If
 
 
@@ -105,7 +105,7 @@ Public Class clscommonfun
                         Case "ListBox"
                             If isedit = False Then
                                 strValue = strValue + "'"
-                                For i As Integer = 0 To Strings.Format(((TryCast(objecttype, ListBox).SelectedItems.Count) - 1), "") Step 1
+                                For i As Integer = 0 To TryCast(objecttype, ListBox).SelectedItems.Count - 1 Step 1
                                     strValue = strValue + Strings.Format(TryCast(objecttype, ListBox).SelectedItems(i), "").Replace("'", "''") + ","
                                 Next
                                 strValue = strValue.TrimEnd(",")
@@ -114,7 +114,7 @@ Public Class clscommonfun
                                 strgetcol += "[" & objecttype.Tag & "]" & ","
                             Else
                                 strValue += objecttype.Tag & "='"
-                                For i As Integer = 0 To Strings.Format(((TryCast(objecttype, ListBox).SelectedItems.Count) - 1), "") Step 1
+                                For i As Integer = 0 To TryCast(objecttype, ListBox).SelectedItems.Count - 1 Step 1
                                     strValue = strValue + Strings.Format(TryCast(objecttype, ListBox).SelectedItems(i), "").Replace("'", "''") + ","
                                 Next
                                 strValue = strValue.TrimEnd(",")
