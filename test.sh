@@ -1,8 +1,8 @@
 #!/bin/bash
 # Builds everything and runs the tests: the SQL Server stand-in (stubs/sqlserver) starts on
 # 127.0.0.1:$OPD_TEST_PORT (default 14334, the port the tests' App.config names) with a new database
-# from 003_gp/src/Database/gp.sql and a new machine registry (so the trial gate starts afresh), then
-# NUnit runs 003_gp/tests under Xvfb; the SMS gateway stand-in (stubs/smsgateway) takes their messages
+# from gp/src/Database/gp.sql and a new machine registry (so the trial gate starts afresh), then
+# NUnit runs gp/tests under Xvfb; the SMS gateway stand-in (stubs/smsgateway) takes their messages
 # on 127.0.0.1:$OPD_TEST_SMS_PORT (default 14380) and logs them to $OPD_SMS_LOG.
 # Extra arguments go to nunit3-console (e.g. --where "class =~ Start").
 # Ends with a line "N passed, N failed".
@@ -11,15 +11,15 @@ here=$(cd "$(dirname "$0")" && pwd)
 port=${OPD_TEST_PORT:-14334}
 smsport=${OPD_TEST_SMS_PORT:-14380}
 work=$(mktemp -d /tmp/opd-test.XXXXXX)
-dotnet build "$here/003_gp/tests/App.Tests.vbproj" -nologo -v:q
-dotnet build "$here/001_AxACTIVEX3DX3Lib/example/Example.csproj" -nologo -v:q
+dotnet build "$here/gp/tests/App.Tests.vbproj" -nologo -v:q
+dotnet build "$here/AxACTIVEX3DX3Lib/example/Example.csproj" -nologo -v:q
 dotnet build "$here/stubs/sqlserver/SqlServerStandIn.csproj" -c Release -o "$work/sqlserver" -nologo -v:q
-out=$here/003_gp/tests/bin/Debug/net48
+out=$here/gp/tests/bin/Debug/net48
 gcc -shared -fPIC -o "$out/libwininet.so" "$here/stubs/wininet/wininet.c"
 sed -i "s/127\.0\.0\.1,[0-9]*/127.0.0.1,$port/g; s/127\.0\.0\.1:[0-9]*/127.0.0.1:$smsport/g" "$out/App.Tests.dll.config"
 
 dotnet "$work/sqlserver/SqlServerStandIn.dll" --port "$port" --db "$work/gp.sqlite" \
-  --init "$here/003_gp/src/Database/gp.sql" > "$work/sqlserver.log" 2>&1 &
+  --init "$here/gp/src/Database/gp.sql" > "$work/sqlserver.log" 2>&1 &
 server=$!
 python3 "$here/stubs/smsgateway/smsgateway.py" --port "$smsport" --log "$work/sms.log" > "$work/smsgateway.log" 2>&1 &
 sms=$!
