@@ -103,7 +103,7 @@ Public Class Dignosissummary
 
                         cmdstr = "INSERT INTO [finaldiag]([findg],[visitid],[patientid],[patientname],[address],[area],[city],[contact],[vdate])VALUES(@findg,@visitid,@patientid,@patientname,@address,@area,@city,@contact,@vdate)"
                         cmd = New SqlCommand(cmdstr, objshelper.con)
-                        cmd.Parameters.AddWithValue("@findg", fulltextsplit(k).ToString.ToString.Trim)
+                        cmd.Parameters.AddWithValue("@findg", fulltextsplit(k).ToString.Trim)
                         cmd.Parameters.AddWithValue("@visitid", "" & ds.Tables(0).Rows(j)("id"))
                         cmd.Parameters.AddWithValue("@patientid", "" & ds.Tables(0).Rows(j)("patientid"))
                         ' Each field is a separate lookup per diagnosis. The leading "" & turns

@@ -227,16 +227,16 @@ Public Class Frmserarchpatient
                     ' The view's own spelling: Mono looks grid columns up by name with case.
                     CType(MDIMain.ActiveMdiChild, OPD).txtpatientid.Text = grdpatientdetails.Item("Patientid", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtpatientname.Text = grdpatientdetails.Item("PatientName", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).dtpregdt.Text = grdpatientdetails.Item("RegDate", grdpatientdetails.CurrentRow.Index).Value.ToString.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).dtpregdt.Text = grdpatientdetails.Item("RegDate", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtage.Text = grdpatientdetails.Item("Age", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtdays.Text = grdpatientdetails.Item("days", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtmonth.Text = grdpatientdetails.Item("month", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).CMBGENDER.Text = grdpatientdetails.Item("Gender", grdpatientdetails.CurrentRow.Index).Value.ToString
                     CType(MDIMain.ActiveMdiChild, OPD).txtrelation.Text = grdpatientdetails.Item("Relation", grdpatientdetails.CurrentRow.Index).Value.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).txtfamilyid.Text = grdpatientdetails.Item("Familyid", grdpatientdetails.CurrentRow.Index).Value.ToString.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).cmbOccupation.Text = grdpatientdetails.Item("Occupation", grdpatientdetails.CurrentRow.Index).Value.ToString.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).TextBoxAadhar.Text = grdpatientdetails.Item("aadhar", grdpatientdetails.CurrentRow.Index).Value.ToString.ToString
-                    CType(MDIMain.ActiveMdiChild, OPD).TextBoxRation.Text = grdpatientdetails.Item("ration", grdpatientdetails.CurrentRow.Index).Value.ToString.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).txtfamilyid.Text = grdpatientdetails.Item("Familyid", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).cmbOccupation.Text = grdpatientdetails.Item("Occupation", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).TextBoxAadhar.Text = grdpatientdetails.Item("aadhar", grdpatientdetails.CurrentRow.Index).Value.ToString
+                    CType(MDIMain.ActiveMdiChild, OPD).TextBoxRation.Text = grdpatientdetails.Item("ration", grdpatientdetails.CurrentRow.Index).Value.ToString
                     ' Address and habit fields are blanked before their own blocks run. If those
                     ' blocks throw partway, the remaining fields show empty instead of the
                     ' previous patient's values.

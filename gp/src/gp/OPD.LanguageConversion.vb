@@ -151,7 +151,7 @@ Partial Public Class OPD
             frm.Label1.Text = txtpatientid.Text
             frm.lbldoctorid.Text = CStr(id)
             frm.visitid.Text = txtvisitno.Text
-            frm.refname = CType(cmbreferedto.Text, String)
+            frm.refname = cmbreferedto.Text
             frm.reporttext.Text = "case"
             frm.Show()
             ContextMenuStrip1.Close()

@@ -973,7 +973,7 @@ Public Class frmmedicinemaster
     ''' </summary>
     Private Sub cmbdrug_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbdrug.Leave
         Try
-            cmbdrug.Text = StrConv(CStr(cmbdrug.Text), VbStrConv.Uppercase)
+            cmbdrug.Text = StrConv(cmbdrug.Text, VbStrConv.Uppercase)
         Catch ex As Exception
 
         End Try
