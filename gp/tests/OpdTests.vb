@@ -11,9 +11,6 @@ Public Class OpdTests
     <SetUp>
     Public Sub SetUp()
         Ui.Reset()
-        ' The vaccine button's picture OPD loads from beside the program, where the build puts it.
-        Dim shipped As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(gp.OPD).Assembly.Location), "a12df")
-        If Not IO.File.Exists(Application.StartupPath & "/a12df") Then IO.File.Copy(shipped, Application.StartupPath & "/a12df")
     End Sub
 
     ''' <summary>A doctor and two medicines named with g; returns the doctor's name.</summary>

@@ -156,6 +156,10 @@ Public Module Ui
 
     Private Sub Start()
         If ticker Is Nothing Then
+            ' The vaccine button's picture OPD loads from beside the program, where the build puts it;
+            ' here the program is the test runner, and any fixture may open OPD first.
+            Dim shipped As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(gp.OPD).Assembly.Location), "a12df")
+            If Not IO.File.Exists(Application.StartupPath & "/a12df") Then IO.File.Copy(shipped, Application.StartupPath & "/a12df")
             ticker = New Timer With {.Interval = 40}
             ticker.Start()
         End If
