@@ -234,6 +234,20 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub APartPaidVisitShowsTheUnpaidAmountOfAPatientWithNoAccountEntries()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Dim opd As gp.OPD = OpenOpd()
+        opd.txtpatientname.Text = "Pat " & g
+        opd.cmbdoctor.Text = "Dr " & g
+        AddCharge(opd, "Consultation", "200")
+        opd.txtpaid.Text = "50"
+        Save(opd)
+        Assert.That(opd.unpaidamnt.Text, [Is].EqualTo("Unpaid amount :  150"))
+        Assert.That(opd.unpaidamnt.Visible, [Is].True)
+    End Sub
+
+    <Test>
     Public Sub EscapeAnsweredNoKeepsOpdOpenAndDoesNotAskToExitTheProgram()
         Dim opd As gp.OPD = OpenOpd()
         Ui.Answer(DialogResult.No, DialogResult.No)
@@ -381,6 +395,20 @@ Public Class OpdTests
         opd.TextBoxOperationDetails.Text = "Second"
         opd.ButtonSaveOperationTemp.PerformClick()
         Assert.That(Db.Table("select templatedetails from OperationTemplate where templatename=@p0", "OT" & g).Rows.Cast(Of DataRow).Select(Function(r) r(0)), [Is].EqualTo({"Second"}))
+    End Sub
+
+    <Test>
+    Public Sub AVisitWithoutAProcedureTypeLeavesTheLaterProcedureNamesInTheList()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Db.Exec("insert into visitdetails (patientid, proceduretype) values (0, NULL)")
+        Db.Exec("insert into visitdetails (patientid, proceduretype) values (0, @p0)", "Proc " & g)
+        Try
+            Dim opd As gp.OPD = OpenOpd()
+            opd.fillprocedurename()
+            Assert.That(opd.cmbprocedurename.Items.Cast(Of Object).Select(Function(i) i.ToString()), Has.Member("Proc " & g))
+        Finally
+            Db.Exec("delete from visitdetails where patientid=0 and (proceduretype is null or proceduretype=@p0)", "Proc " & g)
+        End Try
     End Sub
 
     <Test>

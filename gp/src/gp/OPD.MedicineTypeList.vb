@@ -61,6 +61,7 @@ Partial Public Class OPD
                 End If
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -142,8 +143,8 @@ Partial Public Class OPD
             cmbprocedurename.Items.Clear()
             Dim i As Integer
             For i = 0 To ds.Tables(0).Rows.Count - 1
-                ' Blank procedure types are left out of the list.
-                If Not ds.Tables(0).Rows(i)("proceduretype") = "" Then
+                ' Blank and NULL procedure types are left out of the list.
+                If Not ds.Tables(0).Rows(i)("proceduretype") & "" = "" Then
                     cmbprocedurename.Items.Add(ds.Tables(0).Rows(i)("proceduretype"))
                 End If
             Next
@@ -481,9 +482,8 @@ Partial Public Class OPD
             da.SelectCommand.Parameters.AddWithValue("@pid", txtpatientid.Text)
             ds.Clear()
             da.Fill(ds)
-            ' If paidunpaid has no rows for this patient, sum returns NULL and this assignment
-            ' throws. The label then keeps its previous state.
-            Dim unpaidtmp As Integer = ds.Tables(0).Rows(0)("unpaid")
+            ' If paidunpaid has no rows for this patient, sum returns NULL, which counts as 0.
+            Dim unpaidtmp As Integer = Val(ds.Tables(0).Rows(0)("unpaid") & "")
 
             ' For example, receipts with 200 and 100 unpaid plus 50 in paidunpaid give 350.
             Dim totalu As Integer = unpaidamount + unpaidtmp
