@@ -193,6 +193,24 @@ Public Class OpdTests
     End Sub
 
     <Test>
+    Public Sub ASaveWhoseVisitAndReceiptFailForAnUnknownDoctorIsNotReportedAsSaved()
+        Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+        Masters(g)
+        Dim opd As gp.OPD = OpenOpd()
+        NewVisit(opd, g)
+        Assert.That(Ui.Messages, Has.Member("Saved successfully"))
+        ' The stored patient, then a new one, with a doctor's name not in the master.
+        opd.cmbdoctor.Text = "Dr Typo " & g
+        Save(opd)
+        Assert.That(Ui.Messages, [Is].Not.Empty.And.No.Member("Saved successfully"), "a stored patient")
+        Ui.CallPrivate(opd, "pboxnewpatient_Click", opd.pboxnewpatient, EventArgs.Empty)
+        opd.txtpatientname.Text = "Next " & g
+        opd.cmbdoctor.Text = "Dr Typo " & g
+        Save(opd)
+        Assert.That(Ui.Messages, [Is].Not.Empty.And.No.Member("Saved successfully"), "a new patient")
+    End Sub
+
+    <Test>
     Public Sub APlainVisitIsNotAdmittedAndTheNextPatientStartsWithAnEmptyInPatientTab()
         Dim g As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Masters(g)

@@ -197,37 +197,38 @@ Partial Public Class OPD
                 End If
                 ' The stored patient's number, which every row of the visit refers to.
                 txtpatientid.Text = objsqlhelper.getsingle("select max(id) from patientmast")
+                Dim saved As Boolean = True
                 Try
-                    Savevisit()
+                    saved = Savevisit() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
                 Try
-                    updatereceiptdetails()
+                    saved = updatereceiptdetails() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
                 Try
-                    saveprescriptiondetails()
+                    saved = saveprescriptiondetails() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
                 Try
-                    inpatientsavedata()
+                    saved = inpatientsavedata() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
                 Try
                     saveinvest()
                 Catch ex As Exception
-
+                    saved = False
                 End Try
                 Try
-                    savevitals()
+                    saved = savevitals() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
-                MsgBox("Saved successfully", MsgBoxStyle.Information, "Save Patient")
+                If saved Then MsgBox("Saved successfully", MsgBoxStyle.Information, "Save Patient")
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -371,7 +372,7 @@ Partial Public Class OPD
             cmd.ExecuteNonQuery()
             Return True
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
         Return False
     End Function

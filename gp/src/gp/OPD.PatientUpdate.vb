@@ -138,9 +138,9 @@ Partial Public Class OPD
             cmd.Parameters.AddWithValue("@visitid", txtvisitno.Text)
             cmd.ExecuteNonQuery()
 
-            saveprescriptiondetails()
+            Return saveprescriptiondetails()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Function
 
@@ -193,21 +193,22 @@ Partial Public Class OPD
                 objsqlhelper.con.Open()
             End If
             cmd.ExecuteNonQuery()
-            ' The function returns True only after the update has run. Any failure returns the
-            ' default False without a message.
+            ' The function returns True only after the update has run. Any failure shows its
+            ' message and returns the default False.
             Return True
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Function
 
     'Payment
     Public Function updatereceiptdetails() As Boolean
+        Dim tran As SqlTransaction = Nothing
         Try
             Dim i As Integer
             i = 0
-            ' With an empty receipt number, nothing is written and the default False is returned.
+            ' With an empty receipt number, nothing is written and True is returned.
             If receiptno.Text <> "" Then
                 Dim myDA As SqlDataAdapter
                 myDA = New SqlDataAdapter()
@@ -215,14 +216,16 @@ Partial Public Class OPD
                 myDS = New DataSet
                 Dim doctorid As Integer
                 ' An unknown doctor name makes Rows(0) throw here, before the delete. The function
-                ' then returns False and leaves the existing receipt lines in place.
+                ' then shows the message, returns False and leaves the existing receipt lines in
+                ' place.
                 myDA = New SqlDataAdapter("select id from doctmast where name=@name", objsqlhelper.con)
                 myDA.SelectCommand.Parameters.AddWithValue("@name", cmbdoctor.Text)
                 myDS.Clear()
                 myDA.Fill(myDS)
                 doctorid = myDS.Tables(0).Rows(0)("id")
 
-                ' The receipt's lines are replaced as a whole. An empty grid deletes them all and
+                ' The receipt's lines are replaced as a whole, in one transaction, so a failed
+                ' insert leaves the stored lines as they were. An empty grid deletes them all and
                 ' still returns True.
                 sql = " delete from ReceiptDetails where receiptno=@receiptno"
                 Dim cmd1 As New SqlCommand(sql, objsqlhelper.con)
@@ -230,6 +233,8 @@ Partial Public Class OPD
                 If objsqlhelper.con.State = ConnectionState.Closed Then
                     objsqlhelper.con.Open()
                 End If
+                tran = objsqlhelper.con.BeginTransaction()
+                cmd1.Transaction = tran
                 cmd1.ExecuteNonQuery()
                 If DataGridViewReceipt.Rows.Count > 0 Then
                     For i = 0 To DataGridViewReceipt.Rows.Count - 1
@@ -238,7 +243,7 @@ Partial Public Class OPD
 
 
                         Dim cmd As New SqlCommand
-                        cmd = New SqlCommand(sql, objsqlhelper.con)
+                        cmd = New SqlCommand(sql, objsqlhelper.con, tran)
                         cmd.Parameters.AddWithValue("@PatientID", txtpatientid.Text)
                         cmd.Parameters.AddWithValue("@visitid", txtvisitno.Text)
                         cmd.Parameters.AddWithValue("@receiptno", receiptno.Text)
@@ -261,9 +266,12 @@ Partial Public Class OPD
                         cmd.ExecuteNonQuery()
                     Next
                 End If
-                Return True
+                tran.Commit()
             End If
+            Return True
         Catch ex As Exception
+            If tran IsNot Nothing Then tran.Rollback()
+            MsgBox(ex.Message)
             Return False
         End Try
     End Function
@@ -278,53 +286,55 @@ Partial Public Class OPD
 
     ''' <summary>
     ''' Each save step has its own Try, so a failure in one step still lets the later steps run. The
-    ''' success message depends only on Validation, not on what the steps return.
+    ''' success message is shown only when no step threw or returned False; a failing step shows
+    ''' its own message.
     ''' </summary>
     Public Sub updatepatient1()
         Try
             If Validation() = True Then
+                Dim saved As Boolean = True
                 Try
-                    updatepatientmast()
+                    saved = updatepatientmast() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
 
                 Try
-                    updatevisit()
+                    saved = updatevisit() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
                 Try
-                    updatereceiptdetails()
+                    saved = updatereceiptdetails() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
 
 
                 Try
-                    updateprescriptiondetails()
+                    saved = updateprescriptiondetails() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
                 Try
-                    inpatientupdatedata()
+                    saved = inpatientupdatedata() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
                 Try
                     saveinvest()
                 Catch ex As Exception
-
+                    saved = False
                 End Try
 
                 Try
-                    savevitals()
+                    saved = savevitals() And saved
                 Catch ex As Exception
-
+                    saved = False
                 End Try
 
 
-                MsgBox("Saved successfully", MsgBoxStyle.Information, "Save Patient")
+                If saved Then MsgBox("Saved successfully", MsgBoxStyle.Information, "Save Patient")
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -169,8 +169,8 @@ Partial Public Class OPD
     End Sub
 
     ''' <summary>
-    ''' Returns True only after an existing visit is updated. The insert path through Savevisit and
-    ''' every error return False.
+    ''' Returns True after an existing visit is updated, or Savevisit's result when a new one is
+    ''' inserted. Every error returns False.
     ''' </summary>
     Public Function updatevisit() As Boolean
         Try
@@ -196,7 +196,7 @@ Partial Public Class OPD
             ' Zero means no visit has this number, so a new visit is inserted instead.
             If visitid = 0 Then
 
-                Savevisit()
+                updatevisit = Savevisit()
 
             Else
                 ' An unticked follow-up box stores an empty string, not NULL.
