@@ -341,6 +341,7 @@ Public Class MasterAdminTests
         del.dgvuser.CurrentCell = del.dgvuser.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells(0).Value) = user).Cells(0)
         Click(del, "btndelete_Click")
         Assert.That(Db.Scalar("select count(*) from UserPermissionMast where username=@p0", user), [Is].EqualTo(0))
+        Assert.That(del.dgvuser.Rows.Cast(Of DataGridViewRow).Select(Function(r) Convert.ToString(r.Cells(0).Value)), Has.None.EqualTo(user), "the deleted user leaves the list")
         Assert.That(Ui.Messages, [Is].EqualTo({"User Saved Successfully", "Current password is not correct", "Password changed successfully",
             "Are you sure want to delete the user =" & user, "Are you sure want to delete the user =" & user, "User Deleted successfully"}))
     End Sub

@@ -51,6 +51,7 @@ Public Class DeleteUserForm
                     ' O'Neil becomes O''Neil.
                     objsqlhelper.ExecuteNonQuery(SqlHelper.strCon, "delete from UserPermissionMast  where [username]='" + dgvuser("username", dgvuser.CurrentRow.Index).Value.ToString.Replace("'", "''") + "'", Nothing, Nothing)
                     MessageBox.Show("User Deleted successfully", "Delete User")
+                    fillgrid()
                 End If
             End If
 
