@@ -188,6 +188,10 @@ Public Class AccountPurchaseTests
         Ui.Pump()
         Dim fu As gp.FormFamilyUnpaidOnly = Ui.Open(Of gp.FormFamilyUnpaidOnly)()
         Assert.That(Lines(fu.DataGridView1), Has.Some.StartWith(fid & "|Shah " & g & "|250|0"))
+        Dim rows As List(Of DataGridViewRow) = fu.DataGridView1.Rows.Cast(Of DataGridViewRow)().ToList()
+        Dim totals As DataGridViewRow = rows.Find(Function(r) Convert.ToString(r.Cells("familyname").Value) = "Total")
+        Assert.That(totals, [Is].Not.Null, "the totals get a row of their own")
+        Assert.That(Val(Convert.ToString(totals.Cells("paid").Value)), [Is].EqualTo(rows.Where(Function(r) r.Index < totals.Index).Sum(Function(r) Val(Convert.ToString(r.Cells("paid").Value)))))
     End Sub
 
     ''' <summary>Receipt: new for a picked patient, saved, loaded again and changed, previewed, deleted.</summary>
