@@ -151,7 +151,7 @@ Public Class threeregister
             xlWorkSheet.Columns.AutoFit()
             ' Column B holds the Date column of the select.
             xlWorkSheet.Range("B:B").NumberFormat = "DD-MM-YYYY"
-            Dim strFileName As String = "3C_Register" + ".xls"
+            Dim strFileName As String = System.IO.Path.Combine(xlApp.DefaultFilePath, "3C_Register" + ".xls")
             Dim bFileExist As Boolean = False
             Try
                 Dim fs As System.IO.FileStream = System.IO.File.OpenWrite(strFileName)
@@ -170,7 +170,7 @@ Public Class threeregister
             xlApp.Visible = True
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
