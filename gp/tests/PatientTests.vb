@@ -175,6 +175,20 @@ Public Class PatientTests
     End Sub
 
     <Test>
+    Public Sub SaveOfANewPatientLeavesAPatientSavedMeanwhileElsewhereUnderTheShownId()
+        Main()
+        Dim f = Registration()
+        f.txtpatientname.Text = "MINE " & g
+        ' Another desk saves its patient first and gets the ID this screen still shows.
+        Db.Exec("insert into patientmast (patientname, regdate, age, gender, address) values (@p0, '01-12-2026', '30', 'MALE', 'Addr')", "THEIRS " & g)
+        f.txtpatientid.Text = Db.Scalar("select max(id) from patientmast where patientname=@p0", "THEIRS " & g).ToString()
+        Ui.Answer(DialogResult.No)
+        f.btnsave.PerformClick()
+        Assert.That(Db.Scalar("select count(*) from patientmast where patientname=@p0", "THEIRS " & g), [Is].EqualTo(1), "the other desk's patient is kept")
+        Assert.That(Db.Scalar("select count(*) from patientmast where patientname=@p0", "MINE " & g), [Is].EqualTo(1), "this one is added")
+    End Sub
+
+    <Test>
     Public Sub SearchFindsByNamePartsInAnyOrderByContactAndByFamily()
         Main()
         Visit("KUMAR " & g & " RAM", Today, Today, "Completed", 0)

@@ -215,8 +215,8 @@ Partial Public Class PatientReg
         Try
             objclscommonfun = New clscommonfun
             objclscommonfun.AddRecords(Me)
-            ' The ID is only the next free number at this moment. Saving decides insert or update
-            ' by looking this ID up again.
+            ' The ID is only the next free number at this moment. Saving a new registration takes
+            ' it again, then decides insert or update by looking it up.
             txtpatientid.Text = Getid("select max(id) from patientmast")
             txtpatientname.Text = ""
             ' Value, not Text: Mono's picker reads Text only in its display format, without the time.
@@ -245,6 +245,9 @@ Partial Public Class PatientReg
                 If objsqlhelper.con.State = ConnectionState.Closed Then
                     objsqlhelper.con.Open()
                 End If
+                ' The timer runs only for a new registration; its next free ID is taken afresh here,
+                ' so a patient saved meanwhile at another desk under the shown ID is not updated.
+                If Timer1.Enabled Then txtpatientid.Text = Getid("select max(id) from patientmast")
                 Timer1.Enabled = False
                 Dim myDS As New DataSet
                 Dim myAdapter As New SqlDataAdapter
