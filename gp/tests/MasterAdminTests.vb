@@ -402,6 +402,26 @@ Public Class MasterAdminTests
         Assert.That(Ui.Messages.First(), [Is].EqualTo("Please select Page and Username"))
     End Sub
 
+    <Test>
+    Public Sub SettingsKeepTheLocalDefaultDoctorWhenNoDoctorIsChosen()
+        Dim file As String = IO.Path.Combine(Application.StartupPath, "ddnm.dg")
+        Dim before As String = If(IO.File.Exists(file), IO.File.ReadAllText(file), Nothing)
+        IO.File.WriteAllText(file, "DrKept")
+        Try
+            Dim st As New gp.Setting
+            st.Show()
+            Ui.Pump()
+            Ui.Messages.Clear()
+            st.cmbdruser.Text = "admin" : st.cmbdoctor.Text = ""
+            Click(st, "GlassButton7_Click")
+            st.Close()
+            Assert.That(IO.File.ReadAllText(file), [Is].EqualTo("DrKept"))
+            Assert.That(Ui.Messages, [Is].EqualTo({"Please select username or doctor"}))
+        Finally
+            If before Is Nothing Then IO.File.Delete(file) Else IO.File.WriteAllText(file, before)
+        End Try
+    End Sub
+
     ' ---- Job 16: utility ----
 
     <Test>

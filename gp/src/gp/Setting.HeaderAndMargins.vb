@@ -60,6 +60,7 @@ Partial Public Class Setting
             ' doctor are chosen.
             If cmbdruser.Text = "" Or cmbdoctor.Text = "" Then
                 MsgBox("Please select username or doctor")
+                Exit Sub
             Else
                 ' Keeps one defaultdata row per username: an existing row is updated, otherwise a
                 ' new one is inserted.
@@ -81,10 +82,10 @@ Partial Public Class Setting
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-
+            Exit Sub
         End Try
-        ' This block runs whether or not the database step above succeeded, so the local file is
-        ' written and the success message shown even after a database error was reported.
+        ' This block runs only after the database step above succeeded, so the local file and the
+        ' success message follow a stored default doctor.
         Try
 
             If System.IO.File.Exists(System.Windows.Forms.Application.StartupPath & "\ddnm.dg") = True Then
