@@ -170,6 +170,20 @@ Public Class CertificateTests
     End Sub
 
     <Test>
+    Public Sub MedicalFitnessOpensASavedCertificateForAUserWithoutADefaultDoctor()
+        Dim name As String = Unique("MedEdit")
+        Dim pid As String = NewPatient(name)
+        Db.Exec("insert into certificate2(pid,pname,type,age,cdate,time,mark,ht,wt,bmi,pulse,bp,blood,doctor) values(@p0,@p1,'Male','40',@p2,'','Scar','170','70',24.2,'80','120/80','O+','DrCert')", pid, name, Today.ToShortDateString())
+        Global.My.MyProject.Forms.MDIMain.lbluname.Text = Unique("clerk")
+        Dim f As gp.fitnesscertificate2 = Global.My.MyProject.Forms.fitnesscertificate2
+        f.edit = Db.Scalar("select max(id) from certificate2 where pid=@p0", pid).ToString()
+        f.Show() : Ui.Pump()
+        Assert.That({f.txtpatient.Text, f.txtmark.Text, f.cmbdoctor.Text}, [Is].EqualTo({name, "Scar", "DrCert"}))
+        Assert.That(f.cmbdoctor.Items.Contains("DrCert"), "every doctor is listed")
+        f.Close()
+    End Sub
+
+    <Test>
     Public Sub ReferringLetterNamesTheChosenReferenceDoctor()
         Dim name As String = Unique("Ref")
         Dim pid As String = NewPatient(name)
